@@ -1,0 +1,4 @@
+Partial Class mdiPrincipal
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,560 @@
+Partial Public Class poa_telrelin
+    Inherits Global.System.Data.DataSet
+    
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Public Class vsProyectos_ActividadesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of vsProyectos_ActividadesRow)
+        
+        Private columnId_Proyecto As Global.System.Data.DataColumn
+        
+        Private columnId_Objetivo_Especifico As Global.System.Data.DataColumn
+        
+        Private columnId_Meta As Global.System.Data.DataColumn
+        
+        Private columnId_Actividad As Global.System.Data.DataColumn
+        
+        Private columnNum_Actividad As Global.System.Data.DataColumn
+        
+        Private columnActividad As Global.System.Data.DataColumn
+        
+        Private columnMedida As Global.System.Data.DataColumn
+        
+        Private columnProgramada As Global.System.Data.DataColumn
+        
+        Private columnEnero As Global.System.Data.DataColumn
+        
+        Private columnFebrero As Global.System.Data.DataColumn
+        
+        Private columnMarzo As Global.System.Data.DataColumn
+        
+        Private columnAbril As Global.System.Data.DataColumn
+        
+        Private columnMayo As Global.System.Data.DataColumn
+        
+        Private columnJunio As Global.System.Data.DataColumn
+        
+        Private columnJulio As Global.System.Data.DataColumn
+        
+        Private columnAgosto As Global.System.Data.DataColumn
+        
+        Private columnSeptiembre As Global.System.Data.DataColumn
+        
+        Private columnOctubre As Global.System.Data.DataColumn
+        
+        Private columnNoviembre As Global.System.Data.DataColumn
+        
+        Private columnDiciembre As Global.System.Data.DataColumn
+        
+        Private columnCantidad As Global.System.Data.DataColumn
+        
+        Private columnModifico As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "vsProyectos_Actividades"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Id_ProyectoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Proyecto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Id_Objetivo_EspecificoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Objetivo_Especifico
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Id_MetaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Meta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Id_ActividadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId_Actividad
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Num_ActividadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNum_Actividad
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ActividadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActividad
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MedidaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMedida
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ProgramadaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProgramada
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property EneroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEnero
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FebreroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFebrero
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MarzoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarzo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AbrilColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAbril
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MayoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMayo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property JunioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJunio
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property JulioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJulio
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AgostoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAgosto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property SeptiembreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSeptiembre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property OctubreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOctubre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property NoviembreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNoviembre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property DiciembreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDiciembre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CantidadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCantidad
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ModificoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnModifico
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As vsProyectos_ActividadesRow
+            Get
+                Return CType(Me.Rows(index),vsProyectos_ActividadesRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event vsProyectos_ActividadesRowChanging As vsProyectos_ActividadesRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event vsProyectos_ActividadesRowChanged As vsProyectos_ActividadesRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event vsProyectos_ActividadesRowDeleting As vsProyectos_ActividadesRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event vsProyectos_ActividadesRowDeleted As vsProyectos_ActividadesRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub AddvsProyectos_ActividadesRow(ByVal row As vsProyectos_ActividadesRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function AddvsProyectos_ActividadesRow( _
+                    ByVal Id_Proyecto As Integer,  _
+                    ByVal Id_Objetivo_Especifico As Integer,  _
+                    ByVal Id_Meta As Integer,  _
+                    ByVal Num_Actividad As String,  _
+                    ByVal Actividad As String,  _
+                    ByVal Medida As String,  _
+                    ByVal Programada As Integer,  _
+                    ByVal Enero As Integer,  _
+                    ByVal Febrero As Integer,  _
+                    ByVal Marzo As Integer,  _
+                    ByVal Abril As Integer,  _
+                    ByVal Mayo As Integer,  _
+                    ByVal Junio As Integer,  _
+                    ByVal Julio As Integer,  _
+                    ByVal Agosto As Integer,  _
+                    ByVal Septiembre As Integer,  _
+                    ByVal Octubre As Integer,  _
+                    ByVal Noviembre As Integer,  _
+                    ByVal Diciembre As Integer,  _
+                    ByVal Cantidad As Integer,  _
+                    ByVal Modifico As String) As vsProyectos_ActividadesRow
+            Dim rowvsProyectos_ActividadesRow As vsProyectos_ActividadesRow = CType(Me.NewRow,vsProyectos_ActividadesRow)
+            Dim columnValuesArray() As Object = New Object() {Id_Proyecto, Id_Objetivo_Especifico, Id_Meta, Nothing, Num_Actividad, Actividad, Medida, Programada, Enero, Febrero, Marzo, Abril, Mayo, Junio, Julio, Agosto, Septiembre, Octubre, Noviembre, Diciembre, Cantidad, Modifico}
+            rowvsProyectos_ActividadesRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowvsProyectos_ActividadesRow)
+            Return rowvsProyectos_ActividadesRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function FindById_ProyectoId_Objetivo_EspecificoId_MetaId_Actividad(ByVal Id_Proyecto As Integer, ByVal Id_Objetivo_Especifico As Integer, ByVal Id_Meta As Integer, ByVal Id_Actividad As Integer) As vsProyectos_ActividadesRow
+            Return CType(Me.Rows.Find(New Object() {Id_Proyecto, Id_Objetivo_Especifico, Id_Meta, Id_Actividad}),vsProyectos_ActividadesRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As vsProyectos_ActividadesDataTable = CType(MyBase.Clone,vsProyectos_ActividadesDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New vsProyectos_ActividadesDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnId_Proyecto = MyBase.Columns("Id_Proyecto")
+            Me.columnId_Objetivo_Especifico = MyBase.Columns("Id_Objetivo_Especifico")
+            Me.columnId_Meta = MyBase.Columns("Id_Meta")
+            Me.columnId_Actividad = MyBase.Columns("Id_Actividad")
+            Me.columnNum_Actividad = MyBase.Columns("Num_Actividad")
+            Me.columnActividad = MyBase.Columns("Actividad")
+            Me.columnMedida = MyBase.Columns("Medida")
+            Me.columnProgramada = MyBase.Columns("Programada")
+            Me.columnEnero = MyBase.Columns("Enero")
+            Me.columnFebrero = MyBase.Columns("Febrero")
+            Me.columnMarzo = MyBase.Columns("Marzo")
+            Me.columnAbril = MyBase.Columns("Abril")
+            Me.columnMayo = MyBase.Columns("Mayo")
+            Me.columnJunio = MyBase.Columns("Junio")
+            Me.columnJulio = MyBase.Columns("Julio")
+            Me.columnAgosto = MyBase.Columns("Agosto")
+            Me.columnSeptiembre = MyBase.Columns("Septiembre")
+            Me.columnOctubre = MyBase.Columns("Octubre")
+            Me.columnNoviembre = MyBase.Columns("Noviembre")
+            Me.columnDiciembre = MyBase.Columns("Diciembre")
+            Me.columnCantidad = MyBase.Columns("Cantidad")
+            Me.columnModifico = MyBase.Columns("Modifico")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnId_Proyecto = New Global.System.Data.DataColumn("Id_Proyecto", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Proyecto)
+            Me.columnId_Objetivo_Especifico = New Global.System.Data.DataColumn("Id_Objetivo_Especifico", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Objetivo_Especifico)
+            Me.columnId_Meta = New Global.System.Data.DataColumn("Id_Meta", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Meta)
+            Me.columnId_Actividad = New Global.System.Data.DataColumn("Id_Actividad", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId_Actividad)
+            Me.columnNum_Actividad = New Global.System.Data.DataColumn("Num_Actividad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNum_Actividad)
+            Me.columnActividad = New Global.System.Data.DataColumn("Actividad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActividad)
+            Me.columnMedida = New Global.System.Data.DataColumn("Medida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMedida)
+            Me.columnProgramada = New Global.System.Data.DataColumn("Programada", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProgramada)
+            Me.columnEnero = New Global.System.Data.DataColumn("Enero", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEnero)
+            Me.columnFebrero = New Global.System.Data.DataColumn("Febrero", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFebrero)
+            Me.columnMarzo = New Global.System.Data.DataColumn("Marzo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarzo)
+            Me.columnAbril = New Global.System.Data.DataColumn("Abril", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAbril)
+            Me.columnMayo = New Global.System.Data.DataColumn("Mayo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMayo)
+            Me.columnJunio = New Global.System.Data.DataColumn("Junio", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJunio)
+            Me.columnJulio = New Global.System.Data.DataColumn("Julio", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJulio)
+            Me.columnAgosto = New Global.System.Data.DataColumn("Agosto", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAgosto)
+            Me.columnSeptiembre = New Global.System.Data.DataColumn("Septiembre", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSeptiembre)
+            Me.columnOctubre = New Global.System.Data.DataColumn("Octubre", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOctubre)
+            Me.columnNoviembre = New Global.System.Data.DataColumn("Noviembre", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNoviembre)
+            Me.columnDiciembre = New Global.System.Data.DataColumn("Diciembre", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiciembre)
+            Me.columnCantidad = New Global.System.Data.DataColumn("Cantidad", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCantidad)
+            Me.columnModifico = New Global.System.Data.DataColumn("Modifico", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnModifico)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId_Proyecto, Me.columnId_Objetivo_Especifico, Me.columnId_Meta, Me.columnId_Actividad}, true))
+            Me.columnId_Proyecto.AllowDBNull = false
+            Me.columnId_Objetivo_Especifico.AllowDBNull = false
+            Me.columnId_Meta.AllowDBNull = false
+            Me.columnId_Actividad.AutoIncrement = true
+            Me.columnId_Actividad.AutoIncrementSeed = -1
+            Me.columnId_Actividad.AutoIncrementStep = -1
+            Me.columnId_Actividad.AllowDBNull = false
+            Me.columnId_Actividad.ReadOnly = true
+            Me.columnNum_Actividad.AllowDBNull = false
+            Me.columnNum_Actividad.MaxLength = 6
+            Me.columnActividad.AllowDBNull = false
+            Me.columnActividad.MaxLength = 200
+            Me.columnMedida.AllowDBNull = false
+            Me.columnMedida.MaxLength = 50
+            Me.columnProgramada.AllowDBNull = false
+            Me.columnCantidad.AllowDBNull = false
+            Me.columnModifico.AllowDBNull = false
+            Me.columnModifico.MaxLength = 3
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewvsProyectos_ActividadesRow() As vsProyectos_ActividadesRow
+            Return CType(Me.NewRow,vsProyectos_ActividadesRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New vsProyectos_ActividadesRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(vsProyectos_ActividadesRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent vsProyectos_ActividadesRowChanged(Me, New vsProyectos_ActividadesRowChangeEvent(CType(e.Row,vsProyectos_ActividadesRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent vsProyectos_ActividadesRowChanging(Me, New vsProyectos_ActividadesRowChangeEvent(CType(e.Row,vsProyectos_ActividadesRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent vsProyectos_ActividadesRowDeleted(Me, New vsProyectos_ActividadesRowChangeEvent(CType(e.Row,vsProyectos_ActividadesRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent vsProyectos_ActividadesRowDeleting(Me, New vsProyectos_ActividadesRowChangeEvent(CType(e.Row,vsProyectos_ActividadesRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemovevsProyectos_ActividadesRow(ByVal row As vsProyectos_ActividadesRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As poa_telrelin = New poa_telrelin()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "vsProyectos_ActividadesDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+End Class

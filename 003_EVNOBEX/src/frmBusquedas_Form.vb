@@ -523,6 +523,15 @@ Public Class frmBusquedas_Form
         End If
     End Sub
 
+    ''' <summary>
+    ''' Manda el reporte a pantalla o impresora con los registros que deja el filtro de la busqueda.
+    ''' </summary>
+    Private Sub _VistaPreliminar_Imprimir(ByVal _Imprimir_A As NorveLor.Data_Table.enumImprimir)
+        Dim _Data_Table As New NorveLor.Data_Table
+        _Data_Table._Imprimir_A_CrystalReports(vRs_Datos, vReporte, Me.Text, _Imprimir_A, vParametros_RPT, vImpresora, vImpresora_Margenes)
+        _Data_Table = Nothing
+    End Sub
+
     'Procedimiento que muestra la ayuda dela busqueda
     Private Sub cmdAyuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAyuda.Click
         MsgBox("1.- Puede agregar filtros a su busqueda, por medio de los botones Mas y Menos" _

@@ -57,4 +57,57 @@ Module mdl
     Public _POA_VisionEstrategica_PDI As String = "2018"
 #End Region
 
+#Region "Estructuras"
+    ''' <summary>
+    ''' Usuario que accedio al sistema (frmAcceso). Id_Sucursal guarda la dependencia del usuario; "0" = todas.
+    ''' </summary>
+    Public Structure strucUsuario
+        Dim Id_Usuario As String
+        Dim Nick As String
+        Dim Nombre As String
+        Dim Tipo_Usuario As String
+        Dim Password As String
+        Dim Id_Sucursal As String
+    End Structure
+
+    ''' <summary>
+    ''' Datos de la Empresa (procedimiento _Empresa).
+    ''' </summary>
+    Public Structure strucEmpresa
+        Dim Representante As String
+        Dim Nombre_Comercial As String
+        Dim Nombre_Fiscal As String
+        Dim RFC As String
+        Dim Domicilio As String
+        Dim Colonia As String
+        Dim Ciudad As String
+        Dim Estado As String
+        Dim CP As String
+        Dim Eslogan As String
+        Dim Direccion_IP As String
+        Dim Fecha_Instalacion As Date
+        Dim Licencia As String
+        Dim Fecha_Caducidad As Date
+    End Structure
+
+    ''' <summary>
+    ''' Sucursal actual (procedimiento _Cat_Sucursales_Actual).
+    ''' </summary>
+    Public Structure strucSucursales
+        Dim Id_Sucursal As String
+        Dim Sucursal As String
+        Dim Representante As String
+        Dim RFC As String
+        Dim Domicilio As String
+        Dim Colonia As String
+        Dim Ciudad As String
+        Dim Estado As String
+        Dim CP As String
+        Dim Eslogan As String
+        Dim Logo As Image
+        Dim Direccion_IP As String
+        Dim Activo As Boolean
+    End Structure
+#End Region
+
 End Module

@@ -942,6 +942,106 @@ Module mdlFunciones
         End If
     End Function
     ''' <summary>
+    ''' Genera un reporte de Crystal Reports con los registros de la tabla, o, si se indica la busqueda
+    ''' (_Busqueda con su campo clave), muestra frmBusquedas_Form sobre esos registros, desde donde se
+    ''' puede seleccionar, imprimir o exportar.
+    ''' </summary>
+    ''' <param name="_rptReporte">Reporte a mostrar</param>
+    ''' <param name="_Rs_Datos">Registros del reporte (se toman los de su DefaultView)</param>
+    ''' <param name="_Titulo">Titulo del reporte (Subtitulo_01) y de la ventana</param>
+    ''' <param name="_Subtitulo">Segundo subtitulo del reporte (Subtitulo_02)</param>
+    ''' <param name="_Imprimir_A">Pantalla, impresora o preguntar</param>
+    ''' <param name="_Busqueda">Configuracion de la busqueda; sin campo clave no hay busqueda</param>
+    ''' <param name="_Parametros_RPT">Parametros del reporte, despues de los del encabezado</param>
+    ''' <param name="_Impresora">Impresora a la que se manda el reporte</param>
+    ''' <param name="_Impresora_Margenes">Margenes del papel</param>
+    ''' <param name="_SubReportes">Datos de los subreportes, por su nombre</param>
+    ''' <returns>El valor del campo clave del registro seleccionado en la busqueda; "" si no se selecciono</returns>
+    Friend Function __Generar_Reporte(ByVal _rptReporte As CrystalDecisions.CrystalReports.Engine.ReportDocument, ByRef _Rs_Datos As DataTable, _
+                                      ByVal _Titulo As String, Optional ByVal _Subtitulo As String = "", _
+                                      Optional ByVal _Imprimir_A As Data_Table.enumImprimir = Data_Table.enumImprimir.Pantalla, _
+                                      Optional ByVal _Busqueda As strucGenerar_Busqueda = Nothing, _
+                                      Optional ByVal _Parametros_RPT() As Procedimientos.strucParametros = Nothing, _
+                                      Optional ByVal _Impresora As String = Nothing, _
+                                      Optional ByVal _Impresora_Margenes() As Data_Table.struc_Impresion_Margenes = Nothing, _
+                                      Optional ByVal _SubReportes() As Data_Table.struc_SubReportes = Nothing) As String
+        __Generar_Reporte = ""
+
+        'Parametros del encabezado de los reportes (Titulo_Empresa, Subtitulo_01, Subtitulo_02, Sucursal), luego los del llamador
+        Dim _Parametros As New List(Of Procedimientos.strucParametros)
+        Dim _Parametro As New Procedimientos.strucParametros
+        _Parametro.Agregar_Parametros("Titulo_Empresa", _Empresa.Nombre_Comercial) : _Parametros.Add(_Parametro)
+        _Parametro.Agregar_Parametros("Subtitulo_01", _Titulo) : _Parametros.Add(_Parametro)
+        _Parametro.Agregar_Parametros("Subtitulo_02", _Subtitulo) : _Parametros.Add(_Parametro)
+        _Parametro.Agregar_Parametros("Sucursal", _Sucursal.Sucursal) : _Parametros.Add(_Parametro)
+        If Not IsNothing(_Parametros_RPT) Then
+            For Each _Parametro In _Parametros_RPT
+                ' Las posiciones que el llamador no lleno no tienen nombre
+                If Not String.IsNullOrEmpty(_Parametro.Nombre) Then _Parametros.Add(_Parametro)
+            Next
+        End If
+
+        If String.IsNullOrEmpty(_Busqueda.vId_Campo) Then
+            Dim _Data_Table As New Data_Table
+            _Data_Table._Imprimir_A_CrystalReports(_Rs_Datos, _rptReporte, _Titulo, _Imprimir_A, _Parametros.ToArray, _Impresora, _Impresora_Margenes, _SubReportes)
+            _Data_Table = Nothing
+        Else
+            ' La busqueda filtra y ordena la vista de la tabla; al terminar se deja como estaba
+            Dim _Filtro As String = _Rs_Datos.DefaultView.RowFilter
+            Dim _Orden As String = _Rs_Datos.DefaultView.Sort
+            Dim _Frm As New frmBusquedas_Form
+
+            _Frm.Text = _Titulo
+            _Frm._Configuracion_Busqueda(_Rs_Datos, _rptReporte, _Busqueda.vId_Campo, _Busqueda.vNo_Campo_Ordenar, _Busqueda.vOrdenar, _
+                                         _Busqueda.vSeleccionar, _Busqueda.vImprimir, _Busqueda.vExportar, _Sucursal.Sucursal, _
+                                         _Busqueda.vGrid_Formato, _Parametros.ToArray, _Impresora, _Impresora_Margenes)
+            _Frm.ShowDialog()
+            If Not IsNothing(_Frm._Registro_Seleccionado) Then __Generar_Reporte = _Frm._Registro_Seleccionado
+            _Frm.Close()
+            _Frm.Dispose()
+            _Frm = Nothing
+
+            _Rs_Datos.DefaultView.RowFilter = _Filtro
+            _Rs_Datos.DefaultView.Sort = _Orden
+        End If
+        _Parametros = Nothing
+    End Function
+    ''' <summary>
+    ''' Genera el reporte con los registros que regresa un procedimiento almacenado. Si se pide
+    ''' exportar, imprimir o seleccionar, los registros se muestran antes en frmBusquedas_Form.
+    ''' </summary>
+    ''' <param name="_Exportar">La busqueda permite exportar a Excel</param>
+    ''' <param name="_Imprimir">La busqueda permite imprimir</param>
+    ''' <param name="_Seleccionar">La busqueda permite seleccionar un registro</param>
+    ''' <param name="_Id_Campo">Campo cuyo valor regresa la busqueda</param>
+    ''' <param name="_Procedimiento">Procedimiento almacenado que regresa los registros</param>
+    ''' <param name="_Grid_Formato">Columnas de la busqueda</param>
+    ''' <param name="_Parametros_SP">Parametros del procedimiento almacenado</param>
+    Friend Function __Generar_Reporte(ByVal _Exportar As Boolean, ByVal _Imprimir As Boolean, ByVal _Seleccionar As Boolean, _
+                                      ByVal _rptReporte As CrystalDecisions.CrystalReports.Engine.ReportDocument, ByVal _Id_Campo As String, _
+                                      ByVal _Procedimiento As String, ByVal _Titulo As String, ByVal _Subtitulo As String, _
+                                      ByVal _Imprimir_A As Data_Table.enumImprimir, ByVal _Grid_Formato() As Data_Grid.struc_Estilo_Columna, _
+                                      ByVal _Parametros_RPT() As Procedimientos.strucParametros, ByVal _Parametros_SP() As Procedimientos.strucParametros, _
+                                      Optional ByVal _Impresora As String = Nothing, _
+                                      Optional ByVal _Impresora_Margenes() As Data_Table.struc_Impresion_Margenes = Nothing, _
+                                      Optional ByVal _SubReportes() As Data_Table.struc_SubReportes = Nothing) As String
+        Dim _Tablas As New Procedimientos
+        Dim _Tabla As New DataTable
+        Dim _Busqueda As New strucGenerar_Busqueda
+        __Generar_Reporte = ""
+
+        _Tablas._Obtener_Datos(_Tabla, _Conexion, _Procedimiento, _Parametros_SP, True, Nothing)
+        If _Tablas._Exito = -1 Then
+            MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Titulo)
+        Else
+            If _Exportar Or _Imprimir Or _Seleccionar Then _Busqueda._Agregar(_Id_Campo, -1, True, _Exportar, _Imprimir, _Seleccionar, _Grid_Formato)
+            __Generar_Reporte = __Generar_Reporte(_rptReporte, _Tabla, _Titulo, _Subtitulo, _Imprimir_A, _Busqueda, _Parametros_RPT, _Impresora, _Impresora_Margenes, _SubReportes)
+        End If
+        _Tabla.Dispose()
+        _Tabla = Nothing
+        _Tablas = Nothing
+    End Function
+    ''' <summary>
     ''' Configurar el formulario de las busquedas en el datagrid
     ''' </summary>
     ''' <remarks>

@@ -86,7 +86,7 @@ Public Class frmAcceso
             If _Acceso_Ok = True Then
                 Dim DtGestion As New DataTable
                 Dim Opc As New NorveLor.Procedimientos
-                Opc._Obtener_Datos(DtGestion, _Conexion, "SELECT * FROM Cat_Gestiones WHERE (Id_Gestion=" & cboGestiones._Valor & ")")
+                Opc._Obtener_Datos(DtGestion, _Conexion, "SELECT * FROM Cat_Gestiones WHERE (Id_Gestion=" & cboGestiones._Valor & ")", Nothing, False)
                 If Opc._Exito = -1 Then
                     MsgBox(Opc._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 ElseIf DtGestion.Rows.Count = 0 Then
@@ -117,7 +117,7 @@ Public Class frmAcceso
         Dim dtGestiones As New DataTable
         Dim clsProcedimientos As New NorveLor.Procedimientos
 
-        clsProcedimientos._Obtener_Datos(dtGestiones, _Conexion, "SELECT * FROM Cat_Gestiones order by Id_Gestion desc")
+        clsProcedimientos._Obtener_Datos(dtGestiones, _Conexion, "SELECT * FROM Cat_Gestiones order by Id_Gestion desc", Nothing, False)
 
         If clsProcedimientos._Exito = -1 Then
             MsgBox(clsProcedimientos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)

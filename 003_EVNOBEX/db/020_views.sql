@@ -2,7 +2,7 @@
 -- with the columns each dataset lists, built from the tables of 010_tables.sql.
 SET NAMES utf8mb4;
 
-CREATE OR REPLACE VIEW `vsAyuda` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsAyuda` AS
 SELECT
     t.`Id_Ayuda` AS `Id_Ayuda`,
     t.`Tema` AS `Tema`,
@@ -10,14 +10,14 @@ SELECT
     t.`Descripcion` AS `Descripcion`
 FROM `Ayuda` t;
 
-CREATE OR REPLACE VIEW `vsCat_Beneficiarios` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Beneficiarios` AS
 SELECT
     t.`Id_Beneficiario` AS `Id_Beneficiario`,
     t.`Beneficiario` AS `Beneficiario`,
     t.`Modifico` AS `Modifico`
 FROM `Cat_Beneficiarios` t;
 
-CREATE OR REPLACE VIEW `vsCat_Capitulos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Capitulos` AS
 SELECT
     t.`Id_Capitulo` AS `Id_Capitulo`,
     t.`Num_Capitulo` AS `Num_Capitulo`,
@@ -26,7 +26,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Capitulos` t;
 
-CREATE OR REPLACE VIEW `vsCat_Colonias` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Colonias` AS
 SELECT
     t.`Id_Colonia` AS `Id_Colonia`,
     t.`Pais` AS `Pais`,
@@ -37,7 +37,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Colonias` t;
 
-CREATE OR REPLACE VIEW `vsCat_Dependencias` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Dependencias` AS
 SELECT
     t.`Id_DES_EDU` AS `Id_DES_EDU`,
     t.`Id_Dependencia` AS `Id_Dependencia`,
@@ -56,7 +56,7 @@ SELECT
     e.`DES_EDU` AS `DES_EDU`
 FROM Cat_Dependencias t LEFT JOIN Cat_DES_EDU e ON e.Id_DES_EDU = t.Id_DES_EDU;
 
-CREATE OR REPLACE VIEW `vsCat_DES_EDU` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_DES_EDU` AS
 SELECT
     t.`Id_DES_EDU` AS `Id_DES_EDU`,
     t.`Num_DES_EDU` AS `Num_DES_EDU`,
@@ -64,7 +64,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_DES_EDU` t;
 
-CREATE OR REPLACE VIEW `vsCat_Fuentes` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Fuentes` AS
 SELECT
     t.`Id_Fuente` AS `Id_Fuente`,
     t.`Num_Fuente` AS `Num_Fuente`,
@@ -73,14 +73,14 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Fuentes` t;
 
-CREATE OR REPLACE VIEW `vsCat_Funciones` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Funciones` AS
 SELECT
     t.`Id_Funcion` AS `Id_Funcion`,
     t.`Funcion` AS `Funcion`,
     t.`Modifico` AS `Modifico`
 FROM `Cat_Funciones` t;
 
-CREATE OR REPLACE VIEW `vsCat_Localidades` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Localidades` AS
 SELECT
     t.`Id_Region` AS `Id_Region`,
     t.`Id_Municipio` AS `Id_Municipio`,
@@ -90,7 +90,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Localidades` t;
 
-CREATE OR REPLACE VIEW `vsCat_Medidas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Medidas` AS
 SELECT
     t.`Id_Medida` AS `Id_Medida`,
     t.`Clasificacion` AS `Clasificacion`,
@@ -98,7 +98,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Medidas` t;
 
-CREATE OR REPLACE VIEW `vsCat_Municipios` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Municipios` AS
 SELECT
     t.`Id_Region` AS `Id_Region`,
     t.`Id_Municipio` AS `Id_Municipio`,
@@ -109,7 +109,7 @@ SELECT
     r.`Region` AS `Region`
 FROM Cat_Municipios t JOIN Cat_Regiones r ON r.Id_Region = t.Id_Region;
 
-CREATE OR REPLACE VIEW `vsCat_Partidas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Partidas` AS
 SELECT
     t.`Id_Partida` AS `Id_Partida`,
     t.`Num_Partida` AS `Num_Partida`,
@@ -119,7 +119,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Partidas` t;
 
-CREATE OR REPLACE VIEW `vsCat_Politicas_Institucionales` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Politicas_Institucionales` AS
 SELECT
     t.`Id_Funcion` AS `Id_Funcion`,
     t.`Id_Politica` AS `Id_Politica`,
@@ -128,7 +128,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Politicas_Institucionales` t;
 
-CREATE OR REPLACE VIEW `vsCat_Programas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Programas` AS
 SELECT
     t.`Id_Programa` AS `Id_Programa`,
     t.`Num_Programa` AS `Num_Programa`,
@@ -139,7 +139,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM Cat_Programas t LEFT JOIN Cat_Funciones f ON f.Id_Funcion = t.Id_Funcion;
 
-CREATE OR REPLACE VIEW `vsCat_Proveedores` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Proveedores` AS
 SELECT
     t.`Id_Proveedor` AS `Id_Proveedor`,
     t.`Num_Proveedor` AS `Num_Proveedor`,
@@ -151,7 +151,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Proveedores` t;
 
-CREATE OR REPLACE VIEW `vsCat_Proyectos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Proyectos` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Num_Proyecto` AS `Num_Proyecto`,
@@ -161,7 +161,7 @@ SELECT
     d.`Dependencia` AS `Dependencia`
 FROM Cat_Proyectos t LEFT JOIN Cat_Dependencias d ON d.Num_Dependencia = t.Num_Dependencia;
 
-CREATE OR REPLACE VIEW `vsCat_Regiones` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Regiones` AS
 SELECT
     t.`Id_Region` AS `Id_Region`,
     t.`Num_Region` AS `Num_Region`,
@@ -169,7 +169,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Regiones` t;
 
-CREATE OR REPLACE VIEW `vsCat_Subdependencias` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Subdependencias` AS
 SELECT
     t.`Id_Dependencia` AS `Id_Dependencia`,
     t.`Id_Subdependencia` AS `Id_Subdependencia`,
@@ -186,7 +186,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Subdependencias` t;
 
-CREATE OR REPLACE VIEW `vsCat_Subfuentes` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Subfuentes` AS
 SELECT
     t.`Id_Fuente` AS `Id_Fuente`,
     t.`Id_Subfuente` AS `Id_Subfuente`,
@@ -195,7 +195,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Subfuentes` t;
 
-CREATE OR REPLACE VIEW `vsCat_Subprogramas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Subprogramas` AS
 SELECT
     t.`Id_Subprograma` AS `Id_Subprograma`,
     t.`Num_Subprograma` AS `Num_Subprograma`,
@@ -204,7 +204,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Subprogramas` t;
 
-CREATE OR REPLACE VIEW `vsCat_Sucursales` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Sucursales` AS
 SELECT
     t.`Id_Sucursal` AS `Id_Sucursal`,
     t.`Sucursal` AS `Sucursal`,
@@ -222,7 +222,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Sucursales` t;
 
-CREATE OR REPLACE VIEW `vsCat_Tipos_Usuarios` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Tipos_Usuarios` AS
 SELECT
     t.`Id_Tipo_Usuario` AS `Id_Tipo_Usuario`,
     t.`Tipo_Usuario` AS `Tipo_Usuario`,
@@ -230,7 +230,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Cat_Tipos_Usuarios` t;
 
-CREATE OR REPLACE VIEW `vsCat_Usuarios` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsCat_Usuarios` AS
 SELECT
     t.`Id_Usuario` AS `Id_Usuario`,
     t.`Clave_Usuario` AS `Clave_Usuario`,
@@ -250,7 +250,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM Cat_Usuarios t LEFT JOIN Cat_Dependencias d ON d.Id_Dependencia = t.Id_Dependencia;
 
-CREATE OR REPLACE VIEW `vsConfiguraciones` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsConfiguraciones` AS
 SELECT
     t.`Configurar` AS `Configurar`,
     t.`Valor` AS `Valor`,
@@ -260,7 +260,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Configuraciones` t;
 
-CREATE OR REPLACE VIEW `vsEmpresa` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsEmpresa` AS
 SELECT
     t.`Representante` AS `Representante`,
     t.`Nombre_Comercial` AS `Nombre_Comercial`,
@@ -279,7 +279,7 @@ SELECT
     t.`Licencia` AS `Licencia`
 FROM `Empresa` t;
 
-CREATE OR REPLACE VIEW `vsProyectos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos` AS
 SELECT
     p.`Id_Proyecto` AS `Id_Proyecto`,
     p.`Num_Proyecto` AS `Num_Proyecto`,
@@ -326,7 +326,7 @@ SELECT
     p.`Modifico` AS `Modifico`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia;
 
-CREATE OR REPLACE VIEW `vsProyectos_Actividades` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Actividades` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Objetivo_Especifico` AS `Id_Objetivo_Especifico`,
@@ -352,7 +352,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM Proyectos_Actividades t;
 
-CREATE OR REPLACE VIEW `vsProyectos_Adjuntos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Adjuntos` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Adjunto` AS `Id_Adjunto`,
@@ -364,7 +364,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Proyectos_Adjuntos` t;
 
-CREATE OR REPLACE VIEW `vsProyectos_Beneficiarios` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Beneficiarios` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Beneficiario` AS `Beneficiario`,
@@ -375,7 +375,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Proyectos_Beneficiarios` t;
 
-CREATE OR REPLACE VIEW `vsProyectos_Concentrados` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Concentrados` AS
 SELECT
     p.`Id_Proyecto` AS `Id_Proyecto`,
     p.`Num_Proyecto` AS `Num_Proyecto`,
@@ -401,7 +401,7 @@ SELECT
     k.Capitulo_6000 AS `Capitulo_6000`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Subfuentes ps ON ps.Id_Proyecto = p.Id_Proyecto JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = ps.Id_Subfuente LEFT JOIN (SELECT pp.Id_Proyecto, SUM(pp.Costo) AS Sum_Costo, MIN(LEFT(cp.Num_Partida, 1)) AS Capitulo, SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '2' THEN pp.Costo ELSE 0 END) AS Capitulo_2000, SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '3' THEN pp.Costo ELSE 0 END) AS Capitulo_3000, SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '4' THEN pp.Costo ELSE 0 END) AS Capitulo_4000, SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '5' THEN pp.Costo ELSE 0 END) AS Capitulo_5000, SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '6' THEN pp.Costo ELSE 0 END) AS Capitulo_6000 FROM Proyectos_Partidas pp JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida GROUP BY pp.Id_Proyecto) k ON k.Id_Proyecto = p.Id_Proyecto;
 
-CREATE OR REPLACE VIEW `vsProyectos_conLineasAccion` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_conLineasAccion` AS
 SELECT
     COALESCE(l.Id_Funcion, v.Id_Funcion) AS `Id_Funcion`,
     l.`Id_Programa` AS `Id_Programa`,
@@ -412,7 +412,7 @@ SELECT
     pa.`Id_Proyecto` AS `Id_Proyecto`
 FROM Proyectos_PA_2010 pa JOIN Vision_Estrategica_PA_Linea l ON l.Id_Gestion = pa.Id_Gestion AND l.Id_Linea_Estrategica = pa.Id_Linea_Estrategica LEFT JOIN Vision_Estrategica_PA v ON v.Id_Gestion = l.Id_Gestion AND v.Id_Programa = l.Id_Programa;
 
-CREATE OR REPLACE VIEW `vsProyectos_conPartidas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_conPartidas` AS
 SELECT
     p.`Num_Proyecto` AS `Num_Proyecto`,
     p.`Clave_Presupuestal` AS `Clave_Presupuestal`,
@@ -468,7 +468,7 @@ SELECT
     pp.Costo AS `Part_Costo`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_ObjetivosEspecificos oe ON oe.Id_Proyecto = p.Id_Proyecto JOIN Proyectos_Metas me ON me.Id_Proyecto = oe.Id_Proyecto AND me.Id_Objetivo_Especifico = oe.Id_Objetivo_Especifico JOIN Proyectos_Actividades ac ON ac.Id_Proyecto = me.Id_Proyecto AND ac.Id_Objetivo_Especifico = me.Id_Objetivo_Especifico AND ac.Id_Meta = me.Id_Meta JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = ac.Id_Proyecto AND pp.Id_Objetivo_Especifico = ac.Id_Objetivo_Especifico AND pp.Id_Meta = ac.Id_Meta AND pp.Id_Actividad = ac.Id_Actividad JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida;
 
-CREATE OR REPLACE VIEW `vsProyectos_Control` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Control` AS
 SELECT
     d.`Id_Dependencia` AS `Id_Dependencia`,
     d.`Num_Dependencia` AS `Num_Dependencia`,
@@ -491,7 +491,7 @@ SELECT
     COALESCE(g.Programado, 0) AS `Programado`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia LEFT JOIN (SELECT Id_Proyecto, SUM(Costo) AS Programado FROM Proyectos_Partidas GROUP BY Id_Proyecto) g ON g.Id_Proyecto = p.Id_Proyecto;
 
-CREATE OR REPLACE VIEW `vsProyectos_Memorias` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Memorias` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Partida` AS `Id_Partida`,
@@ -501,7 +501,7 @@ SELECT
     cp.`Partida` AS `Partida`
 FROM Proyectos_Memorias t JOIN Cat_Partidas cp ON cp.Id_Partida = t.Id_Partida;
 
-CREATE OR REPLACE VIEW `vsProyectos_Memorias_Detalle` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Memorias_Detalle` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Partida` AS `Id_Partida`,
@@ -517,7 +517,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Proyectos_Memorias_Detalle` t;
 
-CREATE OR REPLACE VIEW `vsProyectos_Memorias_Reporte` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Memorias_Reporte` AS
 SELECT
     p.`Id_Proyecto` AS `Id_Proyecto`,
     p.`Num_Proyecto` AS `Num_Proyecto`,
@@ -545,7 +545,7 @@ SELECT
     md.Observaciones AS `Observaciones`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Memorias m ON m.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = m.Id_Partida JOIN Proyectos_Memorias_Detalle md ON md.Id_Proyecto = m.Id_Proyecto AND md.Id_Partida = m.Id_Partida;
 
-CREATE OR REPLACE VIEW `vsProyectos_Metas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Metas` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Objetivo_Especifico` AS `Id_Objetivo_Especifico`,
@@ -555,7 +555,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Proyectos_Metas` t;
 
-CREATE OR REPLACE VIEW `vsProyectos_ObjetivosEspecificos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_ObjetivosEspecificos` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Objetivo_Especifico` AS `Id_Objetivo_Especifico`,
@@ -570,7 +570,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM Proyectos_ObjetivosEspecificos t LEFT JOIN Cat_Subprogramas sp ON sp.Id_Subprograma = t.Id_Subprograma LEFT JOIN Cat_Programas pr ON pr.Id_Programa = t.Id_Programa;
 
-CREATE OR REPLACE VIEW `vsProyectos_PA_2010` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_PA_2010` AS
 SELECT
     pa.`Id_Proyecto` AS `Id_Proyecto`,
     l.`Id_Programa` AS `Id_Programa`,
@@ -582,7 +582,7 @@ SELECT
     pa.`Modifico` AS `Modifico`
 FROM Proyectos_PA_2010 pa JOIN Vision_Estrategica_PA_Linea l ON l.Id_Gestion = pa.Id_Gestion AND l.Id_Linea_Estrategica = pa.Id_Linea_Estrategica LEFT JOIN Vision_Estrategica_PA v ON v.Id_Gestion = l.Id_Gestion AND v.Id_Programa = l.Id_Programa;
 
-CREATE OR REPLACE VIEW `vsProyectos_Partidas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Partidas` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Objetivo_Especifico` AS `Id_Objetivo_Especifico`,
@@ -610,7 +610,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM Proyectos_Partidas t JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = t.Id_Subfuente JOIN Cat_Partidas cp ON cp.Id_Partida = t.Id_Partida;
 
-CREATE OR REPLACE VIEW `vsProyectos_PDI_2018_Objetivos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_PDI_2018_Objetivos` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Objetivo` AS `Id_Objetivo`,
@@ -621,7 +621,7 @@ SELECT
     o.`Objetivo` AS `Objetivo`
 FROM Proyectos_PDI_2018_Objetivos t JOIN Vision_Estrategica_PDI_Objetivos o ON o.Id_Objetivo = t.Id_Objetivo JOIN Vision_Estrategica_PDI_Retos r ON r.Id_Reto = t.Id_Reto JOIN Vision_Estrategica_PDI a ON a.Id_Atributo = o.Id_Atributo;
 
-CREATE OR REPLACE VIEW `vsProyectos_PDI_2018_Politicas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_PDI_2018_Politicas` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Politica` AS `Id_Politica`,
@@ -629,7 +629,7 @@ SELECT
     pi.`Politica` AS `Politica`
 FROM Proyectos_PDI_2018_Politicas t JOIN Cat_Politicas_Institucionales pi ON pi.Id_Politica = t.Id_Politica;
 
-CREATE OR REPLACE VIEW `vsProyectos_Regiones` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Regiones` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Region` AS `Region`,
@@ -638,7 +638,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Proyectos_Regiones` t;
 
-CREATE OR REPLACE VIEW `vsProyectos_Subfuentes` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Subfuentes` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Subfuente` AS `Id_Subfuente`,
@@ -648,7 +648,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM Proyectos_Subfuentes t JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = t.Id_Subfuente;
 
-CREATE OR REPLACE VIEW `vsProyectos_Subfuentes_Sumas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Subfuentes_Sumas` AS
 SELECT
     sf.`Num_Subfuente` AS `Num_Subfuente`,
     sf.`Subfuente` AS `Subfuente`,
@@ -668,7 +668,7 @@ SELECT
 FROM Proyectos_Partidas pp JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = pp.Id_Subfuente
 GROUP BY sf.Id_Subfuente, sf.Num_Subfuente, sf.Subfuente;
 
-CREATE OR REPLACE VIEW `vsProyectosPartidas_Codigos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectosPartidas_Codigos` AS
 SELECT
     pp.`Id_Proyecto` AS `Id_Proyecto`,
     pp.`Id_Partida` AS `Id_Partida`,
@@ -702,7 +702,7 @@ SELECT
 FROM Proyectos_Partidas pp JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida JOIN Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia ON p.Id_Proyecto = pp.Id_Proyecto
 GROUP BY pp.Id_Proyecto, pp.Id_Partida;
 
-CREATE OR REPLACE VIEW `vsProyectosPartidas_Resumen` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectosPartidas_Resumen` AS
 SELECT
     pp.`Id_Proyecto` AS `Id_Proyecto`,
     pp.`Id_Partida` AS `Id_Partida`,
@@ -737,7 +737,7 @@ SELECT
 FROM Proyectos_Partidas pp JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida JOIN Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia ON p.Id_Proyecto = pp.Id_Proyecto
 GROUP BY pp.Id_Proyecto, pp.Id_Partida;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_Codigos_Exportacion` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_Codigos_Exportacion` AS
 SELECT
     pr.Id_Funcion AS `FUNCION`,
     RIGHT(pr.Num_Programa, 2) AS `PROGRAMA`,
@@ -761,7 +761,7 @@ SELECT
 FROM Proyectos_Partidas pp JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida JOIN Proyectos_ObjetivosEspecificos oe ON oe.Id_Proyecto = pp.Id_Proyecto AND oe.Id_Objetivo_Especifico = pp.Id_Objetivo_Especifico JOIN Cat_Programas pr ON pr.Id_Programa = oe.Id_Programa JOIN Cat_Subprogramas sp ON sp.Id_Subprograma = oe.Id_Subprograma JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
 GROUP BY pp.Id_Proyecto, pr.Id_Funcion, pr.Num_Programa, sp.Num_Subprograma, d.Num_Dependencia, p.Num_Proyecto, cp.Num_Partida;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xCapitulo_xDependencia` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xCapitulo_xDependencia` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -780,7 +780,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY YEAR(p.Fecha_Inicial), d.Id_Dependencia;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xCapitulo_xInstitucion` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xCapitulo_xInstitucion` AS
 SELECT
     (SELECT MIN(Nombre_Comercial) FROM Empresa) AS `Institucion`,
     COUNT(DISTINCT p.Id_Proyecto) AS `Num_Proyectos`,
@@ -796,7 +796,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY YEAR(p.Fecha_Inicial);
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xCapitulo_xProyecto` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xCapitulo_xProyecto` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -820,7 +820,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY p.Id_Proyecto;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xCapitulo_xProyecto_xCodigo` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xCapitulo_xProyecto_xCodigo` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -848,7 +848,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY p.Id_Proyecto, pp.Id_Partida;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xCapitulo_xProyecto_xFuente` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xCapitulo_xProyecto_xFuente` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -875,7 +875,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida LEFT JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = pp.Id_Subfuente
 GROUP BY p.Id_Proyecto, pp.Id_Subfuente;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xCapitulo_xSubdependencia` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xCapitulo_xSubdependencia` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -897,7 +897,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY YEAR(p.Fecha_Inicial), s.Id_Subdependencia;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xCapituloSumas` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xCapituloSumas` AS
 SELECT
     pp.`Id_Proyecto` AS `Id_Proyecto`,
     SUM(pp.Costo) AS `Sum_Costo`,
@@ -905,7 +905,7 @@ SELECT
 FROM Proyectos_Partidas pp JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY pp.Id_Proyecto, LEFT(cp.Num_Partida, 1);
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xMes_xDependencia` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xMes_xDependencia` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -929,7 +929,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY YEAR(p.Fecha_Inicial), d.Id_Dependencia;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xMes_xInstitucion` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xMes_xInstitucion` AS
 SELECT
     (SELECT MIN(Nombre_Comercial) FROM Empresa) AS `Institucion`,
     COUNT(DISTINCT p.Id_Proyecto) AS `Num_Proyectos`,
@@ -950,7 +950,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY YEAR(p.Fecha_Inicial);
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xMes_xProyecto` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xMes_xProyecto` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -979,7 +979,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY p.Id_Proyecto;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xMes_xProyecto_xCodigo` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xMes_xProyecto_xCodigo` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -1012,7 +1012,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY p.Id_Proyecto, pp.Id_Partida;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xMes_xProyecto_xFuente` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xMes_xProyecto_xFuente` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -1044,7 +1044,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida LEFT JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = pp.Id_Subfuente
 GROUP BY p.Id_Proyecto, pp.Id_Subfuente;
 
-CREATE OR REPLACE VIEW `vsResumenPresupuestal_xMes_xSubdependencia` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsResumenPresupuestal_xMes_xSubdependencia` AS
 SELECT
     YEAR(p.Fecha_Inicial) AS `TELRELIN`,
     d.`Id_Dependencia` AS `Id_Dependencia`,
@@ -1071,7 +1071,7 @@ SELECT
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY YEAR(p.Fecha_Inicial), s.Id_Subdependencia;
 
-CREATE OR REPLACE VIEW `vsVision_Estrategica_PA` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsVision_Estrategica_PA` AS
 SELECT
     v.`Id_Programa` AS `Id_Programa`,
     v.`Programa` AS `Programa`,
@@ -1083,7 +1083,7 @@ SELECT
     v.`Modifico` AS `Modifico`
 FROM Vision_Estrategica_PA v LEFT JOIN Cat_Funciones f ON f.Id_Funcion = v.Id_Funcion;
 
-CREATE OR REPLACE VIEW `vsVision_Estrategica_PA_Linea` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsVision_Estrategica_PA_Linea` AS
 SELECT
     t.`Id_Programa` AS `Id_Programa`,
     t.`Id_Subprograma` AS `Id_Subprograma`,
@@ -1092,7 +1092,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM Vision_Estrategica_PA_Linea t;
 
-CREATE OR REPLACE VIEW `vsVision_Estrategica_PA_Subprograma` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsVision_Estrategica_PA_Subprograma` AS
 SELECT
     t.`Id_Programa` AS `Id_Programa`,
     t.`Id_Subprograma` AS `Id_Subprograma`,
@@ -1102,7 +1102,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM Vision_Estrategica_PA_Subprograma t;
 
-CREATE OR REPLACE VIEW `vsVision_Estrategica_PDI` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsVision_Estrategica_PDI` AS
 SELECT
     t.`Id_Atributo` AS `Id_Atributo`,
     t.`Num_Atributo` AS `Num_Atributo`,
@@ -1110,7 +1110,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Vision_Estrategica_PDI` t;
 
-CREATE OR REPLACE VIEW `vsVision_Estrategica_PDI_Objetivos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsVision_Estrategica_PDI_Objetivos` AS
 SELECT
     t.`Id_Atributo` AS `Id_Atributo`,
     t.`Id_Objetivo` AS `Id_Objetivo`,
@@ -1119,7 +1119,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Vision_Estrategica_PDI_Objetivos` t;
 
-CREATE OR REPLACE VIEW `vsVision_Estrategica_PDI_Retos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsVision_Estrategica_PDI_Retos` AS
 SELECT
     t.`Id_Atributo` AS `Id_Atributo`,
     t.`Id_Reto` AS `Id_Reto`,
@@ -1128,7 +1128,7 @@ SELECT
     t.`Modifico` AS `Modifico`
 FROM `Vision_Estrategica_PDI_Retos` t;
 
-CREATE OR REPLACE VIEW `vsProyectos_Metas_indicadores` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsProyectos_Metas_indicadores` AS
 SELECT
     t.`Id_Proyecto` AS `Id_Proyecto`,
     t.`Id_Objetivo_Especifico` AS `Id_Objetivo_Especifico`,
@@ -1144,5 +1144,5 @@ SELECT
     i3.descripcion AS `descripcion3`
 FROM Proyectos_Metas t LEFT JOIN cat_indicadores i1 ON i1.id_indicador = t.Id_Indicador1 LEFT JOIN cat_indicadores i2 ON i2.id_indicador = t.Id_Indicador2 LEFT JOIN cat_indicadores i3 ON i3.id_indicador = t.Id_Indicador3;
 
-CREATE OR REPLACE VIEW `vsExportacion_Presupuestos` AS
+CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsExportacion_Presupuestos` AS
 SELECT * FROM vsResumenPresupuestal_Codigos_Exportacion t;

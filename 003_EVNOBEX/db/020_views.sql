@@ -1,5 +1,10 @@
 -- EVNOBEX database, MariaDB dialect: the views (vs*) the typed datasets declare,
 -- with the columns each dataset lists, built from the tables of 010_tables.sql.
+-- Conventions: a nullable Dependencia/Subdependencia/Subfuente of length 106 is the number and the
+-- name joined by a space; TELRELIN is the cycle (the year of Fecha_Inicial) the budget summaries
+-- group by (the program filters them by tsCiclo, a year); capitulo N is the first digit of
+-- Num_Partida; Programado sums the budget lines, Autorizado is the project Costo. Views that no
+-- DataTable class declares yet take the columns of their table and of the names they join.
 SET NAMES utf8mb4;
 
 CREATE OR REPLACE SQL SECURITY INVOKER VIEW `vsAyuda` AS
@@ -816,7 +821,7 @@ SELECT
     SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '6' THEN pp.Costo ELSE 0 END) AS `c6000`,
     SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '7' THEN pp.Costo ELSE 0 END) AS `c7000`,
     SUM(pp.Costo) AS `Programado`,
-    (SELECT SUM(x.Costo) FROM Proyectos x JOIN Cat_Subdependencias xs ON xs.Id_Subdependencia = x.Id_Subdependencia WHERE YEAR(x.Fecha_Inicial) = YEAR(p.Fecha_Inicial) AND x.Id_Proyecto = p.Id_Proyecto) AS `Autorizado`
+    p.Costo AS `Autorizado`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY p.Id_Proyecto;
 
@@ -835,7 +840,7 @@ SELECT
     cp.`Id_Partida` AS `Id_Partida`,
     cp.`Num_Partida` AS `Num_Partida`,
     cp.`Partida` AS `Partida`,
-    CONCAT(p.Clave_Presupuestal, '-', MIN(cp.Num_Partida)) AS `Codigo_Presupuestal`,
+    CONCAT(p.Clave_Presupuestal, '-', cp.Num_Partida) AS `Codigo_Presupuestal`,
     SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '1' THEN pp.Costo ELSE 0 END) AS `c1000`,
     SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '2' THEN pp.Costo ELSE 0 END) AS `c2000`,
     SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '3' THEN pp.Costo ELSE 0 END) AS `c3000`,
@@ -844,7 +849,7 @@ SELECT
     SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '6' THEN pp.Costo ELSE 0 END) AS `c6000`,
     SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '7' THEN pp.Costo ELSE 0 END) AS `c7000`,
     SUM(pp.Costo) AS `Programado`,
-    (SELECT SUM(x.Costo) FROM Proyectos x JOIN Cat_Subdependencias xs ON xs.Id_Subdependencia = x.Id_Subdependencia WHERE YEAR(x.Fecha_Inicial) = YEAR(p.Fecha_Inicial) AND x.Id_Proyecto = p.Id_Proyecto) AS `Autorizado`
+    p.Costo AS `Autorizado`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY p.Id_Proyecto, pp.Id_Partida;
 
@@ -871,7 +876,7 @@ SELECT
     SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '6' THEN pp.Costo ELSE 0 END) AS `c6000`,
     SUM(CASE WHEN LEFT(cp.Num_Partida, 1) = '7' THEN pp.Costo ELSE 0 END) AS `c7000`,
     SUM(pp.Costo) AS `Programado`,
-    (SELECT SUM(x.Costo) FROM Proyectos x JOIN Cat_Subdependencias xs ON xs.Id_Subdependencia = x.Id_Subdependencia WHERE YEAR(x.Fecha_Inicial) = YEAR(p.Fecha_Inicial) AND x.Id_Proyecto = p.Id_Proyecto) AS `Autorizado`
+    p.Costo AS `Autorizado`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida LEFT JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = pp.Id_Subfuente
 GROUP BY p.Id_Proyecto, pp.Id_Subfuente;
 
@@ -975,7 +980,7 @@ SELECT
     SUM(pp.Noviembre) AS `Sum_Noviembre`,
     SUM(pp.Diciembre) AS `Sum_Diciembre`,
     SUM(pp.Costo) AS `Sum_Programado`,
-    (SELECT SUM(x.Costo) FROM Proyectos x JOIN Cat_Subdependencias xs ON xs.Id_Subdependencia = x.Id_Subdependencia WHERE YEAR(x.Fecha_Inicial) = YEAR(p.Fecha_Inicial) AND x.Id_Proyecto = p.Id_Proyecto) AS `Autorizado`
+    p.Costo AS `Autorizado`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY p.Id_Proyecto;
 
@@ -994,7 +999,7 @@ SELECT
     cp.`Id_Partida` AS `Id_Partida`,
     cp.`Num_Partida` AS `Num_Partida`,
     cp.`Partida` AS `Partida`,
-    CONCAT(p.Clave_Presupuestal, '-', MIN(cp.Num_Partida)) AS `Codigo_Presupuestal`,
+    CONCAT(p.Clave_Presupuestal, '-', cp.Num_Partida) AS `Codigo_Presupuestal`,
     SUM(pp.Enero) AS `Sum_Enero`,
     SUM(pp.Febrero) AS `Sum_Febrero`,
     SUM(pp.Marzo) AS `Sum_Marzo`,
@@ -1008,7 +1013,7 @@ SELECT
     SUM(pp.Noviembre) AS `Sum_Noviembre`,
     SUM(pp.Diciembre) AS `Sum_Diciembre`,
     SUM(pp.Costo) AS `Sum_Programado`,
-    (SELECT SUM(x.Costo) FROM Proyectos x JOIN Cat_Subdependencias xs ON xs.Id_Subdependencia = x.Id_Subdependencia WHERE YEAR(x.Fecha_Inicial) = YEAR(p.Fecha_Inicial) AND x.Id_Proyecto = p.Id_Proyecto) AS `Autorizado`
+    p.Costo AS `Autorizado`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida
 GROUP BY p.Id_Proyecto, pp.Id_Partida;
 
@@ -1040,7 +1045,7 @@ SELECT
     SUM(pp.Noviembre) AS `Sum_Noviembre`,
     SUM(pp.Diciembre) AS `Sum_Diciembre`,
     SUM(pp.Costo) AS `Sum_Programado`,
-    (SELECT SUM(x.Costo) FROM Proyectos x JOIN Cat_Subdependencias xs ON xs.Id_Subdependencia = x.Id_Subdependencia WHERE YEAR(x.Fecha_Inicial) = YEAR(p.Fecha_Inicial) AND x.Id_Proyecto = p.Id_Proyecto) AS `Autorizado`
+    p.Costo AS `Autorizado`
 FROM Proyectos p JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia JOIN Proyectos_Partidas pp ON pp.Id_Proyecto = p.Id_Proyecto JOIN Cat_Partidas cp ON cp.Id_Partida = pp.Id_Partida LEFT JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = pp.Id_Subfuente
 GROUP BY p.Id_Proyecto, pp.Id_Subfuente;
 

@@ -57,7 +57,7 @@ Public Class DatabaseSchemaTests
     Private Shared Function Conexion() As SqlClient.SqlConnection
         Dim Password As String = ""
         For Each Linea As String In IO.File.ReadAllLines(IO.Path.Combine(Raiz(), "stubs", "database.conf"))
-            Dim m As Text.RegularExpressions.Match = Buscar(Linea, "(?i)^\s*(?:export\s+)?\w*pass\w*\s*=\s*[""']?([^""'\s]*)")
+            Dim m As Text.RegularExpressions.Match = Buscar(Linea, "(?i)^\s*(?:export\s+)?\w*pass\w*\s*[=:]\s*[""']?([^""'\s]*)")
             If m.Success Then Password = m.Groups(1).Value
         Next
         Dim Cn As New SqlClient.SqlConnection("Data Source=127.0.0.1,1433;Initial Catalog=EVNOBEX;User ID=sa;Password=" & Password & ";Connect Timeout=30")

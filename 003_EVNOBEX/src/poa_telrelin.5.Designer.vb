@@ -3,7 +3,7 @@ Partial Public Class poa_telrelin
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableAyuda = CType(MyBase.Tables("Ayuda"),AyudaDataTable)
         If (initTable = true) Then
             If (Not (Me.tableAyuda) Is Nothing) Then

@@ -39,7 +39,7 @@ Namespace poa_telrelinTableAdapters
             End Get
         End Property
 
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Public Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 Return Me._connection
             End Get

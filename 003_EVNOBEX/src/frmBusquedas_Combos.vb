@@ -113,7 +113,7 @@ Public Class frmBusquedas_Combos
     End Sub
 
     Private Sub frmBusquedas_Combos_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        If e.KeyData = Keys.Escape Then Me.Visible = False
+        If e.KeyData = Keys.Escape Then Me.Close()
     End Sub
 
     ''' <summary>
@@ -164,12 +164,12 @@ Public Class frmBusquedas_Combos
     End Sub
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub cmdAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAgregar.Click
         _Ok_Agregar_Registro = True
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub cmdExportar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportar.Click
@@ -182,7 +182,7 @@ Public Class frmBusquedas_Combos
 
     ''' <summary>
     ''' Toma el registro actual (o el unico que quedo en la lista) y copia sus columnas al arreglo de
-    ''' encabezados. La ventana se oculta para que el llamador lea _Ok y los valores.
+    ''' encabezados. Cerrada desde ShowDialog la ventana no se destruye: el llamador lee _Ok y los valores.
     ''' </summary>
     Private Sub _Seleccionar()
         Dim _Fila As DataRowView = Nothing
@@ -197,6 +197,6 @@ Public Class frmBusquedas_Combos
             vEncabezados(i) = _Fila(vColumnas(i)).ToString
         Next
         _Ok = True
-        Me.Visible = False
+        Me.Close()
     End Sub
 End Class

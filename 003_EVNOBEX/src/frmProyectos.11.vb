@@ -120,7 +120,7 @@ Partial Public Class frmProyectos
             FROYPROY_PA.Dispose()
             FROYPROY_PA = Nothing
         Else
-            Dim FROYPROY_PA As New frmProyectos_PA_2014
+            Dim FROYPROY_PA As New frmProyectos_PA_2010
             FROYPROY_PA._Id_Proyecto = txtId_Proyecto.Text
             FROYPROY_PA.ShowDialog()
             If FROYPROY_PA._Ok Then

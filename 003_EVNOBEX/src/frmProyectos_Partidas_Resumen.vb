@@ -552,7 +552,7 @@ Public Class frmProyectos_Partidas_Resumen
 
             ' This report prints the table loaded in _Configurar, so it shows the partidas as they
             ' were when the form was configured.
-            __Generar_Reporte(New rptProyectosPartidas_Resumen, vRs_Partidas_Resumen, "Resumen de partidas", " ", Data_Table.enumImprimir.Vista_Preliminar, Nothing, Param_Configuraciones, Nothing, Nothing, Nothing)
+            __Generar_Reporte(New rptProyectosPartidas_Resumen, vRs_Partidas_Resumen, "Resumen de partidas", " ", Data_Table.enumImprimir.Pantalla, Nothing, Param_Configuraciones, Nothing, Nothing, Nothing)
 
             Parametros = Nothing
 
@@ -849,7 +849,7 @@ Public Class frmProyectos_Partidas_Resumen
 
             ' This overload receives the stored procedure name and the @Id_Proyecto parameter, not
             ' a loaded table.
-            __Generar_Reporte(False, False, False, New rptProyectosPartidas_Codigos, "x", "_ProyectosPartidas_Codigos_xIdProyecto", "Resumen por códigos programáticos", " ", Data_Table.enumImprimir.Vista_Preliminar, Nothing, Param_Configuraciones, Parametros, "", Nothing, Nothing)
+            __Generar_Reporte(False, False, False, New rptProyectosPartidas_Codigos, "x", "_ProyectosPartidas_Codigos_xIdProyecto", "Resumen por códigos programáticos", " ", Data_Table.enumImprimir.Pantalla, Nothing, Param_Configuraciones, Parametros, "", Nothing, Nothing)
 
             Parametros = Nothing
 
@@ -1122,7 +1122,7 @@ Public Class frmProyectos_Partidas_Resumen
             Parametros = New strucParametros(0) {}
             Parametros(0).Agregar_Parametros("Observaciones", Observaciones)
 
-            __Generar_Reporte(New rptProyectos_Memorias, Rs_Memoria, "MEMORIA DE CÁLCULO", " ", Data_Table.enumImprimir.Vista_Preliminar, Nothing, Parametros, Nothing, Nothing, Nothing)
+            __Generar_Reporte(New rptProyectos_Memorias, Rs_Memoria, "MEMORIA DE CÁLCULO", " ", Data_Table.enumImprimir.Pantalla, Nothing, Parametros, Nothing, Nothing, Nothing)
 
             Parametros = Nothing
         Else

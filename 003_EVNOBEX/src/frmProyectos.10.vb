@@ -19,7 +19,7 @@ Partial Public Class frmProyectos
             vRs_Folio_Siguiente = New DataTable
             vProcedimientos = New Procedimientos
             vProcedimientos._Obtener_Datos(vRs_Folio_Siguiente, _Conexion, "_Proyectos_FolioSiguiente", "@Ejercicio", Today.Year)
-            If vProcedimientos._Exito = NorveLor.Procedimientos.enumExito._Error Then
+            If vProcedimientos._Exito = enumEstatus.ConErrores Then
                 MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
             Else
                 If vRs_Folio_Siguiente.Rows.Count = 0 Then
@@ -49,7 +49,7 @@ Partial Public Class frmProyectos
                     vRs_Folio_Siguiente = New DataTable
                     vProcedimientos = New Procedimientos
                     vProcedimientos._Obtener_Datos(vRs_Folio_Siguiente, _Conexion, "_Proyectos_FolioSiguiente", "@Ejercicio", txtFecha_Inicial.Value.Year)
-                    If vProcedimientos._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                    If vProcedimientos._Exito = enumEstatus.ConErrores Then
                         MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
                     Else
                         If vRs_Folio_Siguiente.Rows.Count = 0 Then
@@ -161,7 +161,7 @@ Partial Public Class frmProyectos
             Dim vProcedimientos As New Procedimientos
 
             vProcedimientos._Obtener_Datos(vRs_Consulta, _Conexion, "_Cat_Dependencias_Buscar", "@Id_Dependencia", vForm.lstDependencias._Valor)
-            If vProcedimientos._Exito = NorveLor.Procedimientos.enumExito._Error Then
+            If vProcedimientos._Exito = enumEstatus.ConErrores Then
                 MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
             Else
                 If vRs_Consulta.Rows.Count > 0 Then
@@ -180,7 +180,7 @@ Partial Public Class frmProyectos
             vParametros(0).Agregar_Parametros("@Id_Dependencia", vForm.lstDependencias._Valor)
             vParametros(1).Agregar_Parametros("@Id_Subdependencia", cboSubdependencias._Valor)
             vProcedimientos._Obtener_Datos(vRs_Consulta, _Conexion, "_Cat_Subdependencias_Buscar", vParametros)
-            If vProcedimientos._Exito = NorveLor.Procedimientos.enumExito._Error Then
+            If vProcedimientos._Exito = enumEstatus.ConErrores Then
                 MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
             Else
                 If vRs_Consulta.Rows.Count = 0 Then
@@ -344,7 +344,7 @@ Partial Public Class frmProyectos
                         vParametros(3).Agregar_Parametros("@Costo_Total", vCosto_Fuente)
 
                         vProcedimientos._Actualizar_Datos(_Conexion, "_Proyectos_Subfuentes_Modificar_Aportacion", vParametros)
-                        If vProcedimientos._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                        If vProcedimientos._Exito = enumEstatus.ConErrores Then
                             ' When the update fails, reloading from the database throws away the
                             ' local edit made above.
                             _Cargar_Subfuentes()
@@ -380,7 +380,7 @@ Partial Public Class frmProyectos
                         vParametros(2).Agregar_Parametros("@Id_Subfuente_Nueva", vForm_Subfuente.lstSubfuente._Valor)
 
                         vProcedimientos._Actualizar_Datos(_Conexion, "_Proyectos_Subfuentes_Modificar_Fuente", vParametros)
-                        If vProcedimientos._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                        If vProcedimientos._Exito = enumEstatus.ConErrores Then
                             MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
                         Else
                             _Cargar_Subfuentes()
@@ -432,7 +432,7 @@ Partial Public Class frmProyectos
                 vParametros(1).Agregar_Parametros("@Id_Subfuente", Grid_Subfuentes.CurrentRow.Cells("Id_Subfuente").Value)
 
                 vProcedimientos._Obtener_Datos(vRs_Datos, _Conexion, "_Proyectos_Partidas_Buscar_xIdProyecto_xIdSubfuente", vParametros)
-                If vProcedimientos._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                If vProcedimientos._Exito = enumEstatus.ConErrores Then
                     MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
                 Else
                     ' A subfuente still linked to partidas cannot be removed. Each partida is

@@ -16,7 +16,7 @@ Partial Public Class frmProyectos
             TabControl1.SelectedIndex = 0
             MsgBox("Es obligatorio seleccionar la fuente de financiamiento del proyecto", MsgBoxStyle.Information, Me.Text)
         Else
-            If vFormulario_Estatus = NorveLor.Controles.enumFormulario_Estatus.Modificar Then
+            If vFormulario_Estatus = NorveLor.Controles.enumFormulario_Estatus.Modificando Then
                 If TabControl1.SelectedIndex = 0 Then ToolTip1.Show("Buscar Dependencias", cmdDependencias, 1500)
 
                 ' When editing, a project id of 0 counts as not yet saved. Moving past the first
@@ -90,7 +90,7 @@ Partial Public Class frmProyectos
 
                     ' Outside edit mode, opening this tab preselects the first specific objective.
                     ' An empty list leaves the selection unchanged.
-                    If vFormulario_Estatus <> NorveLor.Controles.enumFormulario_Estatus.Modificar Then
+                    If vFormulario_Estatus <> NorveLor.Controles.enumFormulario_Estatus.Modificando Then
                         If cboObjetivos_Especificos.Items.Count > 0 Then cboObjetivos_Especificos.SelectedIndex = 0
                     End If
             End Select

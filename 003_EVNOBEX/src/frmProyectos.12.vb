@@ -217,7 +217,7 @@ Partial Public Class frmProyectos
                 Datos._Obtener_Datos(vRs, _Conexion, "_Proyectos_Partidas_Buscar_xIdProyecto_xIdPartida", Campos, True, Nothing)
 
                 ' If the lookup fails, nothing is deleted and no transaction is started.
-                If Datos._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                If Datos._Exito = Resultado.Error Then
                     vEliminar = False
                     MsgBox(Datos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 ElseIf vRs.Rows.Count = 1 Then
@@ -252,7 +252,7 @@ Partial Public Class frmProyectos
                     If vEliminar = True Then
                         ' The transaction is committed only when the delete reports success. Both
                         ' the partidas and fuentes grids are then reloaded.
-                        If Datos._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                        If Datos._Exito = Resultado.Error Then
                             MsgBox(Datos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                         Else
                             _Transaccion.Commit()

@@ -293,9 +293,9 @@ Partial Public Class frmProyectos
             Case EVNOBEX.mdiPrincipal.enumEventos.Cerrar
                 _Consultar(EVNOBEX.mdiPrincipal.enumEventos.Cerrar)
             Case EVNOBEX.mdiPrincipal.enumEventos.Vista_Prelimiar
-                _Imprimir_VistaPreliminar(NorveLor.Data_Table.enumImprimir.Pantalla)
+                _Imprimir_VistaPreliminar(NorveLor.Data_Table.enumImprimir.Vista_Preliminar)
             Case EVNOBEX.mdiPrincipal.enumEventos.Imprimir
-                _Imprimir_VistaPreliminar(NorveLor.Data_Table.enumImprimir.Impresora)
+                _Imprimir_VistaPreliminar(NorveLor.Data_Table.enumImprimir.Imprimir)
             Case EVNOBEX.mdiPrincipal.enumEventos.Buscar
                 _Buscar()
             Case EVNOBEX.mdiPrincipal.enumEventos.Cobrar

@@ -378,7 +378,7 @@ Partial Public Class frmProyectos
                             ' this user last modified. This must run after _Guardar_Datos has
                             ' inserted the header and before the funding rows are saved.
                             _Validar._Obtener_Datos(_Tabla, _Conexion, "select max(id_proyecto) as id_proyecto from proyectos where Modifico=" & Val(_Usuario.Id_Usuario).ToString, Nothing, False, _Transaccion)
-                            If _Validar._Exito = NorveLor.Procedimientos.enumExito._Ok Then
+                            If _Validar._Exito = NorveLor.Procedimientos.enumExito.Ninguno Then
                                 For Each _Fila As DataRow In vRs_Subfuentes.Rows
                                     ' Column 0 of vRs_Subfuentes is taken as Id_Proyecto, so every
                                     ' funding row, including any added while the id was still 0,
@@ -395,9 +395,9 @@ Partial Public Class frmProyectos
                         Dim _Validar_2 As New NorveLor.Procedimientos
 
                         _Validar_2._Actualizar_Datos_Detalle(vRs_Subfuentes, _Conexion, "_Proyectos_Subfuentes_Guardar", True, _Transaccion)
-                        ' Only an _Error result from the funding save blocks the commit. Any
+                        ' Only a Duplicado result from the funding save blocks the commit. Any
                         ' other result commits the transaction and reloads the data.
-                        If _Validar_2._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                        If _Validar_2._Exito = NorveLor.Procedimientos.enumExito.Duplicado Then
                             MsgBox(_Validar_2._Mensaje_Error, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, Me.Text)
                         Else
 
@@ -434,7 +434,7 @@ Partial Public Class frmProyectos
         End If
     End Sub
     ''' <summary>
-    ''' Any result other than _Error is treated as a successful delete: the list is reloaded and
+    ''' Any result other than Duplicado is treated as a successful delete: the list is reloaded and
     ''' the user is told the project was deleted.
     ''' </summary>
     Private Sub _Eliminar()
@@ -442,7 +442,7 @@ Partial Public Class frmProyectos
         If MsgBox("¿Desea eliminar este Proyecto?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Me.Text) = MsgBoxResult.Yes Then
             Dim _Validar As New NorveLor.Procedimientos
             _Validar._Actualizar_Datos(_Conexion, "_Proyectos_Eliminar", "@Id_Proyecto", txtId_Proyecto.Text, True, Nothing)
-            If _Validar._Exito = NorveLor.Procedimientos.enumExito._Error Then
+            If _Validar._Exito = NorveLor.Procedimientos.enumExito.Duplicado Then
                 MsgBox(_Validar._Mensaje_Error, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Datos(mdiPrincipal.enumEventos.Eliminar)

@@ -85,7 +85,7 @@ Partial Public Class frmProyectos
                         vEstilo(4).Agregar_Columna("Id_Linea_Estrategica", "Línea acción", True, DataGridViewAutoSizeColumnMode.None, 50)
                         ' Fill columns leave the width argument empty because they take the space
                         ' the fixed-width columns leave over.
-                        vEstilo(5).Agregar_Columna("Linea_Estrategica", "Líneas de acción", True, DataGridViewAutoSizeColumnMode.Fill, , _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                        vEstilo(5).Agregar_Columna("Linea_Estrategica", "Líneas de acción", True, DataGridViewAutoSizeColumnMode.Fill, , Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     Else
                         ReDim vEstilo(6)
                         vEstilo(0).Agregar_Columna("Id_Programa", "Programa", True, DataGridViewAutoSizeColumnMode.None, 60)
@@ -93,7 +93,7 @@ Partial Public Class frmProyectos
                         vEstilo(2).Agregar_Columna("Id_Objetivo_Gral", "Objetivo general", True, DataGridViewAutoSizeColumnMode.None, 55)
                         vEstilo(3).Agregar_Columna("Id_Subprograma", "Sub programa", True, DataGridViewAutoSizeColumnMode.None, 60)
                         vEstilo(4).Agregar_Columna("Id_Linea_Estrategica", "Línea / Reto", True, DataGridViewAutoSizeColumnMode.None, 50)
-                        vEstilo(5).Agregar_Columna("Linea_Estrategica", "Líneas de acción / Reto", True, DataGridViewAutoSizeColumnMode.Fill, , _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                        vEstilo(5).Agregar_Columna("Linea_Estrategica", "Líneas de acción / Reto", True, DataGridViewAutoSizeColumnMode.Fill, , Justificar:=DataGridViewContentAlignment.MiddleLeft)
                         ' The empty header leaves this 40-pixel column without a caption.
                         vEstilo(6).Agregar_Columna("Tipo", "", True, DataGridViewAutoSizeColumnMode.None, 40)
                     End If
@@ -111,13 +111,13 @@ Partial Public Class frmProyectos
                     vEstilo(0).Agregar_Columna("Num_Atributo", "Atributo", True, DataGridViewAutoSizeColumnMode.None, 55)
                     ' Empty header: this column shows numbers with no caption.
                     vEstilo(1).Agregar_Columna("Num_Objetivo", "", True, DataGridViewAutoSizeColumnMode.None, 55)
-                    vEstilo(2).Agregar_Columna("Objetivo", "Objetivo", True, DataGridViewAutoSizeColumnMode.Fill, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(2).Agregar_Columna("Objetivo", "Objetivo", True, DataGridViewAutoSizeColumnMode.Fill, Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     ._Aplicar_Estilo(Grid_PDI2018_Objetivos, vEstilo)
                     Grid_PDI2018_Objetivos.Columns("Objetivo").DefaultCellStyle.WrapMode = DataGridViewTriState.True
 
                     ReDim vEstilo(1)
                     vEstilo(0).Agregar_Columna("Num_Politica", "", True, DataGridViewAutoSizeColumnMode.None, 50)
-                    vEstilo(1).Agregar_Columna("Politica", "Política", True, DataGridViewAutoSizeColumnMode.Fill, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(1).Agregar_Columna("Politica", "Política", True, DataGridViewAutoSizeColumnMode.Fill, Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     ._Aplicar_Estilo(Grid_PDI2018_Politicas, vEstilo)
                     Grid_PDI2018_Politicas.Columns("Politica").DefaultCellStyle.WrapMode = DataGridViewTriState.True
 
@@ -126,8 +126,8 @@ Partial Public Class frmProyectos
                     ' AllCells sizes the Id column to its widest value, so long identifiers widen
                     ' it instead of being cut off.
                     vEstilo(0).Agregar_Columna("Num_Objetivo_Especifico", "Id", True, DataGridViewAutoSizeColumnMode.AllCells)
-                    vEstilo(1).Agregar_Columna("Objetivo_Especifico", "Objetivos específicos", True, DataGridViewAutoSizeColumnMode.Fill, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
-                    vEstilo(2).Agregar_Columna("Subprograma", "Subprograma específicos", True, DataGridViewAutoSizeColumnMode.AllCells, , _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(1).Agregar_Columna("Objetivo_Especifico", "Objetivos específicos", True, DataGridViewAutoSizeColumnMode.Fill, Justificar:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(2).Agregar_Columna("Subprograma", "Subprograma específicos", True, DataGridViewAutoSizeColumnMode.AllCells, , Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     ' "c" is the .NET currency format and follows the current culture. For
                     ' example, 1500 shows as $1,500.00 under en-US, but with another symbol and
                     ' separators elsewhere.
@@ -144,10 +144,10 @@ Partial Public Class frmProyectos
                     ' and "Indicadores" by name below. Keep that order if the block is moved.
                     ReDim vEstilo(3)
                     vEstilo(0).Agregar_Columna("Num_Meta", "Id", True, DataGridViewAutoSizeColumnMode.None, 25)
-                    vEstilo(1).Agregar_Columna("Meta", "METAS PROPUESTAS", True, DataGridViewAutoSizeColumnMode.Fill, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(1).Agregar_Columna("Meta", "METAS PROPUESTAS", True, DataGridViewAutoSizeColumnMode.Fill, Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     ' Fixed at 300 pixels rather than Fill, so the Meta column is the only one
                     ' that grows with the grid.
-                    vEstilo(2).Agregar_Columna("Indicadores", "INDICADORES", True, DataGridViewAutoSizeColumnMode.None, 300, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(2).Agregar_Columna("Indicadores", "INDICADORES", True, DataGridViewAutoSizeColumnMode.None, 300, Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     vEstilo(3).Agregar_Columna("Costo", "Programado", True, DataGridViewAutoSizeColumnMode.AllCells, , "c", DataGridViewContentAlignment.MiddleRight)
                     ._Aplicar_Estilo(Grid_Metas, vEstilo)
                     Grid_Metas.Columns("Meta").DefaultCellStyle.WrapMode = DataGridViewTriState.True
@@ -159,8 +159,8 @@ Partial Public Class frmProyectos
                     ' "Actividad" by name below. The same ordering rule applies.
                     ReDim vEstilo(4)
                     vEstilo(0).Agregar_Columna("Num_Actividad", "Id", True, DataGridViewAutoSizeColumnMode.None, 40)
-                    vEstilo(1).Agregar_Columna("Actividad", "ACTIVIDADES", True, DataGridViewAutoSizeColumnMode.Fill, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
-                    vEstilo(2).Agregar_Columna("Medida", "Medida", True, DataGridViewAutoSizeColumnMode.AllCells, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(1).Agregar_Columna("Actividad", "ACTIVIDADES", True, DataGridViewAutoSizeColumnMode.Fill, Justificar:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(2).Agregar_Columna("Medida", "Medida", True, DataGridViewAutoSizeColumnMode.AllCells, Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     ' The header is only "#", so Programada is named only here and in the data.
                     vEstilo(3).Agregar_Columna("Programada", "#", True, DataGridViewAutoSizeColumnMode.AllCells)
                     vEstilo(4).Agregar_Columna("Costo", "Programado", True, DataGridViewAutoSizeColumnMode.AllCells, , "c", DataGridViewContentAlignment.MiddleRight)
@@ -169,16 +169,16 @@ Partial Public Class frmProyectos
 
                     '-ADJUNTOS-
                     ReDim vEstilo(3)
-                    vEstilo(0).Agregar_Columna("Tipo", "Tipo", True, DataGridViewAutoSizeColumnMode.AllCells, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
-                    vEstilo(1).Agregar_Columna("Nombre", "Nombre", True, DataGridViewAutoSizeColumnMode.AllCells, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
-                    vEstilo(2).Agregar_Columna("Descripcion", "Descripción", True, DataGridViewAutoSizeColumnMode.Fill, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(0).Agregar_Columna("Tipo", "Tipo", True, DataGridViewAutoSizeColumnMode.AllCells, Justificar:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(1).Agregar_Columna("Nombre", "Nombre", True, DataGridViewAutoSizeColumnMode.AllCells, Justificar:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(2).Agregar_Columna("Descripcion", "Descripción", True, DataGridViewAutoSizeColumnMode.Fill, Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     vEstilo(3).Agregar_Columna("Adjunto_Extension", "Ext.", True, DataGridViewAutoSizeColumnMode.AllCells)
                     ._Aplicar_Estilo(Grid_Adjuntos, vEstilo)
                     Grid_Adjuntos.Columns("Descripcion").DefaultCellStyle.WrapMode = DataGridViewTriState.True
 
                     '-BENEFICIARIOS-
                     ReDim vEstilo(4)
-                    vEstilo(0).Agregar_Columna("Beneficiario", "Beneficiario", True, DataGridViewAutoSizeColumnMode.Fill, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(0).Agregar_Columna("Beneficiario", "Beneficiario", True, DataGridViewAutoSizeColumnMode.Fill, Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     ' All four count columns are fixed at 50 pixels and the Beneficiario column
                     ' fills the rest, so long counts may be cut off.
                     vEstilo(1).Agregar_Columna("Directos_Hombre", "Directos Hombre", True, DataGridViewAutoSizeColumnMode.None, 50)
@@ -189,9 +189,9 @@ Partial Public Class frmProyectos
 
                     '-REGIONES-
                     ReDim vEstilo(2)
-                    vEstilo(0).Agregar_Columna("Region", "Region", True, DataGridViewAutoSizeColumnMode.AllCells, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
-                    vEstilo(1).Agregar_Columna("Municipio", "Municipio", True, DataGridViewAutoSizeColumnMode.AllCells, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
-                    vEstilo(2).Agregar_Columna("Localidad", "Localidad", True, DataGridViewAutoSizeColumnMode.AllCells, _Alineacion:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(0).Agregar_Columna("Region", "Region", True, DataGridViewAutoSizeColumnMode.AllCells, Justificar:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(1).Agregar_Columna("Municipio", "Municipio", True, DataGridViewAutoSizeColumnMode.AllCells, Justificar:=DataGridViewContentAlignment.MiddleLeft)
+                    vEstilo(2).Agregar_Columna("Localidad", "Localidad", True, DataGridViewAutoSizeColumnMode.AllCells, Justificar:=DataGridViewContentAlignment.MiddleLeft)
                     ._Aplicar_Estilo(Grid_Regiones, vEstilo)
 
                     vEstilo = Nothing

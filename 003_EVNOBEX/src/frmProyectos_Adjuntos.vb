@@ -113,7 +113,7 @@ Public Class frmProyectos_Adjuntos
                         _Proc._Actualizar_Datos(_Conexion, "_Proyectos_Adjuntos_Modificar", _Parametros, True, Nothing)
                     End If
                     '
-                    If _Proc._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                    If _Proc._Exito = NorveLor.Procedimientos.enumExito.Malo Then
                         MsgBox(_Proc._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                     Else
                         _Ok = True
@@ -136,7 +136,7 @@ Public Class frmProyectos_Adjuntos
                         _Parametros(0).Agregar_Parametros("@Id_Adjunto", vId_Adjunto)
                         _Parametros(1).Agregar_Parametros("@Id_Proyecto", vId_Proyecto)
                         _Proc._Actualizar_Datos(_Conexion, "_Proyectos_Adjuntos_Eliminar", _Parametros, True, Nothing)
-                        If _Proc._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                        If _Proc._Exito = NorveLor.Procedimientos.enumExito.Malo Then
                             MsgBox(_Proc._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                         Else
                             MsgBox("Documento adjunto eliminado", MsgBoxStyle.Information, Me.Text)
@@ -255,7 +255,7 @@ Public Class frmProyectos_Adjuntos
         ' If loading the types fails, the list stays empty. Outside Nuevo the combo is
         ' DropDownList, so no type can be chosen.
         _Proc._Obtener_Datos(_Tabla, _Conexion, "_Proyectos_Adjuntos_Tipos", Nothing, True, Nothing)
-        If _Proc._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If _Proc._Exito = NorveLor.Procedimientos.enumExito.Malo Then
             MsgBox(_Proc._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             For f As Integer = 0 To _Tabla.Rows.Count - 1

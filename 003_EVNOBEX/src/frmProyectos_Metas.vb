@@ -110,7 +110,7 @@ Public Class frmProyectos_Metas
                             ._Actualizar_Datos(_Conexion, "_Proyectos_Metas_Modificar_ind", _Parametros, True, Nothing)
                         End If
 
-                        If ._Exito = Procedimientos.enumExito._Error Then
+                        If ._Exito = Procedimientos.enums_Errores.Hay_Errores Then
                             MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
                         Else
                             _Ok = True
@@ -139,7 +139,7 @@ Public Class frmProyectos_Metas
 
                             ' Every failed delete shows this one message, and ._Mensaje_Error is
                             ' not displayed.
-                            If ._Exito = Procedimientos.enumExito._Error Then
+                            If ._Exito = Procedimientos.enums_Errores.Hay_Errores Then
                                 MsgBox("No es permitido eliminar una meta que contiene actividades relacionadas", MsgBoxStyle.Exclamation, Text)
                             Else
                                 MsgBox("Meta eliminada", MsgBoxStyle.Information, Text)
@@ -169,7 +169,7 @@ Public Class frmProyectos_Metas
             ._Obtener_Datos(tabla3, _Conexion, "SELECT * FROM cat_indicadores", Nothing, False, Nothing)
 
 
-            If ._Exito = Procedimientos.enumExito._Error Then
+            If ._Exito = Procedimientos.enums_Errores.Hay_Errores Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Critical, Text)
             Else
                 For i As Integer = 0 To tabla.Rows.Count - 1

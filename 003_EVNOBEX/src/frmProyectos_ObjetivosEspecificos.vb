@@ -96,7 +96,7 @@ Public Class frmProyectos_ObjetivosEspecificos
                     Exit Select
                 End If
 
-                Dim _Tabla As New NorveLor.Procedimientos
+                Dim _Tabla As New Procedimientos
                 ' (6) declares indexes 0 to 6, one slot for each of the seven parameters below.
                 Dim _Parametros(6) As strucParametros
 
@@ -122,7 +122,7 @@ Public Class frmProyectos_ObjetivosEspecificos
 
                 ' On failure _Ok stays False, so the form stays open for the user to correct the
                 ' data.
-                If _Tabla._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                If _Tabla._Exito = Exito.Err Then
                     MsgBox(_Tabla._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Else
                     Me._Ok = True
@@ -147,7 +147,7 @@ Public Class frmProyectos_ObjetivosEspecificos
                         MsgBox("Falta especificar el Objetivo específico", MsgBoxStyle.Information, Me.Text)
                         Exit Select
                     End If
-                    Dim Tabla As New NorveLor.Procedimientos
+                    Dim Tabla As New Procedimientos
                     ' (1) gives two slots: project and objective ids.
                     Dim Parametros(1) As strucParametros
 
@@ -158,7 +158,7 @@ Public Class frmProyectos_ObjetivosEspecificos
 
                     ' Every failure here shows the dependent-goals message; _Mensaje_Error is not
                     ' shown.
-                    If Tabla._Exito = NorveLor.Procedimientos.enumExito._Error Then
+                    If Tabla._Exito = Exito.Err Then
                         MsgBox("No es posible eliminar este objetivo porque contiene metas dependientes", MsgBoxStyle.Exclamation, Me.Text)
 
                     Else

@@ -15,7 +15,7 @@ Public Class frmProyectos_PA_2010
 
         _Obj._Obtener_Datos(tbl, _Conexion, "_Vision_Estrategica_PA_xIdGestion", "@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion, True)
         ' Only Row_No_Encontrado is shown to the user; any other result goes on to fill the list.
-        If _Obj._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If _Obj._Exito = NorveLor.Procedimientos.clsError.ErrorTipo.Row_No_Encontrado Then
             MsgBox(_Obj._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             For _Row As Integer = 0 To tbl.Rows.Count - 1
@@ -43,7 +43,7 @@ Public Class frmProyectos_PA_2010
         _Param(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
         _Param(1).Agregar_Parametros("@Id_Programa", Me.lstProgramas._Valor)
         _Obj._Obtener_Datos(tbl, _Conexion, "_Vision_Estrategica_PA_Subprograma_Buscar_xIdPrograma", _Param, True)
-        If _Obj._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If _Obj._Exito = NorveLor.Procedimientos.clsError.ErrorTipo.Row_No_Encontrado Then
             MsgBox(_Obj._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             ' Lines belong to the old subprogram, so they are emptied along with it. Each Items
@@ -74,7 +74,7 @@ Public Class frmProyectos_PA_2010
         _Param(1).Agregar_Parametros("@Id_Programa", Me.lstProgramas._Valor)
         _Param(2).Agregar_Parametros("@Id_Subprograma", Me.lstSubprogramas._Valor)
         _Obj._Obtener_Datos(tbl, _Conexion, "_Vision_Estrategica_PA_Linea_Buscar_xIdPrograma_xIdSubprograma", _Param, True)
-        If _Obj._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If _Obj._Exito = NorveLor.Procedimientos.clsError.ErrorTipo.Row_No_Encontrado Then
             MsgBox(_Obj._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Me.lstLineas.Items.Clear()
@@ -101,7 +101,7 @@ Public Class frmProyectos_PA_2010
         _Param(3).Agregar_Parametros("@Tipo", "L")
         _Param(4).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
         _Obj._Actualizar_Datos(_Conexion, "_Proyectos_PA_2010_Guardar", _Param, True)
-        If _Obj._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If _Obj._Exito = NorveLor.Procedimientos.clsError.ErrorTipo.Row_No_Encontrado Then
             MsgBox(_Obj._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Ok = True

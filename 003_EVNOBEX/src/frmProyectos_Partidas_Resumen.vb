@@ -74,7 +74,7 @@ Public Class frmProyectos_Partidas_Resumen
         ' The partidas table is filled before it is bound, so the grid shows the full result at
         ' once.
         Obj._Obtener_Datos(vRs_Partidas_Resumen, _Conexion, "_ProyectosPartidas_Resumen_xIdProyecto", "@Id_Proyecto", vId_Proyecto, True, Nothing)
-        If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+        If Obj._Exito = enum_Error.Sin_Error Then
             Grid_Partidas.DataSource = vRs_Partidas_Resumen
 
             ' Clone copies only the columns, not the rows. Rs therefore ends up holding just the
@@ -244,7 +244,7 @@ Public Class frmProyectos_Partidas_Resumen
             Parametros(1).Agregar_Parametros("@Id_Partida", Grid_Partidas.CurrentRow.Cells("Id_Partida").Value)
 
             Obj._Obtener_Datos(vRs_Memorias, _Conexion, "_Proyectos_Memorias_Buscar", Parametros, True, Nothing)
-            If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+            If Obj._Exito = enum_Error.Sin_Error Then
 
                 If vRs_Memorias.Rows.Count = 0 Then
 
@@ -256,7 +256,7 @@ Public Class frmProyectos_Partidas_Resumen
                     Parametros(3).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
 
                     Obj._Actualizar_Datos(_Conexion, "_Proyectos_Memorias_Guardar", Parametros, True, Nothing)
-                    If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+                    If Obj._Exito = enum_Error.Sin_Error Then
 
                         ' The recursive call re-runs the search. On this second pass the saved
                         ' memoria is found and the else branch loads its detail.
@@ -300,7 +300,7 @@ Public Class frmProyectos_Partidas_Resumen
             ' The detail is refilled into the same table and the grid is bound again, so the
             ' column settings below are reapplied on every load.
             Obj._Obtener_Datos(vRs_Memorias_Detalle, _Conexion, "_Proyectos_Memorias_Detalle_Buscar", Parametros, True, Nothing)
-            If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+            If Obj._Exito = enum_Error.Sin_Error Then
 
                 Grid_Detalle.DataSource = vRs_Memorias_Detalle
                 ' The grid is read-only; detail rows are changed only through the detail dialog.
@@ -523,7 +523,7 @@ Public Class frmProyectos_Partidas_Resumen
         ' Only the four known VAL_ keys are mapped, each to a fixed slot from 0 to 3. Other VAL_
         ' rows are ignored, and the slot for a missing key keeps its default value.
         Obj._Obtener_Datos(Rs_Configuraciones, _Conexion, "SELECT * FROM Configuraciones WHERE Configurar LIKE 'VAL_%'", CType(Nothing, strucParametros()), False, Nothing)
-        If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+        If Obj._Exito = enum_Error.Sin_Error Then
 
             For Fila = 0 To Rs_Configuraciones.Rows.Count - 1
                 Config = Rs_Configuraciones.Rows(Fila)("Configurar")
@@ -552,7 +552,7 @@ Public Class frmProyectos_Partidas_Resumen
 
             ' This report prints the table loaded in _Configurar, so it shows the partidas as they
             ' were when the form was configured.
-            __Generar_Reporte(New rptProyectosPartidas_Resumen, vRs_Partidas_Resumen, "Resumen de partidas", " ", Data_Table.enumImprimir.Pantalla, Nothing, Param_Configuraciones, Nothing, Nothing, Nothing)
+            __Generar_Reporte(New rptProyectosPartidas_Resumen, vRs_Partidas_Resumen, "Resumen de partidas", " ", Data_Table.enumImprimir.Vista_Preliminar, Nothing, Param_Configuraciones, Nothing, Nothing, Nothing)
 
             Parametros = Nothing
 
@@ -589,7 +589,7 @@ Public Class frmProyectos_Partidas_Resumen
 
         '# Consultar el resumen por códigos presupuestales ########################################################################
         Obj._Obtener_Datos(Rs_Codigos_Resumen, _Conexion, "_ProyectosPartidas_Codigos_xIdProyecto", "@Id_Proyecto", vId_Proyecto, True, Nothing)
-        If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+        If Obj._Exito = enum_Error.Sin_Error Then
 
             ' Nothing is exported when the project has no codes; the progress form is still closed
             ' below.
@@ -822,7 +822,7 @@ Public Class frmProyectos_Partidas_Resumen
 
         ' These are the same four validation keys and slots used by the partidas summary report.
         Obj._Obtener_Datos(Rs_Configuraciones, _Conexion, "SELECT * FROM Configuraciones WHERE Configurar LIKE 'VAL_%'", CType(Nothing, strucParametros()), False, Nothing)
-        If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+        If Obj._Exito = enum_Error.Sin_Error Then
 
             For Fila = 0 To Rs_Configuraciones.Rows.Count - 1
                 Config = Rs_Configuraciones.Rows(Fila)("Configurar")
@@ -849,7 +849,7 @@ Public Class frmProyectos_Partidas_Resumen
 
             ' This overload receives the stored procedure name and the @Id_Proyecto parameter, not
             ' a loaded table.
-            __Generar_Reporte(False, False, False, New rptProyectosPartidas_Codigos, "x", "_ProyectosPartidas_Codigos_xIdProyecto", "Resumen por códigos programáticos", " ", Data_Table.enumImprimir.Pantalla, Nothing, Param_Configuraciones, Parametros, "", Nothing, Nothing)
+            __Generar_Reporte(False, False, False, New rptProyectosPartidas_Codigos, "x", "_ProyectosPartidas_Codigos_xIdProyecto", "Resumen por códigos programáticos", " ", Data_Table.enumImprimir.Vista_Preliminar, Nothing, Param_Configuraciones, Parametros, "", Nothing, Nothing)
 
             Parametros = Nothing
 
@@ -1100,7 +1100,7 @@ Public Class frmProyectos_Partidas_Resumen
         Parametros(1).Agregar_Parametros("@Id_Partida", vRs_Memorias.Rows(0)("Id_Partida"))
 
         Obj._Obtener_Datos(Rs_Memoria, _Conexion, "_Proyectos_Memorias_Reporte", Parametros, True, Nothing)
-        If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+        If Obj._Exito = enum_Error.Sin_Error Then
 
             Dim Fila As Integer
             Dim Observaciones As String = ""
@@ -1122,7 +1122,7 @@ Public Class frmProyectos_Partidas_Resumen
             Parametros = New strucParametros(0) {}
             Parametros(0).Agregar_Parametros("Observaciones", Observaciones)
 
-            __Generar_Reporte(New rptProyectos_Memorias, Rs_Memoria, "MEMORIA DE CÁLCULO", " ", Data_Table.enumImprimir.Pantalla, Nothing, Parametros, Nothing, Nothing, Nothing)
+            __Generar_Reporte(New rptProyectos_Memorias, Rs_Memoria, "MEMORIA DE CÁLCULO", " ", Data_Table.enumImprimir.Vista_Preliminar, Nothing, Parametros, Nothing, Nothing, Nothing)
 
             Parametros = Nothing
         Else
@@ -1293,7 +1293,7 @@ Public Class frmProyectos_Partidas_Resumen
             Dim Obj As New Procedimientos
 
             Obj._Actualizar_Datos(_Conexion, "_Proyectos_Modificar_CodigoPresupuestal", Parametros, True, Nothing)
-            If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+            If Obj._Exito = enum_Error.Sin_Error Then
 
                 ' The Friend flag is updated only after the database accepts the change, so
                 ' callers reading it after the form hides see the saved state.
@@ -1347,7 +1347,7 @@ Public Class frmProyectos_Partidas_Resumen
             Parametros(3).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
 
             Obj._Actualizar_Datos(_Conexion, "_Proyectos_Memorias_Modificar", Parametros, True, Nothing)
-            If Obj._Exito <> NorveLor.Procedimientos.enumExito._Error Then
+            If Obj._Exito = enum_Error.Sin_Error Then
 
                 lblJustificacion.Text = Frm.txtValor.Text.Trim
 

@@ -40,7 +40,7 @@ Public Class frmProyectos_Partidas_Subfuentes
             _Param(5).Agregar_Parametros("@Id_Subfuente", Grid_Subfuentes.CurrentRow.Cells("Id_Subfuente").Value)
             _Param(6).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
             _Proceso._Actualizar_Datos(_Conexion, "_Proyectos_Partidas_Modificar_Subfuente", _Param, True, _Transaccion)
-            If _Proceso._Exito = NorveLor.Procedimientos.enumExito._Error Then
+            If _Proceso._Exito = NorveLor.Procedimientos._Codigo_Error.Falso Then
                 MsgBox(_Proceso._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Ok = True

@@ -22,7 +22,7 @@ Public Class frmSel_FuncionesProgramasSub
         Dim Tabla As New DataTable
         Dim Clas_Consultas As New NorveLor.Procedimientos
         Clas_Consultas._Obtener_Datos(Tabla, _Conexion, "_Cat_Funciones")
-        If Clas_Consultas._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If Clas_Consultas._Exito = NorveLor.Procedimientos.enmExito.Error Then
             MsgBox(Clas_Consultas._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             For R As Integer = 0 To Tabla.Rows.Count - 1
@@ -36,7 +36,7 @@ Public Class frmSel_FuncionesProgramasSub
 
         '   Obtener catalogo de subprogramas
         Clas_Consultas._Obtener_Datos(vRs_Subprogramas, _Conexion, "_Cat_Subprogramas")
-        If Clas_Consultas._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If Clas_Consultas._Exito = NorveLor.Procedimientos.enmExito.Error Then
             MsgBox(Clas_Consultas._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Subprogramas.DataSource = vRs_Subprogramas
@@ -78,7 +78,7 @@ Public Class frmSel_FuncionesProgramasSub
             Dim Tabla As New DataTable
             Dim Clas_Consultas As New NorveLor.Procedimientos
             Clas_Consultas._Obtener_Datos(Tabla, _Conexion, "_Cat_Programas_Buscar_xIdFuncion", "@Id_Funcion", lstFunciones._Valor)
-            If Clas_Consultas._Exito = NorveLor.Procedimientos.enumExito._Error Then
+            If Clas_Consultas._Exito = NorveLor.Procedimientos.enmExito.Error Then
                 MsgBox(Clas_Consultas._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For R As Integer = 0 To Tabla.Rows.Count - 1

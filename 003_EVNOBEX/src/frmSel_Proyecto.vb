@@ -26,7 +26,7 @@ Public Class frmSel_Proyecto
         End If
         Dim _Sql As New NorveLor.Procedimientos
         _Sql._Obtener_Datos(vRs_Proyectos, _Conexion, "_Proyectos_Restaurar", "@Id_Proyecto", GridProyectos.CurrentRow.Cells("Id_Proyecto").Value, True, Nothing)
-        If _Sql._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If _Sql._Exito = NorveLor.Procedimientos.Error_SQL Then
             MsgBox(_Sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             ' The list is reloaded only on success, so the restored project leaves the grid.
@@ -53,7 +53,7 @@ Public Class frmSel_Proyecto
         '____________________________________________________________________________________________________________________________
         Dim _Sql As New NorveLor.Procedimientos
         _Sql._Obtener_Datos(vRs_Proyectos, _Conexion, "_Proyectos_Borrar", "@Id_Proyecto", GridProyectos.CurrentRow.Cells("Id_Proyecto").Value, True, Nothing)
-        If _Sql._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If _Sql._Exito = NorveLor.Procedimientos.Error_SQL Then
             MsgBox(_Sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Proyectos_Eliminados()
@@ -66,7 +66,7 @@ Public Class frmSel_Proyecto
         '____________________________________________________________________________________________________________________________
         Dim _Sql As New NorveLor.Procedimientos
         _Sql._Obtener_Datos(vRs_Proyectos, _Conexion, "_Proyectos_Eliminados", Nothing, True, Nothing)
-        If _Sql._Exito = NorveLor.Procedimientos.enumExito._Error Then
+        If _Sql._Exito = NorveLor.Procedimientos.Error_SQL Then
             MsgBox(_Sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             GridProyectos.DataSource = vRs_Proyectos

@@ -96,7 +96,7 @@ Public Class frmProyectos_ObjetivosEspecificos
                     Exit Select
                 End If
 
-                Dim _Tabla As New Procedimientos
+                Dim _Tabla As New NorveLor.Procedimientos
                 ' (6) declares indexes 0 to 6, one slot for each of the seven parameters below.
                 Dim _Parametros(6) As strucParametros
 
@@ -147,7 +147,7 @@ Public Class frmProyectos_ObjetivosEspecificos
                         MsgBox("Falta especificar el Objetivo específico", MsgBoxStyle.Information, Me.Text)
                         Exit Select
                     End If
-                    Dim Tabla As New Procedimientos
+                    Dim Tabla As New NorveLor.Procedimientos
                     ' (1) gives two slots: project and objective ids.
                     Dim Parametros(1) As strucParametros
 

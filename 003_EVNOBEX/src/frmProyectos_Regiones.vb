@@ -23,7 +23,7 @@ Public Class frmProyectos_Regiones
                 Dim Tabla As New DataTable
 
                 ._Obtener_Datos(Tabla, _Conexion, "_Cat_Municipios_Buscar_xIdRegion", "@Id_Region", lstRegiones._Valor, True, Nothing)
-                If ._Exito = Linkers.Error Then
+                If ._Exito = NorveLor.Linkers.Error Then
                     MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
                 Else
                     For NUMREGIONS = 0 To Tabla.Rows.Count - 1
@@ -54,7 +54,7 @@ Public Class frmProyectos_Regiones
                 ' The result is kept in a field rather than a local table, so the search box can
                 ' filter it later.
                 ._Obtener_Datos(vRs_Localidades, _Conexion, "_Cat_Localidades_Buscar_xIdRegion_xIdMunicipio", Parametros, True, Nothing)
-                If ._Exito = Linkers.Error Then
+                If ._Exito = NorveLor.Linkers.Error Then
                     MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
                 Else
                     For NUMREGIONS = 0 To vRs_Localidades.Rows.Count - 1
@@ -90,7 +90,7 @@ Public Class frmProyectos_Regiones
                 End If
                 Parametros(4).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
                 ._Actualizar_Datos(_Conexion, "_Proyectos_Regiones_Guardar", Parametros, True, _Transaccion)
-                If ._Exito = Linkers.Error Then
+                If ._Exito = NorveLor.Linkers.Error Then
                     MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
                 Else
                     _Ok = True
@@ -150,7 +150,7 @@ Public Class frmProyectos_Regiones
             ' Regions load in the constructor. On a database error the message appears before the
             ' form is shown, and the list stays empty.
             ._Obtener_Datos(Tabla, _Conexion, "_Cat_Regiones", Nothing, True, Nothing)
-            If ._Exito = Linkers.Error Then
+            If ._Exito = NorveLor.Linkers.Error Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
             Else
                 For NUMREGIONS = 0 To Tabla.Rows.Count - 1

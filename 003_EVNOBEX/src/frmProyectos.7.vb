@@ -29,7 +29,7 @@ Partial Public Class frmProyectos
 
         vProcedimiento._Obtener_Datos(_Tabla_Auxiliar,
                                       _Conexion,
-                                      "Select * from vsProyectos_Metas_indicadores where Id_Proyecto=" & Val(txtId_Proyecto.Text))
+                                      "Select * from vsProyectos_Metas_indicadores where Id_Proyecto=" & Val(txtId_Proyecto.Text), Nothing, False)
 
         vProcedimiento._Obtener_Datos(_Tabla_Auxiliar_2, _Conexion, _
                                       "_Proyectos_conPartidas", "@Id_Proyecto", txtId_Proyecto.Text)
@@ -70,7 +70,7 @@ Partial Public Class frmProyectos
             ' may match. Unknown keys are ignored by the loop.
             vProcedimiento._Obtener_Datos(_Tabla_3,
                                           _Conexion,
-                                          "SELECT * FROM Configuraciones WHERE Configurar LIKE 'VAL_%'")
+                                          "SELECT * FROM Configuraciones WHERE Configurar LIKE 'VAL_%'", Nothing, False)
             If vProcedimiento._Exito = -1 Then
                 MsgBox(vProcedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else

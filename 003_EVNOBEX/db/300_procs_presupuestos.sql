@@ -2,7 +2,8 @@
 -- (frmPresupuestos_Resumen, frmPresupuestos_Exportacion, frmProyectos_Partidas_Resumen, frmSel_Dep_Sub_Proy).
 -- Every sum comes from the projects' budget lines (Proyectos_Partidas): the months Enero..Diciembre,
 -- Costo as the programmed amount, the chapter as the first digit of the line's Num_Partida (2xxx -> 2000).
--- The authorised amount of a project is what its funding sources give it (Proyectos_Subfuentes.Aportacion).
+-- The authorised amount of a project is its Costo (the sum of what its funding sources give it, as
+-- frmProyectos keeps it); of a funding source, the Aportacion it gives the project.
 -- A project belongs to its subdependencia (Proyectos.Id_Subdependencia) and through it to a dependencia;
 -- its cycle is the year of Fecha_Inicial. A parameter given as 0 means "all" (the callers send 0 when
 -- nothing is chosen). Parameters p_<Name> take the callers' @<Name>.
@@ -26,14 +27,13 @@ BEGIN
            CAST(SUM(COALESCE(pp.Septiembre, 0)) AS DECIMAL(18,2)) AS Sum_Septiembre, CAST(SUM(COALESCE(pp.Octubre, 0)) AS DECIMAL(18,2)) AS Sum_Octubre,
            CAST(SUM(COALESCE(pp.Noviembre, 0)) AS DECIMAL(18,2)) AS Sum_Noviembre, CAST(SUM(COALESCE(pp.Diciembre, 0)) AS DECIMAL(18,2)) AS Sum_Diciembre,
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Programado,
-           (SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2)) FROM Proyectos_Subfuentes ps
-             WHERE ps.Id_Proyecto = p.Id_Proyecto) AS Autorizado
+           p.Costo AS Autorizado
       FROM Proyectos_Partidas pp
       JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
      WHERE (p_Id_Proyecto = 0 OR pp.Id_Proyecto = p_Id_Proyecto)
-     GROUP BY p.Id_Proyecto, d.Id_Dependencia, d.Num_Dependencia, d.Dependencia, s.Subdependencia, p.Num_Proyecto, p.Proyecto
+     GROUP BY p.Id_Proyecto, d.Id_Dependencia, d.Num_Dependencia, d.Dependencia, s.Subdependencia, p.Num_Proyecto, p.Proyecto, p.Costo
      ORDER BY d.Num_Dependencia, p.Num_Proyecto;
 END$$
 
@@ -64,9 +64,8 @@ END$$
 DROP PROCEDURE IF EXISTS `_ResumenPresupuestal_xMes_xInstitucion_Autorizado`$$
 CREATE PROCEDURE `_ResumenPresupuestal_xMes_xInstitucion_Autorizado`(IN p_Ciclo INT)
 BEGIN
-    SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2)) AS Sum_Autorizado
-      FROM Proyectos_Subfuentes ps
-      JOIN Proyectos p ON p.Id_Proyecto = ps.Id_Proyecto
+    SELECT CAST(COALESCE(SUM(p.Costo), 0) AS DECIMAL(18,2)) AS Sum_Autorizado
+      FROM Proyectos p
      WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo);
 END$$
 
@@ -82,9 +81,8 @@ BEGIN
            CAST(SUM(COALESCE(pp.Septiembre, 0)) AS DECIMAL(18,2)) AS Sum_Septiembre, CAST(SUM(COALESCE(pp.Octubre, 0)) AS DECIMAL(18,2)) AS Sum_Octubre,
            CAST(SUM(COALESCE(pp.Noviembre, 0)) AS DECIMAL(18,2)) AS Sum_Noviembre, CAST(SUM(COALESCE(pp.Diciembre, 0)) AS DECIMAL(18,2)) AS Sum_Diciembre,
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Programado,
-           (SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2))
-              FROM Proyectos_Subfuentes ps
-              JOIN Proyectos p2 ON p2.Id_Proyecto = ps.Id_Proyecto
+           (SELECT CAST(COALESCE(SUM(p2.Costo), 0) AS DECIMAL(18,2))
+              FROM Proyectos p2
               JOIN Cat_Subdependencias s2 ON s2.Id_Subdependencia = p2.Id_Subdependencia
              WHERE s2.Id_Dependencia = d.Id_Dependencia
                AND (p_Ciclo = 0 OR YEAR(p2.Fecha_Inicial) = p_Ciclo)) AS Autorizado
@@ -101,9 +99,8 @@ END$$
 DROP PROCEDURE IF EXISTS `_ResumenPresupuestal_xMes_xIdDependencia_Autorizado`$$
 CREATE PROCEDURE `_ResumenPresupuestal_xMes_xIdDependencia_Autorizado`(IN p_Ciclo INT, IN p_Id_Dependencia INT)
 BEGIN
-    SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2)) AS Sum_Autorizado
-      FROM Proyectos_Subfuentes ps
-      JOIN Proyectos p ON p.Id_Proyecto = ps.Id_Proyecto
+    SELECT CAST(COALESCE(SUM(p.Costo), 0) AS DECIMAL(18,2)) AS Sum_Autorizado
+      FROM Proyectos p
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
      WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)
        AND (p_Id_Dependencia = 0 OR s.Id_Dependencia = p_Id_Dependencia);
@@ -121,9 +118,8 @@ BEGIN
            CAST(SUM(COALESCE(pp.Septiembre, 0)) AS DECIMAL(18,2)) AS Sum_Septiembre, CAST(SUM(COALESCE(pp.Octubre, 0)) AS DECIMAL(18,2)) AS Sum_Octubre,
            CAST(SUM(COALESCE(pp.Noviembre, 0)) AS DECIMAL(18,2)) AS Sum_Noviembre, CAST(SUM(COALESCE(pp.Diciembre, 0)) AS DECIMAL(18,2)) AS Sum_Diciembre,
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Programado,
-           (SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2))
-              FROM Proyectos_Subfuentes ps
-              JOIN Proyectos p2 ON p2.Id_Proyecto = ps.Id_Proyecto
+           (SELECT CAST(COALESCE(SUM(p2.Costo), 0) AS DECIMAL(18,2))
+              FROM Proyectos p2
              WHERE p2.Id_Subdependencia = s.Id_Subdependencia
                AND (p_Ciclo = 0 OR YEAR(p2.Fecha_Inicial) = p_Ciclo)) AS Autorizado
       FROM Proyectos_Partidas pp
@@ -139,9 +135,8 @@ END$$
 DROP PROCEDURE IF EXISTS `_ResumenPresupuestal_xMes_xIdSubdependencia_Autorizado`$$
 CREATE PROCEDURE `_ResumenPresupuestal_xMes_xIdSubdependencia_Autorizado`(IN p_Ciclo INT, IN p_Id_Subdependencia INT)
 BEGIN
-    SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2)) AS Sum_Autorizado
-      FROM Proyectos_Subfuentes ps
-      JOIN Proyectos p ON p.Id_Proyecto = ps.Id_Proyecto
+    SELECT CAST(COALESCE(SUM(p.Costo), 0) AS DECIMAL(18,2)) AS Sum_Autorizado
+      FROM Proyectos p
      WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)
        AND (p_Id_Subdependencia = 0 OR p.Id_Subdependencia = p_Id_Subdependencia);
 END$$
@@ -219,15 +214,14 @@ BEGIN
            CAST(SUM(CASE WHEN LEFT(pa.Num_Partida, 1) = '6' THEN pp.Costo ELSE 0 END) AS DECIMAL(18,2)) AS c6000,
            CAST(SUM(CASE WHEN LEFT(pa.Num_Partida, 1) = '7' THEN pp.Costo ELSE 0 END) AS DECIMAL(18,2)) AS c7000,
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Programado,
-           (SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2)) FROM Proyectos_Subfuentes ps
-             WHERE ps.Id_Proyecto = p.Id_Proyecto) AS Autorizado
+           p.Costo AS Autorizado
       FROM Proyectos_Partidas pp
       JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
      WHERE (p_Id_Proyecto = 0 OR pp.Id_Proyecto = p_Id_Proyecto)
-     GROUP BY p.Id_Proyecto, d.Id_Dependencia, d.Num_Dependencia, d.Dependencia, s.Subdependencia, p.Num_Proyecto, p.Proyecto
+     GROUP BY p.Id_Proyecto, d.Id_Dependencia, d.Num_Dependencia, d.Dependencia, s.Subdependencia, p.Num_Proyecto, p.Proyecto, p.Costo
      ORDER BY d.Num_Dependencia, p.Num_Proyecto;
 END$$
 
@@ -243,8 +237,7 @@ BEGIN
            CAST(0 AS DECIMAL(18,2)) AS c1000, CAST(0 AS DECIMAL(18,2)) AS c2000, CAST(0 AS DECIMAL(18,2)) AS c3000,
            CAST(0 AS DECIMAL(18,2)) AS c4000, CAST(0 AS DECIMAL(18,2)) AS c5000, CAST(0 AS DECIMAL(18,2)) AS c6000,
            CAST(0 AS DECIMAL(18,2)) AS c7000, CAST(0 AS DECIMAL(18,2)) AS Programado,
-           (SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2)) FROM Proyectos_Subfuentes ps
-              JOIN Proyectos p ON p.Id_Proyecto = ps.Id_Proyecto
+           (SELECT CAST(COALESCE(SUM(p.Costo), 0) AS DECIMAL(18,2)) FROM Proyectos p
              WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)) AS Sum_Autorizado;
 END$$
 
@@ -325,9 +318,8 @@ BEGIN
            CAST(SUM(CASE WHEN LEFT(pa.Num_Partida, 1) = '6' THEN pp.Costo ELSE 0 END) AS DECIMAL(18,2)) AS c6000,
            CAST(SUM(CASE WHEN LEFT(pa.Num_Partida, 1) = '7' THEN pp.Costo ELSE 0 END) AS DECIMAL(18,2)) AS c7000,
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Programado,
-           (SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2))
-              FROM Proyectos_Subfuentes ps
-              JOIN Proyectos p2 ON p2.Id_Proyecto = ps.Id_Proyecto
+           (SELECT CAST(COALESCE(SUM(p2.Costo), 0) AS DECIMAL(18,2))
+              FROM Proyectos p2
               JOIN Cat_Subdependencias s2 ON s2.Id_Subdependencia = p2.Id_Subdependencia
              WHERE s2.Id_Dependencia = d.Id_Dependencia
                AND (p_Ciclo = 0 OR YEAR(p2.Fecha_Inicial) = p_Ciclo)) AS Autorizado
@@ -355,9 +347,8 @@ BEGIN
            CAST(SUM(CASE WHEN LEFT(pa.Num_Partida, 1) = '6' THEN pp.Costo ELSE 0 END) AS DECIMAL(18,2)) AS c6000,
            CAST(SUM(CASE WHEN LEFT(pa.Num_Partida, 1) = '7' THEN pp.Costo ELSE 0 END) AS DECIMAL(18,2)) AS c7000,
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Programado,
-           (SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2))
-              FROM Proyectos_Subfuentes ps
-              JOIN Proyectos p2 ON p2.Id_Proyecto = ps.Id_Proyecto
+           (SELECT CAST(COALESCE(SUM(p2.Costo), 0) AS DECIMAL(18,2))
+              FROM Proyectos p2
              WHERE p2.Id_Subdependencia = s.Id_Subdependencia
                AND (p_Ciclo = 0 OR YEAR(p2.Fecha_Inicial) = p_Ciclo)) AS Autorizado
       FROM Proyectos_Partidas pp
@@ -408,8 +399,7 @@ BEGIN
            p.Identificacion, p.Alineacion, p.Justificacion, p.Tecnica, p.Presupuestal, p.Codigo_Presupuestal,
            (SELECT CAST(COALESCE(SUM(pp.Costo), 0) AS DECIMAL(18,2)) FROM Proyectos_Partidas pp
              WHERE pp.Id_Proyecto = p.Id_Proyecto) AS Programado,
-           (SELECT CAST(COALESCE(SUM(ps.Aportacion), 0) AS DECIMAL(18,2)) FROM Proyectos_Subfuentes ps
-             WHERE ps.Id_Proyecto = p.Id_Proyecto) AS Autorizado
+           p.Costo AS Autorizado
       FROM Proyectos p
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
@@ -425,29 +415,18 @@ END$$
 DROP PROCEDURE IF EXISTS `_ResumenPresupuestal_Codigos_Exportacion`$$
 CREATE PROCEDURE `_ResumenPresupuestal_Codigos_Exportacion`(IN p_Id_Proyecto INT)
 BEGIN
-    SELECT d.Dependencia, s.Subdependencia, p.Num_Proyecto, p.Proyecto,
-           CONCAT_WS('-', s.Num_Cuenta, pg.Num_Programa, spg.Num_Subprograma, p.Clave_Presupuestal, pa.Num_Partida, sf.Num_Subfuente) AS Codigo_Presupuestal,
-           pa.Num_Partida, pa.Partida, sf.Subfuente,
-           CAST(SUM(COALESCE(pp.Enero, 0)) AS DECIMAL(18,2)) AS Enero, CAST(SUM(COALESCE(pp.Febrero, 0)) AS DECIMAL(18,2)) AS Febrero,
-           CAST(SUM(COALESCE(pp.Marzo, 0)) AS DECIMAL(18,2)) AS Marzo, CAST(SUM(COALESCE(pp.Abril, 0)) AS DECIMAL(18,2)) AS Abril,
-           CAST(SUM(COALESCE(pp.Mayo, 0)) AS DECIMAL(18,2)) AS Mayo, CAST(SUM(COALESCE(pp.Junio, 0)) AS DECIMAL(18,2)) AS Junio,
-           CAST(SUM(COALESCE(pp.Julio, 0)) AS DECIMAL(18,2)) AS Julio, CAST(SUM(COALESCE(pp.Agosto, 0)) AS DECIMAL(18,2)) AS Agosto,
-           CAST(SUM(COALESCE(pp.Septiembre, 0)) AS DECIMAL(18,2)) AS Septiembre, CAST(SUM(COALESCE(pp.Octubre, 0)) AS DECIMAL(18,2)) AS Octubre,
-           CAST(SUM(COALESCE(pp.Noviembre, 0)) AS DECIMAL(18,2)) AS Noviembre, CAST(SUM(COALESCE(pp.Diciembre, 0)) AS DECIMAL(18,2)) AS Diciembre,
-           CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Total
-      FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
-      JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
-      JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
-      JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
-      LEFT JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = pp.Id_Subfuente
-      LEFT JOIN Proyectos_ObjetivosEspecificos oe ON oe.Id_Proyecto = pp.Id_Proyecto AND oe.Id_Objetivo_Especifico = pp.Id_Objetivo_Especifico
-      LEFT JOIN Cat_Programas pg ON pg.Id_Programa = oe.Id_Programa
-      LEFT JOIN Cat_Subprogramas spg ON spg.Id_Subprograma = oe.Id_Subprograma
-     WHERE pp.Id_Proyecto = p_Id_Proyecto
-     GROUP BY d.Dependencia, s.Subdependencia, p.Num_Proyecto, p.Proyecto, s.Num_Cuenta, pg.Num_Programa, spg.Num_Subprograma,
-              p.Clave_Presupuestal, pa.Num_Partida, pa.Partida, sf.Num_Subfuente, sf.Subfuente
-     ORDER BY Codigo_Presupuestal;
+    -- The columns of the export table of the typed dataset (view vsResumenPresupuestal_Codigos_Exportacion):
+    -- the code's parts, then the months.
+    SELECT v.FUNCION, v.PROGRAMA, v.SUBPROGRAMA, v.DEPENDENCIA, v.PROYECTO, v.PARTIDA,
+           CAST(COALESCE(v.ENERO, 0) AS DECIMAL(18,2)) AS ENERO, CAST(COALESCE(v.FEBRERO, 0) AS DECIMAL(18,2)) AS FEBRERO,
+           CAST(COALESCE(v.MARZO, 0) AS DECIMAL(18,2)) AS MARZO, CAST(COALESCE(v.ABRIL, 0) AS DECIMAL(18,2)) AS ABRIL,
+           CAST(COALESCE(v.MAYO, 0) AS DECIMAL(18,2)) AS MAYO, CAST(COALESCE(v.JUNIO, 0) AS DECIMAL(18,2)) AS JUNIO,
+           CAST(COALESCE(v.JULIO, 0) AS DECIMAL(18,2)) AS JULIO, CAST(COALESCE(v.AGOSTO, 0) AS DECIMAL(18,2)) AS AGOSTO,
+           CAST(COALESCE(v.SEPTIEMBRE, 0) AS DECIMAL(18,2)) AS SEPTIEMBRE, CAST(COALESCE(v.OCTUBRE, 0) AS DECIMAL(18,2)) AS OCTUBRE,
+           CAST(COALESCE(v.NOVIEMBRE, 0) AS DECIMAL(18,2)) AS NOVIEMBRE, CAST(COALESCE(v.DICIEMBRE, 0) AS DECIMAL(18,2)) AS DICIEMBRE
+      FROM vsResumenPresupuestal_Codigos_Exportacion v
+     WHERE v.Id_Proyecto = p_Id_Proyecto
+     ORDER BY v.FUNCION, v.PROGRAMA, v.SUBPROGRAMA, v.PARTIDA;
 END$$
 
 -- ---------------------------------------------------------------------------------------------------

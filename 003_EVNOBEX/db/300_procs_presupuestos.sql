@@ -5,8 +5,8 @@
 -- The authorised amount of a project is its Costo (the sum of what its funding sources give it, as
 -- frmProyectos keeps it); of a funding source, the Aportacion it gives the project.
 -- A project belongs to its subdependencia (Proyectos.Id_Subdependencia) and through it to a dependencia;
--- its cycle is the year of Fecha_Inicial. A parameter given as 0 means "all" (the callers send 0 when
--- nothing is chosen). Parameters p_<Name> take the callers' @<Name>.
+-- its cycle is the year of Fecha_Inicial; a deleted project (Estatus 'ELIMINADO') counts nowhere.
+-- A parameter given as 0 means "all" (the callers send 0 when nothing is chosen). Parameters p_<Name> take the callers' @<Name>.
 SET NAMES utf8mb4;
 
 DELIMITER $$
@@ -29,7 +29,7 @@ BEGIN
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Programado,
            p.Costo AS Autorizado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
      WHERE (p_Id_Proyecto = 0 OR pp.Id_Proyecto = p_Id_Proyecto)
@@ -57,7 +57,7 @@ BEGIN
            CAST(COALESCE(SUM(pp.Costo), 0) AS DECIMAL(18,2)) AS Sum_Programado,
            CAST(0 AS DECIMAL(18,2)) AS Autorizado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
      WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo);
 END$$
 
@@ -66,7 +66,7 @@ CREATE PROCEDURE `_ResumenPresupuestal_xMes_xInstitucion_Autorizado`(IN p_Ciclo 
 BEGIN
     SELECT CAST(COALESCE(SUM(p.Costo), 0) AS DECIMAL(18,2)) AS Sum_Autorizado
       FROM Proyectos p
-     WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo);
+     WHERE p.Estatus <> 'ELIMINADO' AND (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo);
 END$$
 
 DROP PROCEDURE IF EXISTS `_ResumenPresupuestal_xMes_xIdDependencia`$$
@@ -84,10 +84,10 @@ BEGIN
            (SELECT CAST(COALESCE(SUM(p2.Costo), 0) AS DECIMAL(18,2))
               FROM Proyectos p2
               JOIN Cat_Subdependencias s2 ON s2.Id_Subdependencia = p2.Id_Subdependencia
-             WHERE s2.Id_Dependencia = d.Id_Dependencia
+             WHERE s2.Id_Dependencia = d.Id_Dependencia AND p2.Estatus <> 'ELIMINADO'
                AND (p_Ciclo = 0 OR YEAR(p2.Fecha_Inicial) = p_Ciclo)) AS Autorizado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
      WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)
@@ -102,7 +102,7 @@ BEGIN
     SELECT CAST(COALESCE(SUM(p.Costo), 0) AS DECIMAL(18,2)) AS Sum_Autorizado
       FROM Proyectos p
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
-     WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)
+     WHERE p.Estatus <> 'ELIMINADO' AND (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)
        AND (p_Id_Dependencia = 0 OR s.Id_Dependencia = p_Id_Dependencia);
 END$$
 
@@ -120,10 +120,10 @@ BEGIN
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Programado,
            (SELECT CAST(COALESCE(SUM(p2.Costo), 0) AS DECIMAL(18,2))
               FROM Proyectos p2
-             WHERE p2.Id_Subdependencia = s.Id_Subdependencia
+             WHERE p2.Id_Subdependencia = s.Id_Subdependencia AND p2.Estatus <> 'ELIMINADO'
                AND (p_Ciclo = 0 OR YEAR(p2.Fecha_Inicial) = p_Ciclo)) AS Autorizado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
      WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)
@@ -137,7 +137,7 @@ CREATE PROCEDURE `_ResumenPresupuestal_xMes_xIdSubdependencia_Autorizado`(IN p_C
 BEGIN
     SELECT CAST(COALESCE(SUM(p.Costo), 0) AS DECIMAL(18,2)) AS Sum_Autorizado
       FROM Proyectos p
-     WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)
+     WHERE p.Estatus <> 'ELIMINADO' AND (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)
        AND (p_Id_Subdependencia = 0 OR p.Id_Subdependencia = p_Id_Subdependencia);
 END$$
 
@@ -155,7 +155,7 @@ BEGIN
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Programado,
            CAST(COALESCE(MAX(ps.Aportacion), 0) AS DECIMAL(18,2)) AS Autorizado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       LEFT JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = pp.Id_Subfuente
@@ -182,7 +182,7 @@ BEGIN
            CAST(SUM(COALESCE(pp.Noviembre, 0)) AS DECIMAL(18,2)) AS Sum_Noviembre, CAST(SUM(COALESCE(pp.Diciembre, 0)) AS DECIMAL(18,2)) AS Sum_Diciembre,
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Programado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
@@ -216,7 +216,7 @@ BEGIN
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Programado,
            p.Costo AS Autorizado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
@@ -232,13 +232,13 @@ CREATE PROCEDURE `_ResumenPresupuestal_xCapitulo_xInstitucion`(IN p_Ciclo INT)
 BEGIN
     SELECT COALESCE((SELECT Nombre_Comercial FROM Empresa LIMIT 1), '') AS Institucion,
            (SELECT COUNT(DISTINCT pp.Id_Proyecto) FROM Proyectos_Partidas pp
-              JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+              JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
              WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)) AS Num_Proyectos,
            CAST(0 AS DECIMAL(18,2)) AS c1000, CAST(0 AS DECIMAL(18,2)) AS c2000, CAST(0 AS DECIMAL(18,2)) AS c3000,
            CAST(0 AS DECIMAL(18,2)) AS c4000, CAST(0 AS DECIMAL(18,2)) AS c5000, CAST(0 AS DECIMAL(18,2)) AS c6000,
            CAST(0 AS DECIMAL(18,2)) AS c7000, CAST(0 AS DECIMAL(18,2)) AS Programado,
            (SELECT CAST(COALESCE(SUM(p.Costo), 0) AS DECIMAL(18,2)) FROM Proyectos p
-             WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)) AS Sum_Autorizado;
+             WHERE p.Estatus <> 'ELIMINADO' AND (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)) AS Sum_Autorizado;
 END$$
 
 DROP PROCEDURE IF EXISTS `_ResumenPresupuestal_xCapituloSumas`$$
@@ -246,7 +246,7 @@ CREATE PROCEDURE `_ResumenPresupuestal_xCapituloSumas`(IN p_Ciclo INT)
 BEGIN
     SELECT CAST(LEFT(pa.Num_Partida, 1) AS SIGNED) AS Capitulo, CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Costo
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
      WHERE (p_Ciclo = 0 OR YEAR(p.Fecha_Inicial) = p_Ciclo)
      GROUP BY CAST(LEFT(pa.Num_Partida, 1) AS SIGNED)
@@ -266,7 +266,7 @@ BEGIN
            CAST(0 AS DECIMAL(18,2)) AS c4000, CAST(0 AS DECIMAL(18,2)) AS c5000, CAST(0 AS DECIMAL(18,2)) AS c6000,
            CAST(0 AS DECIMAL(18,2)) AS c7000, CAST(0 AS DECIMAL(18,2)) AS Programado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
@@ -290,7 +290,7 @@ CREATE PROCEDURE `_ResumenPresupuestal_xCapituloSumas_IdPy_IdPg_IdSubpg_IdSubdep
 BEGIN
     SELECT CAST(LEFT(pa.Num_Partida, 1) AS SIGNED) AS Capitulo, CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Costo
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
       LEFT JOIN Proyectos_ObjetivosEspecificos oe ON oe.Id_Proyecto = pp.Id_Proyecto AND oe.Id_Objetivo_Especifico = pp.Id_Objetivo_Especifico
      WHERE pp.Id_Proyecto = p_Id_Proyecto
@@ -321,10 +321,10 @@ BEGIN
            (SELECT CAST(COALESCE(SUM(p2.Costo), 0) AS DECIMAL(18,2))
               FROM Proyectos p2
               JOIN Cat_Subdependencias s2 ON s2.Id_Subdependencia = p2.Id_Subdependencia
-             WHERE s2.Id_Dependencia = d.Id_Dependencia
+             WHERE s2.Id_Dependencia = d.Id_Dependencia AND p2.Estatus <> 'ELIMINADO'
                AND (p_Ciclo = 0 OR YEAR(p2.Fecha_Inicial) = p_Ciclo)) AS Autorizado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
@@ -349,10 +349,10 @@ BEGIN
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Programado,
            (SELECT CAST(COALESCE(SUM(p2.Costo), 0) AS DECIMAL(18,2))
               FROM Proyectos p2
-             WHERE p2.Id_Subdependencia = s.Id_Subdependencia
+             WHERE p2.Id_Subdependencia = s.Id_Subdependencia AND p2.Estatus <> 'ELIMINADO'
                AND (p_Ciclo = 0 OR YEAR(p2.Fecha_Inicial) = p_Ciclo)) AS Autorizado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
@@ -377,7 +377,7 @@ BEGIN
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Programado,
            CAST(COALESCE(MAX(ps.Aportacion), 0) AS DECIMAL(18,2)) AS Autorizado
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
@@ -403,7 +403,7 @@ BEGIN
       FROM Proyectos p
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
-     WHERE (p_Id_Proyecto = 0 OR p.Id_Proyecto = p_Id_Proyecto)
+     WHERE (p_Id_Proyecto = 0 OR p.Id_Proyecto = p_Id_Proyecto) AND p.Estatus <> 'ELIMINADO'
        AND (p_Id_Gestion IS NULL OR p_Id_Gestion = 0 OR p.Id_Gestion = p_Id_Gestion)
      ORDER BY d.Num_Dependencia, s.Num_Subdependencia, p.Num_Proyecto;
 END$$
@@ -446,7 +446,7 @@ BEGIN
            CAST(SUM(pp.Costo) AS DECIMAL(18,2)) AS Sum_Costo,
            p.Num_Proyecto, p.Proyecto, d.Dependencia, s.Subdependencia
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida
@@ -473,7 +473,7 @@ BEGIN
            p.Num_Proyecto, p.Proyecto, d.Dependencia, s.Subdependencia, p.Estatus,
            p.Fecha_Inicial, p.Fecha_Final, p.Costo, sf.Num_Subfuente, sf.Subfuente
       FROM Proyectos_Partidas pp
-      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto
+      JOIN Proyectos p ON p.Id_Proyecto = pp.Id_Proyecto AND p.Estatus <> 'ELIMINADO'
       JOIN Cat_Subdependencias s ON s.Id_Subdependencia = p.Id_Subdependencia
       JOIN Cat_Dependencias d ON d.Id_Dependencia = s.Id_Dependencia
       JOIN Cat_Partidas pa ON pa.Id_Partida = pp.Id_Partida

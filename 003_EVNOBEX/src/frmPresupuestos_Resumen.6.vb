@@ -265,7 +265,7 @@ Partial Public Class frmPresupuestos_Resumen
     Private Sub _Estilo_Capitulos(ByVal Columna As String, ByVal Titulo As String, Optional ByVal Fuente As Boolean = False)
         Dim Obj_Datos As New Data_Grid
         Dim Estilo_Columnas As New List(Of Data_Grid.struc_Estilo_Columna)
-        Dim Estilo As Data_Grid.struc_Estilo_Columna
+        Dim Estilo As New Data_Grid.struc_Estilo_Columna
 
         If Columna = "Proyecto" Then
             Estilo.Agregar_Columna("Dependencia", "Dependencia", True, DataGridViewAutoSizeColumnMode.AllCells, 0, "", DataGridViewContentAlignment.MiddleLeft) : Estilo_Columnas.Add(Estilo)

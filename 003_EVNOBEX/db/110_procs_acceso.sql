@@ -101,7 +101,7 @@ CREATE PROCEDURE _Cat_Usuarios_FolioSiguiente()
 DROP PROCEDURE IF EXISTS _Cat_Usuarios_Guardar //
 CREATE PROCEDURE _Cat_Usuarios_Guardar(p_Id_Usuario VARCHAR(3), p_Clave_Usuario VARCHAR(30), p_Nombre VARCHAR(30),
     p_Paterno VARCHAR(20), p_Materno VARCHAR(20), p_Iniciales VARCHAR(30), p_Tipo_Usuario VARCHAR(50), p_Nick VARCHAR(20),
-    p_Pass VARCHAR(50), p_Id_Dependencia VARCHAR(20), p_Fecha_Ingreso VARCHAR(30), p_Fecha_Baja VARCHAR(30),
+    p_Pass VARCHAR(100), p_Id_Dependencia VARCHAR(20), p_Fecha_Ingreso VARCHAR(30), p_Fecha_Baja VARCHAR(30),
     p_Estatus VARCHAR(15), p_Foto LONGBLOB, p_Modifico VARCHAR(3))
     INSERT INTO Cat_Usuarios (Id_Usuario, Clave_Usuario, Nombre, Paterno, Materno, Iniciales, Tipo_Usuario, Nick, Pass,
                               Id_Dependencia, Fecha_Ingreso, Fecha_Baja, Estatus, Foto, Modifico)
@@ -112,7 +112,7 @@ CREATE PROCEDURE _Cat_Usuarios_Guardar(p_Id_Usuario VARCHAR(3), p_Clave_Usuario 
 DROP PROCEDURE IF EXISTS _Cat_Usuarios_Modificar //
 CREATE PROCEDURE _Cat_Usuarios_Modificar(p_Id_Usuario VARCHAR(3), p_Clave_Usuario VARCHAR(30), p_Nombre VARCHAR(30),
     p_Paterno VARCHAR(20), p_Materno VARCHAR(20), p_Iniciales VARCHAR(30), p_Tipo_Usuario VARCHAR(50), p_Nick VARCHAR(20),
-    p_Pass VARCHAR(50), p_Id_Dependencia VARCHAR(20), p_Fecha_Ingreso VARCHAR(30), p_Fecha_Baja VARCHAR(30),
+    p_Pass VARCHAR(100), p_Id_Dependencia VARCHAR(20), p_Fecha_Ingreso VARCHAR(30), p_Fecha_Baja VARCHAR(30),
     p_Estatus VARCHAR(15), p_Foto LONGBLOB, p_Modifico VARCHAR(3))
     UPDATE Cat_Usuarios
     SET Clave_Usuario = p_Clave_Usuario, Nombre = p_Nombre, Paterno = p_Paterno, Materno = p_Materno,
@@ -127,7 +127,7 @@ CREATE PROCEDURE _Cat_Usuarios_Eliminar(p_Id_Usuario VARCHAR(3))
 
 -- frmPassword_Cambiar: stores the nick and the (already encrypted) password of the user.
 DROP PROCEDURE IF EXISTS _Cat_Usuarios_Cambiar_Password //
-CREATE PROCEDURE _Cat_Usuarios_Cambiar_Password(p_Id_Usuario VARCHAR(3), p_Nick VARCHAR(20), p_Pass VARCHAR(50))
+CREATE PROCEDURE _Cat_Usuarios_Cambiar_Password(p_Id_Usuario VARCHAR(3), p_Nick VARCHAR(20), p_Pass VARCHAR(100))
     UPDATE Cat_Usuarios SET Nick = p_Nick, Pass = p_Pass WHERE Id_Usuario = p_Id_Usuario //
 
 -- ---------------------------------------------------------------------------------------------

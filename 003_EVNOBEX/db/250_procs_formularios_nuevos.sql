@@ -52,13 +52,5 @@ CREATE PROCEDURE _Vision_Estrategica_PDI_Retos_Modificar(p_Id_Atributo INT, p_Id
 DROP PROCEDURE IF EXISTS _Vision_Estrategica_PDI_Retos_Eliminar //
 CREATE PROCEDURE _Vision_Estrategica_PDI_Retos_Eliminar(p_Id_Atributo INT, p_Id_Reto INT)
   DELETE FROM Vision_Estrategica_PDI_Retos WHERE Id_Atributo = p_Id_Atributo AND Id_Reto = p_Id_Reto //
-DROP PROCEDURE IF EXISTS _Configuraciones_Buscar //
-CREATE PROCEDURE _Configuraciones_Buscar(p_Configurar VARCHAR(20))
-  SELECT Configurar, Valor, Fecha_Cambio, Valor_Anterior, Fecha_Anterior, Modifico FROM Configuraciones WHERE Configurar = p_Configurar //
-DROP PROCEDURE IF EXISTS _Configuraciones_Modificar //
-CREATE PROCEDURE _Configuraciones_Modificar(p_Configurar VARCHAR(20), p_Valor VARCHAR(200), p_Fecha_Cambio VARCHAR(10), p_Valor_Anterior VARCHAR(200), p_Fecha_Anterior VARCHAR(10), p_Modifico VARCHAR(3))
-  INSERT INTO Configuraciones (Configurar, Valor, Fecha_Cambio, Valor_Anterior, Fecha_Anterior, Modifico)
-  VALUES (p_Configurar, p_Valor, p_Fecha_Cambio, p_Valor_Anterior, p_Fecha_Anterior, p_Modifico)
-  ON DUPLICATE KEY UPDATE Valor = p_Valor, Fecha_Cambio = p_Fecha_Cambio, Valor_Anterior = p_Valor_Anterior, Fecha_Anterior = p_Fecha_Anterior, Modifico = p_Modifico //
 DELIMITER ;
 INSERT INTO Vision_Estrategica_PDI (Num_Atributo, Atributo, Modifico) VALUES ('1', 'ATRIBUTO DE PRUEBA', '1');

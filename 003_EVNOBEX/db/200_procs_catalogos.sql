@@ -140,3 +140,226 @@ CREATE PROCEDURE _Cat_Colonias_Eliminar_Todo()
   DELETE FROM Cat_Colonias //
 
 DELIMITER ;
+
+DELIMITER //
+-- ------------------------------------------- Programas (frmCat_Programas, frmSel_FuncionesProgramas*)
+DROP PROCEDURE IF EXISTS _Cat_Programas //
+CREATE PROCEDURE _Cat_Programas()
+  SELECT Id_Programa, Num_Programa, Programa, Id_Funcion, Funcion, Estatus, Modifico FROM vsCat_Programas ORDER BY Num_Programa //
+
+DROP PROCEDURE IF EXISTS _Cat_Programas_Buscar //
+CREATE PROCEDURE _Cat_Programas_Buscar(p_Id_Programa VARCHAR(10))
+  SELECT Id_Programa, Num_Programa, Programa, Id_Funcion, Funcion, Estatus, Modifico FROM vsCat_Programas WHERE Id_Programa = p_Id_Programa //
+
+DROP PROCEDURE IF EXISTS _Cat_Programas_Buscar_xIdFuncion //
+CREATE PROCEDURE _Cat_Programas_Buscar_xIdFuncion(p_Id_Funcion VARCHAR(10))
+  SELECT Id_Programa, Num_Programa, Programa, Id_Funcion, Funcion, Estatus, Modifico FROM vsCat_Programas
+  WHERE Id_Funcion = p_Id_Funcion ORDER BY Num_Programa //
+
+-- Num_Programa is the key: a repeated number fails with the table's duplicate-key error.
+DROP PROCEDURE IF EXISTS _Cat_Programas_Guardar //
+CREATE PROCEDURE _Cat_Programas_Guardar(p_Id_Programa VARCHAR(10), p_Num_Programa VARCHAR(3), p_Programa VARCHAR(100), p_Id_Funcion VARCHAR(10), p_Estatus VARCHAR(20), p_Modifico VARCHAR(3))
+  INSERT INTO Cat_Programas (Num_Programa, Programa, Id_Funcion, Estatus, Modifico)
+  VALUES (p_Num_Programa, p_Programa, p_Id_Funcion, p_Estatus, p_Modifico) //
+
+DROP PROCEDURE IF EXISTS _Cat_Programas_Modificar //
+CREATE PROCEDURE _Cat_Programas_Modificar(p_Id_Programa VARCHAR(10), p_Num_Programa VARCHAR(3), p_Programa VARCHAR(100), p_Id_Funcion VARCHAR(10), p_Estatus VARCHAR(20), p_Modifico VARCHAR(3))
+  UPDATE Cat_Programas SET Num_Programa = p_Num_Programa, Programa = p_Programa, Id_Funcion = p_Id_Funcion, Estatus = p_Estatus, Modifico = p_Modifico
+  WHERE Id_Programa = p_Id_Programa //
+
+-- Projects' objectives hold the program by FK; a dependencia's assignment is checked here.
+DROP PROCEDURE IF EXISTS _Cat_Programas_Eliminar //
+CREATE PROCEDURE _Cat_Programas_Eliminar(p_Id_Programa VARCHAR(10))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Dependencias_Funciones WHERE Id_Programa = p_Id_Programa) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'El programa está asignado a una dependencia, no se puede eliminar';
+  END IF;
+  DELETE FROM Cat_Programas WHERE Id_Programa = p_Id_Programa;
+END //
+
+-- ------------------------------- Subprogramas (frmCat_Subprogramas, frmSel_Subprogramas, frmSel_FuncionesProgramasSub)
+DROP PROCEDURE IF EXISTS _Cat_Subprogramas //
+CREATE PROCEDURE _Cat_Subprogramas()
+  SELECT Id_Subprograma, Num_Subprograma, Subprograma, Nivel_Academico, Modifico FROM Cat_Subprogramas ORDER BY Num_Subprograma //
+
+DROP PROCEDURE IF EXISTS _Cat_Subprogramas_Buscar //
+CREATE PROCEDURE _Cat_Subprogramas_Buscar(p_Id_Subprograma VARCHAR(10))
+  SELECT Id_Subprograma, Num_Subprograma, Subprograma, Nivel_Academico, Modifico FROM Cat_Subprogramas WHERE Id_Subprograma = p_Id_Subprograma //
+
+DROP PROCEDURE IF EXISTS _Cat_Subprogramas_Guardar //
+CREATE PROCEDURE _Cat_Subprogramas_Guardar(p_Id_Subprograma VARCHAR(10), p_Num_Subprograma VARCHAR(3), p_Subprograma VARCHAR(100), p_Nivel_Academico VARCHAR(10), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Subprogramas WHERE Num_Subprograma = p_Num_Subprograma) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe un subprograma con ese número';
+  END IF;
+  INSERT INTO Cat_Subprogramas (Num_Subprograma, Subprograma, Nivel_Academico, Modifico)
+  VALUES (p_Num_Subprograma, p_Subprograma, p_Nivel_Academico, p_Modifico);
+END //
+
+DROP PROCEDURE IF EXISTS _Cat_Subprogramas_Modificar //
+CREATE PROCEDURE _Cat_Subprogramas_Modificar(p_Id_Subprograma VARCHAR(10), p_Num_Subprograma VARCHAR(3), p_Subprograma VARCHAR(100), p_Nivel_Academico VARCHAR(10), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Subprogramas WHERE Num_Subprograma = p_Num_Subprograma AND Id_Subprograma <> p_Id_Subprograma) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe un subprograma con ese número';
+  END IF;
+  UPDATE Cat_Subprogramas SET Num_Subprograma = p_Num_Subprograma, Subprograma = p_Subprograma, Nivel_Academico = p_Nivel_Academico, Modifico = p_Modifico
+  WHERE Id_Subprograma = p_Id_Subprograma;
+END //
+
+DROP PROCEDURE IF EXISTS _Cat_Subprogramas_Eliminar //
+CREATE PROCEDURE _Cat_Subprogramas_Eliminar(p_Id_Subprograma VARCHAR(10))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Dependencias_Subprogramas WHERE Id_Subprograma = p_Id_Subprograma) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'El subprograma está asignado a una dependencia, no se puede eliminar';
+  END IF;
+  DELETE FROM Cat_Subprogramas WHERE Id_Subprograma = p_Id_Subprograma;
+END //
+
+-- Called by frmProyectos_PDI_2018_Politicas with @Id_Funcion; reads Funcion. (Not among the
+-- _Cat_Funciones* of 250.)
+DROP PROCEDURE IF EXISTS _Cat_Funciones_Buscar //
+CREATE PROCEDURE _Cat_Funciones_Buscar(p_Id_Funcion VARCHAR(10))
+  SELECT Id_Funcion, Funcion, Modifico FROM Cat_Funciones WHERE Id_Funcion = p_Id_Funcion //
+
+-- ------------------------------------------------------------------ Fuentes (frmCat_Fuentes)
+DROP PROCEDURE IF EXISTS _Cat_Fuentes //
+CREATE PROCEDURE _Cat_Fuentes()
+  SELECT Id_Fuente, Num_Fuente, Fuente, Tipo, Modifico FROM Cat_Fuentes ORDER BY Num_Fuente //
+
+DROP PROCEDURE IF EXISTS _Cat_Fuentes_Buscar //
+CREATE PROCEDURE _Cat_Fuentes_Buscar(p_Id_Fuente VARCHAR(10))
+  SELECT Id_Fuente, Num_Fuente, Fuente, Tipo, Modifico FROM Cat_Fuentes WHERE Id_Fuente = p_Id_Fuente //
+
+-- Num_Fuente is the key: a repeated number fails with the table's duplicate-key error. Tipo comes
+-- from a numeric text box (sent as a number).
+DROP PROCEDURE IF EXISTS _Cat_Fuentes_Guardar //
+CREATE PROCEDURE _Cat_Fuentes_Guardar(p_Id_Fuente VARCHAR(10), p_Num_Fuente VARCHAR(5), p_Fuente VARCHAR(100), p_Tipo VARCHAR(3), p_Modifico VARCHAR(3))
+  INSERT INTO Cat_Fuentes (Num_Fuente, Fuente, Tipo, Modifico) VALUES (p_Num_Fuente, p_Fuente, p_Tipo, p_Modifico) //
+
+DROP PROCEDURE IF EXISTS _Cat_Fuentes_Modificar //
+CREATE PROCEDURE _Cat_Fuentes_Modificar(p_Id_Fuente VARCHAR(10), p_Num_Fuente VARCHAR(5), p_Fuente VARCHAR(100), p_Tipo VARCHAR(3), p_Modifico VARCHAR(3))
+  UPDATE Cat_Fuentes SET Num_Fuente = p_Num_Fuente, Fuente = p_Fuente, Tipo = p_Tipo, Modifico = p_Modifico WHERE Id_Fuente = p_Id_Fuente //
+
+-- A fuente with subfuentes is refused by FK_Cat_Subfuentes_Cat_Fuentes.
+DROP PROCEDURE IF EXISTS _Cat_Fuentes_Eliminar //
+CREATE PROCEDURE _Cat_Fuentes_Eliminar(p_Id_Fuente VARCHAR(10))
+  DELETE FROM Cat_Fuentes WHERE Id_Fuente = p_Id_Fuente //
+
+-- --------------------------------- Subfuentes (frmCat_Subfuentes, frmCat_Fuentes, frmProyectos_Fuentes)
+DROP PROCEDURE IF EXISTS _Cat_Subfuentes_Buscar_xIdFuente //
+CREATE PROCEDURE _Cat_Subfuentes_Buscar_xIdFuente(p_Id_Fuente VARCHAR(10))
+  SELECT Id_Fuente, Id_Subfuente, Num_Subfuente, Subfuente, Modifico FROM Cat_Subfuentes
+  WHERE Id_Fuente = p_Id_Fuente ORDER BY Num_Subfuente //
+
+-- A new subfuente comes with @Id_Subfuente = -1: the table numbers it.
+DROP PROCEDURE IF EXISTS _Cat_Subfuentes_Guardar //
+CREATE PROCEDURE _Cat_Subfuentes_Guardar(p_Id_Fuente VARCHAR(10), p_Id_Subfuente VARCHAR(10), p_Num_Subfuente VARCHAR(5), p_Subfuente VARCHAR(100), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Subfuentes WHERE Id_Fuente = p_Id_Fuente AND Num_Subfuente = p_Num_Subfuente) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe una subfuente con ese número en la fuente';
+  END IF;
+  INSERT INTO Cat_Subfuentes (Id_Fuente, Num_Subfuente, Subfuente, Modifico) VALUES (p_Id_Fuente, p_Num_Subfuente, p_Subfuente, p_Modifico);
+END //
+
+DROP PROCEDURE IF EXISTS _Cat_Subfuentes_Modificar //
+CREATE PROCEDURE _Cat_Subfuentes_Modificar(p_Id_Fuente VARCHAR(10), p_Id_Subfuente VARCHAR(10), p_Num_Subfuente VARCHAR(5), p_Subfuente VARCHAR(100), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Subfuentes WHERE Id_Fuente = p_Id_Fuente AND Num_Subfuente = p_Num_Subfuente AND Id_Subfuente <> p_Id_Subfuente) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe una subfuente con ese número en la fuente';
+  END IF;
+  UPDATE Cat_Subfuentes SET Num_Subfuente = p_Num_Subfuente, Subfuente = p_Subfuente, Modifico = p_Modifico
+  WHERE Id_Fuente = p_Id_Fuente AND Id_Subfuente = p_Id_Subfuente;
+END //
+
+-- Projects' funding holds the subfuente by FK; its partidas are checked here.
+DROP PROCEDURE IF EXISTS _Cat_Subfuentes_Eliminar //
+CREATE PROCEDURE _Cat_Subfuentes_Eliminar(p_Id_Fuente VARCHAR(10), p_Id_Subfuente VARCHAR(10))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Subfuentes_Partidas WHERE Id_Subfuente = p_Id_Subfuente) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'La subfuente tiene partidas asignadas, no se puede eliminar';
+  END IF;
+  DELETE FROM Cat_Subfuentes WHERE Id_Fuente = p_Id_Fuente AND Id_Subfuente = p_Id_Subfuente;
+END //
+
+-- ------------------------- Partidas of a subfuente (frmCat_Subfuentes_Partidas, frmCat_Fuentes,
+-- frmProyectos_Partidas_Titulos). Num_Partida has 5 digits; a partida of level N+1 belongs to the
+-- one of level N whose first N digits it shares (frmCat_Cuentas builds its tree that way), so the
+-- children of @Num_Partida at level @Nivel share its first @Nivel-1 digits.
+DROP PROCEDURE IF EXISTS _Cat_Subfuentes_Partidas_Buscar_xIdSubfuente //
+CREATE PROCEDURE _Cat_Subfuentes_Partidas_Buscar_xIdSubfuente(p_Id_Subfuente VARCHAR(10))
+  SELECT sp.Id_Subfuente, sp.Id_Partida, p.Num_Partida, p.Partida, p.Nivel, sp.Modifico
+  FROM Cat_Subfuentes_Partidas sp JOIN Cat_Partidas p ON p.Id_Partida = sp.Id_Partida
+  WHERE sp.Id_Subfuente = p_Id_Subfuente ORDER BY p.Num_Partida //
+
+DROP PROCEDURE IF EXISTS _Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel //
+CREATE PROCEDURE _Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel(p_Id_Subfuente VARCHAR(10), p_Nivel VARCHAR(2))
+  SELECT sp.Id_Subfuente, sp.Id_Partida, p.Num_Partida, p.Partida, p.Nivel, sp.Modifico
+  FROM Cat_Subfuentes_Partidas sp JOIN Cat_Partidas p ON p.Id_Partida = sp.Id_Partida
+  WHERE sp.Id_Subfuente = p_Id_Subfuente AND p.Nivel = p_Nivel ORDER BY p.Num_Partida //
+
+DROP PROCEDURE IF EXISTS _Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel_xNumPartida //
+CREATE PROCEDURE _Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel_xNumPartida(p_Id_Subfuente VARCHAR(10), p_Nivel VARCHAR(2), p_Num_Partida VARCHAR(5))
+  SELECT sp.Id_Subfuente, sp.Id_Partida, p.Num_Partida, p.Partida, p.Nivel, sp.Modifico
+  FROM Cat_Subfuentes_Partidas sp JOIN Cat_Partidas p ON p.Id_Partida = sp.Id_Partida
+  WHERE sp.Id_Subfuente = p_Id_Subfuente AND p.Nivel = p_Nivel
+    AND LEFT(p.Num_Partida, p.Nivel - 1) = LEFT(p_Num_Partida, p.Nivel - 1)
+  ORDER BY p.Num_Partida //
+
+-- A partida already linked fails with the key error; the form looks for "PRIMARY" in it.
+DROP PROCEDURE IF EXISTS _Cat_Subfuentes_Partidas_Guardar //
+CREATE PROCEDURE _Cat_Subfuentes_Partidas_Guardar(p_Id_Subfuente VARCHAR(10), p_Id_Partida VARCHAR(10), p_Modifico VARCHAR(3))
+  INSERT INTO Cat_Subfuentes_Partidas (Id_Subfuente, Id_Partida, Modifico) VALUES (p_Id_Subfuente, p_Id_Partida, p_Modifico) //
+
+DROP PROCEDURE IF EXISTS _Cat_Subfuentes_Partidas_Eliminar //
+CREATE PROCEDURE _Cat_Subfuentes_Partidas_Eliminar(p_Id_Subfuente VARCHAR(10), p_Id_Partida VARCHAR(10))
+  DELETE FROM Cat_Subfuentes_Partidas WHERE Id_Subfuente = p_Id_Subfuente AND Id_Partida = p_Id_Partida //
+
+-- --------------------------------- Partidas / cuentas (frmCat_Cuentas, frmCat_Cuentas_Ind, and the
+-- partida pickers of frmCat_Subfuentes_Partidas and frmProyectos_Partidas_Titulos)
+-- frmCat_Cuentas builds its tree in this order: a parent comes before its children.
+DROP PROCEDURE IF EXISTS _Cat_Partidas //
+CREATE PROCEDURE _Cat_Partidas()
+  SELECT Id_Partida, Num_Partida, Partida, Nivel, Activo, Modifico FROM Cat_Partidas ORDER BY Num_Partida //
+
+DROP PROCEDURE IF EXISTS _Cat_Partidas_Buscar //
+CREATE PROCEDURE _Cat_Partidas_Buscar(p_Id_Partida VARCHAR(10))
+  SELECT Id_Partida, Num_Partida, Partida, Nivel, Activo, Modifico FROM Cat_Partidas WHERE Id_Partida = p_Id_Partida //
+
+DROP PROCEDURE IF EXISTS _Cat_Partidas_FolioSiguiente //
+CREATE PROCEDURE _Cat_Partidas_FolioSiguiente()
+  SELECT IFNULL(MAX(Id_Partida), 0) + 1 AS Folio_Siguiente FROM Cat_Partidas //
+
+DROP PROCEDURE IF EXISTS _Cat_Partidas_xNivel //
+CREATE PROCEDURE _Cat_Partidas_xNivel(p_Nivel VARCHAR(2))
+  SELECT Id_Partida, Num_Partida, Partida, Nivel, Activo, Modifico FROM Cat_Partidas WHERE Nivel = p_Nivel ORDER BY Num_Partida //
+
+-- The children (level @Nivel) of the partida @Num_Partida of level @Nivel - 1.
+DROP PROCEDURE IF EXISTS _Cat_Partidas_xNivel_xNumPartida //
+CREATE PROCEDURE _Cat_Partidas_xNivel_xNumPartida(p_Nivel VARCHAR(2), p_Num_Partida VARCHAR(5))
+  SELECT Id_Partida, Num_Partida, Partida, Nivel, Activo, Modifico FROM Cat_Partidas
+  WHERE Nivel = p_Nivel AND LEFT(Num_Partida, Nivel - 1) = LEFT(p_Num_Partida, Nivel - 1)
+  ORDER BY Num_Partida //
+
+-- Num_Partida is the key: a repeated number fails with the table's duplicate-key error.
+DROP PROCEDURE IF EXISTS _Cat_Partidas_Guardar //
+CREATE PROCEDURE _Cat_Partidas_Guardar(p_Id_Partida VARCHAR(10), p_Num_Partida VARCHAR(5), p_Partida VARCHAR(120), p_Nivel VARCHAR(2), p_Activo TINYINT, p_Modifico VARCHAR(3))
+  INSERT INTO Cat_Partidas (Num_Partida, Partida, Nivel, Activo, Modifico) VALUES (p_Num_Partida, p_Partida, p_Nivel, IFNULL(p_Activo, 1), p_Modifico) //
+
+DROP PROCEDURE IF EXISTS _Cat_Partidas_Modificar //
+CREATE PROCEDURE _Cat_Partidas_Modificar(p_Id_Partida VARCHAR(10), p_Num_Partida VARCHAR(5), p_Partida VARCHAR(120), p_Nivel VARCHAR(2), p_Activo TINYINT, p_Modifico VARCHAR(3))
+  UPDATE Cat_Partidas SET Num_Partida = p_Num_Partida, Partida = p_Partida, Nivel = p_Nivel, Activo = IFNULL(p_Activo, Activo), Modifico = p_Modifico
+  WHERE Id_Partida = p_Id_Partida //
+
+-- frmCat_Cuentas_Ind lists the projects using the partida first; a partida in a project's budget
+-- or linked to a subfuente is refused here as well.
+DROP PROCEDURE IF EXISTS _Cat_Partidas_Eliminar //
+CREATE PROCEDURE _Cat_Partidas_Eliminar(p_Id_Partida VARCHAR(10))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Proyectos_Partidas WHERE Id_Partida = p_Id_Partida)
+     OR EXISTS (SELECT 1 FROM Cat_Subfuentes_Partidas WHERE Id_Partida = p_Id_Partida) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'La partida está en uso, no se puede eliminar';
+  END IF;
+  DELETE FROM Cat_Partidas WHERE Id_Partida = p_Id_Partida;
+END //
+
+DELIMITER ;

@@ -363,3 +363,223 @@ BEGIN
 END //
 
 DELIMITER ;
+
+DELIMITER //
+-- --------------------------------------------------------- Proveedores (frmCat_Proveedores,
+-- frmProyectos_Memorias through frmBusquedas_Combos)
+DROP PROCEDURE IF EXISTS _Cat_Proveedores //
+CREATE PROCEDURE _Cat_Proveedores()
+  SELECT Id_Proveedor, Num_Proveedor, Proveedor, RFC, Domicilio, Contacto, Telefono, Modifico FROM Cat_Proveedores ORDER BY Num_Proveedor //
+
+DROP PROCEDURE IF EXISTS _Cat_Proveedores_Buscar //
+CREATE PROCEDURE _Cat_Proveedores_Buscar(p_Id_Proveedor VARCHAR(10))
+  SELECT Id_Proveedor, Num_Proveedor, Proveedor, RFC, Domicilio, Contacto, Telefono, Modifico FROM Cat_Proveedores WHERE Id_Proveedor = p_Id_Proveedor //
+
+DROP PROCEDURE IF EXISTS _Cat_Proveedores_Buscar_xNumProveedor //
+CREATE PROCEDURE _Cat_Proveedores_Buscar_xNumProveedor(p_Num_Proveedor VARCHAR(10))
+  SELECT Id_Proveedor, Num_Proveedor, Proveedor, RFC, Domicilio, Contacto, Telefono, Modifico FROM Cat_Proveedores WHERE Num_Proveedor = p_Num_Proveedor //
+
+-- The form formats the folio with the mask "00000" (Val of Folio_Siguiente).
+DROP PROCEDURE IF EXISTS _Cat_Proveedores_FolioSiguiente //
+CREATE PROCEDURE _Cat_Proveedores_FolioSiguiente()
+  SELECT IFNULL(MAX(CAST(Num_Proveedor AS UNSIGNED)), 0) + 1 AS Folio_Siguiente FROM Cat_Proveedores //
+
+-- A new provider comes with @Id_Proveedor = 0: the table numbers it.
+DROP PROCEDURE IF EXISTS _Cat_Proveedores_Guardar //
+CREATE PROCEDURE _Cat_Proveedores_Guardar(p_Id_Proveedor VARCHAR(10), p_Num_Proveedor VARCHAR(10), p_Proveedor VARCHAR(100), p_RFC VARCHAR(15), p_Domicilio VARCHAR(100), p_Contacto VARCHAR(100), p_Telefono VARCHAR(50), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Proveedores WHERE Num_Proveedor = p_Num_Proveedor) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe un proveedor con ese número';
+  END IF;
+  INSERT INTO Cat_Proveedores (Num_Proveedor, Proveedor, RFC, Domicilio, Contacto, Telefono, Modifico)
+  VALUES (p_Num_Proveedor, p_Proveedor, p_RFC, p_Domicilio, p_Contacto, p_Telefono, p_Modifico);
+END //
+
+DROP PROCEDURE IF EXISTS _Cat_Proveedores_Modificar //
+CREATE PROCEDURE _Cat_Proveedores_Modificar(p_Id_Proveedor VARCHAR(10), p_Num_Proveedor VARCHAR(10), p_Proveedor VARCHAR(100), p_RFC VARCHAR(15), p_Domicilio VARCHAR(100), p_Contacto VARCHAR(100), p_Telefono VARCHAR(50), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Proveedores WHERE Num_Proveedor = p_Num_Proveedor AND Id_Proveedor <> p_Id_Proveedor) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe un proveedor con ese número';
+  END IF;
+  UPDATE Cat_Proveedores SET Num_Proveedor = p_Num_Proveedor, Proveedor = p_Proveedor, RFC = p_RFC, Domicilio = p_Domicilio,
+         Contacto = p_Contacto, Telefono = p_Telefono, Modifico = p_Modifico
+  WHERE Id_Proveedor = p_Id_Proveedor;
+END //
+
+DROP PROCEDURE IF EXISTS _Cat_Proveedores_Eliminar //
+CREATE PROCEDURE _Cat_Proveedores_Eliminar(p_Id_Proveedor VARCHAR(10))
+  DELETE FROM Cat_Proveedores WHERE Id_Proveedor = p_Id_Proveedor //
+
+-- ------------------------------------------------ DES/EDU (frmCat_DES_EDU, frmCat_Dependencias)
+DROP PROCEDURE IF EXISTS _Cat_DES_EDU //
+CREATE PROCEDURE _Cat_DES_EDU()
+  SELECT Id_DES_EDU, Num_DES_EDU, DES_EDU, Modifico FROM Cat_DES_EDU ORDER BY Num_DES_EDU //
+
+DROP PROCEDURE IF EXISTS _Cat_DES_EDU_Buscar //
+CREATE PROCEDURE _Cat_DES_EDU_Buscar(p_Id_DES_EDU VARCHAR(10))
+  SELECT Id_DES_EDU, Num_DES_EDU, DES_EDU, Modifico FROM Cat_DES_EDU WHERE Id_DES_EDU = p_Id_DES_EDU //
+
+-- A new DES/EDU comes with @Id_DES_EDU = 0: the table numbers it.
+DROP PROCEDURE IF EXISTS _Cat_DES_EDU_Guardar //
+CREATE PROCEDURE _Cat_DES_EDU_Guardar(p_Id_DES_EDU VARCHAR(10), p_Num_DES_EDU VARCHAR(4), p_DES_EDU VARCHAR(100), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_DES_EDU WHERE Num_DES_EDU = p_Num_DES_EDU) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe un DES/EDU con ese número';
+  END IF;
+  INSERT INTO Cat_DES_EDU (Num_DES_EDU, DES_EDU, Modifico) VALUES (p_Num_DES_EDU, p_DES_EDU, p_Modifico);
+END //
+
+DROP PROCEDURE IF EXISTS _Cat_DES_EDU_Modificar //
+CREATE PROCEDURE _Cat_DES_EDU_Modificar(p_Id_DES_EDU VARCHAR(10), p_Num_DES_EDU VARCHAR(4), p_DES_EDU VARCHAR(100), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_DES_EDU WHERE Num_DES_EDU = p_Num_DES_EDU AND Id_DES_EDU <> p_Id_DES_EDU) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe un DES/EDU con ese número';
+  END IF;
+  UPDATE Cat_DES_EDU SET Num_DES_EDU = p_Num_DES_EDU, DES_EDU = p_DES_EDU, Modifico = p_Modifico WHERE Id_DES_EDU = p_Id_DES_EDU;
+END //
+
+-- A DES/EDU with dependencias is refused by FK_Cat_Dependencias_Cat_DES_EDU.
+DROP PROCEDURE IF EXISTS _Cat_DES_EDU_Eliminar //
+CREATE PROCEDURE _Cat_DES_EDU_Eliminar(p_Id_DES_EDU VARCHAR(10))
+  DELETE FROM Cat_DES_EDU WHERE Id_DES_EDU = p_Id_DES_EDU //
+
+-- ------------------------------ Dependencias (frmCat_Dependencias; lists of frmProyectos_Dependencias,
+-- frmSel_Dep_Sub_Proy, frmPresupuestos_Resumen_Agrupar, mdiPrincipal, frmProyectos)
+DROP PROCEDURE IF EXISTS _Cat_Dependencias //
+CREATE PROCEDURE _Cat_Dependencias()
+  SELECT Id_DES_EDU, Num_DES_EDU, DES_EDU, Id_Dependencia, Num_Dependencia, Dependencia, Titular, Titular_Cargo, Titular_Correo,
+         Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico
+  FROM vsCat_Dependencias ORDER BY Num_Dependencia //
+
+-- Called with @Id_Dependencia (the user's dependencia, or the one chosen for a project).
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Buscar //
+CREATE PROCEDURE _Cat_Dependencias_Buscar(p_Id_Dependencia VARCHAR(10))
+  SELECT Id_DES_EDU, Num_DES_EDU, DES_EDU, Id_Dependencia, Num_Dependencia, Dependencia, Titular, Titular_Cargo, Titular_Correo,
+         Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico
+  FROM vsCat_Dependencias WHERE Id_Dependencia = p_Id_Dependencia //
+
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Guardar //
+CREATE PROCEDURE _Cat_Dependencias_Guardar(p_Id_Dependencia VARCHAR(10), p_Id_DES_EDU VARCHAR(10), p_Num_Dependencia VARCHAR(5), p_Dependencia VARCHAR(100),
+    p_Titular VARCHAR(100), p_Titular_Cargo VARCHAR(100), p_Titular_Correo VARCHAR(50), p_Administrador VARCHAR(100), p_Administrador_Cargo VARCHAR(100),
+    p_Administrador_Correo VARCHAR(50), p_Telefonos VARCHAR(50), p_Num_Cuenta VARCHAR(5), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Dependencias WHERE Num_Dependencia = p_Num_Dependencia) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe una dependencia con ese número';
+  END IF;
+  INSERT INTO Cat_Dependencias (Id_DES_EDU, Num_Dependencia, Dependencia, Titular, Titular_Cargo, Titular_Correo, Administrador,
+                                Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico)
+  VALUES (p_Id_DES_EDU, p_Num_Dependencia, p_Dependencia, p_Titular, p_Titular_Cargo, p_Titular_Correo, p_Administrador,
+          p_Administrador_Cargo, p_Administrador_Correo, p_Telefonos, p_Num_Cuenta, p_Modifico);
+END //
+
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Modificar //
+CREATE PROCEDURE _Cat_Dependencias_Modificar(p_Id_Dependencia VARCHAR(10), p_Id_DES_EDU VARCHAR(10), p_Num_Dependencia VARCHAR(5), p_Dependencia VARCHAR(100),
+    p_Titular VARCHAR(100), p_Titular_Cargo VARCHAR(100), p_Titular_Correo VARCHAR(50), p_Administrador VARCHAR(100), p_Administrador_Cargo VARCHAR(100),
+    p_Administrador_Correo VARCHAR(50), p_Telefonos VARCHAR(50), p_Num_Cuenta VARCHAR(5), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Dependencias WHERE Num_Dependencia = p_Num_Dependencia AND Id_Dependencia <> p_Id_Dependencia) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'Ya existe una dependencia con ese número';
+  END IF;
+  UPDATE Cat_Dependencias SET Id_DES_EDU = p_Id_DES_EDU, Num_Dependencia = p_Num_Dependencia, Dependencia = p_Dependencia,
+         Titular = p_Titular, Titular_Cargo = p_Titular_Cargo, Titular_Correo = p_Titular_Correo, Administrador = p_Administrador,
+         Administrador_Cargo = p_Administrador_Cargo, Administrador_Correo = p_Administrador_Correo, Telefonos = p_Telefonos,
+         Num_Cuenta = p_Num_Cuenta, Modifico = p_Modifico
+  WHERE Id_Dependencia = p_Id_Dependencia;
+END //
+
+-- Subdependencias hold the dependencia by FK; users, functions and subprograms are checked here.
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Eliminar //
+CREATE PROCEDURE _Cat_Dependencias_Eliminar(p_Id_Dependencia VARCHAR(10))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Usuarios WHERE Id_Dependencia = p_Id_Dependencia)
+     OR EXISTS (SELECT 1 FROM Cat_Dependencias_Funciones WHERE Id_Dependencia = p_Id_Dependencia)
+     OR EXISTS (SELECT 1 FROM Cat_Dependencias_Subprogramas WHERE Id_Dependencia = p_Id_Dependencia) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'La dependencia está en uso, no se puede eliminar';
+  END IF;
+  DELETE FROM Cat_Dependencias WHERE Id_Dependencia = p_Id_Dependencia;
+END //
+
+-- Functions and programs assigned to a dependencia (Grid_Funciones, frmSel_FuncionesProgramas).
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Funciones_xIdDependencia //
+CREATE PROCEDURE _Cat_Dependencias_Funciones_xIdDependencia(p_Id_Dependencia VARCHAR(10))
+  SELECT df.Id_Dependencia, df.Id_Funcion, f.Funcion, df.Id_Programa, p.Num_Programa, p.Programa
+  FROM Cat_Dependencias_Funciones df JOIN Cat_Funciones f ON f.Id_Funcion = df.Id_Funcion JOIN Cat_Programas p ON p.Id_Programa = df.Id_Programa
+  WHERE df.Id_Dependencia = p_Id_Dependencia ORDER BY f.Funcion, p.Num_Programa //
+
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Funciones_Guardar //
+CREATE PROCEDURE _Cat_Dependencias_Funciones_Guardar(p_Id_Dependencia VARCHAR(10), p_Id_Funcion VARCHAR(10), p_Id_Programa VARCHAR(10))
+  INSERT INTO Cat_Dependencias_Funciones (Id_Dependencia, Id_Funcion, Id_Programa) VALUES (p_Id_Dependencia, p_Id_Funcion, p_Id_Programa) //
+
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Funciones_Eliminar //
+CREATE PROCEDURE _Cat_Dependencias_Funciones_Eliminar(p_Id_Dependencia VARCHAR(10), p_Id_Funcion VARCHAR(10), p_Id_Programa VARCHAR(10))
+  DELETE FROM Cat_Dependencias_Funciones WHERE Id_Dependencia = p_Id_Dependencia AND Id_Funcion = p_Id_Funcion AND Id_Programa = p_Id_Programa //
+
+-- Subprograms assigned to a dependencia (Grid_Subprogramas, frmSel_Subprogramas).
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Subprogramas_xIdDependencia //
+CREATE PROCEDURE _Cat_Dependencias_Subprogramas_xIdDependencia(p_Id_Dependencia VARCHAR(10))
+  SELECT ds.Id_Dependencia, ds.Id_Subprograma, s.Num_Subprograma, s.Subprograma
+  FROM Cat_Dependencias_Subprogramas ds JOIN Cat_Subprogramas s ON s.Id_Subprograma = ds.Id_Subprograma
+  WHERE ds.Id_Dependencia = p_Id_Dependencia ORDER BY s.Num_Subprograma //
+
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Subprogramas_Guardar //
+CREATE PROCEDURE _Cat_Dependencias_Subprogramas_Guardar(p_Id_Dependencia VARCHAR(10), p_Id_Subprograma VARCHAR(10))
+  INSERT INTO Cat_Dependencias_Subprogramas (Id_Dependencia, Id_Subprograma) VALUES (p_Id_Dependencia, p_Id_Subprograma) //
+
+DROP PROCEDURE IF EXISTS _Cat_Dependencias_Subprogramas_Eliminar //
+CREATE PROCEDURE _Cat_Dependencias_Subprogramas_Eliminar(p_Id_Dependencia VARCHAR(10), p_Id_Subprograma VARCHAR(10))
+  DELETE FROM Cat_Dependencias_Subprogramas WHERE Id_Dependencia = p_Id_Dependencia AND Id_Subprograma = p_Id_Subprograma //
+
+-- ---------------------- Subdependencias: the whole list (frmSel_Dep_Sub_Proy; frmCat_Usuarios calls it
+-- _Cat_SubDependencias, the same routine since MariaDB routine names ignore case) and one record
+-- (frmProyectos, @Id_Dependencia and @Id_Subdependencia; reads the Titular columns).
+DROP PROCEDURE IF EXISTS _Cat_Subdependencias //
+CREATE PROCEDURE _Cat_Subdependencias()
+  SELECT Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo,
+         Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico
+  FROM Cat_Subdependencias ORDER BY Num_Subdependencia //
+
+DROP PROCEDURE IF EXISTS _Cat_Subdependencias_Buscar //
+CREATE PROCEDURE _Cat_Subdependencias_Buscar(p_Id_Dependencia VARCHAR(10), p_Id_Subdependencia VARCHAR(10))
+  SELECT Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo,
+         Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico
+  FROM Cat_Subdependencias WHERE Id_Dependencia = p_Id_Dependencia AND Id_Subdependencia = p_Id_Subdependencia //
+
+-- ------------------------------------------------ Beneficiarios (frmProyectos_Beneficiarios)
+DROP PROCEDURE IF EXISTS _Cat_Beneficiarios //
+CREATE PROCEDURE _Cat_Beneficiarios()
+  SELECT Id_Beneficiario, Beneficiario, Modifico FROM Cat_Beneficiarios ORDER BY Beneficiario //
+
+-- Sent after every save of a project's beneficiary (@Id_Beneficiario = 0): a name typed for the
+-- first time joins the catalog, one already there is left as it is.
+DROP PROCEDURE IF EXISTS _Cat_Beneficiarios_Guardar //
+CREATE PROCEDURE _Cat_Beneficiarios_Guardar(p_Id_Beneficiario VARCHAR(10), p_Beneficiario VARCHAR(50), p_Modifico VARCHAR(3))
+BEGIN
+  IF NOT EXISTS (SELECT 1 FROM Cat_Beneficiarios WHERE Beneficiario = p_Beneficiario) THEN
+    INSERT INTO Cat_Beneficiarios (Beneficiario, Modifico) VALUES (p_Beneficiario, p_Modifico);
+  END IF;
+END //
+
+-- ---------------------------------------------------- Unidades de medida (frmProyectos_Medidas)
+DROP PROCEDURE IF EXISTS _Cat_Medidas_Clasificaciones //
+CREATE PROCEDURE _Cat_Medidas_Clasificaciones()
+  SELECT DISTINCT Clasificacion FROM Cat_Medidas ORDER BY Clasificacion //
+
+DROP PROCEDURE IF EXISTS _Cat_Medidas_Buscar_xClasificacion //
+CREATE PROCEDURE _Cat_Medidas_Buscar_xClasificacion(p_Clasificacion VARCHAR(20))
+  SELECT Id_Medida, Clasificacion, Medida, Modifico FROM Cat_Medidas WHERE Clasificacion = p_Clasificacion ORDER BY Medida //
+
+-- A new unit comes with @Id_Medida = 0: the table numbers it.
+DROP PROCEDURE IF EXISTS _Cat_Medidas_Guardar //
+CREATE PROCEDURE _Cat_Medidas_Guardar(p_Id_Medida VARCHAR(10), p_Clasificacion VARCHAR(20), p_Medida VARCHAR(50), p_Modifico VARCHAR(3))
+BEGIN
+  IF EXISTS (SELECT 1 FROM Cat_Medidas WHERE Clasificacion = p_Clasificacion AND Medida = p_Medida) THEN
+    SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'La unidad de medida ya existe en esa clasificación';
+  END IF;
+  INSERT INTO Cat_Medidas (Clasificacion, Medida, Modifico) VALUES (p_Clasificacion, p_Medida, p_Modifico);
+END //
+
+DROP PROCEDURE IF EXISTS _Cat_Medidas_Eliminar //
+CREATE PROCEDURE _Cat_Medidas_Eliminar(p_Id_Medida VARCHAR(10))
+  DELETE FROM Cat_Medidas WHERE Id_Medida = p_Id_Medida //
+
+DELIMITER ;

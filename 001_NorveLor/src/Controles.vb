@@ -13,6 +13,18 @@ Public Class Controles
         Consultar
         Nuevo
         Modificar
+        ' Other names the forms give the same three states.
+        Consulta = Consultar
+        Inicio = Consultar
+        Leyendo = Consultar
+        Login = Consultar
+        Inactivo = Consultar
+        Nueva_Captura = Nuevo
+        Agregando = Nuevo
+        Insertar = Nuevo
+        Alta = Nuevo
+        Modificando = Modificar
+        Modificacion = Modificar
     End Enum
     ''' <summary>
     ''' Binds one form control to its table columns. Guardar includes the control in a save. Validar

@@ -13,14 +13,14 @@ Public Class Data_Grid
         Dim Formato As String
         Dim Alineacion As DataGridViewContentAlignment
 
-        Public Sub Agregar_Columna(ByVal _Campo As String, ByVal _Texto As String, Optional ByVal _Read_Only As Boolean = True, Optional ByVal _AutoSize As DataGridViewAutoSizeColumnMode = DataGridViewAutoSizeColumnMode.AllCells, Optional ByVal _Ancho As Integer = 0, Optional ByVal _Formato As String = "", Optional ByVal _Alineacion As DataGridViewContentAlignment = DataGridViewContentAlignment.MiddleLeft)
+        Public Sub Agregar_Columna(ByVal _Campo As String, ByVal _Texto As String, Optional ByVal _Read_Only As Boolean = True, Optional ByVal _AutoSize As DataGridViewAutoSizeColumnMode = DataGridViewAutoSizeColumnMode.AllCells, Optional ByVal _Ancho As Integer = 0, Optional ByVal _Formato As String = "", Optional ByVal Justificar As DataGridViewContentAlignment = DataGridViewContentAlignment.MiddleLeft)
             Campo = _Campo
             Texto = _Texto
             Read_Only = _Read_Only
             AutoSize = _AutoSize
             Ancho = _Ancho
             Formato = _Formato
-            Alineacion = _Alineacion
+            Alineacion = Justificar
         End Sub
 
     End Structure

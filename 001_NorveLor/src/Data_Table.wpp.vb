@@ -447,6 +447,11 @@ Public Class Data_Table
         Pantalla
         Impresora
         Preguntar
+        ' Other names the forms give the same targets.
+        Imprimir = Impresora
+        Vista_Preliminar = Pantalla
+        Vista_Previa = Pantalla
+        VistaPreliminar = Pantalla
     End Enum
 
 End Class

@@ -28,7 +28,47 @@ Public Class Procedimientos
         _Error = -1
         _Ok = 1
         _Ok_Ref_Afec_Dist = 2
+        ' Other names the program gives the same results.
+        Fracaso = _Error
+        Malo = _Error
+        Duplicado = _Error
+        Ninguno = _Ok
     End Enum
+
+    ' Older names of enumExito that the program still compares _Exito with. Each member is the
+    ' enumExito value it stands for.
+    Enum enum_Exito
+        Fallo = enumExito._Error
+    End Enum
+    Enum enmExito
+        [Error] = enumExito._Error
+    End Enum
+    Enum enums_Errores
+        Hay_Errores = enumExito._Error
+    End Enum
+    Enum enumResultado
+        [Error] = enumExito._Error
+        _Error = enumExito._Error
+        ocurrio_un_error = enumExito._Error
+    End Enum
+    Enum enumRegresa
+        Fracaso = enumExito._Error
+    End Enum
+    Enum _Codigo_Error
+        Falso = enumExito._Error
+    End Enum
+    Enum enum_Error
+        Sin_Error = enumExito._Ok
+    End Enum
+    Enum Exito
+        Err = enumExito._Error
+    End Enum
+    Class clsError
+        Enum ErrorTipo
+            Row_No_Encontrado = enumExito._Error
+        End Enum
+    End Class
+    Public Const Error_SQL As enumExito = enumExito._Error
 
 #End Region
 
@@ -455,3 +495,17 @@ Public Class Procedimientos
     End Function
 
 End Class
+
+' Names of the failure value that the program reaches through Imports NorveLor.
+Public Enum clsErrCode
+    ex_error = Procedimientos.enumExito._Error
+End Enum
+Public Enum enumEstatus
+    ConErrores = Procedimientos.enumExito._Error
+End Enum
+Public Enum Resultado
+    [Error] = Procedimientos.enumExito._Error
+End Enum
+Public Enum Linkers
+    [Error] = Procedimientos.enumExito._Error
+End Enum

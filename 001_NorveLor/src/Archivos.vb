@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' Turns pictures and attached documents into the bytes the database keeps, and back. Pictures
 ''' are stored as JPEG, the same as Controles stores a PictureBox.
@@ -7,7 +5,7 @@ Imports System.IO
 Public Class Archivos
 
     Public Function _Imagen_aBytes(ByVal _Imagen As Image) As Byte()
-        Using _Memoria As New MemoryStream
+        Using _Memoria As New IO.MemoryStream
             _Imagen.Save(_Memoria, Imaging.ImageFormat.Jpeg)
             Return _Memoria.ToArray
         End Using
@@ -17,11 +15,11 @@ Public Class Archivos
     ''' The stream stays open for as long as the image lives, as GDI+ needs it.
     ''' </summary>
     Public Function _Bytes_aImagen(ByVal _Bytes As Byte()) As Image
-        Return Image.FromStream(New MemoryStream(_Bytes))
+        Return Image.FromStream(New IO.MemoryStream(_Bytes))
     End Function
 
     Public Function _Documento_aBytes(ByVal _Archivo As String) As Byte()
-        Return File.ReadAllBytes(_Archivo)
+        Return IO.File.ReadAllBytes(_Archivo)
     End Function
 
     ''' <summary>
@@ -29,10 +27,10 @@ Public Class Archivos
     ''' ".doc") and opens it with the program the system has for that type. Returns the file's path.
     ''' </summary>
     Public Function _Documentos_Visualizar(ByVal _Bytes As Byte(), ByVal _Extension As String, ByVal _Titulo As String) As String
-        Dim _Archivo As String = Path.Combine(Path.GetTempPath, _Titulo & _Extension)
+        Dim _Archivo As String = IO.Path.Combine(IO.Path.GetTempPath, _Titulo & _Extension)
         Try
-            File.WriteAllBytes(_Archivo, _Bytes)
-            Process.Start(_Archivo)
+            IO.File.WriteAllBytes(_Archivo, _Bytes)
+            Diagnostics.Process.Start(_Archivo)
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & vbNewLine & "No se pudo abrir el documento: " & _Archivo, MsgBoxStyle.Critical, "NorveLor")
         End Try

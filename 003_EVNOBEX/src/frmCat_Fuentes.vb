@@ -411,7 +411,7 @@ Public Class frmCat_Fuentes
 
             ' txtId_Fuente is hidden. Its value is the parameter for the subsource query and the
             ' filter used when printing.
-            vLista_Controles(0).Agregar_Control(txtId_Fuente, True, , , "Clave", "Id_Fuente")
+            vLista_Controles(0).Agregar_Control(txtId_Fuente, True, False, False, "Clave", "Id_Fuente")
             vLista_Controles(1).Agregar_Control(txtNum_Fuente, True, True, True, "Fuente", "Num_Fuente")
             vLista_Controles(2).Agregar_Control(txtFuente, True, True, True, "Descripción", "Fuente")
             vLista_Controles(3).Agregar_Control(txtTipo, True, True, True, "Tipo de Financiamiento", "Tipo")

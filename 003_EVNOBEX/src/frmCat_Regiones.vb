@@ -299,7 +299,7 @@ Public Class frmCat_Regiones
         _Estilo(1).Agregar_Columna("Num_Region", "Num.", True, DataGridViewAutoSizeColumnMode.AllCells, , , DataGridViewContentAlignment.MiddleCenter)
         _Estilo(2).Agregar_Columna("Region", "Regiión", True, DataGridViewAutoSizeColumnMode.Fill)
 
-        vpos._Agregar(Me.vId_Campo, , True, , , , _Estilo)
+        vpos._Agregar(Me.vId_Campo, 1, True, True, True, True, _Estilo)
         _Estilo = Nothing
         _Valor = __Generar_Reporte(New rptCat_Regiones, Me.vRs_Datos, Me.Text, "", Data_Table.enumImprimir.Vista_Previa, vpos, Nothing, Nothing, Nothing, Nothing)
         vpos = New strucGenerar_Busqueda

@@ -1,5 +1,6 @@
 ' Part of the SQL Server stand-in: one client connection, with its own MariaDB connection.
 Imports System.Text.RegularExpressions
+Imports System.Threading.Tasks
 
 Public Class Sesion
 
@@ -85,9 +86,9 @@ Public Class Sesion
                         If Not Login(New Lector(Datos)) Then Exit Do
                         Continue Do
                     Case &H1
-                        Lote(New Lector(Datos), w)
+                        Atento(Sub() Lote(New Lector(Datos), w), w)
                     Case &H3
-                        Rpc(New Lector(Datos), w)
+                        Atento(Sub() Rpc(New Lector(Datos), w), w)
                     Case &HE
                         Transaccion_Pedida(New Lector(Datos), w)
                     Case &H6
@@ -96,6 +97,12 @@ Public Class Sesion
                         w.Error_Token(16, 16, "Tipo de mensaje TDS no soportado: 0x" & Hex(Tipo))
                         w.Done(&HFD, 2, 0, 0)
                 End Select
+                If Atencion Then
+                    ' The client cancelled: what was written is dropped and the reply ends in DONE (attention).
+                    Atencion = False
+                    w = New Escritor
+                    w.Done(&HFD, &H20, 0, 0)
+                End If
                 Enviar(4, w.ToArray)
             Loop
         Catch ex As EndOfStreamException
@@ -109,6 +116,29 @@ Public Class Sesion
             End Try
             Cliente.Close()
         End Try
+    End Sub
+
+    Private Atencion As Boolean
+    Private Comando_Actual As MySqlCommand
+
+    ''' <summary>Runs a request while watching the socket for an attention (cancel) packet, which cancels the running MariaDB query.</summary>
+    Private Sub Atento(ByVal Pedido As Action, ByVal w As Escritor)
+        Dim Trabajo As Task = Task.Run(Pedido)
+        While Not Trabajo.Wait(50)
+            If Not Atencion AndAlso Cliente.Available >= 8 Then
+                Dim Tipo As Integer, Estado As Integer
+                Leer_Mensaje(Tipo, Estado)
+                If Tipo = 6 Then
+                    Atencion = True
+                    Try
+                        Dim c As MySqlCommand = Comando_Actual
+                        If c IsNot Nothing Then c.Cancel()
+                    Catch
+                    End Try
+                End If
+            End If
+        End While
+        If Trabajo.Exception IsNot Nothing Then Throw Trabajo.Exception.InnerException
     End Sub
 
     ''' <summary>RESETCONNECTION: a pooled connection is handed to a new user.</summary>
@@ -229,6 +259,7 @@ Public Class Sesion
 
     ''' <summary>Runs a command and writes its result sets; returns MariaDB's count of changed rows (-1 if none).</summary>
     Private Function Ejecutar(ByVal c As MySqlCommand, ByVal w As Escritor, ByVal Token_Fin As Integer, ByVal Solo_Formato As Boolean) As Integer
+        Comando_Actual = c
         Using r As MySqlDataReader = c.ExecuteReader()
             Do
                 If r.FieldCount > 0 Then
@@ -251,6 +282,7 @@ Public Class Sesion
                 End If
             Loop While r.NextResult()
             r.Close()
+            Comando_Actual = Nothing
             Return r.RecordsAffected
         End Using
     End Function

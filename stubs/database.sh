@@ -12,6 +12,7 @@
 # last load (then it is dropped and loaded again); otherwise a second start keeps its rows.
 set -u
 RAIZ=$(cd "$(dirname "$0")/.." && pwd)
+HOME=${HOME:-$(getent passwd "$(id -u)" | cut -d: -f6)}
 . "$RAIZ/stubs/database.conf"
 BASE=${EVNOBEX_DB_DIR:-/tmp/evnobex-db}
 DB_PORT=${EVNOBEX_DB_PORT:-3306}

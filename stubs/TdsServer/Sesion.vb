@@ -218,6 +218,7 @@ Public Class Sesion
             Cadena.CharacterSet = "utf8mb4"
             Cadena.DefaultCommandTimeout = 0
             Cadena.SslMode = MySqlSslMode.None
+            Cadena.Pooling = False
             Db = New MySqlConnection(Cadena.ConnectionString)
             Db.Open()
         Catch ex As MySqlException

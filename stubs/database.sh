@@ -107,7 +107,9 @@ iniciar_tds() {
   EVNOBEX_TDS_PORT=$TDS_PORT EVNOBEX_DB_PORT=$DB_PORT nohup dotnet "$BASE/tds/TdsServer.dll" >"$BASE/tds.log" 2>&1 &
   echo $! > "$BASE/tds.pid"
   for _ in $(seq 1 60); do
-    puerto_abierto "$TDS_PORT" && { echo "tds: up on 127.0.0.1:$TDS_PORT"; return 0; }
+    # Ours, not another program on the port: it says so in its log once it listens.
+    grep -q "listening on 127.0.0.1:$TDS_PORT" "$BASE/tds.log" 2>/dev/null && puerto_abierto "$TDS_PORT" \
+      && { echo "tds: up on 127.0.0.1:$TDS_PORT"; return 0; }
     vivo "$BASE/tds.pid" || break
     sleep 0.5
   done

@@ -143,10 +143,10 @@ Public Class Sesion
 
     ''' <summary>RESETCONNECTION: a pooled connection is handed to a new user.</summary>
     Private Sub Reiniciar(ByVal w As Escritor, ByVal Con_Transaccion As Boolean)
-        If Con_Transaccion Then
-            If Transaccion <> 0 Then Ejecutar_Sin_Resultados("ROLLBACK")
+        ' As in SQL Server, the isolation level is kept; an open transaction ends unless the client asked to keep it.
+        If Con_Transaccion AndAlso Transaccion <> 0 Then
+            Ejecutar_Sin_Resultados("ROLLBACK")
             Transaccion = 0
-            Ejecutar_Sin_Resultados("SET SESSION TRANSACTION ISOLATION LEVEL REPEATABLE READ")
         End If
         w.EnvChange_Bytes(18, New Byte() {}, New Byte() {})
     End Sub
@@ -316,7 +316,7 @@ Public Class Sesion
                     w.Done(&HFD, 0, &HC1, 0)
                 End If
             End Using
-        Catch ex As MySqlException
+        Catch ex As Exception
             Escribir_Error(w, ex)
             w.Done(&HFD, 2, 0, 0)
         End Try

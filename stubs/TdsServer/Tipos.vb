@@ -228,11 +228,11 @@ Public Module Tipos
             k.Clase = Clase_Columna.Real
         ElseIf t Is GetType(Decimal) Then
             k.Clase = Clase_Columna.Decimal_
-            k.Precision = If(c.NumericPrecision.HasValue, c.NumericPrecision.Value, 38)
+            ' Always sent as DECIMAL(38, scale): MariaDB's computed columns may report a precision
+            ' that their values exceed.
+            k.Precision = 38
             k.Escala = If(c.NumericScale.HasValue, c.NumericScale.Value, 0)
             If k.Escala > 28 Then k.Escala = 28
-            If k.Precision > 38 OrElse k.Precision < 1 Then k.Precision = 38
-            If k.Escala > k.Precision Then k.Precision = Math.Min(38, k.Escala + 10)
         ElseIf t Is GetType(DateTime) OrElse t Is GetType(DateTimeOffset) OrElse t Is GetType(DateOnly) Then
             k.Clase = Clase_Columna.Fecha
         ElseIf t Is GetType(TimeSpan) OrElse t Is GetType(TimeOnly) Then
@@ -255,13 +255,6 @@ Public Module Tipos
         Return k
     End Function
 
-    Private Function Largo_Decimal(ByVal Precision As Integer) As Integer
-        If Precision <= 9 Then Return 5
-        If Precision <= 19 Then Return 9
-        If Precision <= 28 Then Return 13
-        Return 17
-    End Function
-
     Sub Escribir_Metadatos(ByVal w As Escritor, ByVal Columnas As List(Of Columna))
         w.Byte1(&H81)
         w.UShort2(Columnas.Count)
@@ -274,7 +267,7 @@ Public Module Tipos
                 Case Clase_Columna.Flotante : w.Byte1(&H6D) : w.Byte1(8)
                 Case Clase_Columna.Real : w.Byte1(&H6D) : w.Byte1(4)
                 Case Clase_Columna.Decimal_
-                    w.Byte1(&H6A) : w.Byte1(Largo_Decimal(k.Precision)) : w.Byte1(k.Precision) : w.Byte1(k.Escala)
+                    w.Byte1(&H6A) : w.Byte1(17) : w.Byte1(k.Precision) : w.Byte1(k.Escala)
                 Case Clase_Columna.Fecha : w.Byte1(&H6F) : w.Byte1(8)
                 Case Clase_Columna.Hora : w.Byte1(&H29) : w.Byte1(7)
                 Case Clase_Columna.Guid_ : w.Byte1(&H24) : w.Byte1(16)
@@ -330,11 +323,10 @@ Public Module Tipos
                     .Concat(BitConverter.GetBytes(Bits(0))).Concat(BitConverter.GetBytes(Bits(1))) _
                     .Concat(BitConverter.GetBytes(Bits(2))).Concat(New Byte() {0}).ToArray)
                 Mantisa *= BigInteger.Pow(10, k.Escala - Escala_Valor)
-                Dim n As Integer = Largo_Decimal(k.Precision)
                 Dim Crudo As Byte() = Mantisa.ToByteArray
-                Dim Salida(n - 2) As Byte
-                Array.Copy(Crudo, Salida, Math.Min(Crudo.Length, n - 1))
-                w.Byte1(n) : w.Byte1(If(d < 0, 0, 1)) : w.Bytes(Salida)
+                Dim Salida(15) As Byte
+                Array.Copy(Crudo, Salida, Math.Min(Crudo.Length, 16))
+                w.Byte1(17) : w.Byte1(If(d < 0, 0, 1)) : w.Bytes(Salida)
             Case Clase_Columna.Fecha
                 If Nulo Then w.Byte1(0) : Return
                 Dim f As DateTime = CDate(v)

@@ -364,9 +364,9 @@ Public Class Sesion
                 Else
                     Afectados = Llamar_Procedimiento(Procedimiento, Parametros, w)
                 End If
-                If Afectados >= 0 Then w.Done(&HFF, &H11, &HC3, Afectados)
+                ' RETURNSTATUS, then DONEPROC with MariaDB's count of changed rows.
                 w.Byte1(&H79) : w.Int4(0)
-                w.Done(&HFE, If(l.Fin, 0, 1), &HE0, 0)
+                w.Done(&HFE, If(l.Fin, 0, 1) Or If(Afectados >= 0, &H10, 0), &HE0, Math.Max(Afectados, 0))
             Catch ex As Exception
                 Escribir_Error(w, ex, Procedimiento)
                 w.Done(&HFE, 2 Or If(l.Fin, 0, 1), &HE0, 0)

@@ -58,6 +58,9 @@ lower_case_table_names=1
 character-set-server=utf8mb4
 collation-server=utf8mb4_general_ci
 skip-log-bin
+# SQL Server keeps idle connections open and takes large values.
+wait_timeout=31536000
+max_allowed_packet=256M
 user=$(id -un)
 CNF
   if [ ! -d "$BASE/data/mysql" ]; then

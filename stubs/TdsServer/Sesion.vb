@@ -460,7 +460,7 @@ Public Class Sesion
                     Dim Nivel As Integer = l.Byte1()
                     Iniciar(w, Nivel)
                 Case 7, 8
-                    Dim Nombre As String = If(l.Fin, "", l.BVarchar())
+                    Dim Nombre As String = If(l.Fin, "", Nombre_Transaccion(l))
                     Dim Iniciar_Otra As Boolean = Not l.Fin AndAlso (l.Byte1() And 1) = 1
                     If Pedido = 8 AndAlso Nombre <> "" Then
                         Ejecutar_Sin_Resultados("ROLLBACK TO SAVEPOINT `" & Nombre.Replace("`", "") & "`")
@@ -471,7 +471,7 @@ Public Class Sesion
                     End If
                     If Iniciar_Otra Then Iniciar(w, l.Byte1())
                 Case 9
-                    Ejecutar_Sin_Resultados("SAVEPOINT `" & l.BVarchar().Replace("`", "") & "`")
+                    Ejecutar_Sin_Resultados("SAVEPOINT `" & Nombre_Transaccion(l).Replace("`", "") & "`")
                 Case Else
                     Throw New NotSupportedException("Petición de transacción no soportada: " & Pedido)
             End Select
@@ -481,6 +481,11 @@ Public Class Sesion
             w.Done(&HFD, 2, 0, 0)
         End Try
     End Sub
+
+    ''' <summary>SqlClient sends the length of a transaction or savepoint name in bytes, not characters.</summary>
+    Private Shared Function Nombre_Transaccion(ByVal l As Lector) As String
+        Return l.Unicode(l.Byte1() \ 2)
+    End Function
 
     Private Sub Iniciar(ByVal w As Escritor, ByVal Nivel As Integer)
         Dim Niveles As String() = {"", "READ UNCOMMITTED", "READ COMMITTED", "REPEATABLE READ", "SERIALIZABLE", "REPEATABLE READ"}

@@ -84,7 +84,11 @@ Public Module Tipos
             Case &H34 : b = l.Bytes(2)
             Case &H38, &H3A, &H3B, &H7A : b = l.Bytes(4)
             Case &H3C, &H3D, &H3E, &H7F : b = l.Bytes(8)
-            Case &H23, &H63, &H22, &H62
+            Case &H62
+                Dim n As Integer = l.Int4()
+                If n <= 0 Then Return DBNull.Value
+                Return Leer_Variante(New Lector(l.Bytes(n)))
+            Case &H23, &H63, &H22
                 Dim n As Integer = l.Int4()
                 If n = -1 Then Return DBNull.Value
                 b = l.Bytes(n)
@@ -108,6 +112,21 @@ Public Module Tipos
                 b = l.Bytes(n)
         End Select
         Return Convertir(t, b)
+    End Function
+
+    ''' <summary>A sql_variant value: base type, its properties, then the data.</summary>
+    Private Function Leer_Variante(ByVal l As Lector) As Object
+        Dim t As New Info_Tipo
+        t.Tipo = l.Byte1()
+        Dim Propiedades As Integer = l.Byte1()
+        Dim Inicio As Integer = l.Pos
+        Select Case t.Tipo
+            Case &H37, &H3F, &H6A, &H6C : t.Precision = l.Byte1() : t.Escala = l.Byte1()
+            Case &H29, &H2A, &H2B : t.Escala = l.Byte1()
+            Case &HA7, &HAF, &HE7, &HEF : Leer_Collation(l, t)
+        End Select
+        l.Pos = Inicio + Propiedades
+        Return Convertir(t, l.Bytes(l.Datos.Length - l.Pos))
     End Function
 
     Private Function Entero_LE(ByVal b As Byte(), ByVal Desde As Integer, ByVal n As Integer) As Long

@@ -272,10 +272,13 @@ Public Class Sesion
                     Dim n As Long = 0
                     While r.Read()
                         If Not Solo_Formato Then
-                            w.Byte1(&HD1)
+                            ' A row is built whole first, so a value that fails leaves no half row behind.
+                            Dim Fila As New Escritor
+                            Fila.Byte1(&HD1)
                             For i As Integer = 0 To Columnas.Count - 1
-                                Escribir_Valor(w, Columnas(i), r.GetValue(i))
+                                Escribir_Valor(Fila, Columnas(i), r.GetValue(i))
                             Next
+                            Fila.m.WriteTo(w.m)
                             n += 1
                         End If
                     End While

@@ -7,9 +7,10 @@
 #   bash stubs/database.sh start|stop|status
 #
 # Environment: EVNOBEX_DB_DIR (data and logs, default /tmp/evnobex-db), EVNOBEX_DB_PORT (3306),
-# EVNOBEX_TDS_PORT (1433), EVNOBEX_DB_RESET=1 (drop and reload the database on start).
-# The database is loaded when it is new or when the files of 003_EVNOBEX/db/ changed since the
-# last load (then it is dropped and loaded again); otherwise a second start keeps its rows.
+# EVNOBEX_TDS_PORT (1433), EVNOBEX_DB_KEEP=1 (keep the rows of an earlier run).
+# A start that starts MariaDB drops the database EVNOBEX and loads 003_EVNOBEX/db/ afresh (unless
+# EVNOBEX_DB_KEEP=1 and the files did not change); a start while it runs reloads only when the
+# files changed, so a second start never loads anything twice.
 set -u
 RAIZ=$(cd "$(dirname "$0")/.." && pwd)
 HOME=${HOME:-$(getent passwd "$(id -u)" | cut -d: -f6)}
@@ -43,8 +44,10 @@ XML
   echo "registry: HKCU\\Software\\Telrelin\\SUAPOA\\Servidores\\Server01 -> 127.0.0.1,$TDS_PORT EVNOBEX ($dir)"
 }
 
+FRESCO=0
 iniciar_mariadb() {
   if vivo "$BASE/mariadbd.pid"; then echo "mariadb: already running"; return 0; fi
+  FRESCO=1
   mkdir -p "$BASE"
   cat > "$CNF" <<CNF
 [mariadbd]
@@ -91,7 +94,7 @@ cargar_base() {
   fi
   local huella
   huella=$( { for f in "${archivos[@]}"; do echo "$f"; cat "$f"; done; } | sha256sum | cut -d' ' -f1)
-  if [ "${EVNOBEX_DB_RESET:-0}" != 1 ] && [ -f "$BASE/loaded.sha" ] && [ "$(cat "$BASE/loaded.sha")" = "$huella" ]; then
+  if { [ $FRESCO = 0 ] || [ "${EVNOBEX_DB_KEEP:-0}" = 1 ]; } && [ -f "$BASE/loaded.sha" ] && [ "$(cat "$BASE/loaded.sha")" = "$huella" ]; then
     echo "database EVNOBEX: already loaded (${#archivos[@]} files unchanged)"; return 0
   fi
   rm -f "$BASE/loaded.sha"

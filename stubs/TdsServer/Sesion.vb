@@ -295,6 +295,8 @@ Public Class Sesion
         Dim Numero As Integer = 50000
         If TypeOf ex Is MySqlException Then Numero = CType(ex, MySqlException).Number
         w.Error_Token(Numero, 16, ex.Message, Procedimiento)
+        ' Also in the log (tds.log beside the data folder), to find which call failed.
+        Console.Error.WriteLine("TDS " & Spid & If(Procedimiento <> "", " " & Procedimiento, "") & ": " & ex.Message)
         If Db Is Nothing OrElse Db.State <> Data.ConnectionState.Open Then Throw New IOException("MariaDB connection lost", ex)
     End Sub
 

@@ -1,5 +1,6 @@
 ' Part of the SQL Server stand-in: one client connection, with its own MariaDB connection.
 Imports System.Text.RegularExpressions
+Imports System.Threading.Tasks
 
 Public Class Sesion
 
@@ -85,9 +86,9 @@ Public Class Sesion
                         If Not Login(New Lector(Datos)) Then Exit Do
                         Continue Do
                     Case &H1
-                        Lote(New Lector(Datos), w)
+                        Atento(Sub() Lote(New Lector(Datos), w), w)
                     Case &H3
-                        Rpc(New Lector(Datos), w)
+                        Atento(Sub() Rpc(New Lector(Datos), w), w)
                     Case &HE
                         Transaccion_Pedida(New Lector(Datos), w)
                     Case &H6
@@ -96,6 +97,12 @@ Public Class Sesion
                         w.Error_Token(16, 16, "Tipo de mensaje TDS no soportado: 0x" & Hex(Tipo))
                         w.Done(&HFD, 2, 0, 0)
                 End Select
+                If Atencion Then
+                    ' The client cancelled: what was written is dropped and the reply ends in DONE (attention).
+                    Atencion = False
+                    w = New Escritor
+                    w.Done(&HFD, &H20, 0, 0)
+                End If
                 Enviar(4, w.ToArray)
             Loop
         Catch ex As EndOfStreamException
@@ -111,12 +118,35 @@ Public Class Sesion
         End Try
     End Sub
 
+    Private Atencion As Boolean
+    Private Comando_Actual As MySqlCommand
+
+    ''' <summary>Runs a request while watching the socket for an attention (cancel) packet, which cancels the running MariaDB query.</summary>
+    Private Sub Atento(ByVal Pedido As Action, ByVal w As Escritor)
+        Dim Trabajo As Task = Task.Run(Pedido)
+        While Not Trabajo.Wait(50)
+            If Not Atencion AndAlso Cliente.Available >= 8 Then
+                Dim Tipo As Integer, Estado As Integer
+                Leer_Mensaje(Tipo, Estado)
+                If Tipo = 6 Then
+                    Atencion = True
+                    Try
+                        Dim c As MySqlCommand = Comando_Actual
+                        If c IsNot Nothing Then c.Cancel()
+                    Catch
+                    End Try
+                End If
+            End If
+        End While
+        If Trabajo.Exception IsNot Nothing Then Throw Trabajo.Exception.InnerException
+    End Sub
+
     ''' <summary>RESETCONNECTION: a pooled connection is handed to a new user.</summary>
     Private Sub Reiniciar(ByVal w As Escritor, ByVal Con_Transaccion As Boolean)
-        If Con_Transaccion Then
-            If Transaccion <> 0 Then Ejecutar_Sin_Resultados("ROLLBACK")
+        ' As in SQL Server, the isolation level is kept; an open transaction ends unless the client asked to keep it.
+        If Con_Transaccion AndAlso Transaccion <> 0 Then
+            Ejecutar_Sin_Resultados("ROLLBACK")
             Transaccion = 0
-            Ejecutar_Sin_Resultados("SET SESSION TRANSACTION ISOLATION LEVEL REPEATABLE READ")
         End If
         w.EnvChange_Bytes(18, New Byte() {}, New Byte() {})
     End Sub
@@ -188,6 +218,7 @@ Public Class Sesion
             Cadena.CharacterSet = "utf8mb4"
             Cadena.DefaultCommandTimeout = 0
             Cadena.SslMode = MySqlSslMode.None
+            Cadena.Pooling = False
             Db = New MySqlConnection(Cadena.ConnectionString)
             Db.Open()
         Catch ex As MySqlException
@@ -229,6 +260,7 @@ Public Class Sesion
 
     ''' <summary>Runs a command and writes its result sets; returns MariaDB's count of changed rows (-1 if none).</summary>
     Private Function Ejecutar(ByVal c As MySqlCommand, ByVal w As Escritor, ByVal Token_Fin As Integer, ByVal Solo_Formato As Boolean) As Integer
+        Comando_Actual = c
         Using r As MySqlDataReader = c.ExecuteReader()
             Do
                 If r.FieldCount > 0 Then
@@ -240,10 +272,13 @@ Public Class Sesion
                     Dim n As Long = 0
                     While r.Read()
                         If Not Solo_Formato Then
-                            w.Byte1(&HD1)
+                            ' A row is built whole first, so a value that fails leaves no half row behind.
+                            Dim Fila As New Escritor
+                            Fila.Byte1(&HD1)
                             For i As Integer = 0 To Columnas.Count - 1
-                                Escribir_Valor(w, Columnas(i), r.GetValue(i))
+                                Escribir_Valor(Fila, Columnas(i), r.GetValue(i))
                             Next
+                            Fila.m.WriteTo(w.m)
                             n += 1
                         End If
                     End While
@@ -251,6 +286,7 @@ Public Class Sesion
                 End If
             Loop While r.NextResult()
             r.Close()
+            Comando_Actual = Nothing
             Return r.RecordsAffected
         End Using
     End Function
@@ -259,6 +295,8 @@ Public Class Sesion
         Dim Numero As Integer = 50000
         If TypeOf ex Is MySqlException Then Numero = CType(ex, MySqlException).Number
         w.Error_Token(Numero, 16, ex.Message, Procedimiento)
+        ' Also in the log (tds.log beside the data folder), to find which call failed.
+        Console.Error.WriteLine("TDS " & Spid & If(Procedimiento <> "", " " & Procedimiento, "") & ": " & ex.Message)
         If Db Is Nothing OrElse Db.State <> Data.ConnectionState.Open Then Throw New IOException("MariaDB connection lost", ex)
     End Sub
 
@@ -283,7 +321,7 @@ Public Class Sesion
                     w.Done(&HFD, 0, &HC1, 0)
                 End If
             End Using
-        Catch ex As MySqlException
+        Catch ex As Exception
             Escribir_Error(w, ex)
             w.Done(&HFD, 2, 0, 0)
         End Try
@@ -331,9 +369,9 @@ Public Class Sesion
                 Else
                     Afectados = Llamar_Procedimiento(Procedimiento, Parametros, w)
                 End If
-                If Afectados >= 0 Then w.Done(&HFF, &H11, &HC3, Afectados)
+                ' RETURNSTATUS, then DONEPROC with MariaDB's count of changed rows.
                 w.Byte1(&H79) : w.Int4(0)
-                w.Done(&HFE, If(l.Fin, 0, 1), &HE0, 0)
+                w.Done(&HFE, If(l.Fin, 0, 1) Or If(Afectados >= 0, &H10, 0), &HE0, Math.Max(Afectados, 0))
             Catch ex As Exception
                 Escribir_Error(w, ex, Procedimiento)
                 w.Done(&HFE, 2 Or If(l.Fin, 0, 1), &HE0, 0)
@@ -427,7 +465,7 @@ Public Class Sesion
                     Dim Nivel As Integer = l.Byte1()
                     Iniciar(w, Nivel)
                 Case 7, 8
-                    Dim Nombre As String = If(l.Fin, "", l.BVarchar())
+                    Dim Nombre As String = If(l.Fin, "", Nombre_Transaccion(l))
                     Dim Iniciar_Otra As Boolean = Not l.Fin AndAlso (l.Byte1() And 1) = 1
                     If Pedido = 8 AndAlso Nombre <> "" Then
                         Ejecutar_Sin_Resultados("ROLLBACK TO SAVEPOINT `" & Nombre.Replace("`", "") & "`")
@@ -438,7 +476,7 @@ Public Class Sesion
                     End If
                     If Iniciar_Otra Then Iniciar(w, l.Byte1())
                 Case 9
-                    Ejecutar_Sin_Resultados("SAVEPOINT `" & l.BVarchar().Replace("`", "") & "`")
+                    Ejecutar_Sin_Resultados("SAVEPOINT `" & Nombre_Transaccion(l).Replace("`", "") & "`")
                 Case Else
                     Throw New NotSupportedException("Petición de transacción no soportada: " & Pedido)
             End Select
@@ -448,6 +486,11 @@ Public Class Sesion
             w.Done(&HFD, 2, 0, 0)
         End Try
     End Sub
+
+    ''' <summary>SqlClient sends the length of a transaction or savepoint name in bytes, not characters.</summary>
+    Private Shared Function Nombre_Transaccion(ByVal l As Lector) As String
+        Return l.Unicode(l.Byte1() \ 2)
+    End Function
 
     Private Sub Iniciar(ByVal w As Escritor, ByVal Nivel As Integer)
         Dim Niveles As String() = {"", "READ UNCOMMITTED", "READ COMMITTED", "REPEATABLE READ", "SERIALIZABLE", "REPEATABLE READ"}

@@ -269,6 +269,7 @@ Public Class Sesion
                         Columnas.Add(Describir(k))
                     Next
                     Escribir_Metadatos(w, Columnas)
+                    If Con_Llaves Then Escribir_Llaves(w, r.GetColumnSchema())
                     Dim n As Long = 0
                     While r.Read()
                         If Not Solo_Formato Then
@@ -302,12 +303,46 @@ Public Class Sesion
 
     Private Shared ReadOnly Propias_Del_Cliente As New Regex("SET\s+(FMTONLY|NO_BROWSETABLE)\s+(ON|OFF)\s*;?", RegexOptions.IgnoreCase)
 
+    Private Con_Llaves As Boolean
+
+    ''' <summary>Browse-mode key info (TABNAME + COLINFO) for SqlCommandBuilder.</summary>
+    Private Sub Escribir_Llaves(ByVal w As Escritor, ByVal Esquema As System.Collections.ObjectModel.ReadOnlyCollection(Of System.Data.Common.DbColumn))
+        Dim Tablas As New List(Of String)
+        For Each k In Esquema
+            If Not String.IsNullOrEmpty(k.BaseTableName) AndAlso Not Tablas.Contains(k.BaseTableName) Then Tablas.Add(k.BaseTableName)
+        Next
+        Dim t As New Escritor
+        For Each n In Tablas
+            t.Byte1(1) : t.UsVarchar(n)
+        Next
+        w.Token_Con_Largo(&HA4, t)
+        Dim c As New Escritor
+        Dim i As Integer = 1
+        For Each k In Esquema
+            c.Byte1(i) : c.Byte1(If(String.IsNullOrEmpty(k.BaseTableName), 0, Tablas.IndexOf(k.BaseTableName) + 1))
+            Dim Estado As Integer = If(String.IsNullOrEmpty(k.BaseTableName), 4, 0) Or If(k.IsKey.GetValueOrDefault, 8, 0)
+            Dim Diferente As Boolean = Not String.IsNullOrEmpty(k.BaseColumnName) AndAlso k.BaseColumnName <> k.ColumnName
+            If Diferente Then Estado = Estado Or &H20
+            c.Byte1(Estado)
+            If Diferente Then c.BVarchar(k.BaseColumnName)
+            i += 1
+        Next
+        w.Token_Con_Largo(&HA5, c)
+    End Sub
+    ' SqlCommandBuilder quotes names in brackets; quoted strings are left as they are.
+    Private Shared ReadOnly Corchetes As New Regex("'(?:[^']|'')*'|\[([^\]]*)\]")
+    Private Shared Function Sin_Corchetes(ByVal Texto As String) As String
+        Return Corchetes.Replace(Texto, Function(m) If(m.Groups(1).Success, "`" & m.Groups(1).Value & "`", m.Value))
+    End Function
+
     Private Sub Lote(ByVal l As Lector, ByVal w As Escritor)
         l.Saltar_Encabezados()
         Dim Texto As String = l.Unicode((l.Datos.Length - l.Pos) \ 2)
         ' SqlClient itself wraps schema-only and key-info reads in these SET statements.
         Dim Solo_Formato As Boolean = Regex.IsMatch(Texto, "SET\s+FMTONLY\s+ON", RegexOptions.IgnoreCase)
+        Con_Llaves = Regex.IsMatch(Texto, "SET\s+NO_BROWSETABLE\s+ON", RegexOptions.IgnoreCase)
         Texto = Propias_Del_Cliente.Replace(Texto, "").Trim
+        Texto = Sin_Corchetes(Texto)
         If Texto = "" Then
             w.Done(&HFD, 0, 0, 0)
             Return
@@ -383,6 +418,8 @@ Public Class Sesion
         Nombre = Nombre.Replace("[", "").Replace("]", "").Replace("`", "").Trim
         If Nombre.Contains(";") Then Nombre = Nombre.Substring(0, Nombre.IndexOf(";"c))
         If Nombre.Contains(".") Then Nombre = Nombre.Substring(Nombre.LastIndexOf("."c) + 1)
+        ' MariaDB keeps routine names to 64 characters; a longer one is stored cut to that.
+        If Nombre.Length > 64 Then Nombre = Nombre.Substring(0, 64)
         Return Nombre
     End Function
 
@@ -390,7 +427,9 @@ Public Class Sesion
     Private Function Sp_ExecuteSql(ByVal Parametros As List(Of Parametro), ByVal w As Escritor) As Integer
         Dim Texto As String = CStr(Parametros(0).Valor)
         Dim Solo_Formato As Boolean = Regex.IsMatch(Texto, "SET\s+FMTONLY\s+ON", RegexOptions.IgnoreCase)
+        Con_Llaves = Regex.IsMatch(Texto, "SET\s+NO_BROWSETABLE\s+ON", RegexOptions.IgnoreCase)
         Texto = Propias_Del_Cliente.Replace(Texto, "").Trim
+        Texto = Sin_Corchetes(Texto)
         Using c As New MySqlCommand(Texto, Db)
             For i As Integer = 2 To Parametros.Count - 1
                 Dim Nombre As String = Parametros(i).Nombre

@@ -61,10 +61,10 @@ Public Class Data_Grid
                 _Grid.Columns(_Campos(Cont).Campo).HeaderText = _Campos(Cont).Texto
                 _Grid.Columns(_Campos(Cont).Campo).ReadOnly = _Campos(Cont).Read_Only
 
-                ' Ancho is used only when AutoSize is None. Otherwise the width comes from the
-                ' auto-size mode.
+                ' Ancho is used only when AutoSize is None, and never below the column's minimum
+                ' width. Otherwise the width comes from the auto-size mode.
                 If _Campos(Cont).AutoSize = DataGridViewAutoSizeColumnMode.None Then
-                    _Grid.Columns(_Campos(Cont).Campo).Width = _Campos(Cont).Ancho
+                    _Grid.Columns(_Campos(Cont).Campo).Width = Math.Max(_Campos(Cont).Ancho, _Grid.Columns(_Campos(Cont).Campo).MinimumWidth)
                 Else
                     _Grid.Columns(_Campos(Cont).Campo).AutoSizeMode = _Campos(Cont).AutoSize
                 End If

@@ -484,7 +484,7 @@ SELECT
     p.`Id_Proyecto` AS `Id_Proyecto`,
     p.`Num_Proyecto` AS `Num_Proyecto`,
     p.`Proyecto` AS `Proyecto`,
-    (SELECT MIN(f.Fuente) FROM Proyectos_Subfuentes ps JOIN Cat_Subfuentes sf ON sf.Id_Subfuente = ps.Id_Subfuente JOIN Cat_Fuentes f ON f.Id_Fuente = sf.Id_Fuente WHERE ps.Id_Proyecto = p.Id_Proyecto) AS `Fuente`,
+    CAST('' AS CHAR(200)) AS `Fuente`,
     p.`Estatus` AS `Estatus`,
     p.`Identificacion` AS `Identificacion`,
     p.`Alineacion` AS `Alineacion`,

@@ -28,7 +28,7 @@ CREATE PROCEDURE _Cat_Politicas_Institucionales_Eliminar(p_Id_Funcion VARCHAR(10
   DELETE FROM Cat_Politicas_Institucionales WHERE Id_Funcion = p_Id_Funcion AND Id_Politica = p_Id_Politica //
 DROP PROCEDURE IF EXISTS _Cat_Subdependencias_Buscar_xIdDependencia //
 CREATE PROCEDURE _Cat_Subdependencias_Buscar_xIdDependencia(p_Id_Dependencia VARCHAR(10))
-  SELECT * FROM Cat_Subdependencias WHERE Id_Dependencia = p_Id_Dependencia ORDER BY Num_Subdependencia //
+  SELECT * FROM Cat_Subdependencias WHERE p_Id_Dependencia = '0' OR Id_Dependencia = p_Id_Dependencia ORDER BY Num_Subdependencia //
 DROP PROCEDURE IF EXISTS _Cat_Subdependencias_Guardar //
 CREATE PROCEDURE _Cat_Subdependencias_Guardar(p_Id_Dependencia INT, p_Id_Subdependencia INT, p_Num_Subdependencia VARCHAR(5), p_Subdependencia VARCHAR(100), p_Titular VARCHAR(100), p_Titular_Cargo VARCHAR(100), p_Titular_Correo VARCHAR(50), p_Administrador VARCHAR(100), p_Administrador_Cargo VARCHAR(100), p_Administrador_Correo VARCHAR(50), p_Telefonos VARCHAR(50), p_Num_Cuenta VARCHAR(5), p_Modifico VARCHAR(3))
   INSERT INTO Cat_Subdependencias (Id_Dependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico)

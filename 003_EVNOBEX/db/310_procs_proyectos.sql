@@ -1016,17 +1016,11 @@ DROP PROCEDURE IF EXISTS `_Proyectos_Presupuestos`$$
 CREATE PROCEDURE `_Proyectos_Presupuestos`(IN p_Id_Gestion INT)
 BEGIN
     SELECT v.Id_Proyecto, v.Num_Proyecto, v.Clave_Presupuestal, v.Proyecto, v.Id_Dependencia, v.Dependencia,
-           v.Id_Subdependencia, v.Subdependencia, v.Fecha_Inicial, v.Fecha_Final, v.Costo, v.Estatus
+           v.Id_Subdependencia, v.Subdependencia, v.Fecha_Inicial, v.Fecha_Final, v.Costo, v.Estatus,
+           p.Identificacion, p.Alineacion, p.Justificacion, p.Tecnica, p.Presupuestal
       FROM vsProyectos v JOIN Proyectos p ON p.Id_Proyecto = v.Id_Proyecto
      WHERE p.Id_Gestion = p_Id_Gestion AND v.Estatus <> 'ELIMINADO'
      ORDER BY v.Num_Proyecto;
-END$$
-
--- The codes report of the report menu, under the short name it is called by.
-DROP PROCEDURE IF EXISTS `_ProyectosParts_Cods_xIdProy`$$
-CREATE PROCEDURE `_ProyectosParts_Cods_xIdProy`(IN p_Id_Proyecto INT)
-BEGIN
-    CALL `_ProyectosPartidas_Codigos_xIdProyecto`(p_Id_Proyecto);
 END$$
 
 DELIMITER ;

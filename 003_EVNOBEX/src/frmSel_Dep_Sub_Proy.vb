@@ -881,7 +881,7 @@ Public Class frmSel_Dep_Sub_Proy
         ' This overload receives the procedure name and its @Id_Proyecto argument rather than a
         ' filled DataTable.
         mdlFunciones.__Generar_Reporte(False, False, False,
-                                       New rptProyectosPartidas_Codigos(), "", "_ProyectosParts_Cods_xIdProy", Me.lblReporte.Text, " ",
+                                       New rptProyectosPartidas_Codigos(), "", "_ProyectosPartidas_Codigos_xIdProyecto", Me.lblReporte.Text, " ",
                                        0, Nothing, vParametros, _Parametros, "")
 
         _Parametros = Nothing

@@ -1,7 +1,7 @@
 ' Jobs 1 and 2: the start (mdiPrincipal Load -> frmSplash -> registry, _Conexion_Abrir,
 ' _Configuraciones__Iniciales) and the login (frmAcceso -> the menus of the user's role), through the
-' registry key stubs/database.sh seeds, the SQL Server stand-in and MariaDB. Needs
-' `bash stubs/database.sh start`. The seeded administrator is ADMIN / admin (003_EVNOBEX/db/030_seed.sql).
+' registry key stubs/database.sh seeds, the SQL Server stand-in and MariaDB; and (job 22) a catalog's
+' search through __Generar_Reporte and frmBusquedas_Form. Needs `bash stubs/database.sh start`. The seeded administrator is ADMIN / admin (003_EVNOBEX/db/030_seed.sql).
 Imports Microsoft.Win32
 
 Public Class InicioTests
@@ -182,5 +182,26 @@ Public Class InicioTests
                 BaseDatos.Ejecutar(Conexion, Borrar)
             End Using
         End Try
+    End Sub
+    <Fact>
+    Public Sub La_Busqueda_De_Un_Catalogo_Regresa_El_Registro_Elegido()
+        Using Dialogos As New Dialogos
+            Dialogos.Cuando(Of EVNOBEX.frmAcceso)(Entrar("ADMIN", "admin"))
+            Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Form)(Sub(Busqueda) Busqueda.BeginInvoke(Sub()
+                                                                                                 Busqueda.Grid_Registros.CurrentCell = Busqueda.Grid_Registros.Rows(0).Cells(1)
+                                                                                                 Busqueda.cmdSeleccionar_Registro.PerformClick()
+                                                                                             End Sub))
+            Iniciar()
+            Principal.mnuCat_DES_EDU.PerformClick()
+            Principal.tbR_Buscar.PerformClick()
+            Application.DoEvents()
+
+            Dim Catalogo As EVNOBEX.frmCat_DES_EDU = CType(Principal.ActiveMdiChild, EVNOBEX.frmCat_DES_EDU)
+            Assert.Empty(Dialogos.Mensajes)
+            Assert.Equal("1", Catalogo.txtId_DES.Text)
+            Assert.Equal("01", Catalogo.txtNum_DES.Text)
+            Assert.True(Principal.Enabled)
+            Assert.True(Catalogo.Enabled)
+        End Using
     End Sub
 End Class

@@ -37,7 +37,7 @@ Public Class frmAcceso_Sucursales
 
     Private Sub cmdAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAceptar.Click
         If cboSucursales.SelectedItem <> _Sucursal.Sucursal Then _Ok = True
-        ' Hides instead of closing, so the caller can still read _Ok and the chosen branch.
-        Visible = False
+        ' Closing a dialog keeps the instance, so the caller can still read _Ok and the chosen branch.
+        Close()
     End Sub
 End Class

@@ -383,9 +383,10 @@ Public Class frmBusquedas_Form
                 End If
 
                 _Registro_Seleccionado = CType(Grid_Registros.CurrentRow.Cells(vId_Campo).Value, String)
-                ' The form is hidden rather than closed, so the caller can still read
-                ' _Registro_Seleccionado from this instance.
-                Me.Visible = False
+                ' Closing a dialog shown with ShowDialog keeps the instance, so the caller can still
+                ' read _Registro_Seleccionado from it (hiding it instead leaves the other windows
+                ' disabled under Mono).
+                Me.Close()
             End If
         End If
     End Sub

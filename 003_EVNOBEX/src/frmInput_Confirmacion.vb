@@ -14,8 +14,8 @@ Public Class frmInput_Confirmacion
     End Sub
     '-----------------------------------------------------------------------------------------
     Private Sub frmInput_TextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
-        ' Escape hides the form with _Ok still False.
-        If e.KeyData = Keys.Escape Then Me.Visible = False
+        ' Escape closes the form with _Ok still False.
+        If e.KeyData = Keys.Escape Then Me.Close()
     End Sub
     '-----------------------------------------------------------------------------------------
     Private Sub frmInputBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -29,13 +29,13 @@ Public Class frmInput_Confirmacion
             ' Bounds are inclusive: with 10 and 20, both 10 and 20 pass. With the default 0 and 0,
             ' only zero is accepted.
             If txtValor._Valor >= _Valor_Minimo And txtValor._Valor <= _Valor_Maximo Then
-                Me.Visible = False
+                Me.Close()
                 _Ok = True
             Else
                 MsgBox("El valor introducido debe de estar entre: " & Format(_Valor_Minimo, txtValor._Formato_Numero) & " Y " & Format(_Valor_Maximo, txtValor._Formato_Numero), vbInformation + vbOKOnly, Me.Text)
             End If
         Else
-            Me.Visible = False
+            Me.Close()
             _Ok = True
         End If
     End Sub

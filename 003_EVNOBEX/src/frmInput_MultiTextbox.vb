@@ -8,7 +8,7 @@ Public Class frmInput_MultiTextbox
     End Sub
 
     Private Sub cmdAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAceptar.Click
-        Me.Visible = False
+        Me.Close()
         _Ok = True
     End Sub
 End Class

@@ -20,9 +20,9 @@ Public Class frmInput_TextBox
         End If
     End Sub
     Private Sub frmInput_TextBox_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        ' Escape hides without touching _Ok, so the caller sees a cancel.
+        ' Escape closes without touching _Ok, so the caller sees a cancel.
         If e.KeyData = Keys.Escape Then
-            Me.Visible = False
+            Me.Close()
 
         End If
     End Sub
@@ -30,7 +30,7 @@ Public Class frmInput_TextBox
         _Ok = False
     End Sub
     ''' <summary>
-    ''' Hiding the form ends ShowDialog; the form stays open whenever _Ok is still False.
+    ''' Closing the form ends ShowDialog; the form stays open whenever _Ok is still False.
     ''' </summary>
     Private Sub cmdAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAceptar.Click
         Dim frm_Confirmar As EVNOBEX.frmInput_Confirmacion
@@ -54,7 +54,7 @@ Public Class frmInput_TextBox
                         ' Compares the typed text, not the parsed value. On a mismatch or a
                         ' cancelled confirmation this form stays open for another try.
                         If frm_Confirmar.txtValor.Text = Me.txtValor.Text Then
-                            Me.Visible = False
+                            Me.Close()
                             _Ok = True
                         Else
                             MsgBox("Confirmación invalida" & ControlChars.CrLf & ControlChars.CrLf & "Verifica la información proporcionada ", MsgBoxStyle.Information, Me.Text)
@@ -64,7 +64,7 @@ Public Class frmInput_TextBox
                     frm_Confirmar.Dispose()
                     frm_Confirmar = Nothing
                 Else
-                    Me.Visible = False
+                    Me.Close()
                     _Ok = True
                 End If
             Else
@@ -84,7 +84,7 @@ Public Class frmInput_TextBox
                 frm_Confirmar.ShowDialog()
                 If frm_Confirmar._Ok Then
                     If frm_Confirmar.txtValor.Text = Me.txtValor.Text Then
-                        Me.Visible = False
+                        Me.Close()
                         _Ok = True
                     Else
                         MsgBox("Confirmación invalida" & ControlChars.CrLf & ControlChars.CrLf & "Verifica la información proporcionada ", MsgBoxStyle.Information, Me.Text)
@@ -95,7 +95,7 @@ Public Class frmInput_TextBox
                 frm_Confirmar.Dispose()
                 frm_Confirmar = Nothing
             Else
-                Me.Visible = False
+                Me.Close()
                 _Ok = True
             End If
         End If

@@ -4,6 +4,8 @@ Public NotInheritable Class Dialogos
     Implements IDisposable
 
     Public ReadOnly Mensajes As New List(Of String)
+    ''' <summary>The reports shown on screen (NorveLor's viewer window), closed once kept.</summary>
+    Public ReadOnly Reportes As New List(Of CrystalDecisions.CrystalReports.Engine.ReportDocument)
     ''' <summary>Buttons to press on the next message boxes, in order; then Predeterminada.</summary>
     Public ReadOnly Respuestas As New Queue(Of DialogResult)
     Public Predeterminada As DialogResult = DialogResult.OK
@@ -40,6 +42,10 @@ Public NotInheritable Class Dialogos
                 Dim Elegido As Button = Botones.Find(Function(b) b.DialogResult = Boton OrElse b.Text = Boton.ToString)
                 If Elegido Is Nothing Then Elegido = Botones(0)
                 Elegido.PerformClick()
+            ElseIf f.Controls.Count > 0 AndAlso TypeOf f.Controls(0) Is CrystalDecisions.Windows.Forms.CrystalReportViewer Then
+                _Atendidas.Add(f)
+                Reportes.Add(CType(CType(f.Controls(0), CrystalDecisions.Windows.Forms.CrystalReportViewer).ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument))
+                f.Close()
             Else
                 For Each a As KeyValuePair(Of Type, Action(Of Form)) In _Acciones.ToArray
                     If a.Key.IsInstanceOfType(f) Then

@@ -69,11 +69,16 @@ DROP PROCEDURE IF EXISTS _Cat_Tipos_Usuarios //
 CREATE PROCEDURE _Cat_Tipos_Usuarios()
     SELECT Id_Tipo_Usuario, Tipo_Usuario, Descripcion, Modifico FROM vsCat_Tipos_Usuarios ORDER BY Id_Tipo_Usuario //
 
+-- frmCat_Usuarios lists and edits the users with this one. Its cmdDependencias gives a user the
+-- Id_Subdependencia chosen from _Cat_SubDependencias, while the first access (mdiPrincipal) gives one
+-- an Id_Dependencia: Dependencia names whichever the user's id is, so the combo shows it again.
 DROP PROCEDURE IF EXISTS _Cat_Usuarios //
 CREATE PROCEDURE _Cat_Usuarios()
-    SELECT Id_Usuario, Clave_Usuario, Nombre, Paterno, Materno, Iniciales, Tipo_Usuario, Nick, Pass, Id_Dependencia,
-           Dependencia, Fecha_Ingreso, Fecha_Baja, Estatus, Foto, Modifico
-    FROM vsCat_Usuarios ORDER BY Id_Usuario //
+    SELECT u.Id_Usuario, u.Clave_Usuario, u.Nombre, u.Paterno, u.Materno, u.Iniciales, u.Tipo_Usuario, u.Nick, u.Pass,
+           u.Id_Dependencia, IFNULL(u.Dependencia, s.Subdependencia) AS Dependencia, u.Fecha_Ingreso, u.Fecha_Baja,
+           u.Estatus, u.Foto, u.Modifico
+    FROM vsCat_Usuarios u LEFT JOIN Cat_Subdependencias s ON s.Id_Subdependencia = u.Id_Dependencia
+    ORDER BY u.Id_Usuario //
 
 DROP PROCEDURE IF EXISTS _Cat_Usuarios_Buscar //
 CREATE PROCEDURE _Cat_Usuarios_Buscar(p_Id_Usuario VARCHAR(3))

@@ -24,9 +24,9 @@ Public Class frmAyuda_Ind
     '-----------------------------------------------------------
     '--- Definicion de Procedimientos
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
-        ' Only hides the form, so its fields, including _Ok, can still be read after the dialog
-        ' ends.
-        Me.Visible = False
+        ' Closing a dialog keeps the instance, so its fields, including _Ok, can still be read after
+        ' the dialog ends (hiding it instead leaves the other windows disabled under Mono).
+        Me.Close()
     End Sub
 
     Private Sub cmdAccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAccion.Click
@@ -105,9 +105,9 @@ Public Class frmAyuda_Ind
         'Preguntar si los datos se guardaro o se elimino
         '-> en consulta 
         If _Ok = True Then
-            ' The dialog is hidden only after a successful save or delete; on a failed one it
+            ' The dialog is closed only after a successful save or delete; on a failed one it
             ' stays open for another try.
-            Me.Visible = False
+            Me.Close()
         End If
 
 

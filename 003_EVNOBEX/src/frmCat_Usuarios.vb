@@ -288,6 +288,8 @@ Public Class frmCat_Usuarios
 
             cmdDependencias.Visible = True
 
+            ' The list holds the passwords decrypted (_Consultar); the box keeps them encrypted while editing.
+            txtPassword.Text = txtPassword._Encriptar(txtNick.Text)
             txtPassword.Tag = txtPassword.Text
             Me.tsModifico.Text = _Usuario.Id_Usuario
             txtClave_Usuario.Focus()
@@ -436,18 +438,9 @@ Public Class frmCat_Usuarios
     End Sub
 
     Private Sub _Consultar(ByVal _Posicion As mdiPrincipal.enumEventos)
-        Dim vRow As DataRow
-        Dim txtPass As New JaltaRix.TextBox  'Utilizado solo para las contraseñas encriptadas
-
         vFormulario_Estatus = 0  'Consultar
         vControles._Configurar(vLista_Controles, 0, , "Consultar")
         vBarra_Herramientas._Aplicar_Enabled(mdiPrincipal.Barra_Acciones, False)
-
-        'Modificar los passwrs
-        For Each vRow In vRs_Datos.Rows
-            txtPass.Text = vRow.Item(8).ToString
-            vRow.Item(8) = txtPass._Desencriptar(vRow.Item(7).ToString)
-        Next
 
         'Verificar si hay datos para asignar el Indice, si no mandar error al control correspondiente
         If vRs_Datos.Rows.Count = 0 Then
@@ -505,10 +498,18 @@ Siguiente:
 
     Private Sub _Cargar_Datos(ByVal _Evento As mdiPrincipal.enumEventos)
         Dim _Obj_Datos As New NorveLor.Procedimientos
+        Dim vRow As DataRow
+        Dim txtPass As New JaltaRix.TextBox  'Utilizado solo para las contraseñas encriptadas
 
         _Obj_Datos._Obtener_Datos(vRs_Datos, _Conexion, vProcedimiento_Consultar, , True)
 
         If _Obj_Datos._Exito = -1 Then MsgBox(_Obj_Datos._Mensaje_Error, MsgBoxStyle.OkOnly + MsgBoxStyle.Information, Me.Text) : GoTo Salir
+
+        'Modificar los passwrs (una vez por lectura: _Consultar también se llama sin volver a leer)
+        For Each vRow In vRs_Datos.Rows
+            txtPass.Text = vRow.Item(8).ToString
+            vRow.Item(8) = txtPass._Desencriptar(vRow.Item(7).ToString)
+        Next
         vId_Valor = txtId_Usuario.Text
 
         Call _Consultar(_Evento)

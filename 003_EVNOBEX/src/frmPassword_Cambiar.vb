@@ -91,8 +91,8 @@ Public Class frmPassword_Cambiar
     End Sub
 
     Private Sub frmCambiar_Password_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        ' Escape hides the form rather than closing it.
-        If e.KeyData = Keys.Escape Then Me.Visible() = False
+        ' Escape closes the dialog (hiding it instead leaves the other windows disabled under Mono).
+        If e.KeyData = Keys.Escape Then Me.Close()
     End Sub
 
     Private Sub frmCambiar_Password_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -114,7 +114,7 @@ Public Class frmPassword_Cambiar
         Else
             _Usuario.Nick = txtNick.Text
             MsgBox("La Contraseña se cambio con exito", MsgBoxStyle.Information, Text)
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 

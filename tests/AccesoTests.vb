@@ -1,0 +1,456 @@
+' Jobs 3, 5, 20 and 21 (and the rest of job 2): the Tools menu (change dependencia, change password,
+' back up, reconnect, cycle, deleted projects), the users catalog, the mail settings and subjects, and
+' the help, each from the main window of a logged-in user (tests/Programa.vb), through the SQL Server
+' stand-in and MariaDB. Needs `bash stubs/database.sh start`.
+Public Class AccesoTests
+
+    Private Shared Sub Sql(ByVal Texto As String)
+        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
+            BaseDatos.Ejecutar(Conexion, Texto)
+        End Using
+    End Sub
+
+    Private Shared Function Valor(ByVal Consulta As String) As Object
+        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
+            Using Comando As New SqlClient.SqlCommand(Consulta, Conexion)
+                Return Comando.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A user of the given type in dependencia 1, its password kept as frmAcceso compares it.</summary>
+    Private Shared Sub Usuario(ByVal Id As String, ByVal Nick As String, ByVal Password As String, ByVal Tipo As String)
+        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
+            BaseDatos.Ejecutar(Conexion, "DELETE FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'")
+            Using Comando As New SqlClient.SqlCommand("INSERT INTO Cat_Usuarios (Id_Usuario, Clave_Usuario, Nombre, Paterno, Materno, Iniciales, Tipo_Usuario, Nick, Pass, Id_Dependencia, Fecha_Ingreso, Estatus, Modifico) " &
+                                                      "VALUES (@Id, @Id, 'USUARIO', 'DE', 'PRUEBA', 'UDP', @Tipo, @Nick, @Pass, 1, '14/12/2026', 'ACTIVO', '001')", Conexion)
+                Comando.Parameters.AddWithValue("@Id", Id)
+                Comando.Parameters.AddWithValue("@Tipo", Tipo)
+                Comando.Parameters.AddWithValue("@Nick", Nick)
+                Comando.Parameters.AddWithValue("@Pass", New NorveLor.Utilerias()._Encriptar_Texto(Password, Nick))
+                Comando.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>A project of subdependencia 9101 (of dependencia 1) starting in the given year.</summary>
+    Private Shared Sub Proyecto(ByVal Id As Integer, ByVal Nombre As String, ByVal Anio As Integer, ByVal Estatus As String)
+        Sql("DELETE FROM Proyectos WHERE Id_Proyecto = " & Id & "; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101;" &
+            "INSERT INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
+            "VALUES (1, 9101, '9101', 'SUBDEPENDENCIA DE HERRAMIENTAS', '', '', '', '', '', '', '', '9101', '001');" &
+            "INSERT INTO Proyectos (Id_Gestion, Id_Proyecto, Num_Proyecto, Clave_Presupuestal, Proyecto, Responsable, Responsable_Cargo, Responsable_Correo, Corresponsable, Corresponsable_Cargo, Corresponsable_Correo, Modelo_Educativo, Modelo_Gestion, Fecha_Inicial, Fecha_Final, Costo, Id_Subdependencia, Cuerpo_Academico, Lineas_Generacion, Situacion_Actual, Situacion_Esperada, Antecedentes, Objetivo_General, Metodologia, Observaciones, Estatus, Modifico) " &
+            "VALUES (1, " & Id & ", '" & Id & "', '" & Id & "', '" & Nombre & "', '', '', '', '', '', '', 0, 0, '" & Anio & "-01-01', '" & Anio & "-12-31', 0, 9101, '', '', '', '', '', '', '', '', '" & Estatus & "', '001')")
+    End Sub
+
+    ''' <summary>Answers the modal selection list with the row whose search column holds Texto.</summary>
+    Private Shared Function Elegir(ByVal Texto As String) As Action(Of EVNOBEX.frmBusquedas_Combos)
+        Return Sub(Lista) Lista.BeginInvoke(Sub()
+                                                Lista.txtBuscar.Text = Texto
+                                                Lista.cmdAceptar.PerformClick()
+                                            End Sub)
+    End Function
+
+    ' ---------------------------------------------------------------- job 3: Tools menu
+
+    <Fact>
+    Public Sub El_Administrador_Cambia_De_Dependencia()
+        Sql("DELETE FROM Cat_Dependencias WHERE Id_Dependencia = 912;" &
+            "INSERT INTO Cat_Dependencias (Id_DES_EDU, Id_Dependencia, Num_Dependencia, Dependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
+            "VALUES (1, 912, '912', 'DEPENDENCIA ELEGIDA', '', '', '', '', '', '', '', '912', '001')")
+        Try
+            Using P As New Programa
+                P.Dialogos.Cuando(Elegir("DEPENDENCIA ELEGIDA"))
+                Assert.Equal("1", EVNOBEX.mdl._Usuario.Id_Sucursal)
+
+                P.Principal.mnuCambiar_Dependencia.PerformClick()
+
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("912", EVNOBEX.mdl._Usuario.Id_Sucursal)
+                Assert.True(P.Principal.Enabled)
+            End Using
+        Finally
+            Sql("DELETE FROM Cat_Dependencias WHERE Id_Dependencia = 912")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Con_Ventanas_Abiertas_No_Cambia_De_Dependencia()
+        Using P As New Programa
+            P.Principal.mnuAyuda_Contenido.PerformClick()
+            P.Principal.mnuCambiar_Dependencia.PerformClick()
+
+            Assert.Equal({"Cierre todas las ventas, antes de cambiar de Dependencia"}, P.Dialogos.Mensajes)
+            Assert.Equal("1", EVNOBEX.mdl._Usuario.Id_Sucursal)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' frmPassword_Cambiar from the Tools menu: each try types the current password and the new one,
+    ''' then the new one again in frmInput_TextBox; a window a failed try leaves open is closed.
+    ''' </summary>
+    Private Shared Sub Cambiar_Password(ByVal P As Programa, ByVal ParamArray Intentos As String())
+        Dim Confirmaciones As New Queue(Of String)
+        P.Dialogos.Cuando(Of EVNOBEX.frmInput_TextBox)(Sub(f) f.BeginInvoke(Sub()
+                                                                                f.txtValor.Text = Confirmaciones.Dequeue
+                                                                                f.cmdAceptar.PerformClick()
+                                                                            End Sub))
+        P.Dialogos.Cuando(Of EVNOBEX.frmPassword_Cambiar)(Sub(f) f.BeginInvoke(Sub()
+                                                                                   For i As Integer = 0 To Intentos.Length - 1 Step 2
+                                                                                       f.txtPass_Anterior.Text = Intentos(i)
+                                                                                       f.txtPass_Nuevo.Text = Intentos(i + 1)
+                                                                                       Confirmaciones.Enqueue(Intentos(i + 1))
+                                                                                       f.cmdAceptar.PerformClick()
+                                                                                   Next
+                                                                                   If f.Visible Then f.Close()
+                                                                               End Sub))
+        P.Principal.mnuHer_Cambiar_Password.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Cambia_La_Contrasena_Y_Entra_Con_La_Nueva()
+        Usuario("913", "CAMBIO", "vieja", "RESPONSABLE")
+        Try
+            Using P As New Programa("CAMBIO", "vieja")
+                Assert.True(EVNOBEX.mdl._Acceso_Ok)
+                Cambiar_Password(P, "vieja", "nueva")
+
+                Assert.Equal({"La Contraseña se cambio con exito"}, P.Dialogos.Mensajes)
+                Assert.True(P.Principal.Enabled)
+            End Using
+            Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("nueva", "CAMBIO"), Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '913'"))
+
+            Using P As New Programa("CAMBIO", "nueva")
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.True(EVNOBEX.mdl._Acceso_Ok)
+                Assert.Equal("913", EVNOBEX.mdl._Usuario.Id_Usuario)
+            End Using
+        Finally
+            Sql("DELETE FROM Cat_Usuarios WHERE Id_Usuario = '913'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Una_Contrasena_Anterior_Equivocada_O_Una_Nueva_Vacia_No_Cambian_Nada()
+        Usuario("914", "NOCAMBIA", "vieja", "RESPONSABLE")
+        Dim Guardada As Object = Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '914'")
+        Try
+            Using P As New Programa("NOCAMBIA", "vieja")
+                Cambiar_Password(P, "otra", "nueva", "vieja", "")
+
+                Assert.Equal({"La contraseña Anterior no es valida; vuelva a intentarlo", "Las Contraseña Actual es incorrecta"}, P.Dialogos.Mensajes)
+                Assert.True(P.Principal.Enabled)
+            End Using
+            Assert.Equal(Guardada, Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '914'"))
+        Finally
+            Sql("DELETE FROM Cat_Usuarios WHERE Id_Usuario = '914'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub El_Respaldo_Escribe_El_Archivo_En_La_Carpeta_Respaldo()
+        Dim Carpeta As String = IO.Path.Combine(Application.StartupPath, "Respaldo")
+        If IO.Directory.Exists(Carpeta) Then IO.Directory.Delete(Carpeta, True)
+        Try
+            Using P As New Programa
+                ' Without the folder the procedure fails and the message points the user there.
+                P.Principal.mnuHer_Respaldar_Sistema.PerformClick()
+                Assert.Single(P.Dialogos.Mensajes)
+                Assert.Contains("Verifique que exista la carpeta 'Respaldo'", P.Dialogos.Mensajes(0))
+
+                IO.Directory.CreateDirectory(Carpeta)
+                P.Principal.mnuHer_Respaldar_Sistema.PerformClick()
+                Assert.Equal("Respaldo de la Base de Datos finalizado", P.Dialogos.Mensajes(1))
+            End Using
+
+            Dim Archivos As String() = IO.Directory.GetFiles(Carpeta, "EVNOBEX(" & Format(Today, "yyyy-MM-dd") & ")-*.bak")
+            Assert.Single(Archivos)
+            Dim Respaldo As String = IO.File.ReadAllText(Archivos(0))
+            ' MariaDB keeps the table names in lower case (lower_case_table_names=1).
+            Assert.Contains("INSERT INTO `cat_usuarios`", Respaldo)
+            Assert.Contains("'ADMIN'", Respaldo)
+        Finally
+            If IO.Directory.Exists(Carpeta) Then IO.Directory.Delete(Carpeta, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Reconectar_Abre_De_Nuevo_La_Conexion()
+        Using P As New Programa
+            EVNOBEX.mdl._Conexion.Close()
+            P.Principal.mnuHer_Reconectar_BD.PerformClick()
+
+            Assert.Equal({"Estado de la Conexión: 1"}, P.Dialogos.Mensajes)
+            Assert.Equal(ConnectionState.Open, EVNOBEX.mdl._Conexion.State)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub El_Ciclo_De_Consulta_Se_Elige_De_Los_Anios_De_Los_Proyectos()
+        Proyecto(9102, "PROYECTO DEL CICLO", 2031, "NUEVO")
+        Try
+            Using P As New Programa
+                P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Combos)(Sub(Lista) Lista.BeginInvoke(Sub()
+                                                                                                  For Each Fila As DataGridViewRow In Lista.Grid_Registros.Rows
+                                                                                                      If CStr(Fila.Cells(0).Value) = "2031" Then Lista.Grid_Registros.CurrentCell = Fila.Cells(0)
+                                                                                                  Next
+                                                                                                  Lista.cmdAceptar.PerformClick()
+                                                                                              End Sub))
+                P.Principal.mnuCiclo.PerformClick()
+
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("2031", P.Principal.tsCiclo.Tag)
+                Assert.Equal("Ciclo de consulta  ->  2031", P.Principal.tsCiclo.Text)
+            End Using
+        Finally
+            Sql("DELETE FROM Proyectos WHERE Id_Proyecto = 9102; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Un_Proyecto_Eliminado_Se_Recupera()
+        Proyecto(9103, "PROYECTO ELIMINADO", 2031, "ELIMINADO")
+        Try
+            Using P As New Programa
+                Dim Listados As Integer = -1
+                P.Dialogos.Cuando(Of EVNOBEX.frmSel_Proyecto)(Sub(f) f.BeginInvoke(Sub()
+                                                                                       f.txtProyectos.Text = "PROYECTO ELIMINADO"
+                                                                                       Listados = f.GridProyectos.Rows.Count
+                                                                                       f.GridProyectos.CurrentCell = f.GridProyectos.Rows(0).Cells("Proyecto")
+                                                                                       f.cmdRecuperar.PerformClick()
+                                                                                       f.Close()
+                                                                                   End Sub))
+                P.Principal.mnuHer_ProyectosEliminados.PerformClick()
+
+                Assert.Equal(1, Listados)
+                Assert.Equal({"Proyecto recuperado con éxito"}, P.Dialogos.Mensajes)
+            End Using
+            Assert.Equal("NUEVO", Valor("SELECT Estatus FROM Proyectos WHERE Id_Proyecto = 9103"))
+        Finally
+            Sql("DELETE FROM Proyectos WHERE Id_Proyecto = 9103; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101")
+        End Try
+    End Sub
+
+    ' ---------------------------------------------------------------- job 5: users
+
+    <Fact>
+    Public Sub Usuarios_Lista_Alta_Modificacion_Y_Baja_Desde_La_Barra()
+        Sql("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131;" &
+            "INSERT INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
+            "VALUES (1, 9131, '9131', 'SUBDEPENDENCIA DE USUARIOS', '', '', '', '', '', '', '', '9131', '001')")
+        Dim Usuarios As Integer = CInt(Valor("SELECT COUNT(*) FROM Cat_Usuarios"))
+        Try
+            Using P As New Programa
+                P.Dialogos.Cuando(Elegir("SUBDEPENDENCIA DE USUARIOS"))
+                P.Dialogos.Cuando(Of EVNOBEX.frmInput_TextBox)(Sub(f) f.BeginInvoke(Sub()
+                                                                                        f.txtValor.Text = "clave"
+                                                                                        f.cmdAceptar.PerformClick()
+                                                                                    End Sub))
+                Dim Imagen As Boolean = False
+                P.Dialogos.Cuando(Of EVNOBEX.frmImagenes)(Sub(f) f.BeginInvoke(Sub()
+                                                                                   Imagen = True
+                                                                                   f.Close()
+                                                                               End Sub))
+                P.Principal.mnuCat_Usuarios.PerformClick()
+                Dim Forma As EVNOBEX.frmCat_Usuarios = P.Activo(Of EVNOBEX.frmCat_Usuarios)()
+                Assert.Equal(Usuarios & " registros", Forma.tsNo_Registros.Text)
+                Assert.Equal("ADMIN", Forma.txtNick.Text)
+                ' A double click on the photo of a listed user shows it in frmImagenes.
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Forma.Fotografia, {EventArgs.Empty})
+                Assert.True(Imagen)
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                Forma.txtClave_Usuario.Text = "NU1"
+                Forma.txtNombre.Text = "NUEVO"
+                Forma.txtPaterno.Text = "USUARIO"
+                Forma.txtMaterno.Text = "DE PRUEBA"
+                Forma.txtIniciales.Text = "NUP"
+                Forma.cboTipos_Usuarios.SelectedItem = "RESPONSABLE"
+                Forma.txtNick.Text = "NUEVOUSR"
+                ' What the password box keeps when it loses the focus: the password encrypted with the nick.
+                Forma.txtPassword.Text = "clave"
+                Forma.txtPassword.Text = Forma.txtPassword._Encriptar(Forma.txtNick.Text)
+                Forma.cmdDependencias.PerformClick()
+                Assert.Equal("SUBDEPENDENCIA DE USUARIOS", Forma.cboDependencias.Text)
+                P.Principal.tbR_Guardar.PerformClick()
+
+                Assert.Empty(P.Dialogos.Mensajes)
+                Dim Id As String = CStr(Valor("SELECT Id_Usuario FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'"))
+                Assert.Equal("9131", CStr(Valor("SELECT Id_Dependencia FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'")))
+                Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("clave", "NUEVOUSR"), Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
+                Assert.Equal(Id, Forma.txtId_Usuario.Text)
+                Assert.Equal(Usuarios + 1 & " registros", Forma.tsNo_Registros.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                Forma.txtNombre.Text = "MODIFICADO"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal("MODIFICADO", Valor("SELECT Nombre FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
+
+                P.Principal.tbR_Vista_Previa.PerformClick()
+                Application.DoEvents()
+                Assert.Single(P.Dialogos.Reportes)
+                Assert.Equal(1, P.Dialogos.Reportes(0).Datos.Rows.Count)
+                Assert.Equal("NUEVOUSR", P.Dialogos.Reportes(0).Datos.Rows(0)("Nick"))
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                P.Principal.tbR_Eliminar.PerformClick()
+                Assert.Equal({"¿Desea eliminar este registro?", "Registro eliminado"}, P.Dialogos.Mensajes)
+                Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'")))
+                Assert.Equal(Usuarios & " registros", Forma.tsNo_Registros.Text)
+            End Using
+        Finally
+            Sql("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Un_Usuario_Sin_Clave_No_Se_Guarda_Y_El_Administrador_No_Se_Modifica()
+        Dim Usuarios As Object = Valor("SELECT COUNT(*) FROM Cat_Usuarios")
+        Using P As New Programa
+            P.Principal.mnuCat_Usuarios.PerformClick()
+            Dim Forma As EVNOBEX.frmCat_Usuarios = P.Activo(Of EVNOBEX.frmCat_Usuarios)()
+            P.Principal.tbR_Modificar.PerformClick()
+
+            P.Principal.tbR_Nuevo.PerformClick()
+            Forma.txtNombre.Text = "SIN CLAVE"
+            P.Principal.tbR_Guardar.PerformClick()
+            P.Principal.tbR_Cerrar.PerformClick()
+
+            ' Back to the listed administrator, whose password the list shows decrypted once.
+            Assert.Equal("ADMIN", Forma.txtNick.Text)
+            Assert.Equal("admin", Forma.txtPassword.Text)
+            Assert.Equal({"Este usuario no se puede modificar en esta versión del sistema", "'Clave de Usuario'.- No permite espacios en blanco"}, P.Dialogos.Mensajes)
+        End Using
+        Assert.Equal(Usuarios, Valor("SELECT COUNT(*) FROM Cat_Usuarios"))
+    End Sub
+
+    ' ---------------------------------------------------------------- job 20: mail settings and subjects
+
+    <Fact>
+    Public Sub La_Configuracion_Del_Correo_Se_Guarda_Y_Se_Lee_De_Nuevo()
+        Try
+            Using P As New Programa
+                P.Principal.mnuConfig_Firmas_Correo.PerformClick()
+                Dim Forma As EVNOBEX.frmConfiguraciones = P.Activo(Of EVNOBEX.frmConfiguraciones)()
+                Assert.Equal("127.0.0.1", Forma.txtCorreo_SMTP.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal({"Falta especificar el correo del Remitente"}, P.Dialogos.Mensajes)
+
+                Forma.txtCorreo.Text = "poa@institucion.mx"
+                Forma.txtCorreo_Pass.Text = "secreto"
+                Forma.txtCorreo_Puerto.Text = "465"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal("Configuración del correo actualizada", P.Dialogos.Mensajes(1))
+                Forma.Close()
+
+                P.Principal.mnuConfig_Firmas_Correo.PerformClick()
+                Forma = P.Activo(Of EVNOBEX.frmConfiguraciones)()
+                Assert.Equal("poa@institucion.mx", Forma.txtCorreo.Text)
+                Assert.Equal("secreto", Forma.txtCorreo_Pass.Text)
+                Assert.Equal("127.0.0.1", Forma.txtCorreo_SMTP.Text)
+                Assert.Equal("465", Forma.txtCorreo_Puerto.Text)
+            End Using
+            Assert.Equal("0", Valor("SELECT Valor_Anterior FROM Configuraciones WHERE Configurar = 'CORREO_PUERTO'"))
+        Finally
+            Sql("UPDATE Configuraciones SET Valor = '', Valor_Anterior = NULL, Fecha_Anterior = NULL WHERE Configurar IN ('CORREO', 'CORREO_PASS');" &
+                "UPDATE Configuraciones SET Valor = '0', Valor_Anterior = NULL, Fecha_Anterior = NULL WHERE Configurar = 'CORREO_PUERTO'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Un_Asunto_De_Correo_Con_Dos_Destinatarios()
+        Dim Marca As String = Guid.NewGuid.ToString("N").Substring(0, 8)
+        Dim Asunto As String = "ASUNTO " & Marca
+        Dim Borrar As String = "DELETE d FROM CorreosAsuntos_Detalle d JOIN CorreosAsuntos a ON a.Id_Asunto = d.Id_Asunto WHERE a.Asunto = '" & Asunto & "';" &
+                               "DELETE FROM CorreosAsuntos WHERE Asunto = '" & Asunto & "'; DELETE FROM Correos WHERE Correo LIKE '%" & Marca & "%'"
+        Sql("INSERT INTO Correos (Correo) VALUES ('registrado" & Marca & "@correo.mx')")
+        Try
+            Using P As New Programa
+                P.Dialogos.Cuando(Of EVNOBEX.frmInput_MultiTextbox)(Sub(f) f.BeginInvoke(Sub()
+                                                                                             f.txtValor.Text = Asunto
+                                                                                             f.cmdAceptar.PerformClick()
+                                                                                         End Sub))
+                ' The address list: an address already kept is chosen, a new one is added from the search text.
+                Dim Listas As New Queue(Of Action(Of EVNOBEX.frmBusquedas_Combos))
+                Listas.Enqueue(Sub(Lista)
+                                   Lista.txtBuscar.Text = "registrado" & Marca
+                                   Lista.cmdAceptar.PerformClick()
+                               End Sub)
+                Listas.Enqueue(Sub(Lista)
+                                   Lista.txtBuscar.Text = "nuevo" & Marca & "@correo.mx"
+                                   Lista.cmdAgregar.PerformClick()
+                               End Sub)
+                Listas.Enqueue(Sub(Lista)
+                                   Lista.txtBuscar.Text = "sinarroba" & Marca
+                                   Lista.cmdAgregar.PerformClick()
+                               End Sub)
+                P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Combos)(Sub(Lista) Lista.BeginInvoke(Sub() Listas.Dequeue.Invoke(Lista)))
+
+                P.Principal.mnuConfig_Asuntos_Correos.PerformClick()
+                Dim Forma As EVNOBEX.frmAsuntos_Correos = P.Activo(Of EVNOBEX.frmAsuntos_Correos)()
+                Forma.cmdAsunto_Nuevo.PerformClick()
+                For Each Fila As DataGridViewRow In Forma.Grid_Asuntos.Rows
+                    If CStr(Fila.Cells("Asunto").Value) = Asunto Then Forma.Grid_Asuntos.CurrentCell = Fila.Cells("Asunto")
+                Next
+                Assert.Equal(Asunto, Forma.Grid_Asuntos.CurrentRow.Cells("Asunto").Value)
+
+                Forma.cmdCorreo_Agregar.PerformClick()
+                Forma.cmdCorreo_Agregar.PerformClick()
+                Forma.cmdCorreo_Agregar.PerformClick()
+
+                Assert.Equal({"Dirección de correo mal escrito" & vbCrLf & vbCrLf & "Falta: @"}, P.Dialogos.Mensajes)
+                Dim Correos As New List(Of String)
+                For Each Fila As DataGridViewRow In Forma.Grid_Correos.Rows
+                    Correos.Add(CStr(Fila.Cells("Correo").Value))
+                Next
+                Assert.Equal({"nuevo" & Marca & "@correo.mx", "registrado" & Marca & "@correo.mx"}, Correos)
+            End Using
+            Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM CorreosAsuntos_Detalle d JOIN CorreosAsuntos a ON a.Id_Asunto = d.Id_Asunto WHERE a.Asunto = '" & Asunto & "'")))
+        Finally
+            Sql(Borrar)
+        End Try
+    End Sub
+
+    ' ---------------------------------------------------------------- job 21: help
+
+    <Fact>
+    Public Sub Un_Tema_De_Ayuda_Se_Agrega_Y_Se_Elimina()
+        Dim Tema As String = "TEMA " & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Try
+            Using P As New Programa
+                Dim Ayudas As New Queue(Of Action(Of EVNOBEX.frmAyuda_Ind))
+                Ayudas.Enqueue(Sub(f)
+                                   f.txtTema.Text = Tema
+                                   f.txtSubtema.Text = "SUBTEMA"
+                                   f.cmdAccion.PerformClick()
+                                   f.txtDescripcion.Text = "COMO SE USA"
+                                   f.cmdAccion.PerformClick()
+                               End Sub)
+                Ayudas.Enqueue(Sub(f)
+                                   P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                                   f.cmdAccion.PerformClick()
+                               End Sub)
+                P.Dialogos.Cuando(Of EVNOBEX.frmAyuda_Ind)(Sub(f) f.BeginInvoke(Sub() Ayudas.Dequeue.Invoke(f)))
+
+                P.Principal.mnuAyuda_Contenido.PerformClick()
+                Dim Forma As EVNOBEX.frmAyuda = P.Activo(Of EVNOBEX.frmAyuda)()
+                Forma.cmdNuevo.PerformClick()
+
+                Assert.Equal({"Falta especificar la descripción"}, P.Dialogos.Mensajes)
+                Assert.Equal(Tema, Forma.Grid_Temas.CurrentRow.Cells("Tema").Value)
+                Assert.Equal("SUBTEMA", Forma.Grid_Subtemas.CurrentRow.Cells("Subtema").Value)
+                Assert.Equal(1, Forma.Grid_Descripcion.Rows.Count)
+                Assert.Equal("COMO SE USA", Forma.Grid_Descripcion.Rows(0).Cells("Descripcion").Value)
+                Assert.True(P.Principal.Enabled)
+
+                Forma.cmdEliminar.PerformClick()
+                Assert.Equal({"Falta especificar la descripción", "¿Eliminar Ayuda?", "Ayuda eliminada"}, P.Dialogos.Mensajes)
+            End Using
+            Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM Ayuda WHERE Tema = '" & Tema & "'")))
+        Finally
+            Sql("DELETE FROM Ayuda WHERE Tema = '" & Tema & "'")
+        End Try
+    End Sub
+
+End Class

@@ -17,7 +17,7 @@ Public Class frmCat_Localidades
     Public _Accion As enumAccion
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub cmdAccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAccion.Click
@@ -115,10 +115,10 @@ Public Class frmCat_Localidades
                 End If
         End Select
 
-        ' The form is hidden, not closed, so the caller keeps the instance and can still read
-        ' _Ok and the ids. In view mode _Ok is not set here, so the form stays open for
-        ' editing.
-        If _Ok Then Me.Visible = False
+        ' Closing a dialog keeps the instance, so the caller can still read _Ok and the ids
+        ' (hiding it leaves the other windows disabled under Mono). In view mode _Ok is not set
+        ' here, so the form stays open for editing.
+        If _Ok Then Me.Close()
     End Sub
 
     Private Sub frmCat_Localidades_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

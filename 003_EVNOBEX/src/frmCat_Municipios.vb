@@ -15,7 +15,7 @@ Public Class frmCat_Municipios
     End Enum
 
     Private Sub cmdCancelar_Click(sender As Object, e As EventArgs) Handles cmdCancelar.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub cmdAccion_Click(sender As Object, e As EventArgs) Handles cmdAccion.Click
@@ -100,10 +100,10 @@ Public Class frmCat_Municipios
                 End If
         End Select
 
-        ' The form is hidden rather than closed, so the caller can still read _Ok after the dialog
-        ' returns.
+        ' Closing a dialog keeps the instance, so the caller can still read _Ok after the dialog
+        ' returns (hiding it instead leaves the other windows disabled under Mono).
         If _Ok Then
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 

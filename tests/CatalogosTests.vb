@@ -116,4 +116,242 @@ Public Class CatalogosTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Regiones_Rechaza_Campo_Vacio_Numero_Repetido_Y_Region_Con_Municipios()
+        Dim Borrar As String = "DELETE m FROM Cat_Municipios m JOIN Cat_Regiones r ON r.Id_Region = m.Id_Region WHERE r.Num_Region = '903';" &
+                               "DELETE FROM Cat_Regiones WHERE Num_Region = '903'"
+        Ejecutar(Borrar)
+        Ejecutar("INSERT INTO Cat_Regiones (Num_Region, Region, Modifico) VALUES ('903', 'REGION CON MUNICIPIO', '001');" &
+                 "INSERT INTO Cat_Municipios (Id_Region, Num_Municipio, Municipio, Modifico) SELECT Id_Region, '01', 'MUNICIPIO', '001' FROM Cat_Regiones WHERE Num_Region = '903'")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Regiones.PerformClick()
+                Dim F As EVNOBEX.frmCat_Regiones = P.Activo(Of EVNOBEX.frmCat_Regiones)()
+
+                ' A required field left empty: NorveLor's check names it and nothing is sent.
+                Pulsar(P.Principal.tbR_Nuevo)
+                F.txtNum_Region.Text = "904"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Equal({"'Descripción'.- No permite espacios en blanco"}, P.Dialogos.Mensajes)
+                Assert.True(P.Principal.tbR_Guardar.Enabled)
+
+                ' A number already taken: the procedure's message, and the form stays in edit.
+                F.txtNum_Region.Text = "903"
+                F.txtRegion.Text = "OTRA REGION"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.StartsWith("Ya existe una región con ese número", P.Dialogos.Mensajes(1))
+                Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Regiones WHERE Num_Region = '903'")))
+                Pulsar(P.Principal.tbR_Cerrar)
+
+                ' A region that still has municipios stays.
+                Elegir_En_Busqueda(P, "Num_Region", "903")
+                Pulsar(P.Principal.tbR_Buscar)
+                Assert.Equal("REGION CON MUNICIPIO", F.txtRegion.Text)
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(P.Principal.tbR_Eliminar)
+                Assert.Equal(4, P.Dialogos.Mensajes.Count)
+                Assert.Contains("FK_Cat_Municipios_Cat_Regiones", P.Dialogos.Mensajes(3))
+                Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Regiones WHERE Num_Region = '903'")))
+            End Using
+        Finally
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
+    ' ------------------------------------------------- Job 4: the action toolbar and the record menu
+
+    ''' <summary>
+    ''' The record menu (mnuR_* of mnuP_Archivo and mnuP_Edicion) runs the same events as the
+    ''' toolbar, and follows the toolbar's state after each event; on frmCat_Subprogramas.
+    ''' </summary>
+    <Fact>
+    Public Sub La_Barra_De_Acciones_Y_El_Menu_De_Registros_Llevan_El_Catalogo()
+        Dim Borrar As String = "DELETE FROM Cat_Subprogramas WHERE Num_Subprograma IN ('981','982','983')"
+        Ejecutar(Borrar)
+        Ejecutar("INSERT INTO Cat_Subprogramas (Num_Subprograma, Subprograma, Nivel_Academico, Modifico) VALUES ('981', 'SUBPROGRAMA UNO', 1, '001'), ('982', 'SUBPROGRAMA DOS', 2, '001')")
+        Dim Numeros As New List(Of String)
+        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
+            Using Lector As SqlClient.SqlDataReader = New SqlClient.SqlCommand("SELECT Num_Subprograma FROM Cat_Subprogramas ORDER BY Num_Subprograma", Conexion).ExecuteReader()
+                While Lector.Read()
+                    Numeros.Add(Lector.GetString(0))
+                End While
+            End Using
+        End Using
+        Dim Salida As IO.TextWriter = Console.Out
+        Try
+            Using P As New Programa
+                Dim M As EVNOBEX.mdiPrincipal = P.Principal
+                M.mnuCat_Subprogramas.PerformClick()
+                Dim F As EVNOBEX.frmCat_Subprogramas = P.Activo(Of EVNOBEX.frmCat_Subprogramas)()
+                Dim Sigue_A_La_Barra As Action = Sub()
+                                                     For Each Par As ToolStripItem() In {New ToolStripItem() {M.tbR_Nuevo, M.mnuR_Nuevo}, New ToolStripItem() {M.tbR_Guardar, M.mnuR_Guardar},
+                                                                                          New ToolStripItem() {M.tbR_Inicial, M.mnuR_Inicial}, New ToolStripItem() {M.tbR_Siguiente, M.mnuR_Siguiente},
+                                                                                          New ToolStripItem() {M.tbR_Eliminar, M.mnuR_Eliminar}, New ToolStripItem() {M.tbR_Cerrar, M.mnuR_Cerrar}}
+                                                         Assert.Equal(Par(0).Enabled, Par(1).Enabled)
+                                                         Assert.Equal(Par(0).Available, Par(1).Available)
+                                                     Next
+                                                 End Sub
+                Assert.Equal(Numeros(0), F.txtNum_Subprograma.Text)
+                Assert.False(M.mnuR_Inicial.Enabled)
+                Assert.True(M.mnuR_Siguiente.Enabled)
+                Sigue_A_La_Barra()
+
+                Pulsar(M.mnuR_Final)
+                Assert.Equal(Numeros(Numeros.Count - 1), F.txtNum_Subprograma.Text)
+                Assert.False(M.mnuR_Siguiente.Enabled)
+                Pulsar(M.mnuR_Inicial)
+                Pulsar(M.mnuR_Siguiente)
+                Assert.Equal(Numeros(1), F.txtNum_Subprograma.Text)
+                Pulsar(M.mnuR_Anterior)
+                Assert.Equal(Numeros(0), F.txtNum_Subprograma.Text)
+
+                ' New, then Cerrar: the edit is dropped and the record comes back.
+                Pulsar(M.mnuR_Nuevo)
+                Assert.False(M.mnuR_Nuevo.Enabled)
+                Assert.True(M.mnuR_Guardar.Enabled)
+                Sigue_A_La_Barra()
+                F.txtNum_Subprograma.Text = "983"
+                F.txtSubprograma.Text = "SUBPROGRAMA TRES"
+                Pulsar(M.mnuR_Cerrar)
+                Assert.Equal(0L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Subprogramas WHERE Num_Subprograma = '983'")))
+                Assert.Equal(Numeros(0), F.txtNum_Subprograma.Text)
+                Assert.True(M.mnuR_Nuevo.Enabled)
+
+                Pulsar(M.mnuR_Nuevo)
+                F.txtNum_Subprograma.Text = "983"
+                F.txtSubprograma.Text = "SUBPROGRAMA TRES"
+                F.txtNivel_Academico.Text = "3"
+                Pulsar(M.mnuR_Guardar)
+                Assert.Equal("SUBPROGRAMA TRES", CStr(Escalar("SELECT Subprograma FROM Cat_Subprogramas WHERE Num_Subprograma = '983'")))
+                Assert.Equal("983", F.txtNum_Subprograma.Text)
+
+                Elegir_En_Busqueda(P, "Num_Subprograma", "982")
+                Pulsar(M.mnuR_Buscar)
+                Assert.Equal("SUBPROGRAMA DOS", F.txtSubprograma.Text)
+                Pulsar(M.mnuR_Modificar)
+                F.txtSubprograma.Text = "SUBPROGRAMA DOS MODIFICADO"
+                Pulsar(M.mnuR_Guardar)
+                Assert.Equal("SUBPROGRAMA DOS MODIFICADO", CStr(Escalar("SELECT Subprograma FROM Cat_Subprogramas WHERE Num_Subprograma = '982'")))
+                Sigue_A_La_Barra()
+
+                Pulsar(M.mnuR_Vista_Previa)
+                Dim Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = Assert.Single(P.Dialogos.Reportes)
+                Assert.Equal("SUBPROGRAMA DOS MODIFICADO", CStr(Assert.Single(Reporte.Datos.Rows)("Subprograma")))
+                Dim Impreso As New IO.StringWriter
+                Console.SetOut(Impreso)
+                Pulsar(M.mnuR_Imprimir)
+                Console.SetOut(Salida)
+                Assert.Contains("SUBPROGRAMA DOS MODIFICADO", Impreso.ToString)
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(M.mnuR_Eliminar)
+                Assert.Equal({"¿Desea eliminar este Subprograma?", "Subprograma eliminado"}, P.Dialogos.Mensajes)
+                Assert.Equal(0L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Subprogramas WHERE Num_Subprograma = '982'")))
+
+                ' Closed, the catalog hides the toolbar, and the menu entries no longer reach a form.
+                F.Close()
+                Application.DoEvents()
+                Assert.Null(M.ActiveMdiChild)
+                Assert.False(M.tbR_Nuevo.Available)
+                Assert.False(M.mnuR_Nuevo.Available)
+                Pulsar(M.mnuR_Nuevo)
+                Assert.Equal(2, P.Dialogos.Mensajes.Count)
+            End Using
+        Finally
+            Console.SetOut(Salida)
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
+    ' ------------------------------------------------------------- Job 7: programs and subprograms
+
+    <Fact>
+    Public Sub Programas_Por_La_Barra_De_Acciones()
+        Dim Borrar As String = "DELETE FROM Cat_Programas WHERE Num_Programa IN ('981','982'); DELETE FROM Cat_Funciones WHERE Funcion = 'FUNCION DE CATALOGOS'"
+        Ejecutar(Borrar)
+        Ejecutar("INSERT INTO Cat_Funciones (Funcion, Modifico) VALUES ('FUNCION DE CATALOGOS', '001')")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Programas.PerformClick()
+                Dim F As EVNOBEX.frmCat_Programas = P.Activo(Of EVNOBEX.frmCat_Programas)()
+
+                For Each Programa As String() In {New String() {"981", "PROGRAMA UNO"}, New String() {"982", "PROGRAMA DOS"}}
+                    Pulsar(P.Principal.tbR_Nuevo)
+                    F.txtNum_Programa.Text = Programa(0)
+                    F.txtPrograma.Text = Programa(1)
+                    F.cboFuncion.SelectedIndex = F.cboFuncion.Items.IndexOf("FUNCION DE CATALOGOS")
+                    Pulsar(P.Principal.tbR_Guardar)
+                Next
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("PROGRAMA DOS", F.txtPrograma.Text)
+                Assert.Equal("ACTIVO", F.cboEstatus.Text)
+                Assert.Equal("FUNCION DE CATALOGOS", CStr(Escalar("SELECT f.Funcion FROM Cat_Programas p JOIN Cat_Funciones f ON f.Id_Funcion = p.Id_Funcion WHERE p.Num_Programa = '981'")))
+
+                Pulsar(P.Principal.tbR_Modificar)
+                F.txtPrograma.Text = "PROGRAMA DOS MODIFICADO"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Equal("PROGRAMA DOS MODIFICADO", CStr(Escalar("SELECT Programa FROM Cat_Programas WHERE Num_Programa = '982'")))
+
+                Pulsar(P.Principal.tbR_Anterior)
+                Assert.Equal("981", F.txtNum_Programa.Text)
+                Assert.Equal("FUNCION DE CATALOGOS", F.cboFuncion.Text)
+
+                Elegir_En_Busqueda(P, "Num_Programa", "982")
+                Pulsar(P.Principal.tbR_Buscar)
+                Assert.Equal("PROGRAMA DOS MODIFICADO", F.txtPrograma.Text)
+
+                Pulsar(P.Principal.tbR_Vista_Previa)
+                Dim Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = Assert.Single(P.Dialogos.Reportes)
+                Assert.Equal("FUNCION DE CATALOGOS", CStr(Assert.Single(Reporte.Datos.Rows)("Funcion")))
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(P.Principal.tbR_Eliminar)
+                Assert.Equal({"¿Desea eliminar este Programa?", "Programa eliminado"}, P.Dialogos.Mensajes)
+                Assert.Equal(0L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Programas WHERE Num_Programa = '982'")))
+            End Using
+        Finally
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Programas_Rechaza_Numero_Mal_Formado_Repetido_Y_Programa_Asignado()
+        Dim Borrar As String = "DELETE d FROM Cat_Dependencias_Funciones d JOIN Cat_Programas p ON p.Id_Programa = d.Id_Programa WHERE p.Num_Programa = '983';" &
+                               "DELETE FROM Cat_Programas WHERE Num_Programa = '983'; DELETE FROM Cat_Funciones WHERE Funcion = 'FUNCION ASIGNADA'"
+        Ejecutar(Borrar)
+        Ejecutar("INSERT INTO Cat_Funciones (Funcion, Modifico) VALUES ('FUNCION ASIGNADA', '001');" &
+                 "INSERT INTO Cat_Programas (Num_Programa, Programa, Id_Funcion, Estatus, Modifico) SELECT '983', 'PROGRAMA ASIGNADO', Id_Funcion, 'ACTIVO', '001' FROM Cat_Funciones WHERE Funcion = 'FUNCION ASIGNADA';" &
+                 "INSERT INTO Cat_Dependencias_Funciones (Id_Dependencia, Id_Funcion, Id_Programa) SELECT 1, Id_Funcion, Id_Programa FROM Cat_Programas WHERE Num_Programa = '983'")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Programas.PerformClick()
+                Dim F As EVNOBEX.frmCat_Programas = P.Activo(Of EVNOBEX.frmCat_Programas)()
+
+                Pulsar(P.Principal.tbR_Nuevo)
+                F.txtNum_Programa.Text = "98"
+                F.txtPrograma.Text = "PROGRAMA CORTO"
+                F.cboFuncion.SelectedIndex = F.cboFuncion.Items.IndexOf("FUNCION ASIGNADA")
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Equal({"El Num. de Programa debe contener 3 digítos"}, P.Dialogos.Mensajes)
+
+                F.txtNum_Programa.Text = "983"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Equal(2, P.Dialogos.Mensajes.Count)
+                Assert.Contains("Duplicate entry '983'", P.Dialogos.Mensajes(1))
+                Assert.True(P.Principal.tbR_Guardar.Enabled)
+                Pulsar(P.Principal.tbR_Cerrar)
+
+                Elegir_En_Busqueda(P, "Num_Programa", "983")
+                Pulsar(P.Principal.tbR_Buscar)
+                Assert.Equal("PROGRAMA ASIGNADO", F.txtPrograma.Text)
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(P.Principal.tbR_Eliminar)
+                Assert.StartsWith("El programa está asignado a una dependencia, no se puede eliminar", P.Dialogos.Mensajes(3))
+                Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Programas WHERE Num_Programa = '983'")))
+            End Using
+        Finally
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
 End Class

@@ -186,9 +186,9 @@ Public Class frmCat_Cuentas_Ind
                         Else
                             _Ok = True
                             MsgBox("Partida Eliminada", MsgBoxStyle.Information, Me.Text)
-                            ' Hides rather than closes, so the form is not disposed and _Ok can
-                            ' still be read.
-                            Me.Visible = False
+                            ' Closing a dialog does not dispose it, so _Ok can still be read
+                            ' (hiding it leaves the other windows disabled under Mono).
+                            Me.Close()
                         End If
                     End If
                 End If
@@ -257,7 +257,7 @@ Public Class frmCat_Cuentas_Ind
                         Else
                             _Ok = True
                             MsgBox("Partida actualizada correctamente", MsgBoxStyle.Information, Me.Text)
-                            Me.Visible = False
+                            Me.Close()
                         End If
                     End If
                 End If

@@ -19,9 +19,9 @@ Public Class frmCat_Subfuentes
     Public _Accion As enumAccion
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
-        ' The form is hidden, not closed, so the caller can still read _Ok and the ids from this
-        ' instance.
-        Me.Visible = False
+        ' Closing a dialog keeps the instance, so the caller can still read _Ok and the ids from
+        ' it (hiding it leaves the other windows disabled under Mono).
+        Me.Close()
     End Sub
 
     Private Sub cmdAccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAccion.Click
@@ -109,7 +109,7 @@ Public Class frmCat_Subfuentes
         End Select
         ' The dialog stays open after a failed check or error so the user can correct and retry.
         If _Ok Then
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 

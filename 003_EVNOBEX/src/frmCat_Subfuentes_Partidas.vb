@@ -111,7 +111,7 @@ Public Class frmCat_Subfuentes_Partidas
             ' _Ok is set even if some item inserts reported errors.
             _Ok = True
 
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 

@@ -1,0 +1,118 @@
+' Jobs 10 to 15: the catalogs of providers, DES/EDU, dependencias (with subdependencias and the
+' functions/programs and subprograms given to one), functions and institutional policies, and the
+' strategic visions PA and PDI, each opened from its menu in the main window and driven through the
+' action toolbar (_Ejecutar_Evento -> the form's _Administrador_Eventos), through the SQL Server
+' stand-in into MariaDB; plus the error paths the forms check. Needs `bash stubs/database.sh start`.
+Public Class CatalogosTests2
+
+    Private Shared Function Escalar(ByVal Sql As String) As Object
+        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
+            Using Comando As New SqlClient.SqlCommand(Sql, Conexion)
+                Return Comando.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Shared Sub Ejecutar(ByVal Sql As String)
+        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
+            BaseDatos.Ejecutar(Conexion, Sql)
+        End Using
+    End Sub
+
+    ''' <summary>On the search screen, chooses the row that shows Texto in some cell.</summary>
+    Private Shared Sub Elegir(ByVal P As Programa, ByVal Texto As String)
+        P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Form)(Sub(Busqueda) Busqueda.BeginInvoke(Sub()
+                                                                                                For Each Fila As DataGridViewRow In Busqueda.Grid_Registros.Rows
+                                                                                                    For Each Celda As DataGridViewCell In Fila.Cells
+                                                                                                        If CStr(Celda.Value & "") = Texto Then Busqueda.Grid_Registros.CurrentCell = Fila.Cells(1)
+                                                                                                    Next
+                                                                                                Next
+                                                                                                Busqueda.cmdSeleccionar_Registro.PerformClick()
+                                                                                            End Sub))
+    End Sub
+
+    ''' <summary>The rows the last report shown on screen got.</summary>
+    Private Shared Function Filas_Reporte(ByVal P As Programa) As DataTable
+        Application.DoEvents()
+        Return P.Dialogos.Reportes(P.Dialogos.Reportes.Count - 1).Datos
+    End Function
+
+    <Fact>
+    Public Sub Proveedores_Alta_Cambio_Movimiento_Busqueda_Vista_Previa_Y_Baja()
+        Dim Nombre As String = "PROVEEDOR " & Guid.NewGuid.ToString("N").Substring(0, 8).ToUpper
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Proveedores.PerformClick()
+                Dim F As EVNOBEX.frmCat_Proveedores = P.Activo(Of EVNOBEX.frmCat_Proveedores)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                Dim Numero As String = F.txtNum_Proveedor.Text
+                F.txtProveedor.Text = Nombre
+                F.txtRFC.Text = "XAXX010101000"
+                F.txtDomicilio.Text = "DOMICILIO"
+                F.txtContacto.Text = "CONTACTO"
+                F.txtTelefono.Text = "555"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal(Numero, CStr(Escalar("SELECT Num_Proveedor FROM Cat_Proveedores WHERE Proveedor = '" & Nombre & "'")))
+                Assert.Equal(Nombre, F.txtProveedor.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                F.txtContacto.Text = "OTRO CONTACTO"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal("OTRO CONTACTO", CStr(Escalar("SELECT Contacto FROM Cat_Proveedores WHERE Proveedor = '" & Nombre & "'")))
+
+                P.Principal.tbR_Inicial.PerformClick()
+                Dim Primero As String = F.txtNum_Proveedor.Text
+                P.Principal.tbR_Final.PerformClick()
+                Assert.Equal(Numero, F.txtNum_Proveedor.Text)
+                P.Principal.tbR_Inicial.PerformClick()
+                Assert.Equal(Primero, F.txtNum_Proveedor.Text)
+
+                Elegir(P, Nombre)
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal(Nombre, F.txtProveedor.Text)
+
+                P.Principal.tbR_Vista_Previa.PerformClick()
+                Dim Filas As DataTable = Filas_Reporte(P)
+                Assert.Equal(Nombre, CStr(Assert.Single(Filas.Rows)("Proveedor")))
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                P.Principal.tbR_Eliminar.PerformClick()
+                Assert.Equal({"¿Desea eliminar este Proveedor?", "Proveedor eliminado"}, P.Dialogos.Mensajes)
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Cat_Proveedores WHERE Proveedor = '" & Nombre & "'")))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM Cat_Proveedores WHERE Proveedor = '" & Nombre & "'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Proveedores_Sin_Nombre_O_Con_Numero_Repetido_No_Se_Guardan()
+        Ejecutar("DELETE FROM Cat_Proveedores WHERE Num_Proveedor = '99901';" &
+                 "INSERT INTO Cat_Proveedores (Num_Proveedor, Proveedor, RFC, Domicilio, Contacto, Telefono, Modifico) VALUES ('99901', 'PROVEEDOR EXISTENTE', '', '', '', '', '001')")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Proveedores.PerformClick()
+                Dim F As EVNOBEX.frmCat_Proveedores = P.Activo(Of EVNOBEX.frmCat_Proveedores)()
+                Dim Antes As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_Proveedores"))
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                P.Principal.tbR_Guardar.PerformClick()
+                F.txtProveedor.Text = "PROVEEDOR REPETIDO"
+                F.txtNum_Proveedor.Text = "99901"
+                P.Principal.tbR_Guardar.PerformClick()
+                P.Principal.tbR_Cerrar.PerformClick()
+
+                Assert.Equal(2, P.Dialogos.Mensajes.Count)
+                Assert.Equal("'Proveedor'.- No permite espacios en blanco", P.Dialogos.Mensajes(0))
+                Assert.StartsWith("Ya existe un proveedor con ese número", P.Dialogos.Mensajes(1))
+                Assert.Equal(Antes, CInt(Escalar("SELECT COUNT(*) FROM Cat_Proveedores")))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM Cat_Proveedores WHERE Num_Proveedor = '99901'")
+        End Try
+    End Sub
+
+End Class

@@ -115,4 +115,79 @@ Public Class CatalogosTests2
         End Try
     End Sub
 
+    <Fact>
+    Public Sub DES_EDU_Alta_Cambio_Movimiento_Busqueda_Vista_Previa_Y_Baja()
+        Dim Numero As String = "T" & Guid.NewGuid.ToString("N").Substring(0, 3).ToUpper
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_DES_EDU.PerformClick()
+                Dim F As EVNOBEX.frmCat_DES_EDU = P.Activo(Of EVNOBEX.frmCat_DES_EDU)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtNum_DES.Text = Numero
+                F.txtDES.Text = "DES DE PRUEBA"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("DES DE PRUEBA", CStr(Escalar("SELECT DES_EDU FROM Cat_DES_EDU WHERE Num_DES_EDU = '" & Numero & "'")))
+                Assert.Equal(Numero, F.txtNum_DES.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                F.txtDES.Text = "DES MODIFICADA"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal("DES MODIFICADA", CStr(Escalar("SELECT DES_EDU FROM Cat_DES_EDU WHERE Num_DES_EDU = '" & Numero & "'")))
+
+                P.Principal.tbR_Inicial.PerformClick()
+                Assert.Equal(CStr(Escalar("SELECT Num_DES_EDU FROM Cat_DES_EDU ORDER BY Num_DES_EDU LIMIT 1")), F.txtNum_DES.Text)
+                P.Principal.tbR_Siguiente.PerformClick()
+                Assert.Equal(CStr(Escalar("SELECT Num_DES_EDU FROM Cat_DES_EDU ORDER BY Num_DES_EDU LIMIT 1, 1")), F.txtNum_DES.Text)
+                P.Principal.tbR_Final.PerformClick()
+                P.Principal.tbR_Anterior.PerformClick()
+                Assert.Equal(CStr(Escalar("SELECT Num_DES_EDU FROM Cat_DES_EDU ORDER BY Num_DES_EDU DESC LIMIT 1, 1")), F.txtNum_DES.Text)
+
+                Elegir(P, Numero)
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("DES MODIFICADA", F.txtDES.Text)
+
+                P.Principal.tbR_Vista_Previa.PerformClick()
+                Assert.Equal(Numero, CStr(Assert.Single(Filas_Reporte(P).Rows)("Num_DES_EDU")))
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                P.Principal.tbR_Eliminar.PerformClick()
+                Assert.Equal({"¿Desea eliminar este DES_EDU?", "DES_EDU eliminado"}, P.Dialogos.Mensajes)
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Cat_DES_EDU WHERE Num_DES_EDU = '" & Numero & "'")))
+            End Using
+        Finally
+            Ejecutar("DELETE FROM Cat_DES_EDU WHERE Num_DES_EDU = '" & Numero & "'")
+        End Try
+    End Sub
+
+    ''' <summary>The seeded DES/EDU 01 holds the seeded dependencia.</summary>
+    <Fact>
+    Public Sub DES_EDU_Con_Numero_Repetido_O_En_Uso_Se_Rechaza()
+        Using P As New Programa
+            P.Principal.mnuCat_DES_EDU.PerformClick()
+            Dim F As EVNOBEX.frmCat_DES_EDU = P.Activo(Of EVNOBEX.frmCat_DES_EDU)()
+            Dim Antes As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_DES_EDU"))
+
+            P.Principal.tbR_Nuevo.PerformClick()
+            F.txtNum_DES.Text = "01"
+            F.txtDES.Text = "DES REPETIDA"
+            P.Principal.tbR_Guardar.PerformClick()
+            P.Principal.tbR_Cerrar.PerformClick()
+
+            Elegir(P, "01")
+            P.Principal.tbR_Buscar.PerformClick()
+            Application.DoEvents()
+            P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+            P.Principal.tbR_Eliminar.PerformClick()
+
+            Assert.Equal(3, P.Dialogos.Mensajes.Count)
+            Assert.StartsWith("Ya existe un DES/EDU con ese número", P.Dialogos.Mensajes(0))
+            Assert.Contains("foreign key", P.Dialogos.Mensajes(2))
+            Assert.Equal(Antes, CInt(Escalar("SELECT COUNT(*) FROM Cat_DES_EDU")))
+            Assert.Equal("01", F.txtNum_DES.Text)
+        End Using
+    End Sub
+
 End Class

@@ -190,4 +190,122 @@ Public Class CatalogosTests2
         End Using
     End Sub
 
+    ''' <summary>Picks the first item of a combo whose text starts with Texto.</summary>
+    Private Shared Sub Seleccionar(ByVal Combo As ComboBox, ByVal Texto As String)
+        For i As Integer = 0 To Combo.Items.Count - 1
+            If Combo.Items(i).ToString.StartsWith(Texto) Then Combo.SelectedIndex = i : Return
+        Next
+        Throw New ArgumentException(Texto)
+    End Sub
+
+    <Fact>
+    Public Sub Dependencias_Con_Subdependencias_Funciones_Y_Subprogramas()
+        Dim Numero As String = CStr(New Random().Next(90000, 99999))
+        Dim Limpiar As String =
+            "DELETE FROM Cat_Dependencias_Funciones WHERE Id_Funcion IN (SELECT Id_Funcion FROM Cat_Funciones WHERE Funcion = 'FUNCION DE DEPENDENCIAS');" &
+            "DELETE FROM Cat_Dependencias_Subprogramas WHERE Id_Subprograma IN (SELECT Id_Subprograma FROM Cat_Subprogramas WHERE Num_Subprograma = 'Z91');" &
+            "DELETE FROM Cat_Subdependencias WHERE Id_Dependencia IN (SELECT Id_Dependencia FROM Cat_Dependencias WHERE Num_Dependencia = '" & Numero & "');" &
+            "DELETE FROM Cat_Dependencias WHERE Num_Dependencia = '" & Numero & "';" &
+            "DELETE FROM Cat_Programas WHERE Num_Programa = 'Z91'; DELETE FROM Cat_Subprogramas WHERE Num_Subprograma = 'Z91';" &
+            "DELETE FROM Cat_Funciones WHERE Funcion = 'FUNCION DE DEPENDENCIAS';"
+        Ejecutar(Limpiar &
+            "INSERT INTO Cat_Funciones (Funcion, Modifico) VALUES ('FUNCION DE DEPENDENCIAS', '001');" &
+            "INSERT INTO Cat_Programas (Num_Programa, Programa, Id_Funcion, Estatus, Modifico) SELECT 'Z91', 'PROGRAMA DE DEPENDENCIAS', Id_Funcion, 'ACTIVO', '001' FROM Cat_Funciones WHERE Funcion = 'FUNCION DE DEPENDENCIAS';" &
+            "INSERT INTO Cat_Subprogramas (Num_Subprograma, Subprograma, Nivel_Academico, Modifico) VALUES ('Z91', 'SUBPROGRAMA DE DEPENDENCIAS', 1, '001')")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Dependencias.PerformClick()
+                Dim F As EVNOBEX.frmCat_Dependencias = P.Activo(Of EVNOBEX.frmCat_Dependencias)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                Seleccionar(F.cboDES_EDU, "01-")
+                F.txtNum_Dependencia.Text = Numero
+                F.txtDependencia.Text = "DEPENDENCIA " & Numero
+                F.txtTitular.Text = "TITULAR"
+                F.txtTitular_Cargo.Text = "DIRECTOR"
+                F.txtAdministrador.Text = "ADMINISTRADOR"
+                F.txtAdministrador_Cargo.Text = "JEFE"
+                F.txtCuenta.Text = "123"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Dim Id As String = CStr(Escalar("SELECT Id_Dependencia FROM Cat_Dependencias WHERE Num_Dependencia = '" & Numero & "' AND Id_DES_EDU = 1"))
+                Assert.Equal(Id, F.txtId_Dependencia.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                F.txtTitular.Text = "OTRO TITULAR"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal("OTRO TITULAR", CStr(Escalar("SELECT Titular FROM Cat_Dependencias WHERE Id_Dependencia = " & Id)))
+
+                P.Principal.tbR_Inicial.PerformClick()
+                Assert.Equal(CInt(Escalar("SELECT Num_Dependencia FROM Cat_Dependencias ORDER BY Num_Dependencia LIMIT 1")), CInt(F.txtNum_Dependencia.Text))
+                P.Principal.tbR_Final.PerformClick()
+                Assert.Equal(CInt(Escalar("SELECT Num_Dependencia FROM Cat_Dependencias ORDER BY Num_Dependencia DESC LIMIT 1")), CInt(F.txtNum_Dependencia.Text))
+
+                Elegir(P, Numero)
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal(Id, F.txtId_Dependencia.Text)
+
+                P.Principal.tbR_Vista_Previa.PerformClick()
+                Assert.Equal("OTRO TITULAR", CStr(Assert.Single(Filas_Reporte(P).Rows)("Titular")))
+
+                ' A subdependencia: added, then consulted and changed.
+                P.Dialogos.Cuando(Of EVNOBEX.frmCat_Subdependencias)(Sub(S) S.BeginInvoke(Sub()
+                                                                                            If S.txtSubdependencia.Text = "" Then
+                                                                                                S.txtNum_Subdependencia.Text = "01"
+                                                                                                S.txtSubdependencia.Text = "SUBDEPENDENCIA"
+                                                                                                S.txtTitular.Text = "TITULAR SUB"
+                                                                                            Else
+                                                                                                S.cmdAccion.PerformClick()
+                                                                                                S.txtTitular.Text = "TITULAR CAMBIADO"
+                                                                                            End If
+                                                                                            S.cmdAccion.PerformClick()
+                                                                                        End Sub))
+                F.cmdSub_Agregar.PerformClick()
+                Assert.Equal("ADMINISTRADOR", CStr(Escalar("SELECT Administrador FROM Cat_Subdependencias WHERE Id_Dependencia = " & Id & " AND Subdependencia = 'SUBDEPENDENCIA'")))
+                Assert.Equal(1, F.Grid_Subdependencias.Rows.Count)
+                F.Grid_Subdependencias.CurrentCell = F.Grid_Subdependencias.Rows(0).Cells("Subdependencia")
+                F.cmdSub_Consultar.PerformClick()
+                Assert.Equal("TITULAR CAMBIADO", CStr(Escalar("SELECT Titular FROM Cat_Subdependencias WHERE Id_Dependencia = " & Id)))
+
+                ' A function's program and a subprogram given to the dependencia, on their tab.
+                F.TabControl1.SelectedTab = F.tabFunciones
+                P.Dialogos.Cuando(Of EVNOBEX.frmSel_FuncionesProgramas)(Sub(S) S.BeginInvoke(Sub()
+                                                                                               Seleccionar(S.cboFunciones, S.cboFunciones.Items(S.cboFunciones.Items.Count - 1).ToString)
+                                                                                               S.lstProgramas.SetItemChecked(0, True)
+                                                                                               S.cmdAgregar.PerformClick()
+                                                                                           End Sub))
+                F.cmdFuncion_Agregar.PerformClick()
+                Assert.Equal("PROGRAMA DE DEPENDENCIAS", CStr(Assert.Single(F.Grid_Funciones.Rows.Cast(Of DataGridViewRow)).Cells("Programa").Value))
+
+                P.Dialogos.Cuando(Of EVNOBEX.frmSel_Subprogramas)(Sub(S) S.BeginInvoke(Sub()
+                                                                                         S.txtSubprograma.Text = "SUBPROGRAMA DE DEPENDENCIAS"
+                                                                                         S.Grid_Subprogramas.Rows(0).Cells("OK").Value = True
+                                                                                         S.cmdAgregar.PerformClick()
+                                                                                     End Sub))
+                F.cmdSubprograma_Agregar.PerformClick()
+                Assert.Equal("Z91", CStr(Assert.Single(F.Grid_Subprogramas.Rows.Cast(Of DataGridViewRow)).Cells("Num_Subprograma").Value))
+                Assert.Empty(P.Dialogos.Mensajes)
+
+                ' Everything taken off again, then the dependencia itself.
+                P.Dialogos.Predeterminada = DialogResult.Yes
+                F.Grid_Funciones.CurrentCell = F.Grid_Funciones.Rows(0).Cells("Programa")
+                F.cmdFuncion_Eliminar.PerformClick()
+                F.Grid_Subprogramas.CurrentCell = F.Grid_Subprogramas.Rows(0).Cells("Subprograma")
+                F.cmdSubprograma_Eliminar.PerformClick()
+                F.TabControl1.SelectedTab = F.tabDatos
+                F.Grid_Subdependencias.CurrentCell = F.Grid_Subdependencias.Rows(0).Cells("Subdependencia")
+                P.Dialogos.Cuando(Of EVNOBEX.frmCat_Subdependencias)(Sub(S) S.BeginInvoke(Sub() S.cmdAccion.PerformClick()))
+                F.cmdSub_Eliminar.PerformClick()
+                Assert.Equal(0, F.Grid_Funciones.Rows.Count + F.Grid_Subprogramas.Rows.Count + F.Grid_Subdependencias.Rows.Count)
+                P.Principal.tbR_Eliminar.PerformClick()
+                Assert.Contains("Subdependencia eliminada", P.Dialogos.Mensajes)
+                Assert.Equal("Dependencia eliminada", P.Dialogos.Mensajes(P.Dialogos.Mensajes.Count - 1))
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Cat_Dependencias WHERE Num_Dependencia = '" & Numero & "'")))
+            End Using
+        Finally
+            Ejecutar(Limpiar)
+        End Try
+    End Sub
+
 End Class

@@ -19,8 +19,8 @@ Public Class frmCat_Subdependencias
     Public _Accion As enumAccion
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
-        ' Hidden, not closed, so frmCat_Dependencias can still read _Ok from this instance.
-        Me.Visible = False
+        ' Closing a dialog keeps the instance, so frmCat_Dependencias can still read _Ok from it.
+        Me.Close()
     End Sub
 
     Private Sub cmdAccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAccion.Click
@@ -125,7 +125,7 @@ Public Class frmCat_Subdependencias
         End Select
         ' After a failed check or error the dialog stays open so the user can correct and retry.
         If _Ok Then
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 

@@ -91,8 +91,8 @@ Public Class frmSel_FuncionesProgramas
             strc_Parametros = Nothing
             Dependencias_xFuncion = Nothing
             _Ok = True
-            ' Hiding rather than closing lets the caller still read _Ok afterwards.
-            Me.Visible = False
+            ' Closing a dialog keeps the instance, so the caller can still read _Ok afterwards.
+            Me.Close()
         End If
     End Sub
 End Class

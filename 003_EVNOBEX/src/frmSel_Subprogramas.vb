@@ -68,8 +68,8 @@ Public Class frmSel_Subprogramas
         Cmp_Procedimientos = Nothing
 
         _Ok = True
-        ' Hiding instead of closing keeps the form alive so the caller can still read _Ok.
-        Me.Visible = False
+        ' Closing a dialog keeps the instance, so the caller can still read _Ok.
+        Me.Close()
 
     End Sub
 

@@ -19,10 +19,10 @@ Public Class CatalogosTests2
         End Using
     End Sub
 
-    ''' <summary>On the search screen, chooses the row that shows Texto in some cell.</summary>
+    ''' <summary>On the search screen, chooses the first row that shows Texto in some cell.</summary>
     Private Shared Sub Elegir(ByVal P As Programa, ByVal Texto As String)
         P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Form)(Sub(Busqueda) Busqueda.BeginInvoke(Sub()
-                                                                                                For Each Fila As DataGridViewRow In Busqueda.Grid_Registros.Rows
+                                                                                                For Each Fila As DataGridViewRow In Busqueda.Grid_Registros.Rows.Cast(Of DataGridViewRow).Reverse
                                                                                                     For Each Celda As DataGridViewCell In Fila.Cells
                                                                                                         If CStr(Celda.Value & "") = Texto Then Busqueda.Grid_Registros.CurrentCell = Fila.Cells(1)
                                                                                                     Next
@@ -302,6 +302,52 @@ Public Class CatalogosTests2
                 Assert.Contains("Subdependencia eliminada", P.Dialogos.Mensajes)
                 Assert.Equal("Dependencia eliminada", P.Dialogos.Mensajes(P.Dialogos.Mensajes.Count - 1))
                 Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Cat_Dependencias WHERE Num_Dependencia = '" & Numero & "'")))
+            End Using
+        Finally
+            Ejecutar(Limpiar)
+        End Try
+    End Sub
+
+    ''' <summary>The seeded dependencia 001 holds the seeded administrator.</summary>
+    <Fact>
+    Public Sub Dependencias_Con_Numero_Repetido_En_Uso_O_Subdependencia_Sin_Numero_Se_Rechazan()
+        Dim Limpiar As String = "DELETE FROM Cat_Dependencias WHERE Num_Dependencia = '91234';"
+        Ejecutar(Limpiar & "INSERT INTO Cat_Dependencias (Id_DES_EDU, Num_Dependencia, Dependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
+                 "VALUES (1, '91234', 'DEPENDENCIA EXISTENTE', 'T', 'T', '', 'A', 'A', '', '', '1', '001')")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Dependencias.PerformClick()
+                Dim F As EVNOBEX.frmCat_Dependencias = P.Activo(Of EVNOBEX.frmCat_Dependencias)()
+                Dim Antes As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_Dependencias"))
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                Seleccionar(F.cboDES_EDU, "01-")
+                F.txtNum_Dependencia.Text = "91234"
+                For Each Campo As Control In {F.txtDependencia, F.txtTitular, F.txtTitular_Cargo, F.txtAdministrador, F.txtAdministrador_Cargo, F.txtCuenta}
+                    Campo.Text = "1"
+                Next
+                P.Principal.tbR_Guardar.PerformClick()
+                P.Principal.tbR_Cerrar.PerformClick()
+
+                Elegir(P, "001")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                P.Principal.tbR_Eliminar.PerformClick()
+
+                P.Dialogos.Cuando(Of EVNOBEX.frmCat_Subdependencias)(Sub(S) S.BeginInvoke(Sub()
+                                                                                            S.cmdAccion.PerformClick()
+                                                                                            S.cmdCancelar.PerformClick()
+                                                                                        End Sub))
+                F.cmdSub_Agregar.PerformClick()
+
+                Assert.Equal(4, P.Dialogos.Mensajes.Count)
+                Assert.StartsWith("Ya existe una dependencia con ese número", P.Dialogos.Mensajes(0))
+                Assert.StartsWith("La dependencia está en uso, no se puede eliminar", P.Dialogos.Mensajes(2))
+                Assert.Equal("Falta especificar el Num. de Subdependencia", P.Dialogos.Mensajes(3))
+                Assert.Equal(Antes, CInt(Escalar("SELECT COUNT(*) FROM Cat_Dependencias")))
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Cat_Subdependencias WHERE Id_Dependencia = 1")))
+                Assert.True(P.Principal.Enabled)
             End Using
         Finally
             Ejecutar(Limpiar)

@@ -354,4 +354,104 @@ Public Class CatalogosTests2
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Funciones_Y_Sus_Politicas_Institucionales()
+        Dim Nombre As String = "FUNCION " & Guid.NewGuid.ToString("N").Substring(0, 8).ToUpper
+        Dim Limpiar As String = "DELETE FROM Cat_Politicas_Institucionales WHERE Num_Politica = 'T.91';" &
+                                "DELETE FROM Cat_Funciones WHERE Funcion LIKE '" & Nombre & "%';"
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Funciones.PerformClick()
+                Dim F As EVNOBEX.frmCat_Funciones = P.Activo(Of EVNOBEX.frmCat_Funciones)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtFuncion.Text = Nombre
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Dim Id As String = CStr(Escalar("SELECT Id_Funcion FROM Cat_Funciones WHERE Funcion = '" & Nombre & "'"))
+                Assert.Equal(Id, F.txtId_Funcion.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                F.txtFuncion.Text = Nombre & " B"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal(Nombre & " B", CStr(Escalar("SELECT Funcion FROM Cat_Funciones WHERE Id_Funcion = " & Id)))
+                Assert.Equal(Id, F.txtId_Funcion.Text)
+
+                P.Principal.tbR_Inicial.PerformClick()
+                Assert.Equal(CStr(Escalar("SELECT MIN(Id_Funcion) FROM Cat_Funciones")), F.txtId_Funcion.Text)
+                P.Principal.tbR_Final.PerformClick()
+                Assert.Equal(CStr(Escalar("SELECT MAX(Id_Funcion) FROM Cat_Funciones")), F.txtId_Funcion.Text)
+                P.Principal.tbR_Inicial.PerformClick()
+
+                Elegir(P, Nombre & " B")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal(Id, F.txtId_Funcion.Text)
+
+                P.Principal.tbR_Vista_Previa.PerformClick()
+                Assert.Equal(Nombre & " B", CStr(Assert.Single(Filas_Reporte(P).Rows)("Funcion")))
+
+                ' A policy of the function: added, changed and taken off.
+                F.txtNum_Politica.Text = "T.91"
+                F.txtPolitica.Text = "POLITICA"
+                F.cmdPolitica_Agregar.PerformClick()
+                Assert.Equal(1, F.Grid_Politicas.Rows.Count)
+                F.Grid_Politicas.CurrentCell = F.Grid_Politicas.Rows(0).Cells("Politica")
+                ' What a click on the row copies into the boxes.
+                F.txtNum_Politica.Text = CStr(F.Grid_Politicas.CurrentRow.Cells("Num_Politica").Value)
+                F.txtPolitica.Text = "POLITICA CAMBIADA"
+                F.cmdPolitica_Modificar.PerformClick()
+                Assert.Equal("POLITICA CAMBIADA", CStr(Escalar("SELECT Politica FROM Cat_Politicas_Institucionales WHERE Id_Funcion = " & Id)))
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                F.Grid_Politicas.CurrentCell = F.Grid_Politicas.Rows(0).Cells("Politica")
+                F.cmdPolitica_Eliminar.PerformClick()
+                Assert.Equal(0, F.Grid_Politicas.Rows.Count)
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                P.Principal.tbR_Eliminar.PerformClick()
+                Assert.Equal("Función eliminada", P.Dialogos.Mensajes(P.Dialogos.Mensajes.Count - 1))
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Cat_Funciones WHERE Id_Funcion = " & Id)))
+            End Using
+        Finally
+            Ejecutar(Limpiar)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Funciones_Repetida_En_Uso_O_Politica_Sin_Numero_Se_Rechazan()
+        Dim Limpiar As String = "DELETE FROM Cat_Programas WHERE Num_Programa = 'Z92'; DELETE FROM Cat_Funciones WHERE Funcion = 'FUNCION EN USO';"
+        Ejecutar(Limpiar & "INSERT INTO Cat_Funciones (Funcion, Modifico) VALUES ('FUNCION EN USO', '001');" &
+                 "INSERT INTO Cat_Programas (Num_Programa, Programa, Id_Funcion, Estatus, Modifico) SELECT 'Z92', 'PROGRAMA', Id_Funcion, 'ACTIVO', '001' FROM Cat_Funciones WHERE Funcion = 'FUNCION EN USO'")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Funciones.PerformClick()
+                Dim F As EVNOBEX.frmCat_Funciones = P.Activo(Of EVNOBEX.frmCat_Funciones)()
+                Dim Antes As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_Funciones"))
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtFuncion.Text = "FUNCION EN USO"
+                P.Principal.tbR_Guardar.PerformClick()
+                P.Principal.tbR_Cerrar.PerformClick()
+
+                Elegir(P, "FUNCION EN USO")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                P.Principal.tbR_Eliminar.PerformClick()
+
+                F.txtPolitica.Text = "POLITICA SIN NUMERO"
+                F.cmdPolitica_Agregar.PerformClick()
+
+                Assert.Equal(4, P.Dialogos.Mensajes.Count)
+                Assert.StartsWith("La Función ya existe", P.Dialogos.Mensajes(0))
+                Assert.Contains("foreign key", P.Dialogos.Mensajes(2))
+                Assert.Equal("Falta especificar el Num. de Política", P.Dialogos.Mensajes(3))
+                Assert.Equal(Antes, CInt(Escalar("SELECT COUNT(*) FROM Cat_Funciones")))
+                Assert.Equal("FUNCION EN USO", F.txtFuncion.Text)
+            End Using
+        Finally
+            Ejecutar(Limpiar)
+        End Try
+    End Sub
+
 End Class

@@ -471,7 +471,7 @@ Partial Public Class frmProyectos
         'gbIdentificacion_2
         '
         Me.gbIdentificacion_2.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.gbIdentificacion_2.Controls.Add(Me.cmdClonar)
+        Me.tabIdentificacion.Controls.Add(Me.cmdClonar)
         Me.gbIdentificacion_2.Controls.Add(Me.cmdSubfuente_Modificar)
         Me.gbIdentificacion_2.Controls.Add(Me.Grid_Subfuentes)
         Me.gbIdentificacion_2.Controls.Add(Me.rbModelo_Gestion)
@@ -513,7 +513,7 @@ Partial Public Class frmProyectos
         Me.cmdClonar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cmdClonar.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdClonar.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.cmdClonar.Location = New System.Drawing.Point(511, 211)
+        Me.cmdClonar.Location = New System.Drawing.Point(517, 434)
         Me.cmdClonar.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
         Me.cmdClonar.Name = "cmdClonar"
         Me.cmdClonar.Size = New System.Drawing.Size(100, 34)

@@ -5,7 +5,7 @@ Public Class frmProyectos_Actividades
     Private vId_Actividad As Integer = 0
     ''' <summary>
     ''' Starts False and is set True only after the save or delete succeeds; the caller reads it
-    ''' once the form is hidden.
+    ''' once the form is closed.
     ''' </summary>
     Public _Ok As Boolean = False
 
@@ -66,13 +66,13 @@ Public Class frmProyectos_Actividades
     End Sub
 
     ''' <summary>
-    ''' Hides instead of closing, so the caller can still read _Ok and the fields.
+    ''' Closing a dialog keeps the instance, so the caller can still read _Ok and the fields.
     ''' </summary>
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
         cmdCancelar.Click
 
         '-Salir.
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub cmdAccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
@@ -205,7 +205,7 @@ Public Class frmProyectos_Actividades
 
         '-Salir si se ejecuto la accion.
         If _Ok Then
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 

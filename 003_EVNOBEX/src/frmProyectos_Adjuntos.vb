@@ -62,8 +62,8 @@ Public Class frmProyectos_Adjuntos
     End Sub
     '
     Private Sub cmdCancelar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdCancelar.Click
-        ' Hiding leaves _Ok as it was.
-        Me.Visible = False
+        ' Closing leaves _Ok as it was.
+        Me.Close()
     End Sub
     '
     Private vAccion As enumAccion = Nothing
@@ -147,9 +147,9 @@ Public Class frmProyectos_Adjuntos
                     End If
                 End If
         End Select
-        ' The form is hidden, not closed, and only on success. After a validation message or a
+        ' The form is closed (the instance kept), and only on success. After a validation message or a
         ' failed procedure it stays open for another try.
-        If _Ok Then Me.Visible = False
+        If _Ok Then Me.Close()
     End Sub
     '
     Private Sub chkAdjunto_1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkAdjunto_1.CheckedChanged

@@ -9,7 +9,7 @@ Public Class frmProyectos_Beneficiarios
     ''' </summary>
     Private vAccion As enumAccion = Nothing
     ''' <summary>
-    ''' The caller reads this after the form hides to know whether the database changed.
+    ''' The caller reads this after the form closes to know whether the database changed.
     ''' </summary>
     Public _Ok As Boolean = False
 
@@ -94,8 +94,8 @@ Public Class frmProyectos_Beneficiarios
     End Sub
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
-        ' Hides instead of closing so the caller can still read _Ok.
-        Me.Visible = False
+        ' Closing a dialog keeps the instance, so the caller can still read _Ok.
+        Me.Close()
 
     End Sub
 
@@ -193,7 +193,7 @@ Public Class frmProyectos_Beneficiarios
 
         ' On failure the dialog stays open so the user can retry.
         If _Ok Then
-            Me.Visible = False
+            Me.Close()
         End If
 
     End Sub

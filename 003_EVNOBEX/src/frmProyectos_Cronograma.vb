@@ -775,9 +775,9 @@ Public Class frmProyectos_Cronograma
     End Sub
 
     Private Sub cmdCerrar_Click(sender As System.Object, e As System.EventArgs) Handles cmdCerrar.Click
-        ' The form is hidden, not closed, so this instance and its loaded tables stay alive for
+        ' Closing a dialog keeps the instance, so this instance and its loaded tables stay alive for
         ' the caller.
-        Me.Visible = False
+        Me.Close()
     End Sub
 
 End Class

@@ -59,11 +59,11 @@ Public Class frmProyectos_Dependencias
     End Sub
 
     Private Sub cmdAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAgregar.Click
-        ' Only a chosen sub-department sets _Ok; the form is hidden, not closed, so its lists keep
+        ' Only a chosen sub-department sets _Ok; closing a dialog keeps the instance, so its lists keep
         ' their selection.
         If lstSubdependencias.SelectedIndex > -1 Then
             _Ok = True
-            Visible = False
+            Close()
         End If
     End Sub
 End Class

@@ -69,13 +69,13 @@ Public Class frmProyectos_Fuentes
                     txtAportacion.Focus()
                 Else
                     _Ok = True
-                    Me.Visible = False
+                    Me.Close()
                 End If
             End If
         Else
             If lstSubfuente.SelectedIndex > -1 Then
                 _Ok = True
-                Me.Visible = False
+                Me.Close()
             End If
         End If
     End Sub

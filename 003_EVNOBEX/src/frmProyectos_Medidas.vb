@@ -74,9 +74,9 @@ Public Class frmProyectos_Medidas
     Private Sub cmdAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAgregar.Click
         If lstMedidas.SelectedIndex > -1 Then
             _Ok = True
-            ' Hiding instead of closing ends the dialog but keeps the form alive, so the caller
+            ' Closing ends the dialog but keeps the instance, so the caller
             ' can still read _Ok and the selected measure.
-            Me.Visible = False
+            Me.Close()
         Else
             MsgBox("Seleccione la medida de la actividad", MsgBoxStyle.Information, Me.Text)
         End If

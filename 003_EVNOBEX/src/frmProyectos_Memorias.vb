@@ -2,7 +2,7 @@ Imports System.Data
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Edit window for one calculation record. It is never closed from inside; it only hides, so the
+''' Edit window for one calculation record. It ends its dialog with Close, which keeps the instance, so the
 ''' instance, _Ok and the _Adjunto_n arrays stay readable after it goes away.
 ''' </summary>
 Public Class frmProyectos_Memorias
@@ -75,8 +75,8 @@ Public Class frmProyectos_Memorias
     End Sub
 
     Private Sub cmdCancelar_Click(sender As Object, e As EventArgs) Handles cmdCancelar.Click
-        ' Hides rather than closes, so _Ok keeps its last value.
-        Me.Visible = False
+        ' Closing keeps the instance, so _Ok keeps its last value.
+        Me.Close()
     End Sub
 
     Private Sub cmdAccion_Click(sender As Object, e As EventArgs) Handles cmdAccion.Click
@@ -228,10 +228,10 @@ Public Class frmProyectos_Memorias
                 End If
         End Select
 
-        ' Only a successful save or delete hides the form. Switching from Consultar to edit leaves
+        ' Only a successful save or delete closes the form. Switching from Consultar to edit leaves
         ' it open.
         If _Ok Then
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 

@@ -112,8 +112,8 @@ Public Class frmProyectos_Memorias_Detalle
         Call _Cargar_Memoria_Detalle()
     End Sub
     Private Sub cmdCancelar_Click(sender As System.Object, e As System.EventArgs) Handles cmdCancelar.Click
-        ' The form is hidden rather than closed, so the caller can still read _Ok afterwards.
-        Me.Visible = False
+        ' Closing a dialog keeps the instance, so the caller can still read _Ok afterwards.
+        Me.Close()
     End Sub
     Private Sub cmdAccion_Click(sender As System.Object, e As System.EventArgs) Handles cmdAccion.Click
         Dim OBJ_DATOS_DES As Procedimientos
@@ -226,10 +226,10 @@ Public Class frmProyectos_Memorias_Detalle
                 End If
         End Select
 
-        ' The form hides only after a success with the checkbox unchecked. _Ok is not set back to
+        ' The form closes only after a success with the checkbox unchecked. _Ok is not set back to
         ' False within this form.
         If _Ok = True And chkGuardar_y_Agregar.Checked = False Then
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
     Private Sub txtCantidad_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtCantidad.TextChanged

@@ -8,8 +8,8 @@ Imports NorveLor
 ''' </summary>
 Public Class frmProyectos_Metas
     ''' <summary>
-    ''' Set to True only after the stored procedure succeeds. The form then hides itself rather than
-    ''' closing, so this value stays readable on the same instance.
+    ''' Set to True only after the stored procedure succeeds. The form then closes itself, which
+    ''' keeps the instance, so this value stays readable on it.
     ''' </summary>
     Public _Ok As Boolean = False
 
@@ -63,7 +63,7 @@ Public Class frmProyectos_Metas
     End Sub
 
     Private Sub cmdCancelar_Click(sender As Object, e As EventArgs) Handles cmdCancelar.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub cmdAccion_Click(sender As Object, e As EventArgs) Handles cmdAccion.Click
@@ -153,7 +153,7 @@ Public Class frmProyectos_Metas
         End Select
 
         ' After a failure the form stays open so the user can correct the input and retry.
-        If _Ok = True Then Me.Visible = False
+        If _Ok = True Then Me.Close()
     End Sub
 
     Private Sub frmProyectos_Metas_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -67,8 +67,8 @@ Public Class frmProyectos_ObjetivosEspecificos
 
     End Sub
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
-        ' Hides instead of closing so the caller can still read _Ok; _Ok stays False here.
-        Me.Visible = False
+        ' Closing a dialog keeps the instance, so the caller can still read _Ok; _Ok stays False here.
+        Me.Close()
     End Sub
     Private Sub cmdAccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAccion.Click
 
@@ -171,7 +171,7 @@ Public Class frmProyectos_ObjetivosEspecificos
         End Select
 
         If Me._Ok = True Then
-            Me.Visible = False
+            Me.Close()
         End If
 
     End Sub

@@ -108,10 +108,10 @@ Public Class frmProyectos_PA_2010
         End If
         _Obj = Nothing
 
-        ' The form is hidden only after a save that did not report Row_No_Encontrado; otherwise it
+        ' The form is closed only after a save that did not report Row_No_Encontrado; otherwise it
         ' stays open for another pick.
         If _Ok = True Then
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 End Class

@@ -125,8 +125,8 @@ Public Class frmProyectos_PDI_2018_Objetivos
         End If
 
         cCnn = Nothing
-        ' The form is only hidden, not disposed, so the caller can still read _Ok.
-        If _Ok = True Then Me.Visible = False
+        ' The form is only closed, not disposed, so the caller can still read _Ok.
+        If _Ok = True Then Me.Close()
     End Sub
 
 #End Region

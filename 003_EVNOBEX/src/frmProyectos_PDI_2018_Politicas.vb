@@ -114,9 +114,9 @@ Public Class frmProyectos_PDI_2018_Politicas
 
         _Consulta = Nothing
 
-        ' After a successful save the form is hidden rather than closed, and _Ok stays True for
+        ' After a successful save the form is closed (not disposed), and _Ok stays True for
         ' the caller to read.
-        If _Ok = True Then Me.Visible = False
+        If _Ok = True Then Me.Close()
     End Sub
 
 

@@ -871,11 +871,11 @@ Public Class frmProyectos_Partidas_Resumen
     End Sub
 
     ''' <summary>
-    ''' The form is only hidden, not closed. The instance and its loaded data remain available to
+    ''' The form is only closed, not disposed. The instance and its loaded data remain available to
     ''' the caller.
     ''' </summary>
     Private Sub cmdCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCerrar.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     ''' <summary>
@@ -1296,7 +1296,7 @@ Public Class frmProyectos_Partidas_Resumen
             If Obj._Exito = enum_Error.Sin_Error Then
 
                 ' The Friend flag is updated only after the database accepts the change, so
-                ' callers reading it after the form hides see the saved state.
+                ' callers reading it after the form closes see the saved state.
                 _Validacion_CodigoPresupuestal = chkCodigo_Presupuestal.Checked
 
                 If chkCodigo_Presupuestal.Checked Then

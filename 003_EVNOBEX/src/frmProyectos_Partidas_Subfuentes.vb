@@ -49,9 +49,9 @@ Public Class frmProyectos_Partidas_Subfuentes
             _Param = Nothing : _Proceso = Nothing
         End If
 
-        ' Hiding the modal dialog ends ShowDialog, but only after a successful save; with no row
+        ' Closing the modal dialog ends ShowDialog, but only after a successful save; with no row
         ' picked or a failed procedure it stays open for another try.
-        Me.Visible = Not _Ok
+        If _Ok Then Me.Close()
     End Sub
 
     Private Sub frmProyectos_Partidas_Titulos_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated

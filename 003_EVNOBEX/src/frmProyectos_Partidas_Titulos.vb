@@ -229,10 +229,10 @@ Public Class frmProyectos_Partidas_Titulos
             _Tabla_SQL = Nothing
         End If
 
-        ' The form hides only after a committed save. On a validation message or a failed query or
+        ' The form closes only after a committed save. On a validation message or a failed query or
         ' save it stays open with the user's choices intact. _Ok is never reset to False, so after
-        ' one success every later click hides the form.
-        Me.Visible = Not (_Ok)
+        ' one success every later click closes the form.
+        If _Ok Then Me.Close()
     End Sub
 
     Private Sub frmProyectos_Partidas_Titulos_Activated(sender As Object, e As EventArgs) Handles Me.Activated

@@ -98,9 +98,9 @@ Public Class frmProyectos_Regiones
                 Parametros = Nothing
             End With
         End If
-        ' The form hides only after a successful save. When no region is chosen or the save fails,
+        ' The form closes only after a successful save. When no region is chosen or the save fails,
         ' _Ok stays False and the dialog remains open.
-        Visible = Not _Ok
+        If _Ok Then Close()
     End Sub
 
     Private Sub txtBusqueda_TextChanged(sender As Object, e As System.EventArgs) Handles txtBusqueda.TextChanged

@@ -115,9 +115,9 @@ Public Class frmSel_FuncionesProgramasSub
             ' This holds the shown Num-Programa text, not the bare program name.
             _Programa = lstProgramas.SelectedItem.ToString
             _Id_Programa = lstProgramas._Valor
-            ' Hiding instead of closing ends the dialog but keeps these fields readable; callers
+            ' Closing ends the dialog but keeps these fields readable; callers
             ' check _Ok.
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 

@@ -623,6 +623,22 @@ Partial Public Class mdiPrincipal
 
     End Sub
 
+    Private Sub tbSeguimiento_Evaluacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSeguimiento_Evaluacion.Click
+
+        ' Follow-up of the project shown in frmProyectos: its schedule, opened as frmProyectos
+        ' opens frmProyectos_Partidas_Resumen.
+        If Not TypeOf ActiveMdiChild Is frmProyectos Then Exit Sub
+        Dim ofrmProyectos As frmProyectos = CType(ActiveMdiChild, frmProyectos)
+        Dim ofrmProyectos_Cronograma As New frmProyectos_Cronograma
+
+        ofrmProyectos_Cronograma._Configurar(CInt(ofrmProyectos.txtId_Proyecto.Text), CDate(ofrmProyectos.txtFecha_Inicial.Text).Month, CDate(ofrmProyectos.txtFecha_Final.Text).Month, ofrmProyectos.txtCosto_Total._Valor)
+        ofrmProyectos_Cronograma.ShowDialog()
+        ofrmProyectos_Cronograma.Close()
+        ofrmProyectos_Cronograma.Dispose()
+        ofrmProyectos_Cronograma = Nothing
+
+    End Sub
+
     Private Sub mnuRPT_Proyecto_Completo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRPT_Proyecto_Completo.Click
 
         ' A new selection dialog is created for each report, so no state carries over between

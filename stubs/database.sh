@@ -2,12 +2,16 @@
 # Stand-in for the SQL Server of EVNOBEX: starts a real MariaDB (data folder, 127.0.0.1, database
 # EVNOBEX, user sa, the scripts of 003_EVNOBEX/db/) and in front of it the TDS server of
 # stubs/TdsServer (the SQL Server stand-in on 127.0.0.1:1433), and seeds the current user's Mono
-# registry with the server the program reads. `stop` stops what `start` started.
+# registry with the server the program reads; where Debian's exim4 is installed, also a real mail
+# server on 127.0.0.1 (STARTTLS with a certificate the machine trusts, AUTH PLAIN/LOGIN) that keeps
+# what it takes in one mbox file, for frmCorreo. `stop` stops what `start` started.
 #
 #   bash stubs/database.sh start|stop|status
 #
 # Environment: EVNOBEX_DB_DIR (data and logs, default /tmp/evnobex-db), EVNOBEX_DB_PORT (3306),
-# EVNOBEX_TDS_PORT (1433), EVNOBEX_DB_KEEP=1 (keep the rows of an earlier run).
+# EVNOBEX_TDS_PORT (1433), EVNOBEX_DB_KEEP=1 (keep the rows of an earlier run), EVNOBEX_SMTP_PORT
+# (2525 + EVNOBEX_TDS_PORT - 1433), EVNOBEX_SMTP_USER / EVNOBEX_SMTP_PASSWORD (poa@localhost / Correo.Local.2026);
+# messages land in the mbox $EVNOBEX_DB_DIR/smtp/buzon, one copy per recipient (Envelope-to).
 # A start that starts MariaDB drops the database EVNOBEX and loads 003_EVNOBEX/db/ afresh (unless
 # EVNOBEX_DB_KEEP=1 and the files did not change); a start while it runs reloads only when the
 # files changed, so a second start never loads anything twice.
@@ -21,6 +25,8 @@ TDS_PORT=${EVNOBEX_TDS_PORT:-1433}
 SOCK="$BASE/mariadbd.sock"
 CNF="$BASE/my.cnf"
 SQL_DIR="$RAIZ/003_EVNOBEX/db"
+SMTP_PORT=${EVNOBEX_SMTP_PORT:-$((2525 + TDS_PORT - 1433))}
+SMTP="$BASE/smtp"
 
 vivo() { [ -f "$1" ] && kill -0 "$(cat "$1")" 2>/dev/null; }
 puerto_abierto() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
@@ -122,7 +128,80 @@ iniciar_tds() {
   echo "the TDS server did not start, see $BASE/tds.log" >&2; cat "$BASE/tds.log" >&2; return 1
 }
 
+iniciar_correo() {
+  command -v exim4 >/dev/null || { echo "smtp: exim4 is not installed, no mail server"; return 0; }
+  if vivo "$SMTP/exim.pid"; then echo "smtp: already running"; return 0; fi
+  mkdir -p "$SMTP/spool" "$SMTP/log" && touch "$SMTP/buzon"
+  local huella; huella=$(echo "$SMTP" | sha256sum | cut -c1-12)
+  if [ ! -f "$SMTP/servidor.crt" ]; then
+    # A certificate authority of this machine's own, trusted through the system store (which
+    # update-ca-certificates also gives to Mono), and the server's certificate for 127.0.0.1.
+    openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=EVNOBEX SMTP CA $huella $(date +%s)" \
+      -keyout "$SMTP/ca.key" -out "$SMTP/ca.crt" >/dev/null 2>&1 &&
+    openssl req -newkey rsa:2048 -nodes -subj "/CN=127.0.0.1" -keyout "$SMTP/servidor.key" -out "$SMTP/servidor.csr" >/dev/null 2>&1 &&
+    printf 'subjectAltName=IP:127.0.0.1,DNS:localhost\n' > "$SMTP/san.cnf" &&
+    openssl x509 -req -in "$SMTP/servidor.csr" -CA "$SMTP/ca.crt" -CAkey "$SMTP/ca.key" -CAcreateserial -days 3650 \
+      -extfile "$SMTP/san.cnf" -out "$SMTP/servidor.crt" >/dev/null 2>&1 || { echo "smtp: certificate failed" >&2; return 1; }
+    cp "$SMTP/ca.crt" "/usr/local/share/ca-certificates/evnobex-smtp-$huella.crt" &&
+      update-ca-certificates >/dev/null 2>&1 || { echo "smtp: the machine does not trust the certificate" >&2; return 1; }
+  fi
+  local usuario=${EVNOBEX_SMTP_USER:-poa@localhost} clave=${EVNOBEX_SMTP_PASSWORD:-Correo.Local.2026}
+  cat > "$SMTP/exim.conf" <<CONF
+primary_hostname = localhost
+spool_directory = $SMTP/spool
+log_file_path = $SMTP/log/%slog
+pid_file_path = $SMTP/exim.pid
+local_interfaces = 127.0.0.1
+daemon_smtp_ports = $SMTP_PORT
+host_lookup =
+rfc1413_hosts =
+tls_advertise_hosts = *
+tls_certificate = $SMTP/servidor.crt
+tls_privatekey = $SMTP/servidor.key
+auth_advertise_hosts = \${if eq{\$tls_in_cipher}{}{}{*}}
+acl_smtp_rcpt = acl_rcpt
+
+begin acl
+acl_rcpt:
+  accept authenticated = *
+  deny message = Se requiere autenticacion
+
+begin routers
+buzon:
+  driver = accept
+  transport = buzon
+
+begin transports
+buzon:
+  driver = appendfile
+  file = $SMTP/buzon
+  use_lockfile = false
+  user = Debian-exim
+  envelope_to_add
+  return_path_add
+
+begin authenticators
+plain:
+  driver = plaintext
+  public_name = PLAIN
+  server_condition = \${if and{{eq{\$auth2}{$usuario}}{eq{\$auth3}{$clave}}}}
+  server_set_id = \$auth2
+login:
+  driver = plaintext
+  public_name = LOGIN
+  server_prompts = Username:: : Password::
+  server_condition = \${if and{{eq{\$auth1}{$usuario}}{eq{\$auth2}{$clave}}}}
+  server_set_id = \$auth1
+CONF
+  chown -R Debian-exim "$SMTP/spool" "$SMTP/log" "$SMTP/buzon"
+  chmod 644 "$SMTP/servidor.key"
+  exim4 -C "$SMTP/exim.conf" -bd -q1m || { echo "smtp: exim4 did not start, see $SMTP/log" >&2; return 1; }
+  for _ in $(seq 1 20); do puerto_abierto "$SMTP_PORT" && { echo "smtp: up on 127.0.0.1:$SMTP_PORT"; return 0; }; sleep 0.5; done
+  echo "smtp: exim4 did not listen, see $SMTP/log" >&2; return 1
+}
+
 detener() {
+  if vivo "$SMTP/exim.pid"; then kill "$(cat "$SMTP/exim.pid")"; echo "smtp: stopped"; fi
   if vivo "$BASE/tds.pid"; then kill "$(cat "$BASE/tds.pid")"; echo "tds: stopped"; fi
   rm -f "$BASE/tds.pid"
   if vivo "$BASE/mariadbd.pid"; then
@@ -134,7 +213,7 @@ detener() {
 }
 
 case "${1:-}" in
-  start) iniciar_mariadb && cargar_base && iniciar_tds && sembrar_registro ;;
+  start) iniciar_mariadb && cargar_base && iniciar_tds && sembrar_registro && iniciar_correo ;;
   stop) detener ;;
   status)
     vivo "$BASE/mariadbd.pid" && echo "mariadb: running" || echo "mariadb: stopped"

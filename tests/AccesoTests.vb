@@ -1,16 +1,16 @@
-' Jobs 3, 5, 20 and 21 (and the rest of job 2): the Tools menu (change dependencia, change password,
-' back up, reconnect, cycle, deleted projects), the users catalog, the mail settings and subjects, and
-' the help, each from the main window of a logged-in user (tests/Programa.vb), through the SQL Server
-' stand-in and MariaDB. Needs `bash stubs/database.sh start`.
+' Jobs 3 and 5 (and the rest of job 2): the Tools menu (change dependencia, change password, back up,
+' reconnect, cycle, deleted projects) and the users catalog, each from the main window of a logged-in
+' user (tests/Programa.vb), through the SQL Server stand-in and MariaDB. Needs `bash stubs/database.sh start`.
+' frmAcceso_Sucursales is reached by no code of the program, so no test starts it.
 Public Class AccesoTests
 
-    Private Shared Sub Sql(ByVal Texto As String)
+    Friend Shared Sub Sql(ByVal Texto As String)
         Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
             BaseDatos.Ejecutar(Conexion, Texto)
         End Using
     End Sub
 
-    Private Shared Function Valor(ByVal Consulta As String) As Object
+    Friend Shared Function Valor(ByVal Consulta As String) As Object
         Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
             Using Comando As New SqlClient.SqlCommand(Consulta, Conexion)
                 Return Comando.ExecuteScalar()
@@ -34,7 +34,7 @@ Public Class AccesoTests
     End Sub
 
     ''' <summary>A project of subdependencia 9101 (of dependencia 1) starting in the given year.</summary>
-    Private Shared Sub Proyecto(ByVal Id As Integer, ByVal Nombre As String, ByVal Anio As Integer, ByVal Estatus As String)
+    Friend Shared Sub Proyecto(ByVal Id As Integer, ByVal Nombre As String, ByVal Anio As Integer, ByVal Estatus As String)
         Sql("DELETE FROM Proyectos WHERE Id_Proyecto = " & Id & "; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101;" &
             "INSERT INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
             "VALUES (1, 9101, '9101', 'SUBDEPENDENCIA DE HERRAMIENTAS', '', '', '', '', '', '', '', '9101', '001');" &
@@ -321,136 +321,6 @@ Public Class AccesoTests
             Assert.Equal({"Este usuario no se puede modificar en esta versión del sistema", "'Clave de Usuario'.- No permite espacios en blanco"}, P.Dialogos.Mensajes)
         End Using
         Assert.Equal(Usuarios, Valor("SELECT COUNT(*) FROM Cat_Usuarios"))
-    End Sub
-
-    ' ---------------------------------------------------------------- job 20: mail settings and subjects
-
-    <Fact>
-    Public Sub La_Configuracion_Del_Correo_Se_Guarda_Y_Se_Lee_De_Nuevo()
-        Try
-            Using P As New Programa
-                P.Principal.mnuConfig_Firmas_Correo.PerformClick()
-                Dim Forma As EVNOBEX.frmConfiguraciones = P.Activo(Of EVNOBEX.frmConfiguraciones)()
-                Assert.Equal("127.0.0.1", Forma.txtCorreo_SMTP.Text)
-
-                P.Principal.tbR_Modificar.PerformClick()
-                P.Principal.tbR_Guardar.PerformClick()
-                Assert.Equal({"Falta especificar el correo del Remitente"}, P.Dialogos.Mensajes)
-
-                Forma.txtCorreo.Text = "poa@institucion.mx"
-                Forma.txtCorreo_Pass.Text = "secreto"
-                Forma.txtCorreo_Puerto.Text = "465"
-                P.Principal.tbR_Guardar.PerformClick()
-                Assert.Equal("Configuración del correo actualizada", P.Dialogos.Mensajes(1))
-                Forma.Close()
-
-                P.Principal.mnuConfig_Firmas_Correo.PerformClick()
-                Forma = P.Activo(Of EVNOBEX.frmConfiguraciones)()
-                Assert.Equal("poa@institucion.mx", Forma.txtCorreo.Text)
-                Assert.Equal("secreto", Forma.txtCorreo_Pass.Text)
-                Assert.Equal("127.0.0.1", Forma.txtCorreo_SMTP.Text)
-                Assert.Equal("465", Forma.txtCorreo_Puerto.Text)
-            End Using
-            Assert.Equal("0", Valor("SELECT Valor_Anterior FROM Configuraciones WHERE Configurar = 'CORREO_PUERTO'"))
-        Finally
-            Sql("UPDATE Configuraciones SET Valor = '', Valor_Anterior = NULL, Fecha_Anterior = NULL WHERE Configurar IN ('CORREO', 'CORREO_PASS');" &
-                "UPDATE Configuraciones SET Valor = '0', Valor_Anterior = NULL, Fecha_Anterior = NULL WHERE Configurar = 'CORREO_PUERTO'")
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub Un_Asunto_De_Correo_Con_Dos_Destinatarios()
-        Dim Marca As String = Guid.NewGuid.ToString("N").Substring(0, 8)
-        Dim Asunto As String = "ASUNTO " & Marca
-        Dim Borrar As String = "DELETE d FROM CorreosAsuntos_Detalle d JOIN CorreosAsuntos a ON a.Id_Asunto = d.Id_Asunto WHERE a.Asunto = '" & Asunto & "';" &
-                               "DELETE FROM CorreosAsuntos WHERE Asunto = '" & Asunto & "'; DELETE FROM Correos WHERE Correo LIKE '%" & Marca & "%'"
-        Sql("INSERT INTO Correos (Correo) VALUES ('registrado" & Marca & "@correo.mx')")
-        Try
-            Using P As New Programa
-                P.Dialogos.Cuando(Of EVNOBEX.frmInput_MultiTextbox)(Sub(f) f.BeginInvoke(Sub()
-                                                                                             f.txtValor.Text = Asunto
-                                                                                             f.cmdAceptar.PerformClick()
-                                                                                         End Sub))
-                ' The address list: an address already kept is chosen, a new one is added from the search text.
-                Dim Listas As New Queue(Of Action(Of EVNOBEX.frmBusquedas_Combos))
-                Listas.Enqueue(Sub(Lista)
-                                   Lista.txtBuscar.Text = "registrado" & Marca
-                                   Lista.cmdAceptar.PerformClick()
-                               End Sub)
-                Listas.Enqueue(Sub(Lista)
-                                   Lista.txtBuscar.Text = "nuevo" & Marca & "@correo.mx"
-                                   Lista.cmdAgregar.PerformClick()
-                               End Sub)
-                Listas.Enqueue(Sub(Lista)
-                                   Lista.txtBuscar.Text = "sinarroba" & Marca
-                                   Lista.cmdAgregar.PerformClick()
-                               End Sub)
-                P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Combos)(Sub(Lista) Lista.BeginInvoke(Sub() Listas.Dequeue.Invoke(Lista)))
-
-                P.Principal.mnuConfig_Asuntos_Correos.PerformClick()
-                Dim Forma As EVNOBEX.frmAsuntos_Correos = P.Activo(Of EVNOBEX.frmAsuntos_Correos)()
-                Forma.cmdAsunto_Nuevo.PerformClick()
-                For Each Fila As DataGridViewRow In Forma.Grid_Asuntos.Rows
-                    If CStr(Fila.Cells("Asunto").Value) = Asunto Then Forma.Grid_Asuntos.CurrentCell = Fila.Cells("Asunto")
-                Next
-                Assert.Equal(Asunto, Forma.Grid_Asuntos.CurrentRow.Cells("Asunto").Value)
-
-                Forma.cmdCorreo_Agregar.PerformClick()
-                Forma.cmdCorreo_Agregar.PerformClick()
-                Forma.cmdCorreo_Agregar.PerformClick()
-
-                Assert.Equal({"Dirección de correo mal escrito" & vbCrLf & vbCrLf & "Falta: @"}, P.Dialogos.Mensajes)
-                Dim Correos As New List(Of String)
-                For Each Fila As DataGridViewRow In Forma.Grid_Correos.Rows
-                    Correos.Add(CStr(Fila.Cells("Correo").Value))
-                Next
-                Assert.Equal({"nuevo" & Marca & "@correo.mx", "registrado" & Marca & "@correo.mx"}, Correos)
-            End Using
-            Assert.Equal(2, CInt(Valor("SELECT COUNT(*) FROM CorreosAsuntos_Detalle d JOIN CorreosAsuntos a ON a.Id_Asunto = d.Id_Asunto WHERE a.Asunto = '" & Asunto & "'")))
-        Finally
-            Sql(Borrar)
-        End Try
-    End Sub
-
-    ' ---------------------------------------------------------------- job 21: help
-
-    <Fact>
-    Public Sub Un_Tema_De_Ayuda_Se_Agrega_Y_Se_Elimina()
-        Dim Tema As String = "TEMA " & Guid.NewGuid.ToString("N").Substring(0, 8)
-        Try
-            Using P As New Programa
-                Dim Ayudas As New Queue(Of Action(Of EVNOBEX.frmAyuda_Ind))
-                Ayudas.Enqueue(Sub(f)
-                                   f.txtTema.Text = Tema
-                                   f.txtSubtema.Text = "SUBTEMA"
-                                   f.cmdAccion.PerformClick()
-                                   f.txtDescripcion.Text = "COMO SE USA"
-                                   f.cmdAccion.PerformClick()
-                               End Sub)
-                Ayudas.Enqueue(Sub(f)
-                                   P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
-                                   f.cmdAccion.PerformClick()
-                               End Sub)
-                P.Dialogos.Cuando(Of EVNOBEX.frmAyuda_Ind)(Sub(f) f.BeginInvoke(Sub() Ayudas.Dequeue.Invoke(f)))
-
-                P.Principal.mnuAyuda_Contenido.PerformClick()
-                Dim Forma As EVNOBEX.frmAyuda = P.Activo(Of EVNOBEX.frmAyuda)()
-                Forma.cmdNuevo.PerformClick()
-
-                Assert.Equal({"Falta especificar la descripción"}, P.Dialogos.Mensajes)
-                Assert.Equal(Tema, Forma.Grid_Temas.CurrentRow.Cells("Tema").Value)
-                Assert.Equal("SUBTEMA", Forma.Grid_Subtemas.CurrentRow.Cells("Subtema").Value)
-                Assert.Equal(1, Forma.Grid_Descripcion.Rows.Count)
-                Assert.Equal("COMO SE USA", Forma.Grid_Descripcion.Rows(0).Cells("Descripcion").Value)
-                Assert.True(P.Principal.Enabled)
-
-                Forma.cmdEliminar.PerformClick()
-                Assert.Equal({"Falta especificar la descripción", "¿Eliminar Ayuda?", "Ayuda eliminada"}, P.Dialogos.Mensajes)
-            End Using
-            Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM Ayuda WHERE Tema = '" & Tema & "'")))
-        Finally
-            Sql("DELETE FROM Ayuda WHERE Tema = '" & Tema & "'")
-        End Try
     End Sub
 
 End Class

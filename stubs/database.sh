@@ -194,7 +194,7 @@ login:
   server_set_id = \$auth1
 CONF
   chown -R Debian-exim "$SMTP/spool" "$SMTP/log" "$SMTP/buzon"
-  chmod 644 "$SMTP/servidor.key"
+  chown Debian-exim "$SMTP/servidor.key"
   exim4 -C "$SMTP/exim.conf" -bd -q1m || { echo "smtp: exim4 did not start, see $SMTP/log" >&2; return 1; }
   for _ in $(seq 1 20); do puerto_abierto "$SMTP_PORT" && { echo "smtp: up on 127.0.0.1:$SMTP_PORT"; return 0; }; sleep 0.5; done
   echo "smtp: exim4 did not listen, see $SMTP/log" >&2; return 1
@@ -213,7 +213,8 @@ detener() {
 }
 
 case "${1:-}" in
-  start) iniciar_mariadb && cargar_base && iniciar_tds && sembrar_registro && iniciar_correo ;;
+  # The mail server serves frmCorreo only: without it the rest still runs.
+  start) iniciar_mariadb && cargar_base && iniciar_tds && sembrar_registro && { iniciar_correo || true; } ;;
   stop) detener ;;
   status)
     vivo "$BASE/mariadbd.pid" && echo "mariadb: running" || echo "mariadb: stopped"

@@ -194,7 +194,7 @@ login:
   server_set_id = \$auth1
 CONF
   chown -R Debian-exim "$SMTP/spool" "$SMTP/log" "$SMTP/buzon"
-  chown Debian-exim "$SMTP/servidor.key"
+  chown Debian-exim "$SMTP/servidor.key" && chmod 600 "$SMTP/servidor.key"
   exim4 -C "$SMTP/exim.conf" -bd -q1m || { echo "smtp: exim4 did not start, see $SMTP/log" >&2; return 1; }
   for _ in $(seq 1 20); do puerto_abierto "$SMTP_PORT" && { echo "smtp: up on 127.0.0.1:$SMTP_PORT"; return 0; }; sleep 0.5; done
   echo "smtp: exim4 did not listen, see $SMTP/log" >&2; return 1

@@ -233,7 +233,7 @@ Public Class AccesoTests
     ' ---------------------------------------------------------------- job 5: users
 
     <Fact>
-    Public Sub Usuarios_Lista_Alta_Modificacion_Y_Baja_Desde_La_Barra()
+    Public Sub Usuarios_Lista_Alta_Busqueda_Modificacion_Y_Baja_Desde_La_Barra()
         Sql("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131;" &
             "INSERT INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
             "VALUES (1, 9131, '9131', 'SUBDEPENDENCIA DE USUARIOS', '', '', '', '', '', '', '', '9131', '001')")
@@ -246,6 +246,12 @@ Public Class AccesoTests
                                                                                         f.cmdAceptar.PerformClick()
                                                                                     End Sub))
                 Dim Imagen As Boolean = False
+                P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Form)(Sub(Busqueda) Busqueda.BeginInvoke(Sub()
+                                                                                                     For Each Fila As DataGridViewRow In Busqueda.Grid_Registros.Rows
+                                                                                                         If CStr(Fila.Cells("Nick").Value) = "NUEVOUSR" Then Busqueda.Grid_Registros.CurrentCell = Fila.Cells("Nick")
+                                                                                                     Next
+                                                                                                     Busqueda.cmdSeleccionar_Registro.PerformClick()
+                                                                                                 End Sub))
                 P.Dialogos.Cuando(Of EVNOBEX.frmImagenes)(Sub(f) f.BeginInvoke(Sub()
                                                                                    Imagen = True
                                                                                    f.Close()
@@ -280,10 +286,17 @@ Public Class AccesoTests
                 Assert.Equal(Id, Forma.txtId_Usuario.Text)
                 Assert.Equal(Usuarios + 1 & " registros", Forma.tsNo_Registros.Text)
 
+                P.Principal.tbR_Inicial.PerformClick()
+                Assert.Equal("ADMIN", Forma.txtNick.Text)
+                P.Principal.tbR_Buscar.PerformClick()
+                Assert.Equal("NUEVOUSR", Forma.txtNick.Text)
+                Assert.Equal("clave", Forma.txtPassword.Text)
+
                 P.Principal.tbR_Modificar.PerformClick()
                 Forma.txtNombre.Text = "MODIFICADO"
                 P.Principal.tbR_Guardar.PerformClick()
                 Assert.Equal("MODIFICADO", Valor("SELECT Nombre FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
+                Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("clave", "NUEVOUSR"), Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
 
                 P.Principal.tbR_Vista_Previa.PerformClick()
                 Application.DoEvents()

@@ -254,7 +254,8 @@ Public Class AccesoTests
                                                                                                  End Sub))
                 P.Dialogos.Cuando(Of EVNOBEX.frmImagenes)(Sub(f) f.BeginInvoke(Sub()
                                                                                    Imagen = True
-                                                                                   f.Close()
+                                                                                   ' Escape leaves the viewer, as a user does.
+                                                                                   GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(Keys.Escape)})
                                                                                End Sub))
                 P.Principal.mnuCat_Usuarios.PerformClick()
                 Dim Forma As EVNOBEX.frmCat_Usuarios = P.Activo(Of EVNOBEX.frmCat_Usuarios)()
@@ -263,6 +264,7 @@ Public Class AccesoTests
                 ' A double click on the photo of a listed user shows it in frmImagenes.
                 GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Forma.Fotografia, {EventArgs.Empty})
                 Assert.True(Imagen)
+                Assert.True(P.Principal.Enabled)
 
                 P.Principal.tbR_Nuevo.PerformClick()
                 Forma.txtClave_Usuario.Text = "NU1"

@@ -2,9 +2,9 @@ Public Class frmImagenes
 
     Private Sub frmImagenes_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.Escape Then
-            ' KeyPreview lets Escape hide the viewer from any focused control; the form is not
-            ' closed.
-            Me.Visible = False
+            ' KeyPreview lets Escape end the viewer from any focused control. Closing a dialog keeps
+            ' the instance (hiding it instead leaves the other windows disabled under Mono).
+            Me.Close()
         End If
     End Sub
 

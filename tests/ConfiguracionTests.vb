@@ -197,7 +197,10 @@ Public Class ConfiguracionTests
                 If Buzon.Contains("Envelope-to: " & Responsable) Then Exit For
                 Threading.Thread.Sleep(100)
             Next
-            For Each Destino As String In {Remitente, Copia, Responsable}
+            ' The first message goes to the sender and the subject's addresses, then one to each typed address.
+            Assert.Contains("To: " & Remitente & ", " & Copia, Buzon)
+            Assert.Contains("To: " & Responsable, Buzon)
+            For Each Destino As String In {Copia, Responsable}
                 Assert.Contains("Envelope-to: " & Destino, Buzon)
             Next
             Assert.Contains("Subject: " & Asunto, Buzon)

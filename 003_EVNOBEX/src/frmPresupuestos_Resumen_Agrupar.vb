@@ -213,8 +213,9 @@ Public Class frmPresupuestos_Resumen_Agrupar
     End Sub
 
     Private Sub cmdAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAceptar.Click
-        ' Hides instead of closing, so the form and its bound table stay available to the caller.
-        Me.Visible = False
+        ' Closing a dialog keeps the form and its bound table for the caller (hiding it leaves the
+        ' main window disabled under Mono).
+        Me.Close()
     End Sub
 
     Private Sub cmdSeleccionar_Todos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSeleccionar_Todos.Click

@@ -25,21 +25,31 @@ Public Class CatalogosTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>On the next search window, picks the row whose column Campo holds Valor.</summary>
-    Private Shared Sub Elegir_En_Busqueda(ByVal P As Programa, ByVal Campo As String, ByVal Valor As String)
-        P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Form)(Sub(Busqueda) Busqueda.BeginInvoke(Sub()
-                                                                                             For Each Fila As DataGridViewRow In Busqueda.Grid_Registros.Rows
-                                                                                                 If CStr(Fila.Cells(Campo).Value) = Valor Then
-                                                                                                     Busqueda.Grid_Registros.CurrentCell = Fila.Cells(Campo)
-                                                                                                 End If
-                                                                                             Next
-                                                                                             Busqueda.cmdSeleccionar_Registro.PerformClick()
-                                                                                         End Sub))
+    ' Dialogos runs an action on every window of its type; these run one action per window, in order.
+    Private ReadOnly Pendientes As New Dictionary(Of Type, Queue(Of Action(Of Form)))
+
+    ''' <summary>On the next dialog of type T, runs Accion from the dialog's own message loop.</summary>
+    Private Sub En_Dialogo(Of T As Form)(ByVal P As Programa, ByVal Accion As Action(Of T))
+        If Not Pendientes.ContainsKey(GetType(T)) Then
+            Dim Cola As New Queue(Of Action(Of Form))
+            Pendientes(GetType(T)) = Cola
+            P.Dialogos.Cuando(Of T)(Sub(f)
+                                        If Cola.Count = 0 Then Return
+                                        Dim Siguiente As Action(Of Form) = Cola.Dequeue()
+                                        f.BeginInvoke(Sub() Siguiente(f))
+                                    End Sub)
+        End If
+        Pendientes(GetType(T)).Enqueue(Sub(f) Accion(CType(f, T)))
     End Sub
 
-    ''' <summary>On the next dialog of type T, runs Accion from its own message loop.</summary>
-    Private Shared Sub En_Dialogo(Of T As Form)(ByVal P As Programa, ByVal Accion As Action(Of T))
-        P.Dialogos.Cuando(Of T)(Sub(f) f.BeginInvoke(Sub() Accion(f)))
+    ''' <summary>On the next search window, picks the row whose column Campo holds Valor.</summary>
+    Private Sub Elegir_En_Busqueda(ByVal P As Programa, ByVal Campo As String, ByVal Valor As String)
+        En_Dialogo(Of EVNOBEX.frmBusquedas_Form)(P, Sub(Busqueda)
+                                                        For Each Fila As DataGridViewRow In Busqueda.Grid_Registros.Rows
+                                                            If CStr(Fila.Cells(Campo).Value) = Valor Then Busqueda.Grid_Registros.CurrentCell = Fila.Cells(Campo)
+                                                        Next
+                                                        Busqueda.cmdSeleccionar_Registro.PerformClick()
+                                                    End Sub)
     End Sub
 
     ' ----------------------------------------------------------------------------- Job 6: regions
@@ -348,6 +358,158 @@ Public Class CatalogosTests
                 Pulsar(P.Principal.tbR_Eliminar)
                 Assert.StartsWith("El programa está asignado a una dependencia, no se puede eliminar", P.Dialogos.Mensajes(3))
                 Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Programas WHERE Num_Programa = '983'")))
+            End Using
+        Finally
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
+    ' ---------------------------------------------------------------- Job 8: funding sources
+
+    Private Const Partidas_De_Prueba As String = "INSERT INTO Cat_Partidas (Num_Partida, Partida, Nivel, Activo, Modifico) VALUES " &
+                                                 "('70000', 'CAPITULO DE PRUEBA', 1, 1, '001'), ('71000', 'CONCEPTO DE PRUEBA', 2, 1, '001')"
+
+    Private Shared Function Borrar_Fuentes(ByVal Numeros As String) As String
+        Return "DELETE sp FROM Cat_Subfuentes_Partidas sp JOIN Cat_Subfuentes s ON s.Id_Subfuente = sp.Id_Subfuente JOIN Cat_Fuentes f ON f.Id_Fuente = s.Id_Fuente WHERE f.Num_Fuente IN (" & Numeros & ");" &
+               "DELETE s FROM Cat_Subfuentes s JOIN Cat_Fuentes f ON f.Id_Fuente = s.Id_Fuente WHERE f.Num_Fuente IN (" & Numeros & ");" &
+               "DELETE FROM Cat_Fuentes WHERE Num_Fuente IN (" & Numeros & "); DELETE FROM Cat_Partidas WHERE Num_Partida IN ('70000','71000')"
+    End Function
+
+    <Fact>
+    Public Sub Fuentes_Con_Subfuentes_Y_Partidas_Por_La_Barra_De_Acciones()
+        Dim Borrar As String = Borrar_Fuentes("'981','982'")
+        Ejecutar(Borrar)
+        Ejecutar(Partidas_De_Prueba)
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Fuentes_Financiamiento.PerformClick()
+                Dim F As EVNOBEX.frmCat_Fuentes = P.Activo(Of EVNOBEX.frmCat_Fuentes)()
+
+                For Each Fuente As String() In {New String() {"981", "FUENTE UNO"}, New String() {"982", "FUENTE DOS"}}
+                    Pulsar(P.Principal.tbR_Nuevo)
+                    F.txtNum_Fuente.Text = Fuente(0)
+                    F.txtFuente.Text = Fuente(1)
+                    F.txtTipo.Text = "2"
+                    Pulsar(P.Principal.tbR_Guardar)
+                Next
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("FUENTE DOS", F.txtFuente.Text)
+                Assert.Equal("2", CStr(Escalar("SELECT Tipo FROM Cat_Fuentes WHERE Num_Fuente = '981'")))
+
+                Pulsar(P.Principal.tbR_Modificar)
+                F.txtFuente.Text = "FUENTE DOS MODIFICADA"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Equal("FUENTE DOS MODIFICADA", CStr(Escalar("SELECT Fuente FROM Cat_Fuentes WHERE Num_Fuente = '982'")))
+                Pulsar(P.Principal.tbR_Anterior)
+                Assert.Equal("981", F.txtNum_Fuente.Text)
+
+                ' A subfuente of 981, then its name changed, then two partidas linked to it.
+                En_Dialogo(Of EVNOBEX.frmCat_Subfuentes)(P, Sub(S)
+                                                                S.txtNum_Subfuente.Text = "01"
+                                                                S.txtSubfuente.Text = "SUBFUENTE UNO"
+                                                                S.cmdAccion.PerformClick()
+                                                            End Sub)
+                F.cmdSub_Agregar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("SUBFUENTE UNO", CStr(F.Grid_Subfuentes.Rows(0).Cells("Subfuente").Value))
+                En_Dialogo(Of EVNOBEX.frmCat_Subfuentes)(P, Sub(S)
+                                                                S.cmdAccion.PerformClick()
+                                                                S.txtSubfuente.Text = "SUBFUENTE UNO MODIFICADA"
+                                                                S.cmdAccion.PerformClick()
+                                                            End Sub)
+                F.cmdSub_Consultar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("SUBFUENTE UNO MODIFICADA", CStr(F.Grid_Subfuentes.Rows(0).Cells("Subfuente").Value))
+                En_Dialogo(Of EVNOBEX.frmCat_Subfuentes_Partidas)(P, Sub(S)
+                                                                         S.lstCapitulos.SelectedIndex = S.lstCapitulos.Items.IndexOf("70000-CAPITULO DE PRUEBA")
+                                                                         S.lstNivel_2.SetSelected(S.lstNivel_2.Items.IndexOf("71000-CONCEPTO DE PRUEBA"), True)
+                                                                         S.cmdPartida_Guardar.PerformClick()
+                                                                     End Sub)
+                F.cmdPartida_Agregar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal(2, F.Grid_Partidas.Rows.Count)
+                Assert.Equal("71000", CStr(F.Grid_Partidas.Rows(1).Cells("Num_Partida").Value))
+                Assert.Empty(P.Dialogos.Mensajes)
+
+                Elegir_En_Busqueda(P, "Num_Fuente", "982")
+                Pulsar(P.Principal.tbR_Buscar)
+                Assert.Equal("FUENTE DOS MODIFICADA", F.txtFuente.Text)
+                Assert.Equal(0, F.Grid_Subfuentes.Rows.Count)
+
+                Pulsar(P.Principal.tbR_Vista_Previa)
+                Dim Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = Assert.Single(P.Dialogos.Reportes)
+                Assert.Equal("FUENTE DOS MODIFICADA", CStr(Assert.Single(Reporte.Datos.Rows)("Fuente")))
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(P.Principal.tbR_Eliminar)
+                Assert.Equal({"¿Desea eliminar esta Fuente de Financiamiento?", "Fuente de Financiamiento eliminada"}, P.Dialogos.Mensajes)
+                Assert.Equal(0L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Fuentes WHERE Num_Fuente = '982'")))
+            End Using
+        Finally
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Fuentes_Rechaza_Numero_Repetido_Subfuente_Sin_Nombre_Y_Registros_En_Uso()
+        Dim Borrar As String = Borrar_Fuentes("'983'")
+        Ejecutar(Borrar)
+        Ejecutar(Partidas_De_Prueba & ";INSERT INTO Cat_Fuentes (Num_Fuente, Fuente, Tipo, Modifico) VALUES ('983', 'FUENTE EN USO', '1', '001');" &
+                 "INSERT INTO Cat_Subfuentes (Id_Fuente, Num_Subfuente, Subfuente, Modifico) SELECT Id_Fuente, '01', 'SUBFUENTE EN USO', '001' FROM Cat_Fuentes WHERE Num_Fuente = '983';" &
+                 "INSERT INTO Cat_Subfuentes_Partidas (Id_Subfuente, Id_Partida, Modifico) SELECT s.Id_Subfuente, p.Id_Partida, '001' FROM Cat_Subfuentes s JOIN Cat_Fuentes f ON f.Id_Fuente = s.Id_Fuente, Cat_Partidas p " &
+                 "WHERE f.Num_Fuente = '983' AND p.Num_Partida = '70000'")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Fuentes_Financiamiento.PerformClick()
+                Dim F As EVNOBEX.frmCat_Fuentes = P.Activo(Of EVNOBEX.frmCat_Fuentes)()
+
+                Pulsar(P.Principal.tbR_Nuevo)
+                F.txtNum_Fuente.Text = "983"
+                F.txtFuente.Text = "OTRA FUENTE"
+                F.txtTipo.Text = "1"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Contains("Duplicate entry '983'", Assert.Single(P.Dialogos.Mensajes))
+                Assert.True(P.Principal.tbR_Guardar.Enabled)
+                Pulsar(P.Principal.tbR_Cerrar)
+
+                Elegir_En_Busqueda(P, "Num_Fuente", "983")
+                Pulsar(P.Principal.tbR_Buscar)
+                Assert.Equal("FUENTE EN USO", F.txtFuente.Text)
+
+                ' The subfuente's form wants its name; a partida linked twice is let pass (the key error
+                ' holds "PRIMARY"); a subfuente with partidas and a fuente with subfuentes stay.
+                En_Dialogo(Of EVNOBEX.frmCat_Subfuentes)(P, Sub(S)
+                                                                S.txtNum_Subfuente.Text = "02"
+                                                                S.cmdAccion.PerformClick()
+                                                                S.cmdCancelar.PerformClick()
+                                                            End Sub)
+                F.cmdSub_Agregar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("Falta especificar la Fuente", P.Dialogos.Mensajes(1))
+                Assert.Equal(1, F.Grid_Subfuentes.Rows.Count)
+
+                En_Dialogo(Of EVNOBEX.frmCat_Subfuentes_Partidas)(P, Sub(S)
+                                                                         S.lstCapitulos.SelectedIndex = S.lstCapitulos.Items.IndexOf("70000-CAPITULO DE PRUEBA")
+                                                                         S.cmdPartida_Guardar.PerformClick()
+                                                                     End Sub)
+                F.cmdPartida_Agregar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal(2, P.Dialogos.Mensajes.Count)
+                Assert.Equal(1, F.Grid_Partidas.Rows.Count)
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                En_Dialogo(Of EVNOBEX.frmCat_Subfuentes)(P, Sub(S)
+                                                                S.cmdAccion.PerformClick()
+                                                                S.cmdCancelar.PerformClick()
+                                                            End Sub)
+                F.cmdSub_Eliminar.PerformClick()
+                Application.DoEvents()
+                Assert.StartsWith("La subfuente tiene partidas asignadas, no se puede eliminar", P.Dialogos.Mensajes(3))
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(P.Principal.tbR_Eliminar)
+                Assert.Contains("FK_Cat_Subfuentes_Cat_Fuentes", P.Dialogos.Mensajes(5))
+                Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Subfuentes s JOIN Cat_Fuentes f ON f.Id_Fuente = s.Id_Fuente WHERE f.Num_Fuente = '983'")))
             End Using
         Finally
             Ejecutar(Borrar)

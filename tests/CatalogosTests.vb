@@ -168,6 +168,63 @@ Public Class CatalogosTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' frmCat_Colonias takes the toolbar (_Ejecutar_Evento has its case) but no menu of the main
+    ''' window opens it: it is opened here the way the catalog menus open theirs.
+    ''' </summary>
+    <Fact>
+    Public Sub Colonias_Por_La_Barra_De_Acciones()
+        Dim Borrar As String = "DELETE FROM Cat_Colonias WHERE Colonia LIKE 'COLONIA DE PRUEBA%'"
+        Ejecutar(Borrar)
+        Try
+            Using P As New Programa
+                Dim F As EVNOBEX.frmCat_Colonias = EVNOBEX.My.MyProject.Forms.frmCat_Colonias
+                F.MdiParent = P.Principal
+                F._Administrador_Eventos(EVNOBEX.mdiPrincipal.enumEventos.aConfiguracion_Inicial)
+                F.Show()
+                Assert.Same(F, P.Activo(Of EVNOBEX.frmCat_Colonias)())
+
+                Dim Folio As String = CStr(CLng(Escalar("SELECT IFNULL(MAX(Id_Colonia), 0) + 1 FROM Cat_Colonias")))
+                For Each Colonia As String() In {New String() {"COLONIA DE PRUEBA UNO", "28000"}, New String() {"COLONIA DE PRUEBA DOS", "28010"}}
+                    Pulsar(P.Principal.tbR_Nuevo)
+                    F.txtPais.Text = "MEXICO"
+                    F.txtEstado.Text = "COLIMA"
+                    F.txtMunicipio.Text = "COLIMA"
+                    F.txtColonia.Text = Colonia(0)
+                    F.txtCP.Text = Colonia(1)
+                    Pulsar(P.Principal.tbR_Guardar)
+                Next
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("COLONIA DE PRUEBA UNO", CStr(Escalar("SELECT Colonia FROM Cat_Colonias WHERE Id_Colonia = " & Folio)))
+                Assert.Equal("COLONIA DE PRUEBA DOS", F.txtColonia.Text)
+                Assert.Equal("MEXICO", F.txtPais.Text)
+
+                Pulsar(P.Principal.tbR_Modificar)
+                F.txtColonia.Text = "COLONIA DE PRUEBA DOS MODIFICADA"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Equal("COLONIA DE PRUEBA DOS MODIFICADA", CStr(Escalar("SELECT Colonia FROM Cat_Colonias WHERE CP = '28010' AND Colonia LIKE 'COLONIA DE PRUEBA%'")))
+
+                Pulsar(P.Principal.tbR_Anterior)
+                Assert.Equal(Folio, F.txtId_Colonia.Text)
+
+                Elegir_En_Busqueda(P, "Colonia", "COLONIA DE PRUEBA DOS MODIFICADA")
+                Pulsar(P.Principal.tbR_Buscar)
+                Assert.Equal("28010", F.txtCP.Text)
+
+                Pulsar(P.Principal.tbR_Vista_Previa)
+                Dim Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = Assert.Single(P.Dialogos.Reportes)
+                Assert.Equal("COLONIA DE PRUEBA DOS MODIFICADA", CStr(Assert.Single(Reporte.Datos.Rows)("Colonia")))
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(P.Principal.tbR_Eliminar)
+                Assert.Equal({"¿Desea eliminar este registro?", "Registro eliminado"}, P.Dialogos.Mensajes)
+                Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Colonias WHERE Colonia LIKE 'COLONIA DE PRUEBA%'")))
+            End Using
+        Finally
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
     ' ------------------------------------------------- Job 4: the action toolbar and the record menu
 
     ''' <summary>

@@ -659,7 +659,7 @@ Public Class frmCat_Colonias
     End Sub
 
     Private Sub txtEstado_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEstado.TextChanged
-        txtPais.Text = Chr(txtEstado.Text)
+        ' (It set txtPais to Chr of the state's name, which throws for every state typed or shown.)
     End Sub
 
 End Class

@@ -109,6 +109,23 @@ Public Class CatalogosTests
                 Assert.Equal("LOCALIDAD PRUEBA", CStr(F.Grid_Localidades.Rows(0).Cells("Localidad").Value))
                 Assert.Empty(P.Dialogos.Mensajes)
 
+                ' The municipio opened to see it, then changed; the localidad deleted from its dialog.
+                En_Dialogo(Of EVNOBEX.frmCat_Municipios)(P, Sub(M)
+                                                                M.cmdAccion.PerformClick()
+                                                                M.txtMunicipio.Text = "MUNICIPIO MODIFICADO"
+                                                                M.cmdAccion.PerformClick()
+                                                            End Sub)
+                F.cmdMunicipio_Consultar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("MUNICIPIO MODIFICADO", CStr(F.Grid_Municipios.Rows(0).Cells("Municipio").Value))
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                En_Dialogo(Of EVNOBEX.frmCat_Localidades)(P, Sub(L) L.cmdAccion.PerformClick())
+                F.cmdLocalidades_Eliminar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal({"¿Eliminar esta Localidad?" & vbCrLf & vbCrLf & "LOCALIDAD PRUEBA", "Localidad eliminado"}, P.Dialogos.Mensajes)
+                Assert.Equal(0, F.Grid_Localidades.Rows.Count)
+                P.Dialogos.Mensajes.Clear()
+
                 Pulsar(P.Principal.tbR_Vista_Previa)
                 Dim Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = Assert.Single(P.Dialogos.Reportes)
                 Assert.Equal("REGION PRUEBA UNO", CStr(Reporte.Datos.Rows(0)("Region")))
@@ -127,12 +144,14 @@ Public Class CatalogosTests
     End Sub
 
     <Fact>
-    Public Sub Regiones_Rechaza_Campo_Vacio_Numero_Repetido_Y_Region_Con_Municipios()
-        Dim Borrar As String = "DELETE m FROM Cat_Municipios m JOIN Cat_Regiones r ON r.Id_Region = m.Id_Region WHERE r.Num_Region = '903';" &
+    Public Sub Regiones_Rechaza_Campo_Vacio_Numero_Repetido_Y_Registros_En_Uso()
+        Dim Borrar As String = "DELETE l FROM Cat_Localidades l JOIN Cat_Regiones r ON r.Id_Region = l.Id_Region WHERE r.Num_Region = '903';" &
+                               "DELETE m FROM Cat_Municipios m JOIN Cat_Regiones r ON r.Id_Region = m.Id_Region WHERE r.Num_Region = '903';" &
                                "DELETE FROM Cat_Regiones WHERE Num_Region = '903'"
         Ejecutar(Borrar)
         Ejecutar("INSERT INTO Cat_Regiones (Num_Region, Region, Modifico) VALUES ('903', 'REGION CON MUNICIPIO', '001');" &
-                 "INSERT INTO Cat_Municipios (Id_Region, Num_Municipio, Municipio, Modifico) SELECT Id_Region, '01', 'MUNICIPIO', '001' FROM Cat_Regiones WHERE Num_Region = '903'")
+                 "INSERT INTO Cat_Municipios (Id_Region, Num_Municipio, Municipio, Modifico) SELECT Id_Region, '01', 'MUNICIPIO', '001' FROM Cat_Regiones WHERE Num_Region = '903';" &
+                 "INSERT INTO Cat_Localidades (Id_Region, Id_Municipio, Num_Localidad, Localidad, Modifico) SELECT m.Id_Region, m.Id_Municipio, '001', 'LOCALIDAD', '001' FROM Cat_Municipios m JOIN Cat_Regiones r ON r.Id_Region = m.Id_Region WHERE r.Num_Region = '903'")
         Try
             Using P As New Programa
                 P.Principal.mnuCat_Regiones.PerformClick()
@@ -153,10 +172,29 @@ Public Class CatalogosTests
                 Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Regiones WHERE Num_Region = '903'")))
                 Pulsar(P.Principal.tbR_Cerrar)
 
-                ' A region that still has municipios stays.
+                ' A region that still has municipios stays; so does a municipio with localidades, and
+                ' the municipio's form wants its name.
                 Elegir_En_Busqueda(P, "Num_Region", "903")
                 Pulsar(P.Principal.tbR_Buscar)
                 Assert.Equal("REGION CON MUNICIPIO", F.txtRegion.Text)
+                En_Dialogo(Of EVNOBEX.frmCat_Municipios)(P, Sub(M)
+                                                                M.txtNum_Municipio.Text = "02"
+                                                                M.cmdAccion.PerformClick()
+                                                                M.cmdCancelar.PerformClick()
+                                                            End Sub)
+                F.cmdMunicipio_Agregar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("Falta especificar el municipio", P.Dialogos.Mensajes(2))
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                En_Dialogo(Of EVNOBEX.frmCat_Municipios)(P, Sub(M)
+                                                                M.cmdAccion.PerformClick()
+                                                                M.cmdCancelar.PerformClick()
+                                                            End Sub)
+                F.cmdMunicipio_Eliminar.PerformClick()
+                Application.DoEvents()
+                Assert.Contains("FK_Cat_Localidades_Cat_Municipios", P.Dialogos.Mensajes(4))
+                Assert.Equal(1, F.Grid_Municipios.Rows.Count)
+                P.Dialogos.Mensajes.RemoveRange(2, 3)
                 P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
                 Pulsar(P.Principal.tbR_Eliminar)
                 Assert.Equal(4, P.Dialogos.Mensajes.Count)
@@ -415,6 +453,44 @@ Public Class CatalogosTests
                 Pulsar(P.Principal.tbR_Eliminar)
                 Assert.StartsWith("El programa está asignado a una dependencia, no se puede eliminar", P.Dialogos.Mensajes(3))
                 Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Programas WHERE Num_Programa = '983'")))
+            End Using
+        Finally
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Subprogramas_Rechaza_Numero_Mal_Formado_Repetido_Y_Subprograma_Asignado()
+        Dim Borrar As String = "DELETE d FROM Cat_Dependencias_Subprogramas d JOIN Cat_Subprogramas s ON s.Id_Subprograma = d.Id_Subprograma WHERE s.Num_Subprograma = '984';" &
+                               "DELETE FROM Cat_Subprogramas WHERE Num_Subprograma = '984'"
+        Ejecutar(Borrar)
+        Ejecutar("INSERT INTO Cat_Subprogramas (Num_Subprograma, Subprograma, Nivel_Academico, Modifico) VALUES ('984', 'SUBPROGRAMA ASIGNADO', 1, '001');" &
+                 "INSERT INTO Cat_Dependencias_Subprogramas (Id_Dependencia, Id_Subprograma) SELECT 1, Id_Subprograma FROM Cat_Subprogramas WHERE Num_Subprograma = '984'")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Subprogramas.PerformClick()
+                Dim F As EVNOBEX.frmCat_Subprogramas = P.Activo(Of EVNOBEX.frmCat_Subprogramas)()
+
+                Pulsar(P.Principal.tbR_Nuevo)
+                F.txtNum_Subprograma.Text = "9841"
+                F.txtSubprograma.Text = "SUBPROGRAMA LARGO"
+                F.txtNivel_Academico.Text = "1"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Equal({"El Num. de Subprograma debe contener 3 digítos"}, P.Dialogos.Mensajes)
+
+                F.txtNum_Subprograma.Text = "984"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.StartsWith("Ya existe un subprograma con ese número", P.Dialogos.Mensajes(1))
+                Assert.True(P.Principal.tbR_Guardar.Enabled)
+                Pulsar(P.Principal.tbR_Cerrar)
+
+                Elegir_En_Busqueda(P, "Num_Subprograma", "984")
+                Pulsar(P.Principal.tbR_Buscar)
+                Assert.Equal("SUBPROGRAMA ASIGNADO", F.txtSubprograma.Text)
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(P.Principal.tbR_Eliminar)
+                Assert.StartsWith("El subprograma está asignado a una dependencia, no se puede eliminar", P.Dialogos.Mensajes(3))
+                Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Subprogramas WHERE Num_Subprograma = '984'")))
             End Using
         Finally
             Ejecutar(Borrar)

@@ -354,6 +354,15 @@ Partial Public Class CatalogosTests
                 Assert.Equal({"¿Desea eliminar este Subprograma?", "Subprograma eliminado"}, P.Dialogos.Mensajes)
                 Assert.Equal(0L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Subprogramas WHERE Num_Subprograma = '982'")))
 
+                ' Closing in the middle of an edit asks first, and Cancel keeps the form open.
+                Pulsar(M.mnuR_Nuevo)
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Cancel)
+                F.Close()
+                Application.DoEvents()
+                Assert.Equal("¿Desea guardar los cambios efectuados...?", P.Dialogos.Mensajes(2))
+                Assert.Same(F, M.ActiveMdiChild)
+                Pulsar(M.mnuR_Cerrar)
+
                 ' Closed, the catalog hides the toolbar, and the menu entries no longer reach a form.
                 F.Close()
                 Application.DoEvents()
@@ -361,7 +370,7 @@ Partial Public Class CatalogosTests
                 Assert.False(M.tbR_Nuevo.Available)
                 Assert.False(M.mnuR_Nuevo.Available)
                 Pulsar(M.mnuR_Nuevo)
-                Assert.Equal(2, P.Dialogos.Mensajes.Count)
+                Assert.Equal(3, P.Dialogos.Mensajes.Count)
             End Using
         Finally
             Console.SetOut(Salida)

@@ -39,7 +39,9 @@ Public NotInheritable Class Dialogos
                 For Each c As Control In f.Controls
                     If TypeOf c Is Button Then Botones.Add(CType(c, Button))
                 Next
-                Dim Elegido As Button = Botones.Find(Function(b) b.DialogResult = Boton OrElse b.Text = Boton.ToString)
+                ' By text first: Mono's "No" of Yes/No/Cancel also carries DialogResult.Cancel.
+                Dim Elegido As Button = Botones.Find(Function(b) b.Text = Boton.ToString)
+                If Elegido Is Nothing Then Elegido = Botones.Find(Function(b) b.DialogResult = Boton)
                 If Elegido Is Nothing Then Elegido = Botones(0)
                 Elegido.PerformClick()
             ElseIf f.Controls.Count > 0 AndAlso TypeOf f.Controls(0) Is CrystalDecisions.Windows.Forms.CrystalReportViewer Then

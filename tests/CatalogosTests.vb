@@ -2,8 +2,9 @@
 ' subprograms, funding sources (with subfuentes and their partidas) and chapters / budget lines, each
 ' opened from its menu of the main window and driven through the action toolbar (_Ejecutar_Evento ->
 ' the form's _Administrador_Eventos), through the SQL Server stand-in into MariaDB. Needs
-' `bash stubs/database.sh start`. Each test uses numbers of its own (9xx) and deletes its rows.
-Public Class CatalogosTests
+' `bash stubs/database.sh start`. Each test uses numbers of its own and deletes its rows. Jobs 8 and 9
+' are in CatalogosTests.2.vb.
+Partial Public Class CatalogosTests
 
     Private Shared Function Escalar(ByVal Sql As String) As Object
         Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
@@ -25,21 +26,31 @@ Public Class CatalogosTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>On the next search window, picks the row whose column Campo holds Valor.</summary>
-    Private Shared Sub Elegir_En_Busqueda(ByVal P As Programa, ByVal Campo As String, ByVal Valor As String)
-        P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Form)(Sub(Busqueda) Busqueda.BeginInvoke(Sub()
-                                                                                             For Each Fila As DataGridViewRow In Busqueda.Grid_Registros.Rows
-                                                                                                 If CStr(Fila.Cells(Campo).Value) = Valor Then
-                                                                                                     Busqueda.Grid_Registros.CurrentCell = Fila.Cells(Campo)
-                                                                                                 End If
-                                                                                             Next
-                                                                                             Busqueda.cmdSeleccionar_Registro.PerformClick()
-                                                                                         End Sub))
+    ' Dialogos runs an action on every window of its type; these run one action per window, in order.
+    Private ReadOnly Pendientes As New Dictionary(Of Type, Queue(Of Action(Of Form)))
+
+    ''' <summary>On the next dialog of type T, runs Accion from the dialog's own message loop.</summary>
+    Private Sub En_Dialogo(Of T As Form)(ByVal P As Programa, ByVal Accion As Action(Of T))
+        If Not Pendientes.ContainsKey(GetType(T)) Then
+            Dim Cola As New Queue(Of Action(Of Form))
+            Pendientes(GetType(T)) = Cola
+            P.Dialogos.Cuando(Of T)(Sub(f)
+                                        If Cola.Count = 0 Then Return
+                                        Dim Siguiente As Action(Of Form) = Cola.Dequeue()
+                                        f.BeginInvoke(Sub() Siguiente(f))
+                                    End Sub)
+        End If
+        Pendientes(GetType(T)).Enqueue(Sub(f) Accion(CType(f, T)))
     End Sub
 
-    ''' <summary>On the next dialog of type T, runs Accion from its own message loop.</summary>
-    Private Shared Sub En_Dialogo(Of T As Form)(ByVal P As Programa, ByVal Accion As Action(Of T))
-        P.Dialogos.Cuando(Of T)(Sub(f) f.BeginInvoke(Sub() Accion(f)))
+    ''' <summary>On the next search window, picks the row whose column Campo holds Valor.</summary>
+    Private Sub Elegir_En_Busqueda(ByVal P As Programa, ByVal Campo As String, ByVal Valor As String)
+        En_Dialogo(Of EVNOBEX.frmBusquedas_Form)(P, Sub(Busqueda)
+                                                        For Each Fila As DataGridViewRow In Busqueda.Grid_Registros.Rows
+                                                            If CStr(Fila.Cells(Campo).Value) = Valor Then Busqueda.Grid_Registros.CurrentCell = Fila.Cells(Campo)
+                                                        Next
+                                                        Busqueda.cmdSeleccionar_Registro.PerformClick()
+                                                    End Sub)
     End Sub
 
     ' ----------------------------------------------------------------------------- Job 6: regions
@@ -99,6 +110,23 @@ Public Class CatalogosTests
                 Assert.Equal("LOCALIDAD PRUEBA", CStr(F.Grid_Localidades.Rows(0).Cells("Localidad").Value))
                 Assert.Empty(P.Dialogos.Mensajes)
 
+                ' The municipio opened to see it, then changed; the localidad deleted from its dialog.
+                En_Dialogo(Of EVNOBEX.frmCat_Municipios)(P, Sub(M)
+                                                                M.cmdAccion.PerformClick()
+                                                                M.txtMunicipio.Text = "MUNICIPIO MODIFICADO"
+                                                                M.cmdAccion.PerformClick()
+                                                            End Sub)
+                F.cmdMunicipio_Consultar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("MUNICIPIO MODIFICADO", CStr(F.Grid_Municipios.Rows(0).Cells("Municipio").Value))
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                En_Dialogo(Of EVNOBEX.frmCat_Localidades)(P, Sub(L) L.cmdAccion.PerformClick())
+                F.cmdLocalidades_Eliminar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal({"¿Eliminar esta Localidad?" & vbCrLf & vbCrLf & "LOCALIDAD PRUEBA", "Localidad eliminado"}, P.Dialogos.Mensajes)
+                Assert.Equal(0, F.Grid_Localidades.Rows.Count)
+                P.Dialogos.Mensajes.Clear()
+
                 Pulsar(P.Principal.tbR_Vista_Previa)
                 Dim Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = Assert.Single(P.Dialogos.Reportes)
                 Assert.Equal("REGION PRUEBA UNO", CStr(Reporte.Datos.Rows(0)("Region")))
@@ -117,12 +145,14 @@ Public Class CatalogosTests
     End Sub
 
     <Fact>
-    Public Sub Regiones_Rechaza_Campo_Vacio_Numero_Repetido_Y_Region_Con_Municipios()
-        Dim Borrar As String = "DELETE m FROM Cat_Municipios m JOIN Cat_Regiones r ON r.Id_Region = m.Id_Region WHERE r.Num_Region = '903';" &
+    Public Sub Regiones_Rechaza_Campo_Vacio_Numero_Repetido_Y_Registros_En_Uso()
+        Dim Borrar As String = "DELETE l FROM Cat_Localidades l JOIN Cat_Regiones r ON r.Id_Region = l.Id_Region WHERE r.Num_Region = '903';" &
+                               "DELETE m FROM Cat_Municipios m JOIN Cat_Regiones r ON r.Id_Region = m.Id_Region WHERE r.Num_Region = '903';" &
                                "DELETE FROM Cat_Regiones WHERE Num_Region = '903'"
         Ejecutar(Borrar)
         Ejecutar("INSERT INTO Cat_Regiones (Num_Region, Region, Modifico) VALUES ('903', 'REGION CON MUNICIPIO', '001');" &
-                 "INSERT INTO Cat_Municipios (Id_Region, Num_Municipio, Municipio, Modifico) SELECT Id_Region, '01', 'MUNICIPIO', '001' FROM Cat_Regiones WHERE Num_Region = '903'")
+                 "INSERT INTO Cat_Municipios (Id_Region, Num_Municipio, Municipio, Modifico) SELECT Id_Region, '01', 'MUNICIPIO', '001' FROM Cat_Regiones WHERE Num_Region = '903';" &
+                 "INSERT INTO Cat_Localidades (Id_Region, Id_Municipio, Num_Localidad, Localidad, Modifico) SELECT m.Id_Region, m.Id_Municipio, '001', 'LOCALIDAD', '001' FROM Cat_Municipios m JOIN Cat_Regiones r ON r.Id_Region = m.Id_Region WHERE r.Num_Region = '903'")
         Try
             Using P As New Programa
                 P.Principal.mnuCat_Regiones.PerformClick()
@@ -143,15 +173,91 @@ Public Class CatalogosTests
                 Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Regiones WHERE Num_Region = '903'")))
                 Pulsar(P.Principal.tbR_Cerrar)
 
-                ' A region that still has municipios stays.
+                ' A region that still has municipios stays; so does a municipio with localidades, and
+                ' the municipio's form wants its name.
                 Elegir_En_Busqueda(P, "Num_Region", "903")
                 Pulsar(P.Principal.tbR_Buscar)
                 Assert.Equal("REGION CON MUNICIPIO", F.txtRegion.Text)
+                En_Dialogo(Of EVNOBEX.frmCat_Municipios)(P, Sub(M)
+                                                                M.txtNum_Municipio.Text = "02"
+                                                                M.cmdAccion.PerformClick()
+                                                                M.cmdCancelar.PerformClick()
+                                                            End Sub)
+                F.cmdMunicipio_Agregar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("Falta especificar el municipio", P.Dialogos.Mensajes(2))
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                En_Dialogo(Of EVNOBEX.frmCat_Municipios)(P, Sub(M)
+                                                                M.cmdAccion.PerformClick()
+                                                                M.cmdCancelar.PerformClick()
+                                                            End Sub)
+                F.cmdMunicipio_Eliminar.PerformClick()
+                Application.DoEvents()
+                Assert.Contains("FK_Cat_Localidades_Cat_Municipios", P.Dialogos.Mensajes(4))
+                Assert.Equal(1, F.Grid_Municipios.Rows.Count)
+                P.Dialogos.Mensajes.RemoveRange(2, 3)
                 P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
                 Pulsar(P.Principal.tbR_Eliminar)
                 Assert.Equal(4, P.Dialogos.Mensajes.Count)
                 Assert.Contains("FK_Cat_Municipios_Cat_Regiones", P.Dialogos.Mensajes(3))
                 Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Regiones WHERE Num_Region = '903'")))
+            End Using
+        Finally
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' frmCat_Colonias takes the toolbar (_Ejecutar_Evento has its case) but no menu of the main
+    ''' window opens it: it is opened here the way the catalog menus open theirs.
+    ''' </summary>
+    <Fact>
+    Public Sub Colonias_Por_La_Barra_De_Acciones()
+        Dim Borrar As String = "DELETE FROM Cat_Colonias WHERE Colonia LIKE 'COLONIA DE PRUEBA%'"
+        Ejecutar(Borrar)
+        Try
+            Using P As New Programa
+                Dim F As EVNOBEX.frmCat_Colonias = EVNOBEX.My.MyProject.Forms.frmCat_Colonias
+                F.MdiParent = P.Principal
+                F._Administrador_Eventos(EVNOBEX.mdiPrincipal.enumEventos.aConfiguracion_Inicial)
+                F.Show()
+                Assert.Same(F, P.Activo(Of EVNOBEX.frmCat_Colonias)())
+
+                Dim Folio As String = CStr(CLng(Escalar("SELECT IFNULL(MAX(Id_Colonia), 0) + 1 FROM Cat_Colonias")))
+                For Each Colonia As String() In {New String() {"COLONIA DE PRUEBA UNO", "28000"}, New String() {"COLONIA DE PRUEBA DOS", "28010"}}
+                    Pulsar(P.Principal.tbR_Nuevo)
+                    F.txtPais.Text = "MEXICO"
+                    F.txtEstado.Text = "COLIMA"
+                    F.txtMunicipio.Text = "COLIMA"
+                    F.txtColonia.Text = Colonia(0)
+                    F.txtCP.Text = Colonia(1)
+                    Pulsar(P.Principal.tbR_Guardar)
+                Next
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("COLONIA DE PRUEBA UNO", CStr(Escalar("SELECT Colonia FROM Cat_Colonias WHERE Id_Colonia = " & Folio)))
+                Assert.Equal("COLONIA DE PRUEBA DOS", F.txtColonia.Text)
+                Assert.Equal("MEXICO", F.txtPais.Text)
+
+                Pulsar(P.Principal.tbR_Modificar)
+                F.txtColonia.Text = "COLONIA DE PRUEBA DOS MODIFICADA"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Equal("COLONIA DE PRUEBA DOS MODIFICADA", CStr(Escalar("SELECT Colonia FROM Cat_Colonias WHERE CP = '28010' AND Colonia LIKE 'COLONIA DE PRUEBA%'")))
+
+                Pulsar(P.Principal.tbR_Anterior)
+                Assert.Equal(Folio, F.txtId_Colonia.Text)
+
+                Elegir_En_Busqueda(P, "Colonia", "COLONIA DE PRUEBA DOS MODIFICADA")
+                Pulsar(P.Principal.tbR_Buscar)
+                Assert.Equal("28010", F.txtCP.Text)
+
+                Pulsar(P.Principal.tbR_Vista_Previa)
+                Dim Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = Assert.Single(P.Dialogos.Reportes)
+                Assert.Equal("COLONIA DE PRUEBA DOS MODIFICADA", CStr(Assert.Single(Reporte.Datos.Rows)("Colonia")))
+
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(P.Principal.tbR_Eliminar)
+                Assert.Equal({"¿Desea eliminar este registro?", "Registro eliminado"}, P.Dialogos.Mensajes)
+                Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Colonias WHERE Colonia LIKE 'COLONIA DE PRUEBA%'")))
             End Using
         Finally
             Ejecutar(Borrar)
@@ -248,6 +354,15 @@ Public Class CatalogosTests
                 Assert.Equal({"¿Desea eliminar este Subprograma?", "Subprograma eliminado"}, P.Dialogos.Mensajes)
                 Assert.Equal(0L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Subprogramas WHERE Num_Subprograma = '982'")))
 
+                ' Closing in the middle of an edit asks first, and Cancel keeps the form open.
+                Pulsar(M.mnuR_Nuevo)
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Cancel)
+                F.Close()
+                Application.DoEvents()
+                Assert.Equal("¿Desea guardar los cambios efectuados...?", P.Dialogos.Mensajes(2))
+                Assert.Same(F, M.ActiveMdiChild)
+                Pulsar(M.mnuR_Cerrar)
+
                 ' Closed, the catalog hides the toolbar, and the menu entries no longer reach a form.
                 F.Close()
                 Application.DoEvents()
@@ -255,7 +370,7 @@ Public Class CatalogosTests
                 Assert.False(M.tbR_Nuevo.Available)
                 Assert.False(M.mnuR_Nuevo.Available)
                 Pulsar(M.mnuR_Nuevo)
-                Assert.Equal(2, P.Dialogos.Mensajes.Count)
+                Assert.Equal(3, P.Dialogos.Mensajes.Count)
             End Using
         Finally
             Console.SetOut(Salida)
@@ -348,6 +463,44 @@ Public Class CatalogosTests
                 Pulsar(P.Principal.tbR_Eliminar)
                 Assert.StartsWith("El programa está asignado a una dependencia, no se puede eliminar", P.Dialogos.Mensajes(3))
                 Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Programas WHERE Num_Programa = '983'")))
+            End Using
+        Finally
+            Ejecutar(Borrar)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Subprogramas_Rechaza_Numero_Mal_Formado_Repetido_Y_Subprograma_Asignado()
+        Dim Borrar As String = "DELETE d FROM Cat_Dependencias_Subprogramas d JOIN Cat_Subprogramas s ON s.Id_Subprograma = d.Id_Subprograma WHERE s.Num_Subprograma = '984';" &
+                               "DELETE FROM Cat_Subprogramas WHERE Num_Subprograma = '984'"
+        Ejecutar(Borrar)
+        Ejecutar("INSERT INTO Cat_Subprogramas (Num_Subprograma, Subprograma, Nivel_Academico, Modifico) VALUES ('984', 'SUBPROGRAMA ASIGNADO', 1, '001');" &
+                 "INSERT INTO Cat_Dependencias_Subprogramas (Id_Dependencia, Id_Subprograma) SELECT 1, Id_Subprograma FROM Cat_Subprogramas WHERE Num_Subprograma = '984'")
+        Try
+            Using P As New Programa
+                P.Principal.mnuCat_Subprogramas.PerformClick()
+                Dim F As EVNOBEX.frmCat_Subprogramas = P.Activo(Of EVNOBEX.frmCat_Subprogramas)()
+
+                Pulsar(P.Principal.tbR_Nuevo)
+                F.txtNum_Subprograma.Text = "9841"
+                F.txtSubprograma.Text = "SUBPROGRAMA LARGO"
+                F.txtNivel_Academico.Text = "1"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.Equal({"El Num. de Subprograma debe contener 3 digítos"}, P.Dialogos.Mensajes)
+
+                F.txtNum_Subprograma.Text = "984"
+                Pulsar(P.Principal.tbR_Guardar)
+                Assert.StartsWith("Ya existe un subprograma con ese número", P.Dialogos.Mensajes(1))
+                Assert.True(P.Principal.tbR_Guardar.Enabled)
+                Pulsar(P.Principal.tbR_Cerrar)
+
+                Elegir_En_Busqueda(P, "Num_Subprograma", "984")
+                Pulsar(P.Principal.tbR_Buscar)
+                Assert.Equal("SUBPROGRAMA ASIGNADO", F.txtSubprograma.Text)
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                Pulsar(P.Principal.tbR_Eliminar)
+                Assert.StartsWith("El subprograma está asignado a una dependencia, no se puede eliminar", P.Dialogos.Mensajes(3))
+                Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Subprogramas WHERE Num_Subprograma = '984'")))
             End Using
         Finally
             Ejecutar(Borrar)

@@ -207,21 +207,14 @@ Partial Public Class CatalogosTests
         End Try
     End Sub
 
-    ''' <summary>
-    ''' frmCat_Colonias takes the toolbar (_Ejecutar_Evento has its case) but no menu of the main
-    ''' window opens it: it is opened here the way the catalog menus open theirs.
-    ''' </summary>
     <Fact>
     Public Sub Colonias_Por_La_Barra_De_Acciones()
         Dim Borrar As String = "DELETE FROM Cat_Colonias WHERE Colonia LIKE 'COLONIA DE PRUEBA%'"
         Ejecutar(Borrar)
         Try
             Using P As New Programa
-                Dim F As EVNOBEX.frmCat_Colonias = EVNOBEX.My.MyProject.Forms.frmCat_Colonias
-                F.MdiParent = P.Principal
-                F._Administrador_Eventos(EVNOBEX.mdiPrincipal.enumEventos.aConfiguracion_Inicial)
-                F.Show()
-                Assert.Same(F, P.Activo(Of EVNOBEX.frmCat_Colonias)())
+                P.Principal.mnuCat_Colonias.PerformClick()
+                Dim F As EVNOBEX.frmCat_Colonias = P.Activo(Of EVNOBEX.frmCat_Colonias)()
 
                 Dim Folio As String = CStr(CLng(Escalar("SELECT IFNULL(MAX(Id_Colonia), 0) + 1 FROM Cat_Colonias")))
                 For Each Colonia As String() In {New String() {"COLONIA DE PRUEBA UNO", "28000"}, New String() {"COLONIA DE PRUEBA DOS", "28010"}}

@@ -50,6 +50,7 @@ Partial Class mdiPrincipal
         Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuCat_Proveedores = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuCat_Regiones = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuCat_Colonias = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripSeparator()
         Me.mnuP_Reportes = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuCiclo = New System.Windows.Forms.ToolStripMenuItem()
@@ -315,7 +316,7 @@ Partial Class mdiPrincipal
         '
         'mnuP_Catalogos
         '
-        Me.mnuP_Catalogos.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCat_Usuarios, Me.ToolStripMenuItem4, Me.mnuCat_Programas, Me.mnuCat_Subprogramas, Me.mnuCat_Capitulos, Me.mnuCat_Fuentes_Financiamiento, Me.mnuCat_Funciones, Me.mnuVision_Estrategica_PA_2010, Me.mnuVision_Estrategica_PDI_2018, Me.mnuCat_DES_EDU, Me.mnuCat_Dependencias, Me.ToolStripMenuItem8, Me.ToolStripMenuItem6, Me.mnuCat_Proveedores, Me.mnuCat_Regiones, Me.ToolStripMenuItem11})
+        Me.mnuP_Catalogos.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCat_Usuarios, Me.ToolStripMenuItem4, Me.mnuCat_Programas, Me.mnuCat_Subprogramas, Me.mnuCat_Capitulos, Me.mnuCat_Fuentes_Financiamiento, Me.mnuCat_Funciones, Me.mnuVision_Estrategica_PA_2010, Me.mnuVision_Estrategica_PDI_2018, Me.mnuCat_DES_EDU, Me.mnuCat_Dependencias, Me.ToolStripMenuItem8, Me.ToolStripMenuItem6, Me.mnuCat_Proveedores, Me.mnuCat_Regiones, Me.mnuCat_Colonias, Me.ToolStripMenuItem11})
         Me.mnuP_Catalogos.Name = "mnuP_Catalogos"
         Me.mnuP_Catalogos.Size = New System.Drawing.Size(79, 21)
         Me.mnuP_Catalogos.Text = "Catálogos"
@@ -407,6 +408,12 @@ Partial Class mdiPrincipal
         Me.mnuCat_Regiones.Name = "mnuCat_Regiones"
         Me.mnuCat_Regiones.Size = New System.Drawing.Size(401, 22)
         Me.mnuCat_Regiones.Text = "Regiones, municipios y localidades"
+        '
+        'mnuCat_Colonias
+        '
+        Me.mnuCat_Colonias.Name = "mnuCat_Colonias"
+        Me.mnuCat_Colonias.Size = New System.Drawing.Size(401, 22)
+        Me.mnuCat_Colonias.Text = "Colonias"
         '
         'ToolStripMenuItem11
         '

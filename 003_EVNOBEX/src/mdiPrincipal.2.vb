@@ -495,6 +495,17 @@ Partial Public Class mdiPrincipal
 
     End Sub
 
+    Private Sub mnuCat_Colonias_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCat_Colonias.Click
+
+        If Not IsNothing(Me.ActiveMdiChild) Then LayoutMdi(System.Windows.Forms.MdiLayout.Cascade)
+
+        Application.DoEvents()
+        frmCat_Colonias.MdiParent = Me
+        frmCat_Colonias._Administrador_Eventos(enumEventos.aConfiguracion_Inicial)
+        frmCat_Colonias.Show()
+
+    End Sub
+
     Private Sub mnuCat_Subprogramas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCat_Subprogramas.Click
 
         If Not IsNothing(Me.ActiveMdiChild) Then LayoutMdi(System.Windows.Forms.MdiLayout.Cascade)

@@ -113,6 +113,7 @@ Partial Class mdiPrincipal
     Friend WithEvents mnuRPT_Concentrado_FinanDepenProy As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCat_DES_EDU As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCat_Regiones As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCat_Colonias As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCambiar_Dependencia As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripSeparator

@@ -15,6 +15,28 @@ Public Class ProyectosTests
             BaseDatos.Ejecutar(Conexion, "INSERT IGNORE INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, " & _
                 "Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " & _
                 "SELECT MIN(Id_Dependencia), " & Subdependencia & ", '" & Subdependencia & "', 'SUBDEPENDENCIA DE PRUEBA', 'TITULAR DE PRUEBA', 'JEFE', 't@x.mx', 'A', 'AC', 'a@x.mx', '', '', '001' FROM Cat_Dependencias")
+            ' A funding source with a subsource, the four levels of a budget line (the first two
+            ' allowed to the subsource), an indicator, a unit, and a line of action, PDI objective
+            ' and policy of a function, for the sub-forms' pickers.
+            For Each Sql As String In {
+                "INSERT INTO Cat_Fuentes (Num_Fuente, Fuente, Tipo, Modifico) SELECT '99', 'FUENTE DE PRUEBA', 'FED', '001' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA')",
+                "INSERT INTO Cat_Subfuentes (Id_Fuente, Num_Subfuente, Subfuente, Modifico) SELECT Id_Fuente, '99001', 'SUBFUENTE DE PRUEBA', '001' FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA' AND NOT EXISTS (SELECT 1 FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA')",
+                "INSERT IGNORE INTO Cat_Partidas (Num_Partida, Partida, Nivel, Activo, Modifico) VALUES ('90000', 'CAPITULO DE PRUEBA', 1, 1, '001'), ('99000', 'CONCEPTO DE PRUEBA', 2, 1, '001'), ('99900', 'GENERICA DE PRUEBA', 3, 1, '001'), ('99990', 'PARTIDA DE PRUEBA', 4, 1, '001')",
+                "INSERT IGNORE INTO Cat_Subfuentes_Partidas (Id_Subfuente, Id_Partida, Modifico) SELECT s.Id_Subfuente, p.Id_Partida, '001' FROM Cat_Subfuentes s, Cat_Partidas p WHERE s.Subfuente = 'SUBFUENTE DE PRUEBA' AND p.Num_Partida IN ('90000', '99000')",
+                "INSERT IGNORE INTO cat_indicadores (id_indicador, descripcion) VALUES (9901, 'INDICADOR DE PRUEBA')",
+                "INSERT INTO Cat_Medidas (Clasificacion, Medida, Modifico) SELECT 'PRUEBA', 'PIEZAS DE PRUEBA', '001' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM Cat_Medidas WHERE Medida = 'PIEZAS DE PRUEBA')",
+                "INSERT INTO Cat_Funciones (Funcion, Modifico) SELECT 'FUNCION DE PRUEBA', '001' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM Cat_Funciones WHERE Funcion = 'FUNCION DE PRUEBA')",
+                "INSERT INTO Cat_Politicas_Institucionales (Id_Funcion, Num_Politica, Politica, Modifico) SELECT Id_Funcion, '99.1', 'POLITICA DE PRUEBA', '001' FROM Cat_Funciones WHERE Funcion = 'FUNCION DE PRUEBA' AND NOT EXISTS (SELECT 1 FROM Cat_Politicas_Institucionales WHERE Politica = 'POLITICA DE PRUEBA')",
+                "INSERT IGNORE INTO Vision_Estrategica_PA (Id_Gestion, Id_Programa, Programa, Id_Funcion, Atributo, Id_Objetivo_Gral, Objetivo_Gral, Modifico) SELECT g.Id_Gestion, 99, 'PROGRAMA DE PRUEBA', f.Id_Funcion, 'A', '99', 'O', '001' FROM Cat_Gestiones g, Cat_Funciones f WHERE f.Funcion = 'FUNCION DE PRUEBA'",
+                "INSERT IGNORE INTO Vision_Estrategica_PA_Subprograma (Id_Gestion, Id_Programa, Id_Subprograma, Subprograma, Reto, Objetivo_Especifico, Modifico) SELECT Id_Gestion, 99, '99', 'SUBPROGRAMA DE PRUEBA', 'R', 'O', '001' FROM Cat_Gestiones",
+                "INSERT IGNORE INTO Vision_Estrategica_PA_Linea (Id_Gestion, Id_Programa, Id_Subprograma, Id_Linea_Estrategica, Linea_Estrategica, Id_Funcion, Modifico) SELECT g.Id_Gestion, 99, '99', '99.1', 'LINEA DE PRUEBA', f.Id_Funcion, '001' FROM Cat_Gestiones g, Cat_Funciones f WHERE f.Funcion = 'FUNCION DE PRUEBA'",
+                "INSERT INTO Cat_Programas (Num_Programa, Programa, Id_Funcion, Estatus, Modifico) SELECT '999', 'PROGRAMA DE PRUEBA', Id_Funcion, 'ACTIVO', '001' FROM Cat_Funciones WHERE Funcion = 'FUNCION DE PRUEBA' AND NOT EXISTS (SELECT 1 FROM Cat_Programas WHERE Num_Programa = '999')",
+                "INSERT INTO Cat_Subprogramas (Num_Subprograma, Subprograma, Nivel_Academico, Modifico) SELECT '999', 'SUBPROGRAMA DE PRUEBA', 1, '001' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM Cat_Subprogramas WHERE Num_Subprograma = '999')",
+                "INSERT INTO Vision_Estrategica_PDI (Num_Atributo, Atributo, Modifico) SELECT '99', 'ATRIBUTO DE PRUEBA', '001' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM Vision_Estrategica_PDI WHERE Atributo = 'ATRIBUTO DE PRUEBA')",
+                "INSERT INTO Vision_Estrategica_PDI_Objetivos (Id_Atributo, Num_Objetivo, Objetivo, Modifico) SELECT Id_Atributo, '99.1', 'OBJETIVO PDI DE PRUEBA', '001' FROM Vision_Estrategica_PDI WHERE Atributo = 'ATRIBUTO DE PRUEBA' AND NOT EXISTS (SELECT 1 FROM Vision_Estrategica_PDI_Objetivos WHERE Objetivo = 'OBJETIVO PDI DE PRUEBA')",
+                "INSERT INTO Vision_Estrategica_PDI_Retos (Id_Atributo, Num_Reto, Reto, Modifico) SELECT Id_Atributo, 99, 'RETO DE PRUEBA', '001' FROM Vision_Estrategica_PDI WHERE Atributo = 'ATRIBUTO DE PRUEBA' AND NOT EXISTS (SELECT 1 FROM Vision_Estrategica_PDI_Retos WHERE Reto = 'RETO DE PRUEBA')"}
+                BaseDatos.Ejecutar(Conexion, Sql)
+            Next
         End Using
         Limpiar()
     End Sub
@@ -52,7 +74,7 @@ Public Class ProyectosTests
     End Function
 
     ''' <summary>Picks the entry whose value (_Valores) is Valor, as a user clicks it.</summary>
-    Private Shared Sub Elegir(ByVal Lista As ListBox, ByVal Valores As IList, ByVal Valor As Object)
+    Private Shared Sub Elegir(ByVal Lista As Object, ByVal Valores As IList, ByVal Valor As Object)
         For i As Integer = 0 To Valores.Count - 1
             If CStr(Valores(i)) = CStr(Valor) Then Lista.SelectedIndex = i : Exit Sub
         Next
@@ -92,6 +114,133 @@ Public Class ProyectosTests
         Return Proyectos
     End Function
 
+    Private Shared Function Valor(ByVal Sql As String) As Object
+        Return Consultar(Sql).Rows(0)(0)
+    End Function
+
+    ''' <summary>
+    ''' A saved project filled through its sub-forms as a user does: its funding (frmProyectos_Fuentes,
+    ''' Aportacion), its alignment (frmProyectos_PA_2010, _PDI_2018_Objetivos, _PDI_2018_Politicas), an objective of a program (frmSel_FuncionesProgramasSub), a goal, an activity with its unit (frmProyectos_Medidas), a budget
+    ''' line (frmProyectos_Partidas_Titulos) with Mensual in the project's first month and its
+    ''' funding (frmProyectos_Partidas_Subfuentes), and a calculation memory of it
+    ''' (frmProyectos_Partidas_Resumen -> frmProyectos_Memorias_Detalle).
+    ''' </summary>
+    Private Shared Function Proyecto_Completo(ByVal P As Programa, ByVal Proyecto As String, ByVal Aportacion As Integer, ByVal Mensual As Integer) As EVNOBEX.frmProyectos
+        Dim Subfuente As Object = Valor("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'")
+        Dim Proyectos As EVNOBEX.frmProyectos = Guardado(P, Proyecto)
+        With P.Dialogos
+            .Cuando(Of EVNOBEX.frmProyectos_Fuentes)(Sub(d) d.BeginInvoke(Sub()
+                                                                             Elegir(d.lstFuentes, d.lstFuentes._Valores, Valor("SELECT Id_Fuente FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA'"))
+                                                                             Elegir(d.lstSubfuente, d.lstSubfuente._Valores, Subfuente)
+                                                                             d.txtAportacion.Text = CStr(Aportacion)
+                                                                             d.cmdAgregar.PerformClick()
+                                                                         End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_PA_2010)(Sub(d) d.BeginInvoke(Sub()
+                                                                             Elegir(d.lstProgramas, d.lstProgramas._Valores, 99)
+                                                                             Elegir(d.lstSubprogramas, d.lstSubprogramas._Valores, "99")
+                                                                             Elegir(d.lstLineas, d.lstLineas._Valores, "99.1")
+                                                                             d.cmdAgregar.PerformClick()
+                                                                         End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_PDI_2018_Objetivos)(Sub(d) d.BeginInvoke(Sub()
+                                                                                        Elegir(d.cboAtributos, d.cboAtributos._Valores, Valor("SELECT Id_Atributo FROM Vision_Estrategica_PDI WHERE Atributo = 'ATRIBUTO DE PRUEBA'"))
+                                                                                        d.Grid_Objetivos.CurrentCell = d.Grid_Objetivos.Rows(0).Cells("Objetivo")
+                                                                                        d.cmdAgregar.PerformClick()
+                                                                                    End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_PDI_2018_Politicas)(Sub(d) d.BeginInvoke(Sub()
+                                                                                        d.Grid_Politicas.CurrentCell = d.Grid_Politicas.Rows(0).Cells("Politica")
+                                                                                        d.cmdAgregar.PerformClick()
+                                                                                    End Sub))
+            .Cuando(Of EVNOBEX.frmSel_FuncionesProgramasSub)(Sub(d) d.BeginInvoke(Sub()
+                                                                                     Elegir(d.lstFunciones, d.lstFunciones._Valores, Valor("SELECT Id_Funcion FROM Cat_Funciones WHERE Funcion = 'FUNCION DE PRUEBA'"))
+                                                                                     d.lstProgramas.SelectedIndex = 0
+                                                                                     d.txtSubprograma.Text = "SUBPROGRAMA DE PRUEBA"
+                                                                                     d.Grid_Subprogramas.CurrentCell = d.Grid_Subprogramas.Rows(0).Cells("Subprograma")
+                                                                                     d.cmdAgregar.PerformClick()
+                                                                                 End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_ObjetivosEspecificos)(Sub(d) d.BeginInvoke(Sub()
+                                                                                          d.txtObjetivo.Text = "OBJETIVO DE PRUEBA"
+                                                                                          d.cmdProgramas.PerformClick()
+                                                                                          d.cmdAccion.PerformClick()
+                                                                                      End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_Metas)(Sub(d) d.BeginInvoke(Sub()
+                                                                           d.txtMeta.Text = "META DE PRUEBA"
+                                                                           d._cmb_indicador1.SelectedIndex = d._cmb_indicador1.Items.IndexOf("INDICADOR DE PRUEBA")
+                                                                           d.cmdAccion.PerformClick()
+                                                                       End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_Medidas)(Sub(d) d.BeginInvoke(Sub()
+                                                                             d.lstClasificaciones.SelectedIndex = d.lstClasificaciones.Items.IndexOf("PRUEBA")
+                                                                             d.lstMedidas.SelectedIndex = d.lstMedidas.Items.IndexOf("PIEZAS DE PRUEBA")
+                                                                             d.cmdAgregar.PerformClick()
+                                                                         End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_Actividades)(Sub(d) d.BeginInvoke(Sub()
+                                                                                 d.txtActividad.Text = "ACTIVIDAD DE PRUEBA"
+                                                                                 d.txtProgramada.Text = "1"
+                                                                                 d.cmdMedidas.PerformClick()
+                                                                                 d.cmdAccion.PerformClick()
+                                                                             End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_Partidas_Titulos)(Sub(d) d.BeginInvoke(Sub()
+                                                                                      d.Grid_Fuentes.CurrentCell = d.Grid_Fuentes.Rows(0).Cells("Subfuente")
+                                                                                      Elegir(d.lstCapitulos, d.lstCapitulos._Valores, Valor("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '90000'"))
+                                                                                      Elegir(d.lstNivel_2, d.lstNivel_2._Valores, Valor("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '99000'"))
+                                                                                      Elegir(d.lstNivel_3, d.lstNivel_3._Valores, Valor("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '99900'"))
+                                                                                      Elegir(d.lstPartidas, d.lstPartidas._Valores, Valor("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '99990'"))
+                                                                                      d.cmdPartida_Guardar.PerformClick()
+                                                                                  End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_Partidas_Subfuentes)(Sub(d) d.BeginInvoke(Sub()
+                                                                                         d.Grid_Subfuentes.CurrentCell = d.Grid_Subfuentes.Rows(0).Cells("Subfuente")
+                                                                                         d.cmdPartida_Guardar.PerformClick()
+                                                                                     End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_Memorias_Detalle)(Sub(d) d.BeginInvoke(Sub()
+                                                                                      d.txtDescripcion.Text = "MEMORIA DE PRUEBA"
+                                                                                      d.txtMedida.Text = "PIEZA"
+                                                                                      d.cboIVA.SelectedIndex = d.cboIVA.Items.IndexOf("0%")
+                                                                                      d.txtCantidad.Text = "2"
+                                                                                      d.txtCosto_Unitario.Text = CStr(Mensual / 2)
+                                                                                      d.cmdAccion.PerformClick()
+                                                                                  End Sub))
+            .Cuando(Of EVNOBEX.frmProyectos_Partidas_Resumen)(Sub(d) d.BeginInvoke(Sub()
+                                                                                      d.Grid_Partidas.CurrentCell = d.Grid_Partidas.Rows(0).Cells("Partida")
+                                                                                      d.cmdMemoria_Detalle_Agregar.PerformClick()
+                                                                                      d.cmdCerrar.PerformClick()
+                                                                                  End Sub))
+        End With
+
+        ' Identification: the funding, saved with the project.
+        P.Principal.tbR_Modificar.PerformClick()
+        Proyectos.cmdSubfuente_Agregar.PerformClick()
+        P.Principal.tbR_Guardar.PerformClick()
+        ' Alignment: a line of action of the PA, an objective of the PDI, a policy of its function.
+        Proyectos.TabControl1.SelectedTab = Proyectos.tabAlineaciones
+        Proyectos.cmdPA_2010_Crear.PerformClick()
+        Proyectos.cmdPDI2018_Objetivo_Agregar.PerformClick()
+        Proyectos.cmdPDI2018_Politica_Agregar.PerformClick()
+        ' Technical programming: objective, goal, activity.
+        Proyectos.TabControl1.SelectedTab = Proyectos.tabProgramacion_Tecnica
+        Proyectos.cmdObjetivoEsp_Agregar.PerformClick()
+        Proyectos.cmdMeta_Agregar.PerformClick()
+        Proyectos.cmdActividad_Agregar.PerformClick()
+        ' Budget programming: the budget line of the activity, its month, its funding, its memory.
+        Proyectos.TabControl1.SelectedTab = Proyectos.tabProgramacion_Presupuestal
+        Proyectos.cboObjetivos_Especificos.SelectedIndex = 0
+        Proyectos.cboMetas.SelectedIndex = 0
+        Proyectos.cboActividades.SelectedIndex = 0
+        Proyectos.cmdPartida_Agregar.PerformClick()
+        Dim Mes As String = New Globalization.CultureInfo("es-MX").DateTimeFormat.GetMonthName(Proyectos.txtFecha_Inicial.Value.Month)
+        ' The activity's one programmed unit goes in that month, then the budget line's amount.
+        With Proyectos.Grid_Actividad_Crono
+            .CurrentCell = .Rows(0).Cells(StrConv(Mes, VbStrConv.ProperCase))
+            .CurrentCell.Value = 1
+        End With
+        With Proyectos.Grid_Partidas_Crono
+            .CurrentCell = .Rows(0).Cells(StrConv(Mes, VbStrConv.ProperCase))
+            .CurrentCell.Value = Mensual
+        End With
+        Proyectos.cmdPartida_Fuente.PerformClick()
+        Proyectos.cmdPartidas_Resumen.PerformClick()
+        Return Proyectos
+    End Function
+
+
     <Fact>
     Public Sub Crear_Un_Proyecto_Lo_Guarda_Y_Lo_Muestra()
         Using P As New Programa
@@ -109,6 +258,40 @@ Public Class ProyectosTests
             Assert.Equal(Fila("Num_Proyecto"), Proyectos.txtNum_Proyecto.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Un_Proyecto_Se_Llena_Con_Sus_Subformularios_Y_Se_Sigue_En_Su_Cronograma()
+        Using P As New Programa
+            Dim Proyectos As EVNOBEX.frmProyectos = Proyecto_Completo(P, Nombre & " COMPLETO", 1000, 1000)
+            Dim Id As String = Proyectos.txtId_Proyecto.Text
+
+            Assert.Empty(P.Dialogos.Mensajes)
+            Assert.Equal(1000D, CDec(Valor("SELECT Aportacion FROM Proyectos_Subfuentes WHERE Id_Proyecto = " & Id)))
+            Assert.Equal(1000D, CDec(Valor("SELECT Costo FROM Proyectos WHERE Id_Proyecto = " & Id)))
+            Assert.Equal("OBJETIVO DE PRUEBA", Valor("SELECT Objetivo_Especifico FROM Proyectos_ObjetivosEspecificos WHERE Id_Proyecto = " & Id))
+            Assert.Equal("META DE PRUEBA", Valor("SELECT Meta FROM Proyectos_Metas WHERE Id_Proyecto = " & Id))
+            Assert.Equal("PIEZAS DE PRUEBA", Valor("SELECT Medida FROM Proyectos_Actividades WHERE Id_Proyecto = " & Id))
+            Dim Partida As DataRow = Consultar("SELECT p.*, c.Num_Partida FROM Proyectos_Partidas p JOIN Cat_Partidas c ON c.Id_Partida = p.Id_Partida WHERE p.Id_Proyecto = " & Id).Rows(0)
+            Assert.Equal("99990", Partida("Num_Partida"))
+            Assert.Equal(1000D, CDec(Partida("Costo")))
+            Assert.Equal(Valor("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'"), Partida("Id_Subfuente"))
+            Assert.Equal(1000D, CDec(Valor("SELECT Costo_Total FROM Proyectos_Memorias_Detalle WHERE Id_Proyecto = " & Id)))
+            ' The whole cost programmed: nothing left.
+            Assert.Equal(0D, CDec(Proyectos.txtPor_Programar._Valor))
+
+            ' Follow-up (tbSeguimiento_Evaluacion) shows the project's schedule.
+            Dim Objetivos As Integer = -1, Costo As Decimal = -1
+            P.Dialogos.Cuando(Of EVNOBEX.frmProyectos_Cronograma)(Sub(d) d.BeginInvoke(Sub()
+                                                                                          Objetivos = d.Grid_ObjetivosEspecificos.Rows.Count
+                                                                                          Costo = CDec(d.txtCosto_Total._Valor)
+                                                                                          d.cmdCerrar.PerformClick()
+                                                                                      End Sub))
+            P.Principal.tbSeguimiento_Evaluacion.PerformClick()
+            Assert.Equal(1, Objetivos)
+            Assert.Equal(1000D, Costo)
+        End Using
+    End Sub
+
 
     <Fact>
     Public Sub Un_Proyecto_Sin_Nombre_No_Se_Guarda()

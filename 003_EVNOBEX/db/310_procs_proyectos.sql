@@ -445,14 +445,14 @@ BEGIN
 END$$
 
 DROP PROCEDURE IF EXISTS `_Proyectos_PA_2010_Guardar`$$
-CREATE PROCEDURE `_Proyectos_PA_2010_Guardar`(IN p_Id_Proyecto INT, IN p_Id_Gestion INT, IN p_Id_Linea_Estrategica INT, IN p_Tipo VARCHAR(5), IN p_Modifico VARCHAR(3))
+CREATE PROCEDURE `_Proyectos_PA_2010_Guardar`(IN p_Id_Proyecto INT, IN p_Id_Gestion INT, IN p_Id_Linea_Estrategica VARCHAR(8), IN p_Tipo VARCHAR(5), IN p_Modifico VARCHAR(3))
 BEGIN
     INSERT INTO Proyectos_PA_2010 (Id_Proyecto, Id_Gestion, Id_Linea_Estrategica, Tipo, Modifico)
     VALUES (p_Id_Proyecto, p_Id_Gestion, p_Id_Linea_Estrategica, p_Tipo, p_Modifico);
 END$$
 
 DROP PROCEDURE IF EXISTS `_Proyectos_PA_2010_Eliminar`$$
-CREATE PROCEDURE `_Proyectos_PA_2010_Eliminar`(IN p_Id_Proyecto INT, IN p_Id_Linea_Estrategica INT, IN p_Tipo VARCHAR(5))
+CREATE PROCEDURE `_Proyectos_PA_2010_Eliminar`(IN p_Id_Proyecto INT, IN p_Id_Linea_Estrategica VARCHAR(8), IN p_Tipo VARCHAR(5))
 BEGIN
     DELETE FROM Proyectos_PA_2010
      WHERE Id_Proyecto = p_Id_Proyecto AND Id_Linea_Estrategica = p_Id_Linea_Estrategica AND Tipo = p_Tipo;

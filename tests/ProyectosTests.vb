@@ -294,6 +294,55 @@ Public Class ProyectosTests
 
 
     <Fact>
+    Public Sub Los_Reportes_Del_Proyecto_Llegan_Con_Sus_Filas_Y_Totales()
+        Using P As New Programa
+            Dim Proyectos As EVNOBEX.frmProyectos = Proyecto_Completo(P, Nombre & " REPORTES", 1000, 1000)
+            Dim Id As String = Proyectos.txtId_Proyecto.Text, Numero As String = Proyectos.txtNum_Proyecto.Text
+            Dim Dependencia As Object = Valor("SELECT Id_Dependencia FROM Cat_Subdependencias WHERE Id_Subdependencia = " & Subdependencia)
+            ' The project picked in frmSel_Dep_Sub_Proy by dependencia, subdependencia and row, then Imprimir.
+            P.Dialogos.Cuando(Of EVNOBEX.frmSel_Dep_Sub_Proy)(Sub(d) d.BeginInvoke(Sub()
+                                                                                      Elegir(d.lstDependencias, d.lstDependencias._Valores, Dependencia)
+                                                                                      Elegir(d.lstSubdependencias, d.lstSubdependencias._Valores, Subdependencia)
+                                                                                      For Each Renglon As DataGridViewRow In d.GridProyectos.Rows
+                                                                                          If CStr(Renglon.Cells("Id_Proyecto").Value) = Id Then d.GridProyectos.CurrentCell = Renglon.Cells("Proyecto")
+                                                                                      Next
+                                                                                      d.cmdImprimir.PerformClick()
+                                                                                      d.Close()
+                                                                                  End Sub))
+            Dim Reportes As New Dictionary(Of ToolStripMenuItem, List(Of CrystalDecisions.CrystalReports.Engine.ReportDocument))
+            For Each Menu As ToolStripMenuItem In {P.Principal.mnuRPT_Proyecto_Completo, P.Principal.mnuRPT_Proyecto_Planteamiento, P.Principal.mnuRPT_Proyecto_Desglose,
+                                                   P.Principal.mnuRPT_Proyecto_ResumenCodigos, P.Principal.mnuRPT_Proyecto_ResumenPartidas, P.Principal.mnuRPT_Proyecto_MemoriasCalculo,
+                                                   P.Principal.mnuRPT_Concentrado_DepenFinanProy, P.Principal.mnuRPT_Concentrado_FinanDepenProy}
+                Dim Antes As Integer = P.Dialogos.Reportes.Count
+                Menu.PerformClick()
+                Application.DoEvents()
+                Reportes(Menu) = P.Dialogos.Reportes.GetRange(Antes, P.Dialogos.Reportes.Count - Antes)
+            Next
+            ' The project's row of a report's data (by id, or by number where the data has no id).
+            Dim Fila As Func(Of ToolStripMenuItem, Integer, DataRow) = Function(Menu, i) Reportes(Menu)(i).Datos.Select(If(Reportes(Menu)(i).Datos.Columns.Contains("Id_Proyecto"), "Id_Proyecto = " & Id, "Num_Proyecto = '" & Numero & "'")).Single
+            With P.Principal
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal({"rptProyecto_sinCo", "rptProyectos_conPartidas"}, Reportes(.mnuRPT_Proyecto_Completo).Select(Function(r) r.GetType.Name))
+                Assert.Equal(Nombre & " REPORTES", Fila(.mnuRPT_Proyecto_Completo, 0)("Proyecto"))
+                Assert.Equal(1000D, CDec(Fila(.mnuRPT_Proyecto_Completo, 0)("Costo")))
+                Assert.Equal("99990", Fila(.mnuRPT_Proyecto_Completo, 1)("Num_Partida"))
+                Assert.Equal("rptProyecto_sinCo", Reportes(.mnuRPT_Proyecto_Planteamiento).Single.GetType.Name)
+                Assert.Equal("OBJETIVO DE PRUEBA", Fila(.mnuRPT_Proyecto_Desglose, 0)("Objetivo_Especifico"))
+                Assert.Equal("ACTIVIDAD DE PRUEBA", Fila(.mnuRPT_Proyecto_Desglose, 0)("Actividad"))
+                Assert.Equal("SUBFUENTE DE PRUEBA", Fila(.mnuRPT_Proyecto_ResumenCodigos, 0)("Subfuente"))
+                Assert.Equal(1000D, CDec(Fila(.mnuRPT_Proyecto_ResumenCodigos, 0)("Sum_Costo")))
+                Assert.Equal(1000D, CDec(Fila(.mnuRPT_Proyecto_ResumenPartidas, 0)("Sum_Costo")))
+                Assert.Equal("MEMORIA DE PRUEBA", Fila(.mnuRPT_Proyecto_MemoriasCalculo, 0)("Descripcion"))
+                Assert.Equal(1000D, CDec(Fila(.mnuRPT_Proyecto_MemoriasCalculo, 0)("Costo_Total")))
+                For Each Menu As ToolStripMenuItem In {.mnuRPT_Concentrado_DepenFinanProy, .mnuRPT_Concentrado_FinanDepenProy}
+                    Assert.Equal(1000D, CDec(Fila(Menu, 0)("Aportacion")))
+                    Assert.Equal(1000D, CDec(Fila(Menu, 0)("Sum_Costo")))
+                Next
+            End With
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Un_Proyecto_Sin_Nombre_No_Se_Guarda()
         Using P As New Programa
             Nuevo(P, "")

@@ -343,6 +343,22 @@ Public Class ProyectosTests
     End Sub
 
     <Fact>
+    Public Sub Una_Partida_Mayor_A_Su_Financiamiento_No_Deja_Validar_El_Presupuesto()
+        Using P As New Programa
+            Dim Proyectos As EVNOBEX.frmProyectos = Proyecto_Completo(P, Nombre & " EXCEDIDO", 1000, 1500)
+            Assert.Equal(-500D, CDec(Proyectos.txtPor_Programar._Valor))
+
+            ' Validating the budget programming lists what is missing; No leaves it unvalidated.
+            P.Dialogos.Respuestas.Enqueue(DialogResult.No)
+            Marcar(Proyectos.chkPresupuestal)
+
+            Assert.Contains("*   Por programar", P.Dialogos.Mensajes.Last)
+            Assert.False(Proyectos.chkPresupuestal.Checked)
+            Assert.Equal(0, CInt(Valor("SELECT COALESCE(Presupuestal, 0) FROM Proyectos WHERE Id_Proyecto = " & Proyectos.txtId_Proyecto.Text)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Un_Proyecto_Sin_Nombre_No_Se_Guarda()
         Using P As New Programa
             Nuevo(P, "")

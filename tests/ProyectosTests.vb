@@ -9,7 +9,10 @@ Public Class ProyectosTests
     Private Const Nombre As String = "PROYECTO DE PRUEBA"
     Private Const Subdependencia As Integer = 9901
 
-    ''' <summary>A subdependencia of the seeded dependencia to give the projects.</summary>
+    ''' <summary>
+    ''' A subdependencia of the seeded dependencia to give the projects, and the catalog rows the
+    ''' sub-forms offer (unique test values, kept: the projects that use them are removed).
+    ''' </summary>
     Public Sub New()
         Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
             BaseDatos.Ejecutar(Conexion, "INSERT IGNORE INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, " & _

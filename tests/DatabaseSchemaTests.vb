@@ -54,17 +54,6 @@ Public Class DatabaseSchemaTests
         Return Tablas
     End Function
 
-    Private Shared Function Conexion() As SqlClient.SqlConnection
-        Dim Password As String = ""
-        For Each Linea As String In IO.File.ReadAllLines(IO.Path.Combine(Raiz(), "stubs", "database.conf"))
-            Dim m As Text.RegularExpressions.Match = Buscar(Linea, "(?i)^\s*(?:export\s+)?\w*pass\w*\s*[=:]\s*[""']?([^""'\s]*)")
-            If m.Success Then Password = m.Groups(1).Value
-        Next
-        Dim Cn As New SqlClient.SqlConnection("Data Source=127.0.0.1,1433;Initial Catalog=EVNOBEX;User ID=sa;Password=" & Password & ";Connect Timeout=30")
-        Cn.Open()
-        Return Cn
-    End Function
-
     <Fact>
     Public Sub Every_Dataset_Table_And_View_Exists_With_Its_Columns()
         Dim Tablas As Dictionary(Of String, List(Of String)) = Tablas_De_Los_Datasets()
@@ -73,7 +62,7 @@ Public Class DatabaseSchemaTests
         Assert.Contains("Pass", Tablas("Cat_Usuarios"))
 
         Dim Faltan As New List(Of String)
-        Using Cn As SqlClient.SqlConnection = Conexion()
+        Using Cn As SqlClient.SqlConnection = BaseDatos.Abrir()
             For Each Tabla As KeyValuePair(Of String, List(Of String)) In Tablas
                 Dim Columnas As String = If(Tabla.Value.Count = 0, "*", String.Join(", ", Tabla.Value))
                 Try

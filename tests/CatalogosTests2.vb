@@ -454,4 +454,133 @@ Public Class CatalogosTests2
         End Try
     End Sub
 
+    ''' <summary>Each form of type T that opens gets the next of Pasos, run from its own loop.</summary>
+    Private Shared Function En_Orden(Of T As Form)(ByVal P As Programa) As Queue(Of Action(Of T))
+        Dim Pasos As New Queue(Of Action(Of T))
+        P.Dialogos.Cuando(Of T)(Sub(Forma) Forma.BeginInvoke(Sub() Pasos.Dequeue()(Forma)))
+        Return Pasos
+    End Function
+
+    ''' <summary>The text boxes the lines of action and challenges are typed in.</summary>
+    Private Shared Function Textos(ByVal P As Programa) As Queue(Of String)
+        Dim Cola As New Queue(Of String)
+        P.Dialogos.Cuando(Of EVNOBEX.frmInput_MultiTextbox)(Sub(M) M.BeginInvoke(Sub()
+                                                                                    M.txtValor.Text = Cola.Dequeue
+                                                                                    M.cmdAceptar.PerformClick()
+                                                                                End Sub))
+        Return Cola
+    End Function
+
+    Private Const Limpiar_PA As String =
+        "DELETE FROM Vision_Estrategica_PA_Linea WHERE Id_Gestion = 1 AND Id_Programa IN (91, 92, 93);" &
+        "DELETE FROM Vision_Estrategica_PA_Reto WHERE Id_Gestion = 1 AND Id_Programa IN (91, 92, 93);" &
+        "DELETE FROM Vision_Estrategica_PA_Subprograma WHERE Id_Gestion = 1 AND Id_Programa IN (91, 92, 93);" &
+        "DELETE FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa IN (91, 92, 93);" &
+        "DELETE FROM Cat_Funciones WHERE Funcion = 'FUNCION DE VISION';" &
+        "UPDATE Cat_Gestiones SET VisionEstrategica_PA = 'PA' WHERE Id_Gestion = 1;"
+
+    Private Shared Sub Preparar_PA(ByVal Sql As String)
+        Ejecutar(Limpiar_PA & "INSERT INTO Cat_Funciones (Funcion, Modifico) VALUES ('FUNCION DE VISION', '001');" &
+                 "INSERT INTO Vision_Estrategica_PA (Id_Gestion, Id_Programa, Programa, Id_Funcion, Atributo, Id_Objetivo_Gral, Objetivo_Gral, Modifico) " &
+                 "SELECT 1, 92, 'PROGRAMA EXISTENTE', Id_Funcion, 'ATRIBUTO', '92.1', 'OBJETIVO', '001' FROM Cat_Funciones WHERE Funcion = 'FUNCION DE VISION';" & Sql)
+    End Sub
+
+    <Fact>
+    Public Sub Vision_Estrategica_PA_Programa_Subprograma_Lineas_Y_Retos()
+        Preparar_PA("")
+        Try
+            Using P As New Programa
+                Dim Lineas As Queue(Of String) = Textos(P)
+                Dim Dialogo As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PA_Programas)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PA_Programas)(P)
+                P.Principal.mnuVision_Estrategica_PA_2010.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PA = P.Activo(Of EVNOBEX.frmVision_Estrategica_PA)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtId_Programa.Text = "91"
+                F.txtPrograma.Text = "PROGRAMA NUEVO"
+                Seleccionar(F.cboFunciones, "FUNCION DE VISION")
+                F.txtAtributo.Text = "ATRIBUTO"
+                F.txtId_Objetivo_Gral.Text = "91.1"
+                F.txtObjetivo_Gral.Text = "OBJETIVO GENERAL"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("PROGRAMA NUEVO", CStr(Escalar("SELECT Programa FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa = 91")))
+                Assert.Equal("91", F.txtId_Programa.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                F.txtPrograma.Text = "PROGRAMA CAMBIADO"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal("PROGRAMA CAMBIADO", CStr(Escalar("SELECT Programa FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa = 91")))
+
+                P.Principal.tbR_Inicial.PerformClick()
+                Assert.Equal("91", F.txtId_Programa.Text)
+                P.Principal.tbR_Siguiente.PerformClick()
+                Assert.Equal("PROGRAMA EXISTENTE", F.txtPrograma.Text)
+                Elegir(P, "PROGRAMA CAMBIADO")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("91", F.txtId_Programa.Text)
+
+                ' A subprogram: added; then, consulted, given a line of action (changed) and a
+                ' challenge, and changed itself.
+                Dialogo.Enqueue(Sub(S)
+                                    S.txtSubprograma.Text = "SUBPROGRAMA"
+                                    S.txtObjetivo_Especifico.Text = "OBJETIVO ESPECIFICO"
+                                    S.cmdAccion.PerformClick()
+                                End Sub)
+                F.cmdSub_Agregar.PerformClick()
+                Assert.Equal("91.1", CStr(Assert.Single(F.Grid_Subprogramas.Rows.Cast(Of DataGridViewRow)).Cells("Id_Subprograma").Value))
+
+                Lineas.Enqueue("LINEA") : Lineas.Enqueue("RETO") : Lineas.Enqueue("LINEA CAMBIADA")
+                Dialogo.Enqueue(Sub(S)
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.cmdLinea_Agregar.PerformClick()
+                                    S.Grid_Lineas.CurrentCell = S.Grid_Lineas.Rows(0).Cells("Linea_Estrategica")
+                                    S.TabControl1.SelectedTab = S.tabRetos
+                                    S.cmdReto_Agregar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.cmdLinea_Modificar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabSubprograma
+                                    S.cmdAccion.PerformClick()
+                                    S.txtObjetivo_Especifico.Text = "OBJETIVO CAMBIADO"
+                                    S.cmdAccion.PerformClick()
+                                End Sub)
+                F.Grid_Subprogramas.CurrentCell = F.Grid_Subprogramas.Rows(0).Cells("Subprograma")
+                F.cmdSub_Consultar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("LINEA CAMBIADA", CStr(Escalar("SELECT Linea_Estrategica FROM Vision_Estrategica_PA_Linea WHERE Id_Gestion = 1 AND Id_Programa = 91 AND Id_Subprograma = '91.1' AND Id_Linea_Estrategica = '91.1.1'")))
+                Assert.Equal("RETO", CStr(Escalar("SELECT Reto FROM Vision_Estrategica_PA_Reto WHERE Id_Gestion = 1 AND Id_Programa = 91 AND Id_Subprograma = '91.1'")))
+                Assert.Equal("OBJETIVO CAMBIADO", CStr(F.Grid_Subprogramas.Rows(0).Cells("Objetivo_Especifico").Value))
+
+                P.Principal.tbR_Vista_Previa.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("PROGRAMA CAMBIADO", CStr(Assert.Single(Filas_Reporte(P).Rows)("Programa")))
+
+                ' All taken off again: the line and the challenge, the subprogram, the program.
+                P.Dialogos.Predeterminada = DialogResult.Yes
+                Dialogo.Enqueue(Sub(S)
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.Grid_Lineas.CurrentCell = S.Grid_Lineas.Rows(0).Cells("Linea_Estrategica")
+                                    S.cmdLinea_Eliminar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabRetos
+                                    S.Grid_Retos.CurrentCell = S.Grid_Retos.Rows(0).Cells("Reto")
+                                    S.cmdReto_Eliminar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabSubprograma
+                                    S.cmdCancelar.PerformClick()
+                                End Sub)
+                F.cmdSub_Consultar.PerformClick()
+                Dialogo.Enqueue(Sub(S) S.cmdAccion.PerformClick())
+                F.cmdSub_Eliminar.PerformClick()
+                Assert.Equal(0, F.Grid_Subprogramas.Rows.Count)
+                P.Principal.tbR_Eliminar.PerformClick()
+                Assert.Equal(" Vision Estrategica PA eliminada", P.Dialogos.Mensajes(P.Dialogos.Mensajes.Count - 1))
+                Assert.Contains("Subprograma eliminado", P.Dialogos.Mensajes)
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa = 91")))
+                Assert.Equal(0, CInt(Escalar("SELECT (SELECT COUNT(*) FROM Vision_Estrategica_PA_Linea WHERE Id_Programa = 91) + (SELECT COUNT(*) FROM Vision_Estrategica_PA_Reto WHERE Id_Programa = 91)")))
+            End Using
+        Finally
+            Ejecutar(Limpiar_PA)
+        End Try
+    End Sub
+
 End Class

@@ -458,6 +458,7 @@ Public Class frmVision_Estrategica_PA
         Else
             cmdSub_Agregar.Visible = True
             cmdSub_Eliminar.Visible = True
+            cmdSub_Consultar.Visible = True
 
             mdiPrincipal.tbR_Nuevo.Enabled = True
             mdiPrincipal.tbR_Modificar.Enabled = True

@@ -24,8 +24,8 @@ Public Class frmVision_Estrategica_PA_Programas
     End Enum
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
-        ' Hides instead of closing, so the caller can still read _Ok and the fields.
-        Me.Visible = False
+        ' Closing a dialog keeps the instance, so the caller can still read _Ok and the fields.
+        Me.Close()
     End Sub
 
     Private Sub cmdAccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAccion.Click
@@ -115,9 +115,9 @@ Public Class frmVision_Estrategica_PA_Programas
                 End If
         End Select
 
-        ' The form hides only after a successful save or delete. After a validation message, a
+        ' The form closes only after a successful save or delete. After a validation message, a
         ' failed call, a "No" answer or the unlock click, it stays open.
-        If _Ok Then Me.Visible = False
+        If _Ok Then Me.Close()
 
 
     End Sub

@@ -4,10 +4,10 @@ Public Class frmVision_Estrategica_PA_Subprograma
 
 
     ''' <summary>
-    ''' Cerrar hides the form without setting _Ok, so the opener sees no change.
+    ''' Cerrar closes the form without setting _Ok, so the opener sees no change.
     ''' </summary>
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
 
@@ -116,11 +116,11 @@ Public Class frmVision_Estrategica_PA_Subprograma
                 End If
         End Select
 
-        ' Hiding rather than closing keeps the form and its public fields, such as _Ok, readable
+        ' Closing a dialog keeps the form and its public fields, such as _Ok, readable
         ' by whoever opened it.
         If _Ok = True Then
 
-            Me.Visible = False
+            Me.Close()
         End If
 
     End Sub

@@ -583,4 +583,95 @@ Public Class CatalogosTests2
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Vision_Estrategica_PDI_Atributo_Objetivos_Y_Retos()
+        Dim Numero As String = "T" & Guid.NewGuid.ToString("N").Substring(0, 3).ToUpper
+        Dim Limpiar As String = "DELETE FROM Vision_Estrategica_PDI_Objetivos WHERE Num_Objetivo = '" & Numero & ".1';" &
+                                "DELETE FROM Vision_Estrategica_PDI_Retos WHERE Id_Atributo IN (SELECT Id_Atributo FROM Vision_Estrategica_PDI WHERE Num_Atributo = '" & Numero & "');" &
+                                "DELETE FROM Vision_Estrategica_PDI WHERE Num_Atributo = '" & Numero & "';"
+        Try
+            Using P As New Programa
+                Dim Objetivos As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PDI_Objetivos)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PDI_Objetivos)(P)
+                Dim Retos As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PDI_Retos)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PDI_Retos)(P)
+                P.Principal.mnuVision_Estrategica_PDI_2018.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PDI = P.Activo(Of EVNOBEX.frmVision_Estrategica_PDI)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtNum_Atributo.Text = Numero
+                F.txtAtributo.Text = "ATRIBUTO NUEVO"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Dim Id As String = CStr(Escalar("SELECT Id_Atributo FROM Vision_Estrategica_PDI WHERE Num_Atributo = '" & Numero & "'"))
+                Assert.Equal(Id, F.txtId_Atributo.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                F.txtAtributo.Text = "ATRIBUTO CAMBIADO"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal("ATRIBUTO CAMBIADO", CStr(Escalar("SELECT Atributo FROM Vision_Estrategica_PDI WHERE Id_Atributo = " & Id)))
+
+                P.Principal.tbR_Inicial.PerformClick()
+                Assert.Equal(CStr(Escalar("SELECT Num_Atributo FROM Vision_Estrategica_PDI ORDER BY Num_Atributo LIMIT 1")), F.txtNum_Atributo.Text)
+                P.Principal.tbR_Final.PerformClick()
+                Assert.Equal(CStr(Escalar("SELECT Num_Atributo FROM Vision_Estrategica_PDI ORDER BY Num_Atributo DESC LIMIT 1")), F.txtNum_Atributo.Text)
+                Elegir(P, Numero)
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal(Id, F.txtId_Atributo.Text)
+
+                P.Principal.tbR_Vista_Previa.PerformClick()
+                Assert.Equal("ATRIBUTO CAMBIADO", CStr(Assert.Single(Filas_Reporte(P).Rows)("Atributo")))
+
+                ' An objective and a challenge: each added, then consulted and changed.
+                Objetivos.Enqueue(Sub(O)
+                                      O.txtNum_Objetivo.Text = Numero & ".1"
+                                      O.txtObjetivo.Text = "OBJETIVO"
+                                      O.cmdAccion.PerformClick()
+                                  End Sub)
+                Objetivos.Enqueue(Sub(O)
+                                      O.cmdAccion.PerformClick()
+                                      O.txtObjetivo.Text = "OBJETIVO CAMBIADO"
+                                      O.cmdAccion.PerformClick()
+                                  End Sub)
+                F.TabControl1.SelectedTab = F.tabObjetivos
+                F.cmdObjetivo_Agregar.PerformClick()
+                F.Grid_Objetivos.CurrentCell = F.Grid_Objetivos.Rows(0).Cells("Objetivo")
+                F.cmdObjetivo_Consultar.PerformClick()
+                Assert.Equal("OBJETIVO CAMBIADO", CStr(Escalar("SELECT Objetivo FROM Vision_Estrategica_PDI_Objetivos WHERE Id_Atributo = " & Id)))
+
+                Retos.Enqueue(Sub(R)
+                                  R.txtNum_Reto.Text = "1"
+                                  R.txtReto.Text = "RETO"
+                                  R.cmdAccion.PerformClick()
+                              End Sub)
+                Retos.Enqueue(Sub(R)
+                                  R.cmdAccion.PerformClick()
+                                  R.txtReto.Text = "RETO CAMBIADO"
+                                  R.cmdAccion.PerformClick()
+                              End Sub)
+                F.TabControl1.SelectedTab = F.tabRetos
+                F.cmdReto_Agregar.PerformClick()
+                F.Grid_Retos.CurrentCell = F.Grid_Retos.Rows(0).Cells("Reto")
+                F.cmdReto_Consultar.PerformClick()
+                Assert.Equal("RETO CAMBIADO", CStr(Escalar("SELECT Reto FROM Vision_Estrategica_PDI_Retos WHERE Id_Atributo = " & Id)))
+                Assert.Empty(P.Dialogos.Mensajes)
+
+                ' All taken off again.
+                P.Dialogos.Predeterminada = DialogResult.Yes
+                Retos.Enqueue(Sub(R) R.cmdAccion.PerformClick())
+                F.Grid_Retos.CurrentCell = F.Grid_Retos.Rows(0).Cells("Reto")
+                F.cmdReto_Eliminar.PerformClick()
+                Objetivos.Enqueue(Sub(O) O.cmdAccion.PerformClick())
+                F.TabControl1.SelectedTab = F.tabObjetivos
+                F.Grid_Objetivos.CurrentCell = F.Grid_Objetivos.Rows(0).Cells("Objetivo")
+                F.cmdObjetivo_Eliminar.PerformClick()
+                Assert.Equal(0, F.Grid_Objetivos.Rows.Count + F.Grid_Retos.Rows.Count)
+                P.Principal.tbR_Eliminar.PerformClick()
+                Assert.Equal({"Reto eliminado", "Objetivo eliminado", "Atributo eliminado"}, P.Dialogos.Mensajes.FindAll(Function(m) m.EndsWith("eliminado")))
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PDI WHERE Num_Atributo = '" & Numero & "'")))
+            End Using
+        Finally
+            Ejecutar(Limpiar)
+        End Try
+    End Sub
+
 End Class

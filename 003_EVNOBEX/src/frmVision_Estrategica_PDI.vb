@@ -317,7 +317,7 @@ Public Class frmVision_Estrategica_PDI
     Private Sub _Imprimir_VistaPreliminar(ByVal _Enviar_A As Data_Table.enumImprimir)
         ' The filter limits the report to the current attribute. Single quotes are doubled so the
         ' text cannot break the filter expression.
-        vRs_Datos.DefaultView.RowFilter = ("Id_Atributo='" + txtNum_Atributo.Text.Replace("'", "''") + "'")
+        vRs_Datos.DefaultView.RowFilter = ("Id_Atributo='" + txtId_Atributo.Text.Replace("'", "''") + "'")
         '____________________________________________________________
         Dim vReporte As New rptCat_Capitulos
         '____________________________________________________________

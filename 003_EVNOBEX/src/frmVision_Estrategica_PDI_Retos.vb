@@ -22,7 +22,7 @@ Public Class frmVision_Estrategica_PDI_Retos
 
     Private Sub cmdCancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click
         ' Closing this way never sets _Ok, so it stays False.
-        Me.Visible = False
+        Me.Close()
     End Sub
     Private Sub cmdAccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAccion.Click
         Select Case _Accion
@@ -114,10 +114,10 @@ Public Class frmVision_Estrategica_PDI_Retos
                 End With
         End Select
 
-        ' Hiding rather than closing keeps the instance alive, so _Ok can still be read after the
+        ' Closing a dialog keeps the instance alive, so _Ok can still be read after the
         ' form disappears.
         If _Ok = True Then
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
     Private Sub frmVision_Estrategica_PDI_Retos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

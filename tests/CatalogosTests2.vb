@@ -674,4 +674,156 @@ Public Class CatalogosTests2
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Vision_Estrategica_PA_Repetido_En_Uso_O_Incompleto_Se_Rechaza()
+        Preparar_PA("INSERT INTO Vision_Estrategica_PA_Subprograma (Id_Gestion, Id_Programa, Id_Subprograma, Subprograma, Reto, Objetivo_Especifico, Modifico) VALUES (1, 92, '92.1', 'SUBPROGRAMA', '', 'OBJETIVO', '001');" &
+                    "INSERT INTO Vision_Estrategica_PA_Linea (Id_Gestion, Id_Programa, Id_Subprograma, Id_Linea_Estrategica, Linea_Estrategica, Id_Funcion, Modifico) VALUES (1, 92, '92.1', '92.1.1', 'LINEA', NULL, '001')")
+        Try
+            Using P As New Programa
+                Dim Dialogo As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PA_Programas)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PA_Programas)(P)
+                P.Principal.mnuVision_Estrategica_PA_2010.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PA = P.Activo(Of EVNOBEX.frmVision_Estrategica_PA)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtId_Programa.Text = "92"
+                F.txtPrograma.Text = "PROGRAMA REPETIDO"
+                Seleccionar(F.cboFunciones, "FUNCION DE VISION")
+                F.txtAtributo.Text = "ATRIBUTO"
+                F.txtId_Objetivo_Gral.Text = "92.1"
+                F.txtObjetivo_Gral.Text = "OBJETIVO"
+                P.Principal.tbR_Guardar.PerformClick()
+                P.Principal.tbR_Cerrar.PerformClick()
+
+                Elegir(P, "PROGRAMA EXISTENTE")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                P.Dialogos.Predeterminada = DialogResult.Yes
+                P.Principal.tbR_Eliminar.PerformClick()
+
+                Dialogo.Enqueue(Sub(S)
+                                    S.cmdAccion.PerformClick()
+                                    S.cmdCancelar.PerformClick()
+                                End Sub)
+                F.Grid_Subprogramas.CurrentCell = F.Grid_Subprogramas.Rows(0).Cells("Subprograma")
+                F.cmdSub_Eliminar.PerformClick()
+                Dialogo.Enqueue(Sub(S)
+                                    S.txtSubprograma.Text = "SUBPROGRAMA SIN OBJETIVO"
+                                    S.cmdAccion.PerformClick()
+                                    S.cmdCancelar.PerformClick()
+                                End Sub)
+                F.cmdSub_Agregar.PerformClick()
+
+                Dim M As List(Of String) = P.Dialogos.Mensajes
+                Assert.Equal(6, M.Count)
+                Assert.StartsWith("Duplicate entry", M(0))
+                Assert.StartsWith("El programa tiene subprogramas, no se puede eliminar", M(2))
+                Assert.StartsWith("El subprograma tiene líneas de acción o retos, no se puede eliminar", M(4))
+                Assert.Equal("Falta especificar el Objetivo Especifico", M(5))
+                Assert.Equal("PROGRAMA EXISTENTE", CStr(Escalar("SELECT Programa FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa = 92")))
+                Assert.Equal(1, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PA_Subprograma WHERE Id_Gestion = 1 AND Id_Programa = 92")))
+                Assert.True(P.Principal.Enabled)
+            End Using
+        Finally
+            Ejecutar(Limpiar_PA)
+        End Try
+    End Sub
+
+    ''' <summary>Gestiones of the PA 2010-2014 give each subprogram its challenge in frmVision_Estrategica_PA_Subprograma.</summary>
+    <Fact>
+    Public Sub Vision_Estrategica_PA_2010_2014_Subprograma_Con_Reto_Y_Lineas()
+        Preparar_PA("UPDATE Cat_Gestiones SET VisionEstrategica_PA = '2010-2014' WHERE Id_Gestion = 1")
+        Try
+            Using P As New Programa
+                Dim Lineas As Queue(Of String) = Textos(P)
+                Dim Dialogo As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PA_Subprograma)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PA_Subprograma)(P)
+                P.Principal.mnuVision_Estrategica_PA_2010.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PA = P.Activo(Of EVNOBEX.frmVision_Estrategica_PA)()
+                Elegir(P, "PROGRAMA EXISTENTE")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+
+                Dialogo.Enqueue(Sub(S)
+                                    S.txtSubprograma.Text = "SUBPROGRAMA 2010"
+                                    S.txtObjetivo_Especifico.Text = "OBJETIVO"
+                                    S.cmdAccion.PerformClick()
+                                    S.txtReto.Text = "RETO DEL SUBPROGRAMA"
+                                    S.cmdAccion.PerformClick()
+                                End Sub)
+                F.cmdSub_Agregar.PerformClick()
+                Assert.Equal({"Falta especificar el Reto"}, P.Dialogos.Mensajes)
+                Assert.Equal("RETO DEL SUBPROGRAMA", CStr(Assert.Single(F.Grid_Subprogramas.Rows.Cast(Of DataGridViewRow)).Cells("Reto").Value))
+
+                Lineas.Enqueue("LINEA 2010")
+                Dim Guardada As String = Nothing
+                Dialogo.Enqueue(Sub(S)
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.cmdLinea_Agregar.PerformClick()
+                                    Guardada = CStr(Escalar("SELECT Linea_Estrategica FROM Vision_Estrategica_PA_Linea WHERE Id_Gestion = 1 AND Id_Programa = 92 AND Id_Linea_Estrategica = '92.1.1'"))
+                                    S.Grid_Lineas.CurrentCell = S.Grid_Lineas.Rows(0).Cells("Linea_Estrategica")
+                                    S.cmdLinea_Eliminar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabSubprograma
+                                    S.cmdCancelar.PerformClick()
+                                End Sub)
+                P.Dialogos.Predeterminada = DialogResult.Yes
+                F.Grid_Subprogramas.CurrentCell = F.Grid_Subprogramas.Rows(0).Cells("Subprograma")
+                F.cmdSub_Consultar.PerformClick()
+                Assert.Equal("LINEA 2010", Guardada)
+
+                Dialogo.Enqueue(Sub(S) S.cmdAccion.PerformClick())
+                F.cmdSub_Eliminar.PerformClick()
+                Assert.Equal("Subprograma eliminado", P.Dialogos.Mensajes(P.Dialogos.Mensajes.Count - 1))
+                Assert.Equal(0, F.Grid_Subprogramas.Rows.Count)
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PA_Linea WHERE Id_Programa = 92")))
+            End Using
+        Finally
+            Ejecutar(Limpiar_PA)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Vision_Estrategica_PDI_Repetido_En_Uso_U_Objetivo_Sin_Numero_Se_Rechaza()
+        Dim Limpiar As String = "DELETE FROM Vision_Estrategica_PDI_Objetivos WHERE Num_Objetivo = 'T9Z.1'; DELETE FROM Vision_Estrategica_PDI WHERE Num_Atributo = 'T9Z';"
+        Ejecutar(Limpiar & "INSERT INTO Vision_Estrategica_PDI (Num_Atributo, Atributo, Modifico) VALUES ('T9Z', 'ATRIBUTO EN USO', '001');" &
+                 "INSERT INTO Vision_Estrategica_PDI_Objetivos (Id_Atributo, Num_Objetivo, Objetivo, Modifico) SELECT Id_Atributo, 'T9Z.1', 'OBJETIVO', '001' FROM Vision_Estrategica_PDI WHERE Num_Atributo = 'T9Z'")
+        Try
+            Using P As New Programa
+                Dim Objetivos As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PDI_Objetivos)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PDI_Objetivos)(P)
+                P.Principal.mnuVision_Estrategica_PDI_2018.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PDI = P.Activo(Of EVNOBEX.frmVision_Estrategica_PDI)()
+                Dim Antes As Integer = CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PDI"))
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtNum_Atributo.Text = "T9Z"
+                F.txtAtributo.Text = "ATRIBUTO REPETIDO"
+                P.Principal.tbR_Guardar.PerformClick()
+                P.Principal.tbR_Cerrar.PerformClick()
+
+                Elegir(P, "T9Z")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                P.Principal.tbR_Eliminar.PerformClick()
+
+                Objetivos.Enqueue(Sub(O)
+                                      O.txtObjetivo.Text = "OBJETIVO SIN NUMERO"
+                                      O.cmdAccion.PerformClick()
+                                      O.cmdCancelar.PerformClick()
+                                  End Sub)
+                F.TabControl1.SelectedTab = F.tabObjetivos
+                F.cmdObjetivo_Agregar.PerformClick()
+
+                Dim M As List(Of String) = P.Dialogos.Mensajes
+                Assert.Equal(4, M.Count)
+                Assert.StartsWith("Duplicate entry", M(0))
+                Assert.Contains("foreign key", M(2))
+                Assert.Equal("Falta especificar el Num. Objetivo", M(3))
+                Assert.Equal(Antes, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PDI")))
+                Assert.Equal("ATRIBUTO EN USO", F.txtAtributo.Text)
+                Assert.Equal(1, F.Grid_Objetivos.Rows.Count)
+            End Using
+        Finally
+            Ejecutar(Limpiar)
+        End Try
+    End Sub
+
 End Class

@@ -319,6 +319,7 @@ Public Class CatalogosTests2
                 P.Principal.mnuCat_Dependencias.PerformClick()
                 Dim F As EVNOBEX.frmCat_Dependencias = P.Activo(Of EVNOBEX.frmCat_Dependencias)()
                 Dim Antes As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_Dependencias"))
+                Dim Subdependencias As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_Subdependencias"))
 
                 P.Principal.tbR_Nuevo.PerformClick()
                 Seleccionar(F.cboDES_EDU, "01-")
@@ -329,7 +330,7 @@ Public Class CatalogosTests2
                 P.Principal.tbR_Guardar.PerformClick()
                 P.Principal.tbR_Cerrar.PerformClick()
 
-                Elegir(P, "001")
+                Elegir(P, "DEPENDENCIA")
                 P.Principal.tbR_Buscar.PerformClick()
                 Application.DoEvents()
                 P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
@@ -346,7 +347,7 @@ Public Class CatalogosTests2
                 Assert.StartsWith("La dependencia está en uso, no se puede eliminar", P.Dialogos.Mensajes(2))
                 Assert.Equal("Falta especificar el Num. de Subdependencia", P.Dialogos.Mensajes(3))
                 Assert.Equal(Antes, CInt(Escalar("SELECT COUNT(*) FROM Cat_Dependencias")))
-                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Cat_Subdependencias WHERE Id_Dependencia = 1")))
+                Assert.Equal(Subdependencias, CInt(Escalar("SELECT COUNT(*) FROM Cat_Subdependencias")))
                 Assert.True(P.Principal.Enabled)
             End Using
         Finally

@@ -319,6 +319,7 @@ Public Class CatalogosTests2
                 P.Principal.mnuCat_Dependencias.PerformClick()
                 Dim F As EVNOBEX.frmCat_Dependencias = P.Activo(Of EVNOBEX.frmCat_Dependencias)()
                 Dim Antes As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_Dependencias"))
+                Dim Subdependencias As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_Subdependencias"))
 
                 P.Principal.tbR_Nuevo.PerformClick()
                 Seleccionar(F.cboDES_EDU, "01-")
@@ -329,7 +330,7 @@ Public Class CatalogosTests2
                 P.Principal.tbR_Guardar.PerformClick()
                 P.Principal.tbR_Cerrar.PerformClick()
 
-                Elegir(P, "001")
+                Elegir(P, "DEPENDENCIA")
                 P.Principal.tbR_Buscar.PerformClick()
                 Application.DoEvents()
                 P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
@@ -346,7 +347,7 @@ Public Class CatalogosTests2
                 Assert.StartsWith("La dependencia está en uso, no se puede eliminar", P.Dialogos.Mensajes(2))
                 Assert.Equal("Falta especificar el Num. de Subdependencia", P.Dialogos.Mensajes(3))
                 Assert.Equal(Antes, CInt(Escalar("SELECT COUNT(*) FROM Cat_Dependencias")))
-                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Cat_Subdependencias WHERE Id_Dependencia = 1")))
+                Assert.Equal(Subdependencias, CInt(Escalar("SELECT COUNT(*) FROM Cat_Subdependencias")))
                 Assert.True(P.Principal.Enabled)
             End Using
         Finally
@@ -448,6 +449,378 @@ Public Class CatalogosTests2
                 Assert.Equal("Falta especificar el Num. de Política", P.Dialogos.Mensajes(3))
                 Assert.Equal(Antes, CInt(Escalar("SELECT COUNT(*) FROM Cat_Funciones")))
                 Assert.Equal("FUNCION EN USO", F.txtFuncion.Text)
+            End Using
+        Finally
+            Ejecutar(Limpiar)
+        End Try
+    End Sub
+
+    ''' <summary>Each form of type T that opens gets the next of Pasos, run from its own loop.</summary>
+    Private Shared Function En_Orden(Of T As Form)(ByVal P As Programa) As Queue(Of Action(Of T))
+        Dim Pasos As New Queue(Of Action(Of T))
+        P.Dialogos.Cuando(Of T)(Sub(Forma) Forma.BeginInvoke(Sub() Pasos.Dequeue()(Forma)))
+        Return Pasos
+    End Function
+
+    ''' <summary>The text boxes the lines of action and challenges are typed in.</summary>
+    Private Shared Function Textos(ByVal P As Programa) As Queue(Of String)
+        Dim Cola As New Queue(Of String)
+        P.Dialogos.Cuando(Of EVNOBEX.frmInput_MultiTextbox)(Sub(M) M.BeginInvoke(Sub()
+                                                                                    M.txtValor.Text = Cola.Dequeue
+                                                                                    M.cmdAceptar.PerformClick()
+                                                                                End Sub))
+        Return Cola
+    End Function
+
+    Private Const Limpiar_PA As String =
+        "DELETE FROM Vision_Estrategica_PA_Linea WHERE Id_Gestion = 1 AND Id_Programa IN (91, 92, 93);" &
+        "DELETE FROM Vision_Estrategica_PA_Reto WHERE Id_Gestion = 1 AND Id_Programa IN (91, 92, 93);" &
+        "DELETE FROM Vision_Estrategica_PA_Subprograma WHERE Id_Gestion = 1 AND Id_Programa IN (91, 92, 93);" &
+        "DELETE FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa IN (91, 92, 93);" &
+        "DELETE FROM Cat_Funciones WHERE Funcion = 'FUNCION DE VISION';" &
+        "UPDATE Cat_Gestiones SET VisionEstrategica_PA = 'PA' WHERE Id_Gestion = 1;"
+
+    Private Shared Sub Preparar_PA(ByVal Sql As String)
+        Ejecutar(Limpiar_PA & "INSERT INTO Cat_Funciones (Funcion, Modifico) VALUES ('FUNCION DE VISION', '001');" &
+                 "INSERT INTO Vision_Estrategica_PA (Id_Gestion, Id_Programa, Programa, Id_Funcion, Atributo, Id_Objetivo_Gral, Objetivo_Gral, Modifico) " &
+                 "SELECT 1, 92, 'PROGRAMA EXISTENTE', Id_Funcion, 'ATRIBUTO', '92.1', 'OBJETIVO', '001' FROM Cat_Funciones WHERE Funcion = 'FUNCION DE VISION';" & Sql)
+    End Sub
+
+    <Fact>
+    Public Sub Vision_Estrategica_PA_Programa_Subprograma_Lineas_Y_Retos()
+        Preparar_PA("")
+        Try
+            Using P As New Programa
+                Dim Lineas As Queue(Of String) = Textos(P)
+                Dim Dialogo As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PA_Programas)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PA_Programas)(P)
+                P.Principal.mnuVision_Estrategica_PA_2010.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PA = P.Activo(Of EVNOBEX.frmVision_Estrategica_PA)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtId_Programa.Text = "91"
+                F.txtPrograma.Text = "PROGRAMA NUEVO"
+                Seleccionar(F.cboFunciones, "FUNCION DE VISION")
+                F.txtAtributo.Text = "ATRIBUTO"
+                F.txtId_Objetivo_Gral.Text = "91.1"
+                F.txtObjetivo_Gral.Text = "OBJETIVO GENERAL"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("PROGRAMA NUEVO", CStr(Escalar("SELECT Programa FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa = 91")))
+                Assert.Equal("91", F.txtId_Programa.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                F.txtPrograma.Text = "PROGRAMA CAMBIADO"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal("PROGRAMA CAMBIADO", CStr(Escalar("SELECT Programa FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa = 91")))
+
+                P.Principal.tbR_Inicial.PerformClick()
+                Assert.Equal("91", F.txtId_Programa.Text)
+                P.Principal.tbR_Siguiente.PerformClick()
+                Assert.Equal("PROGRAMA EXISTENTE", F.txtPrograma.Text)
+                Elegir(P, "PROGRAMA CAMBIADO")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("91", F.txtId_Programa.Text)
+
+                ' A subprogram: added; then, consulted, given a line of action (changed) and a
+                ' challenge, and changed itself.
+                Dialogo.Enqueue(Sub(S)
+                                    S.txtSubprograma.Text = "SUBPROGRAMA"
+                                    S.txtObjetivo_Especifico.Text = "OBJETIVO ESPECIFICO"
+                                    S.cmdAccion.PerformClick()
+                                End Sub)
+                F.cmdSub_Agregar.PerformClick()
+                Assert.Equal("91.1", CStr(Assert.Single(F.Grid_Subprogramas.Rows.Cast(Of DataGridViewRow)).Cells("Id_Subprograma").Value))
+
+                Lineas.Enqueue("LINEA") : Lineas.Enqueue("RETO") : Lineas.Enqueue("LINEA CAMBIADA")
+                Dialogo.Enqueue(Sub(S)
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.cmdLinea_Agregar.PerformClick()
+                                    S.Grid_Lineas.CurrentCell = S.Grid_Lineas.Rows(0).Cells("Linea_Estrategica")
+                                    S.TabControl1.SelectedTab = S.tabRetos
+                                    S.cmdReto_Agregar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.cmdLinea_Modificar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabSubprograma
+                                    S.cmdAccion.PerformClick()
+                                    S.txtObjetivo_Especifico.Text = "OBJETIVO CAMBIADO"
+                                    S.cmdAccion.PerformClick()
+                                End Sub)
+                F.Grid_Subprogramas.CurrentCell = F.Grid_Subprogramas.Rows(0).Cells("Subprograma")
+                F.cmdSub_Consultar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("LINEA CAMBIADA", CStr(Escalar("SELECT Linea_Estrategica FROM Vision_Estrategica_PA_Linea WHERE Id_Gestion = 1 AND Id_Programa = 91 AND Id_Subprograma = '91.1' AND Id_Linea_Estrategica = '91.1.1'")))
+                Assert.Equal("RETO", CStr(Escalar("SELECT Reto FROM Vision_Estrategica_PA_Reto WHERE Id_Gestion = 1 AND Id_Programa = 91 AND Id_Subprograma = '91.1'")))
+                Assert.Equal("OBJETIVO CAMBIADO", CStr(F.Grid_Subprogramas.Rows(0).Cells("Objetivo_Especifico").Value))
+
+                P.Principal.tbR_Vista_Previa.PerformClick()
+                Application.DoEvents()
+                Assert.Equal("PROGRAMA CAMBIADO", CStr(Assert.Single(Filas_Reporte(P).Rows)("Programa")))
+
+                ' All taken off again: the line and the challenge, the subprogram, the program.
+                P.Dialogos.Predeterminada = DialogResult.Yes
+                Dialogo.Enqueue(Sub(S)
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.Grid_Lineas.CurrentCell = S.Grid_Lineas.Rows(0).Cells("Linea_Estrategica")
+                                    S.cmdLinea_Eliminar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabRetos
+                                    S.Grid_Retos.CurrentCell = S.Grid_Retos.Rows(0).Cells("Reto")
+                                    S.cmdReto_Eliminar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabSubprograma
+                                    S.cmdCancelar.PerformClick()
+                                End Sub)
+                F.cmdSub_Consultar.PerformClick()
+                Dialogo.Enqueue(Sub(S) S.cmdAccion.PerformClick())
+                F.cmdSub_Eliminar.PerformClick()
+                Assert.Equal(0, F.Grid_Subprogramas.Rows.Count)
+                P.Principal.tbR_Eliminar.PerformClick()
+                Assert.Equal(" Vision Estrategica PA eliminada", P.Dialogos.Mensajes(P.Dialogos.Mensajes.Count - 1))
+                Assert.Contains("Subprograma eliminado", P.Dialogos.Mensajes)
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa = 91")))
+                Assert.Equal(0, CInt(Escalar("SELECT (SELECT COUNT(*) FROM Vision_Estrategica_PA_Linea WHERE Id_Programa = 91) + (SELECT COUNT(*) FROM Vision_Estrategica_PA_Reto WHERE Id_Programa = 91)")))
+            End Using
+        Finally
+            Ejecutar(Limpiar_PA)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Vision_Estrategica_PDI_Atributo_Objetivos_Y_Retos()
+        Dim Numero As String = "T" & Guid.NewGuid.ToString("N").Substring(0, 3).ToUpper
+        Dim Limpiar As String = "DELETE FROM Vision_Estrategica_PDI_Objetivos WHERE Num_Objetivo = '" & Numero & ".1';" &
+                                "DELETE FROM Vision_Estrategica_PDI_Retos WHERE Id_Atributo IN (SELECT Id_Atributo FROM Vision_Estrategica_PDI WHERE Num_Atributo = '" & Numero & "');" &
+                                "DELETE FROM Vision_Estrategica_PDI WHERE Num_Atributo = '" & Numero & "';"
+        Try
+            Using P As New Programa
+                Dim Objetivos As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PDI_Objetivos)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PDI_Objetivos)(P)
+                Dim Retos As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PDI_Retos)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PDI_Retos)(P)
+                P.Principal.mnuVision_Estrategica_PDI_2018.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PDI = P.Activo(Of EVNOBEX.frmVision_Estrategica_PDI)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtNum_Atributo.Text = Numero
+                F.txtAtributo.Text = "ATRIBUTO NUEVO"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Dim Id As String = CStr(Escalar("SELECT Id_Atributo FROM Vision_Estrategica_PDI WHERE Num_Atributo = '" & Numero & "'"))
+                Assert.Equal(Id, F.txtId_Atributo.Text)
+
+                P.Principal.tbR_Modificar.PerformClick()
+                F.txtAtributo.Text = "ATRIBUTO CAMBIADO"
+                P.Principal.tbR_Guardar.PerformClick()
+                Assert.Equal("ATRIBUTO CAMBIADO", CStr(Escalar("SELECT Atributo FROM Vision_Estrategica_PDI WHERE Id_Atributo = " & Id)))
+
+                P.Principal.tbR_Inicial.PerformClick()
+                Assert.Equal(CStr(Escalar("SELECT Num_Atributo FROM Vision_Estrategica_PDI ORDER BY Num_Atributo LIMIT 1")), F.txtNum_Atributo.Text)
+                P.Principal.tbR_Final.PerformClick()
+                Assert.Equal(CStr(Escalar("SELECT Num_Atributo FROM Vision_Estrategica_PDI ORDER BY Num_Atributo DESC LIMIT 1")), F.txtNum_Atributo.Text)
+                Elegir(P, Numero)
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                Assert.Equal(Id, F.txtId_Atributo.Text)
+
+                P.Principal.tbR_Vista_Previa.PerformClick()
+                Assert.Equal("ATRIBUTO CAMBIADO", CStr(Assert.Single(Filas_Reporte(P).Rows)("Atributo")))
+
+                ' An objective and a challenge: each added, then consulted and changed.
+                Objetivos.Enqueue(Sub(O)
+                                      O.txtNum_Objetivo.Text = Numero & ".1"
+                                      O.txtObjetivo.Text = "OBJETIVO"
+                                      O.cmdAccion.PerformClick()
+                                  End Sub)
+                Objetivos.Enqueue(Sub(O)
+                                      O.cmdAccion.PerformClick()
+                                      O.txtObjetivo.Text = "OBJETIVO CAMBIADO"
+                                      O.cmdAccion.PerformClick()
+                                  End Sub)
+                F.TabControl1.SelectedTab = F.tabObjetivos
+                F.cmdObjetivo_Agregar.PerformClick()
+                F.Grid_Objetivos.CurrentCell = F.Grid_Objetivos.Rows(0).Cells("Objetivo")
+                F.cmdObjetivo_Consultar.PerformClick()
+                Assert.Equal("OBJETIVO CAMBIADO", CStr(Escalar("SELECT Objetivo FROM Vision_Estrategica_PDI_Objetivos WHERE Id_Atributo = " & Id)))
+
+                Retos.Enqueue(Sub(R)
+                                  R.txtNum_Reto.Text = "1"
+                                  R.txtReto.Text = "RETO"
+                                  R.cmdAccion.PerformClick()
+                              End Sub)
+                Retos.Enqueue(Sub(R)
+                                  R.cmdAccion.PerformClick()
+                                  R.txtReto.Text = "RETO CAMBIADO"
+                                  R.cmdAccion.PerformClick()
+                              End Sub)
+                F.TabControl1.SelectedTab = F.tabRetos
+                F.cmdReto_Agregar.PerformClick()
+                F.Grid_Retos.CurrentCell = F.Grid_Retos.Rows(0).Cells("Reto")
+                F.cmdReto_Consultar.PerformClick()
+                Assert.Equal("RETO CAMBIADO", CStr(Escalar("SELECT Reto FROM Vision_Estrategica_PDI_Retos WHERE Id_Atributo = " & Id)))
+                Assert.Empty(P.Dialogos.Mensajes)
+
+                ' All taken off again.
+                P.Dialogos.Predeterminada = DialogResult.Yes
+                Retos.Enqueue(Sub(R) R.cmdAccion.PerformClick())
+                F.Grid_Retos.CurrentCell = F.Grid_Retos.Rows(0).Cells("Reto")
+                F.cmdReto_Eliminar.PerformClick()
+                Objetivos.Enqueue(Sub(O) O.cmdAccion.PerformClick())
+                F.TabControl1.SelectedTab = F.tabObjetivos
+                F.Grid_Objetivos.CurrentCell = F.Grid_Objetivos.Rows(0).Cells("Objetivo")
+                F.cmdObjetivo_Eliminar.PerformClick()
+                Assert.Equal(0, F.Grid_Objetivos.Rows.Count + F.Grid_Retos.Rows.Count)
+                P.Principal.tbR_Eliminar.PerformClick()
+                Assert.Equal({"Reto eliminado", "Objetivo eliminado", "Atributo eliminado"}, P.Dialogos.Mensajes.FindAll(Function(m) m.EndsWith("eliminado")))
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PDI WHERE Num_Atributo = '" & Numero & "'")))
+            End Using
+        Finally
+            Ejecutar(Limpiar)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Vision_Estrategica_PA_Repetido_En_Uso_O_Incompleto_Se_Rechaza()
+        Preparar_PA("INSERT INTO Vision_Estrategica_PA_Subprograma (Id_Gestion, Id_Programa, Id_Subprograma, Subprograma, Reto, Objetivo_Especifico, Modifico) VALUES (1, 92, '92.1', 'SUBPROGRAMA', '', 'OBJETIVO', '001');" &
+                    "INSERT INTO Vision_Estrategica_PA_Linea (Id_Gestion, Id_Programa, Id_Subprograma, Id_Linea_Estrategica, Linea_Estrategica, Id_Funcion, Modifico) VALUES (1, 92, '92.1', '92.1.1', 'LINEA', NULL, '001')")
+        Try
+            Using P As New Programa
+                Dim Dialogo As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PA_Programas)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PA_Programas)(P)
+                P.Principal.mnuVision_Estrategica_PA_2010.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PA = P.Activo(Of EVNOBEX.frmVision_Estrategica_PA)()
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtId_Programa.Text = "92"
+                F.txtPrograma.Text = "PROGRAMA REPETIDO"
+                Seleccionar(F.cboFunciones, "FUNCION DE VISION")
+                F.txtAtributo.Text = "ATRIBUTO"
+                F.txtId_Objetivo_Gral.Text = "92.1"
+                F.txtObjetivo_Gral.Text = "OBJETIVO"
+                P.Principal.tbR_Guardar.PerformClick()
+                P.Principal.tbR_Cerrar.PerformClick()
+
+                Elegir(P, "PROGRAMA EXISTENTE")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                P.Dialogos.Predeterminada = DialogResult.Yes
+                P.Principal.tbR_Eliminar.PerformClick()
+
+                Dialogo.Enqueue(Sub(S)
+                                    S.cmdAccion.PerformClick()
+                                    S.cmdCancelar.PerformClick()
+                                End Sub)
+                F.Grid_Subprogramas.CurrentCell = F.Grid_Subprogramas.Rows(0).Cells("Subprograma")
+                F.cmdSub_Eliminar.PerformClick()
+                Dialogo.Enqueue(Sub(S)
+                                    S.txtSubprograma.Text = "SUBPROGRAMA SIN OBJETIVO"
+                                    S.cmdAccion.PerformClick()
+                                    S.cmdCancelar.PerformClick()
+                                End Sub)
+                F.cmdSub_Agregar.PerformClick()
+
+                Dim M As List(Of String) = P.Dialogos.Mensajes
+                Assert.Equal(6, M.Count)
+                Assert.StartsWith("Duplicate entry", M(0))
+                Assert.StartsWith("El programa tiene subprogramas, no se puede eliminar", M(2))
+                Assert.StartsWith("El subprograma tiene líneas de acción o retos, no se puede eliminar", M(4))
+                Assert.Equal("Falta especificar el Objetivo Especifico", M(5))
+                Assert.Equal("PROGRAMA EXISTENTE", CStr(Escalar("SELECT Programa FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa = 92")))
+                Assert.Equal(1, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PA_Subprograma WHERE Id_Gestion = 1 AND Id_Programa = 92")))
+                Assert.True(P.Principal.Enabled)
+            End Using
+        Finally
+            Ejecutar(Limpiar_PA)
+        End Try
+    End Sub
+
+    ''' <summary>Gestiones of the PA 2010-2014 give each subprogram its challenge in frmVision_Estrategica_PA_Subprograma.</summary>
+    <Fact>
+    Public Sub Vision_Estrategica_PA_2010_2014_Subprograma_Con_Reto_Y_Lineas()
+        Preparar_PA("UPDATE Cat_Gestiones SET VisionEstrategica_PA = '2010-2014' WHERE Id_Gestion = 1")
+        Try
+            Using P As New Programa
+                Dim Lineas As Queue(Of String) = Textos(P)
+                Dim Dialogo As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PA_Subprograma)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PA_Subprograma)(P)
+                P.Principal.mnuVision_Estrategica_PA_2010.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PA = P.Activo(Of EVNOBEX.frmVision_Estrategica_PA)()
+                Elegir(P, "PROGRAMA EXISTENTE")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+
+                Dialogo.Enqueue(Sub(S)
+                                    S.txtSubprograma.Text = "SUBPROGRAMA 2010"
+                                    S.txtObjetivo_Especifico.Text = "OBJETIVO"
+                                    S.cmdAccion.PerformClick()
+                                    S.txtReto.Text = "RETO DEL SUBPROGRAMA"
+                                    S.cmdAccion.PerformClick()
+                                End Sub)
+                F.cmdSub_Agregar.PerformClick()
+                Assert.Equal({"Falta especificar el Reto"}, P.Dialogos.Mensajes)
+                Assert.Equal("RETO DEL SUBPROGRAMA", CStr(Assert.Single(F.Grid_Subprogramas.Rows.Cast(Of DataGridViewRow)).Cells("Reto").Value))
+
+                Lineas.Enqueue("LINEA 2010")
+                Dim Guardada As String = Nothing
+                Dialogo.Enqueue(Sub(S)
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.cmdLinea_Agregar.PerformClick()
+                                    Guardada = CStr(Escalar("SELECT Linea_Estrategica FROM Vision_Estrategica_PA_Linea WHERE Id_Gestion = 1 AND Id_Programa = 92 AND Id_Linea_Estrategica = '92.1.1'"))
+                                    S.Grid_Lineas.CurrentCell = S.Grid_Lineas.Rows(0).Cells("Linea_Estrategica")
+                                    S.cmdLinea_Eliminar.PerformClick()
+                                    S.TabControl1.SelectedTab = S.tabSubprograma
+                                    S.cmdCancelar.PerformClick()
+                                End Sub)
+                P.Dialogos.Predeterminada = DialogResult.Yes
+                F.Grid_Subprogramas.CurrentCell = F.Grid_Subprogramas.Rows(0).Cells("Subprograma")
+                F.cmdSub_Consultar.PerformClick()
+                Assert.Equal("LINEA 2010", Guardada)
+
+                Dialogo.Enqueue(Sub(S) S.cmdAccion.PerformClick())
+                F.cmdSub_Eliminar.PerformClick()
+                Assert.Equal("Subprograma eliminado", P.Dialogos.Mensajes(P.Dialogos.Mensajes.Count - 1))
+                Assert.Equal(0, F.Grid_Subprogramas.Rows.Count)
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PA_Linea WHERE Id_Programa = 92")))
+            End Using
+        Finally
+            Ejecutar(Limpiar_PA)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Vision_Estrategica_PDI_Repetido_En_Uso_U_Objetivo_Sin_Numero_Se_Rechaza()
+        Dim Limpiar As String = "DELETE FROM Vision_Estrategica_PDI_Objetivos WHERE Num_Objetivo = 'T9Z.1'; DELETE FROM Vision_Estrategica_PDI WHERE Num_Atributo = 'T9Z';"
+        Ejecutar(Limpiar & "INSERT INTO Vision_Estrategica_PDI (Num_Atributo, Atributo, Modifico) VALUES ('T9Z', 'ATRIBUTO EN USO', '001');" &
+                 "INSERT INTO Vision_Estrategica_PDI_Objetivos (Id_Atributo, Num_Objetivo, Objetivo, Modifico) SELECT Id_Atributo, 'T9Z.1', 'OBJETIVO', '001' FROM Vision_Estrategica_PDI WHERE Num_Atributo = 'T9Z'")
+        Try
+            Using P As New Programa
+                Dim Objetivos As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PDI_Objetivos)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PDI_Objetivos)(P)
+                P.Principal.mnuVision_Estrategica_PDI_2018.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PDI = P.Activo(Of EVNOBEX.frmVision_Estrategica_PDI)()
+                Dim Antes As Integer = CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PDI"))
+
+                P.Principal.tbR_Nuevo.PerformClick()
+                F.txtNum_Atributo.Text = "T9Z"
+                F.txtAtributo.Text = "ATRIBUTO REPETIDO"
+                P.Principal.tbR_Guardar.PerformClick()
+                P.Principal.tbR_Cerrar.PerformClick()
+
+                Elegir(P, "T9Z")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+                P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+                P.Principal.tbR_Eliminar.PerformClick()
+
+                Objetivos.Enqueue(Sub(O)
+                                      O.txtObjetivo.Text = "OBJETIVO SIN NUMERO"
+                                      O.cmdAccion.PerformClick()
+                                      O.cmdCancelar.PerformClick()
+                                  End Sub)
+                F.TabControl1.SelectedTab = F.tabObjetivos
+                F.cmdObjetivo_Agregar.PerformClick()
+
+                Dim M As List(Of String) = P.Dialogos.Mensajes
+                Assert.Equal(4, M.Count)
+                Assert.StartsWith("Duplicate entry", M(0))
+                Assert.Contains("foreign key", M(2))
+                Assert.Equal("Falta especificar el Num. Objetivo", M(3))
+                Assert.Equal(Antes, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PDI")))
+                Assert.Equal("ATRIBUTO EN USO", F.txtAtributo.Text)
+                Assert.Equal(1, F.Grid_Objetivos.Rows.Count)
             End Using
         Finally
             Ejecutar(Limpiar)

@@ -16,10 +16,6 @@ DROP PROCEDURE IF EXISTS _Cat_Regiones //
 CREATE PROCEDURE _Cat_Regiones()
   SELECT Id_Region, Num_Region, Region, Modifico FROM Cat_Regiones ORDER BY Num_Region //
 
-DROP PROCEDURE IF EXISTS _Cat_Regiones_Buscar //
-CREATE PROCEDURE _Cat_Regiones_Buscar(p_Id_Region VARCHAR(10))
-  SELECT Id_Region, Num_Region, Region, Modifico FROM Cat_Regiones WHERE Id_Region = p_Id_Region //
-
 DROP PROCEDURE IF EXISTS _Cat_Regiones_Guardar //
 CREATE PROCEDURE _Cat_Regiones_Guardar(p_Id_Region VARCHAR(10), p_Num_Region VARCHAR(5), p_Region VARCHAR(50), p_Modifico VARCHAR(3))
 BEGIN
@@ -110,10 +106,6 @@ DROP PROCEDURE IF EXISTS _Cat_Colonias //
 CREATE PROCEDURE _Cat_Colonias()
   SELECT Id_Colonia, Pais, Estado, Municipio, Colonia, CP, Modifico FROM Cat_Colonias ORDER BY Id_Colonia //
 
-DROP PROCEDURE IF EXISTS _Cat_Colonias_Buscar //
-CREATE PROCEDURE _Cat_Colonias_Buscar(p_Id_Colonia VARCHAR(10))
-  SELECT Id_Colonia, Pais, Estado, Municipio, Colonia, CP, Modifico FROM Cat_Colonias WHERE Id_Colonia = p_Id_Colonia //
-
 -- Read by _Obtener_Folio_Siguiente: one row, column Folio_Siguiente.
 DROP PROCEDURE IF EXISTS _Cat_Colonias_FolioSiguiente //
 CREATE PROCEDURE _Cat_Colonias_FolioSiguiente()
@@ -147,10 +139,6 @@ DROP PROCEDURE IF EXISTS _Cat_Programas //
 CREATE PROCEDURE _Cat_Programas()
   SELECT Id_Programa, Num_Programa, Programa, Id_Funcion, Funcion, Estatus, Modifico FROM vsCat_Programas ORDER BY Num_Programa //
 
-DROP PROCEDURE IF EXISTS _Cat_Programas_Buscar //
-CREATE PROCEDURE _Cat_Programas_Buscar(p_Id_Programa VARCHAR(10))
-  SELECT Id_Programa, Num_Programa, Programa, Id_Funcion, Funcion, Estatus, Modifico FROM vsCat_Programas WHERE Id_Programa = p_Id_Programa //
-
 DROP PROCEDURE IF EXISTS _Cat_Programas_Buscar_xIdFuncion //
 CREATE PROCEDURE _Cat_Programas_Buscar_xIdFuncion(p_Id_Funcion VARCHAR(10))
   SELECT Id_Programa, Num_Programa, Programa, Id_Funcion, Funcion, Estatus, Modifico FROM vsCat_Programas
@@ -181,10 +169,6 @@ END //
 DROP PROCEDURE IF EXISTS _Cat_Subprogramas //
 CREATE PROCEDURE _Cat_Subprogramas()
   SELECT Id_Subprograma, Num_Subprograma, Subprograma, Nivel_Academico, Modifico FROM Cat_Subprogramas ORDER BY Num_Subprograma //
-
-DROP PROCEDURE IF EXISTS _Cat_Subprogramas_Buscar //
-CREATE PROCEDURE _Cat_Subprogramas_Buscar(p_Id_Subprograma VARCHAR(10))
-  SELECT Id_Subprograma, Num_Subprograma, Subprograma, Nivel_Academico, Modifico FROM Cat_Subprogramas WHERE Id_Subprograma = p_Id_Subprograma //
 
 DROP PROCEDURE IF EXISTS _Cat_Subprogramas_Guardar //
 CREATE PROCEDURE _Cat_Subprogramas_Guardar(p_Id_Subprograma VARCHAR(10), p_Num_Subprograma VARCHAR(3), p_Subprograma VARCHAR(100), p_Nivel_Academico VARCHAR(10), p_Modifico VARCHAR(3))
@@ -225,10 +209,6 @@ CREATE PROCEDURE _Cat_Funciones_Buscar(p_Id_Funcion VARCHAR(10))
 DROP PROCEDURE IF EXISTS _Cat_Fuentes //
 CREATE PROCEDURE _Cat_Fuentes()
   SELECT Id_Fuente, Num_Fuente, Fuente, Tipo, Modifico FROM Cat_Fuentes ORDER BY Num_Fuente //
-
-DROP PROCEDURE IF EXISTS _Cat_Fuentes_Buscar //
-CREATE PROCEDURE _Cat_Fuentes_Buscar(p_Id_Fuente VARCHAR(10))
-  SELECT Id_Fuente, Num_Fuente, Fuente, Tipo, Modifico FROM Cat_Fuentes WHERE Id_Fuente = p_Id_Fuente //
 
 -- Num_Fuente is the key: a repeated number fails with the table's duplicate-key error. Tipo comes
 -- from a numeric text box (sent as a number).
@@ -321,14 +301,6 @@ DROP PROCEDURE IF EXISTS _Cat_Partidas //
 CREATE PROCEDURE _Cat_Partidas()
   SELECT Id_Partida, Num_Partida, Partida, Nivel, Activo, Modifico FROM Cat_Partidas ORDER BY Num_Partida //
 
-DROP PROCEDURE IF EXISTS _Cat_Partidas_Buscar //
-CREATE PROCEDURE _Cat_Partidas_Buscar(p_Id_Partida VARCHAR(10))
-  SELECT Id_Partida, Num_Partida, Partida, Nivel, Activo, Modifico FROM Cat_Partidas WHERE Id_Partida = p_Id_Partida //
-
-DROP PROCEDURE IF EXISTS _Cat_Partidas_FolioSiguiente //
-CREATE PROCEDURE _Cat_Partidas_FolioSiguiente()
-  SELECT IFNULL(MAX(Id_Partida), 0) + 1 AS Folio_Siguiente FROM Cat_Partidas //
-
 DROP PROCEDURE IF EXISTS _Cat_Partidas_xNivel //
 CREATE PROCEDURE _Cat_Partidas_xNivel(p_Nivel VARCHAR(2))
   SELECT Id_Partida, Num_Partida, Partida, Nivel, Activo, Modifico FROM Cat_Partidas WHERE Nivel = p_Nivel ORDER BY Num_Partida //
@@ -371,10 +343,6 @@ DROP PROCEDURE IF EXISTS _Cat_Proveedores //
 CREATE PROCEDURE _Cat_Proveedores()
   SELECT Id_Proveedor, Num_Proveedor, Proveedor, RFC, Domicilio, Contacto, Telefono, Modifico FROM Cat_Proveedores ORDER BY Num_Proveedor //
 
-DROP PROCEDURE IF EXISTS _Cat_Proveedores_Buscar //
-CREATE PROCEDURE _Cat_Proveedores_Buscar(p_Id_Proveedor VARCHAR(10))
-  SELECT Id_Proveedor, Num_Proveedor, Proveedor, RFC, Domicilio, Contacto, Telefono, Modifico FROM Cat_Proveedores WHERE Id_Proveedor = p_Id_Proveedor //
-
 DROP PROCEDURE IF EXISTS _Cat_Proveedores_Buscar_xNumProveedor //
 CREATE PROCEDURE _Cat_Proveedores_Buscar_xNumProveedor(p_Num_Proveedor VARCHAR(10))
   SELECT Id_Proveedor, Num_Proveedor, Proveedor, RFC, Domicilio, Contacto, Telefono, Modifico FROM Cat_Proveedores WHERE Num_Proveedor = p_Num_Proveedor //
@@ -414,10 +382,6 @@ CREATE PROCEDURE _Cat_Proveedores_Eliminar(p_Id_Proveedor VARCHAR(10))
 DROP PROCEDURE IF EXISTS _Cat_DES_EDU //
 CREATE PROCEDURE _Cat_DES_EDU()
   SELECT Id_DES_EDU, Num_DES_EDU, DES_EDU, Modifico FROM Cat_DES_EDU ORDER BY Num_DES_EDU //
-
-DROP PROCEDURE IF EXISTS _Cat_DES_EDU_Buscar //
-CREATE PROCEDURE _Cat_DES_EDU_Buscar(p_Id_DES_EDU VARCHAR(10))
-  SELECT Id_DES_EDU, Num_DES_EDU, DES_EDU, Modifico FROM Cat_DES_EDU WHERE Id_DES_EDU = p_Id_DES_EDU //
 
 -- A new DES/EDU comes with @Id_DES_EDU = 0: the table numbers it.
 DROP PROCEDURE IF EXISTS _Cat_DES_EDU_Guardar //

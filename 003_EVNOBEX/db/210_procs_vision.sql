@@ -13,13 +13,6 @@ CREATE PROCEDURE _Vision_Estrategica_PA_xIdGestion(p_Id_Gestion VARCHAR(10))
   FROM Vision_Estrategica_PA v LEFT JOIN Cat_Funciones f ON f.Id_Funcion = v.Id_Funcion
   WHERE v.Id_Gestion = p_Id_Gestion ORDER BY v.Id_Programa //
 
--- Named by the form (vProcedimiento_Buscar) but not called; the program with that key.
-DROP PROCEDURE IF EXISTS _Vision_Estrategica_PA_Buscar //
-CREATE PROCEDURE _Vision_Estrategica_PA_Buscar(p_Id_Gestion VARCHAR(10), p_Id_Programa VARCHAR(10))
-  SELECT v.Id_Gestion, v.Id_Programa, v.Programa, v.Id_Funcion, f.Funcion, v.Atributo, v.Id_Objetivo_Gral, v.Objetivo_Gral, v.Modifico
-  FROM Vision_Estrategica_PA v LEFT JOIN Cat_Funciones f ON f.Id_Funcion = v.Id_Funcion
-  WHERE v.Id_Gestion = p_Id_Gestion AND v.Id_Programa = p_Id_Programa //
-
 -- The key (gestion, program) is the table's: a repeated program fails with its duplicate-key error.
 DROP PROCEDURE IF EXISTS _Vision_Estrategica_PA_Guardar //
 CREATE PROCEDURE _Vision_Estrategica_PA_Guardar(p_Id_Gestion VARCHAR(10), p_Id_Programa VARCHAR(10), p_Programa VARCHAR(100), p_Id_Funcion VARCHAR(10),
@@ -137,11 +130,6 @@ CREATE PROCEDURE _Vision_Estrategica_PA_Reto_Eliminar(p_Id_Gestion VARCHAR(10), 
 DROP PROCEDURE IF EXISTS _Vision_Estrategica_PDI //
 CREATE PROCEDURE _Vision_Estrategica_PDI()
   SELECT Id_Atributo, Num_Atributo, Atributo, Modifico FROM Vision_Estrategica_PDI ORDER BY Num_Atributo //
-
--- Named by the form (vProcedimiento_Buscar) but not called; the attribute with that id.
-DROP PROCEDURE IF EXISTS _Vision_Estrategica_PDI_Buscar //
-CREATE PROCEDURE _Vision_Estrategica_PDI_Buscar(p_Id_Atributo VARCHAR(10))
-  SELECT Id_Atributo, Num_Atributo, Atributo, Modifico FROM Vision_Estrategica_PDI WHERE Id_Atributo = p_Id_Atributo //
 
 -- Num_Atributo is the key: a repeated number fails with the table's duplicate-key error.
 DROP PROCEDURE IF EXISTS _Vision_Estrategica_PDI_Guardar //

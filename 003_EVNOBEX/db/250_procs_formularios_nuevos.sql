@@ -53,4 +53,3 @@ DROP PROCEDURE IF EXISTS _Vision_Estrategica_PDI_Retos_Eliminar //
 CREATE PROCEDURE _Vision_Estrategica_PDI_Retos_Eliminar(p_Id_Atributo INT, p_Id_Reto INT)
   DELETE FROM Vision_Estrategica_PDI_Retos WHERE Id_Atributo = p_Id_Atributo AND Id_Reto = p_Id_Reto //
 DELIMITER ;
-INSERT INTO Vision_Estrategica_PDI (Num_Atributo, Atributo, Modifico) VALUES ('1', 'ATRIBUTO DE PRUEBA', '1');

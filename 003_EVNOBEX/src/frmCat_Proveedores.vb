@@ -323,7 +323,7 @@ Public Class frmCat_Proveedores
         If vProcedimiento <> "" Then
             If vControles._Guardar_Datos(_Conexion, vProcedimiento, vLista_Controles, Nothing) Then
                 ' With no parent control the form serves only to add one supplier: it flags
-                ' _Ok_NuevoProveedor for the caller and hides. Setting Consulta first lets a later
+                ' _Ok_NuevoProveedor for the caller and closes. Setting Consulta first lets the
                 ' close skip the save prompt.
                 If IsNothing(Me.Parent) Then
 
@@ -331,7 +331,7 @@ Public Class frmCat_Proveedores
 
                     vFormulario_Estatus = NorveLor.Controles.enumFormulario_Estatus.Consulta
 
-                    Me.Visible = False
+                    Me.Close()
                 Else
                     ' Reloading with Buscar looks up the saved Num_Proveedor, so the saved record
                     ' stays on screen after the refresh.

@@ -9,12 +9,12 @@ Public Class frmDesiciones
     Private Sub cmdBoton_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBoton_1.Click
         _Boton = 1
         _Ok = True
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub cmdBoton_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBoton_2.Click
         _Boton = 2
         _Ok = True
-        Me.Visible = False
+        Me.Close()
     End Sub
 End Class

@@ -4,20 +4,6 @@
 ' frmAcceso_Sucursales is reached by no code of the program, so no test starts it.
 Public Class AccesoTests
 
-    Friend Shared Sub Sql(ByVal Texto As String)
-        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
-            BaseDatos.Ejecutar(Conexion, Texto)
-        End Using
-    End Sub
-
-    Friend Shared Function Valor(ByVal Consulta As String) As Object
-        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
-            Using Comando As New SqlClient.SqlCommand(Consulta, Conexion)
-                Return Comando.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     ''' <summary>A user of the given type in dependencia 1, its password kept as frmAcceso compares it.</summary>
     Private Shared Sub Usuario(ByVal Id As String, ByVal Nick As String, ByVal Password As String, ByVal Tipo As String)
         Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
@@ -35,7 +21,7 @@ Public Class AccesoTests
 
     ''' <summary>A project of subdependencia 9101 (of dependencia 1) starting in the given year.</summary>
     Friend Shared Sub Proyecto(ByVal Id As Integer, ByVal Nombre As String, ByVal Anio As Integer, ByVal Estatus As String)
-        Sql("DELETE FROM Proyectos WHERE Id_Proyecto = " & Id & "; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101;" &
+        Ejecutar("DELETE FROM Proyectos WHERE Id_Proyecto = " & Id & "; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101;" &
             "INSERT INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
             "VALUES (1, 9101, '9101', 'SUBDEPENDENCIA DE HERRAMIENTAS', '', '', '', '', '', '', '', '9101', '001');" &
             "INSERT INTO Proyectos (Id_Gestion, Id_Proyecto, Num_Proyecto, Clave_Presupuestal, Proyecto, Responsable, Responsable_Cargo, Responsable_Correo, Corresponsable, Corresponsable_Cargo, Corresponsable_Correo, Modelo_Educativo, Modelo_Gestion, Fecha_Inicial, Fecha_Final, Costo, Id_Subdependencia, Cuerpo_Academico, Lineas_Generacion, Situacion_Actual, Situacion_Esperada, Antecedentes, Objetivo_General, Metodologia, Observaciones, Estatus, Modifico) " &
@@ -54,7 +40,7 @@ Public Class AccesoTests
 
     <Fact>
     Public Sub El_Administrador_Cambia_De_Dependencia()
-        Sql("DELETE FROM Cat_Dependencias WHERE Id_Dependencia = 912;" &
+        Ejecutar("DELETE FROM Cat_Dependencias WHERE Id_Dependencia = 912;" &
             "INSERT INTO Cat_Dependencias (Id_DES_EDU, Id_Dependencia, Num_Dependencia, Dependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
             "VALUES (1, 912, '912', 'DEPENDENCIA ELEGIDA', '', '', '', '', '', '', '', '912', '001')")
         Try
@@ -69,7 +55,7 @@ Public Class AccesoTests
                 Assert.True(P.Principal.Enabled)
             End Using
         Finally
-            Sql("DELETE FROM Cat_Dependencias WHERE Id_Dependencia = 912")
+            Ejecutar("DELETE FROM Cat_Dependencias WHERE Id_Dependencia = 912")
         End Try
     End Sub
 
@@ -117,7 +103,7 @@ Public Class AccesoTests
                 Assert.Equal({"La Contraseña se cambio con exito"}, P.Dialogos.Mensajes)
                 Assert.True(P.Principal.Enabled)
             End Using
-            Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("nueva", "CAMBIO"), Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '913'"))
+            Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("nueva", "CAMBIO"), Escalar("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '913'"))
 
             Using P As New Programa("CAMBIO", "nueva")
                 Assert.Empty(P.Dialogos.Mensajes)
@@ -125,14 +111,14 @@ Public Class AccesoTests
                 Assert.Equal("913", EVNOBEX.mdl._Usuario.Id_Usuario)
             End Using
         Finally
-            Sql("DELETE FROM Cat_Usuarios WHERE Id_Usuario = '913'")
+            Ejecutar("DELETE FROM Cat_Usuarios WHERE Id_Usuario = '913'")
         End Try
     End Sub
 
     <Fact>
     Public Sub Una_Contrasena_Anterior_Equivocada_O_Una_Nueva_Vacia_No_Cambian_Nada()
         Usuario("914", "NOCAMBIA", "vieja", "RESPONSABLE")
-        Dim Guardada As Object = Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '914'")
+        Dim Guardada As Object = Escalar("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '914'")
         Try
             Using P As New Programa("NOCAMBIA", "vieja")
                 Cambiar_Password(P, "otra", "nueva", "vieja", "")
@@ -140,9 +126,9 @@ Public Class AccesoTests
                 Assert.Equal({"La contraseña Anterior no es valida; vuelva a intentarlo", "Las Contraseña Actual es incorrecta"}, P.Dialogos.Mensajes)
                 Assert.True(P.Principal.Enabled)
             End Using
-            Assert.Equal(Guardada, Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '914'"))
+            Assert.Equal(Guardada, Escalar("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '914'"))
         Finally
-            Sql("DELETE FROM Cat_Usuarios WHERE Id_Usuario = '914'")
+            Ejecutar("DELETE FROM Cat_Usuarios WHERE Id_Usuario = '914'")
         End Try
     End Sub
 
@@ -202,7 +188,7 @@ Public Class AccesoTests
                 Assert.Equal("Ciclo de consulta  ->  2031", P.Principal.tsCiclo.Text)
             End Using
         Finally
-            Sql("DELETE FROM Proyectos WHERE Id_Proyecto = 9102; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101")
+            Ejecutar("DELETE FROM Proyectos WHERE Id_Proyecto = 9102; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101")
         End Try
     End Sub
 
@@ -224,9 +210,9 @@ Public Class AccesoTests
                 Assert.Equal(1, Listados)
                 Assert.Equal({"Proyecto recuperado con éxito"}, P.Dialogos.Mensajes)
             End Using
-            Assert.Equal("NUEVO", Valor("SELECT Estatus FROM Proyectos WHERE Id_Proyecto = 9103"))
+            Assert.Equal("NUEVO", Escalar("SELECT Estatus FROM Proyectos WHERE Id_Proyecto = 9103"))
         Finally
-            Sql("DELETE FROM Proyectos WHERE Id_Proyecto = 9103; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101")
+            Ejecutar("DELETE FROM Proyectos WHERE Id_Proyecto = 9103; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101")
         End Try
     End Sub
 
@@ -234,10 +220,10 @@ Public Class AccesoTests
 
     <Fact>
     Public Sub Usuarios_Lista_Alta_Busqueda_Modificacion_Y_Baja_Desde_La_Barra()
-        Sql("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131;" &
+        Ejecutar("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131;" &
             "INSERT INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
             "VALUES (1, 9131, '9131', 'SUBDEPENDENCIA DE USUARIOS', '', '', '', '', '', '', '', '9131', '001')")
-        Dim Usuarios As Integer = CInt(Valor("SELECT COUNT(*) FROM Cat_Usuarios"))
+        Dim Usuarios As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_Usuarios"))
         Try
             Using P As New Programa
                 P.Dialogos.Cuando(Elegir("SUBDEPENDENCIA DE USUARIOS"))
@@ -282,9 +268,9 @@ Public Class AccesoTests
                 P.Principal.tbR_Guardar.PerformClick()
 
                 Assert.Empty(P.Dialogos.Mensajes)
-                Dim Id As String = CStr(Valor("SELECT Id_Usuario FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'"))
-                Assert.Equal("9131", CStr(Valor("SELECT Id_Dependencia FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'")))
-                Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("clave", "NUEVOUSR"), Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
+                Dim Id As String = CStr(Escalar("SELECT Id_Usuario FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'"))
+                Assert.Equal("9131", CStr(Escalar("SELECT Id_Dependencia FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'")))
+                Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("clave", "NUEVOUSR"), Escalar("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
                 Assert.Equal(Id, Forma.txtId_Usuario.Text)
                 Assert.Equal(Usuarios + 1 & " registros", Forma.tsNo_Registros.Text)
 
@@ -297,8 +283,8 @@ Public Class AccesoTests
                 P.Principal.tbR_Modificar.PerformClick()
                 Forma.txtNombre.Text = "MODIFICADO"
                 P.Principal.tbR_Guardar.PerformClick()
-                Assert.Equal("MODIFICADO", Valor("SELECT Nombre FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
-                Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("clave", "NUEVOUSR"), Valor("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
+                Assert.Equal("MODIFICADO", Escalar("SELECT Nombre FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
+                Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("clave", "NUEVOUSR"), Escalar("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
 
                 P.Principal.tbR_Vista_Previa.PerformClick()
                 Application.DoEvents()
@@ -309,17 +295,17 @@ Public Class AccesoTests
                 P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
                 P.Principal.tbR_Eliminar.PerformClick()
                 Assert.Equal({"¿Desea eliminar este registro?", "Registro eliminado"}, P.Dialogos.Mensajes)
-                Assert.Equal(0, CInt(Valor("SELECT COUNT(*) FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'")))
+                Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'")))
                 Assert.Equal(Usuarios & " registros", Forma.tsNo_Registros.Text)
             End Using
         Finally
-            Sql("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131")
+            Ejecutar("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131")
         End Try
     End Sub
 
     <Fact>
     Public Sub Un_Usuario_Sin_Clave_No_Se_Guarda_Y_El_Administrador_No_Se_Modifica()
-        Dim Usuarios As Object = Valor("SELECT COUNT(*) FROM Cat_Usuarios")
+        Dim Usuarios As Object = Escalar("SELECT COUNT(*) FROM Cat_Usuarios")
         Using P As New Programa
             P.Principal.mnuCat_Usuarios.PerformClick()
             Dim Forma As EVNOBEX.frmCat_Usuarios = P.Activo(Of EVNOBEX.frmCat_Usuarios)()
@@ -335,7 +321,7 @@ Public Class AccesoTests
             Assert.Equal("admin", Forma.txtPassword.Text)
             Assert.Equal({"Este usuario no se puede modificar en esta versión del sistema", "'Clave de Usuario'.- No permite espacios en blanco"}, P.Dialogos.Mensajes)
         End Using
-        Assert.Equal(Usuarios, Valor("SELECT COUNT(*) FROM Cat_Usuarios"))
+        Assert.Equal(Usuarios, Escalar("SELECT COUNT(*) FROM Cat_Usuarios"))
     End Sub
 
 End Class

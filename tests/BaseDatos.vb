@@ -10,6 +10,22 @@ Public Module BaseDatos
         Return Conexion
     End Function
 
+    ''' <summary>The first cell of a query, on a connection of its own.</summary>
+    Public Function Escalar(ByVal Sql As String) As Object
+        Using Conexion As SqlClient.SqlConnection = Abrir()
+            Using Comando As New SqlClient.SqlCommand(Sql, Conexion)
+                Return Comando.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>Runs SQL of the test's own setup, on a connection of its own.</summary>
+    Public Sub Ejecutar(ByVal Sql As String)
+        Using Conexion As SqlClient.SqlConnection = Abrir()
+            Ejecutar(Conexion, Sql)
+        End Using
+    End Sub
+
     ''' <summary>Runs SQL of the test's own setup.</summary>
     Public Sub Ejecutar(ByVal Conexion As SqlClient.SqlConnection, ByVal Sql As String)
         Using Comando As New SqlClient.SqlCommand(Sql, Conexion)

@@ -6,20 +6,6 @@
 ' are in CatalogosTests.2.vb.
 Partial Public Class CatalogosTests
 
-    Private Shared Function Escalar(ByVal Sql As String) As Object
-        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
-            Using Comando As New SqlClient.SqlCommand(Sql, Conexion)
-                Return Comando.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Shared Sub Ejecutar(ByVal Sql As String)
-        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
-            BaseDatos.Ejecutar(Conexion, Sql)
-        End Using
-    End Sub
-
     ''' <summary>Clicks a toolbar button and lets the form's messages run.</summary>
     Private Shared Sub Pulsar(ByVal Boton As ToolStripItem)
         Boton.PerformClick()

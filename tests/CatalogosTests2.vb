@@ -5,20 +5,6 @@
 ' stand-in into MariaDB; plus the error paths the forms check. Needs `bash stubs/database.sh start`.
 Public Class CatalogosTests2
 
-    Private Shared Function Escalar(ByVal Sql As String) As Object
-        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
-            Using Comando As New SqlClient.SqlCommand(Sql, Conexion)
-                Return Comando.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
-    Private Shared Sub Ejecutar(ByVal Sql As String)
-        Using Conexion As SqlClient.SqlConnection = BaseDatos.Abrir()
-            BaseDatos.Ejecutar(Conexion, Sql)
-        End Using
-    End Sub
-
     ''' <summary>On the search screen, chooses the first row that shows Texto in some cell.</summary>
     Private Shared Sub Elegir(ByVal P As Programa, ByVal Texto As String)
         P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Form)(Sub(Busqueda) Busqueda.BeginInvoke(Sub()

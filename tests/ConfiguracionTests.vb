@@ -32,9 +32,9 @@ Public Class ConfiguracionTests
                 Assert.Equal("127.0.0.1", Forma.txtCorreo_SMTP.Text)
                 Assert.Equal("465", Forma.txtCorreo_Puerto.Text)
             End Using
-            Assert.Equal("0", AccesoTests.Valor("SELECT Valor_Anterior FROM Configuraciones WHERE Configurar = 'CORREO_PUERTO'"))
+            Assert.Equal("0", Escalar("SELECT Valor_Anterior FROM Configuraciones WHERE Configurar = 'CORREO_PUERTO'"))
         Finally
-            AccesoTests.Sql("UPDATE Configuraciones SET Valor = '', Valor_Anterior = NULL, Fecha_Anterior = NULL WHERE Configurar IN ('CORREO', 'CORREO_PASS');" &
+            Ejecutar("UPDATE Configuraciones SET Valor = '', Valor_Anterior = NULL, Fecha_Anterior = NULL WHERE Configurar IN ('CORREO', 'CORREO_PASS');" &
                 "UPDATE Configuraciones SET Valor = '0', Valor_Anterior = NULL, Fecha_Anterior = NULL WHERE Configurar = 'CORREO_PUERTO'")
         End Try
     End Sub
@@ -45,7 +45,7 @@ Public Class ConfiguracionTests
         Dim Asunto As String = "ASUNTO " & Marca
         Dim Borrar As String = "DELETE d FROM CorreosAsuntos_Detalle d JOIN CorreosAsuntos a ON a.Id_Asunto = d.Id_Asunto WHERE a.Asunto = '" & Asunto & "';" &
                                "DELETE FROM CorreosAsuntos WHERE Asunto = '" & Asunto & "'; DELETE FROM Correos WHERE Correo LIKE '%" & Marca & "%'"
-        AccesoTests.Sql("INSERT INTO Correos (Correo) VALUES ('registrado" & Marca & "@correo.mx')")
+        Ejecutar("INSERT INTO Correos (Correo) VALUES ('registrado" & Marca & "@correo.mx')")
         Try
             Using P As New Programa
                 P.Dialogos.Cuando(Of EVNOBEX.frmInput_MultiTextbox)(Sub(f) f.BeginInvoke(Sub()
@@ -87,9 +87,9 @@ Public Class ConfiguracionTests
                 Next
                 Assert.Equal({"nuevo" & Marca & "@correo.mx", "registrado" & Marca & "@correo.mx"}, Correos)
             End Using
-            Assert.Equal(2, CInt(AccesoTests.Valor("SELECT COUNT(*) FROM CorreosAsuntos_Detalle d JOIN CorreosAsuntos a ON a.Id_Asunto = d.Id_Asunto WHERE a.Asunto = '" & Asunto & "'")))
+            Assert.Equal(2, CInt(Escalar("SELECT COUNT(*) FROM CorreosAsuntos_Detalle d JOIN CorreosAsuntos a ON a.Id_Asunto = d.Id_Asunto WHERE a.Asunto = '" & Asunto & "'")))
         Finally
-            AccesoTests.Sql(Borrar)
+            Ejecutar(Borrar)
         End Try
     End Sub
 
@@ -128,9 +128,9 @@ Public Class ConfiguracionTests
                 Forma.cmdEliminar.PerformClick()
                 Assert.Equal({"Falta especificar la descripción", "¿Eliminar Ayuda?", "Ayuda eliminada"}, P.Dialogos.Mensajes)
             End Using
-            Assert.Equal(0, CInt(AccesoTests.Valor("SELECT COUNT(*) FROM Ayuda WHERE Tema = '" & Tema & "'")))
+            Assert.Equal(0, CInt(Escalar("SELECT COUNT(*) FROM Ayuda WHERE Tema = '" & Tema & "'")))
         Finally
-            AccesoTests.Sql("DELETE FROM Ayuda WHERE Tema = '" & Tema & "'")
+            Ejecutar("DELETE FROM Ayuda WHERE Tema = '" & Tema & "'")
         End Try
     End Sub
 
@@ -159,7 +159,7 @@ Public Class ConfiguracionTests
                                "UPDATE Configuraciones SET Valor = '' WHERE Configurar IN ('CORREO', 'CORREO_PASS'); UPDATE Configuraciones SET Valor = '0' WHERE Configurar = 'CORREO_PUERTO';" &
                                "UPDATE Configuraciones SET Valor = '127.0.0.1' WHERE Configurar = 'CORREO_SMTP'"
         AccesoTests.Proyecto(9104, "PROYECTO POR CORREO", Today.Year, "NUEVO")
-        AccesoTests.Sql("UPDATE Proyectos SET Responsable_Correo = '" & Responsable & "' WHERE Id_Proyecto = 9104;" &
+        Ejecutar("UPDATE Proyectos SET Responsable_Correo = '" & Responsable & "' WHERE Id_Proyecto = 9104;" &
             "INSERT INTO CorreosAsuntos (Asunto) VALUES ('" & Asunto & "'); INSERT INTO Correos (Correo) VALUES ('" & Copia & "');" &
             "INSERT INTO CorreosAsuntos_Detalle (Id_Asunto, Id_Correo) SELECT a.Id_Asunto, c.Id_Correo FROM CorreosAsuntos a, Correos c WHERE a.Asunto = '" & Asunto & "' AND c.Correo = '" & Copia & "';" &
             "UPDATE Configuraciones SET Valor = '" & Remitente & "' WHERE Configurar = 'CORREO'; UPDATE Configuraciones SET Valor = '" & Clave & "' WHERE Configurar = 'CORREO_PASS';" &
@@ -206,7 +206,7 @@ Public Class ConfiguracionTests
             Assert.Contains("Subject: " & Asunto, Buzon)
             Assert.Contains(Convert.ToBase64String(Text.Encoding.UTF8.GetBytes("Proyecto listo para su revision")), Buzon)
         Finally
-            AccesoTests.Sql(Borrar)
+            Ejecutar(Borrar)
         End Try
     End Sub
 

@@ -117,10 +117,6 @@ Public Class ProyectosTests
         Return Proyectos
     End Function
 
-    Private Shared Function Valor(ByVal Sql As String) As Object
-        Return Consultar(Sql).Rows(0)(0)
-    End Function
-
     ''' <summary>
     ''' A saved project filled through its sub-forms as a user does: its funding (frmProyectos_Fuentes,
     ''' Aportacion), its alignment (frmProyectos_PA_2010, _PDI_2018_Objetivos, _PDI_2018_Politicas), an objective of a program (frmSel_FuncionesProgramasSub), a goal, an activity with its unit (frmProyectos_Medidas), a budget
@@ -129,11 +125,11 @@ Public Class ProyectosTests
     ''' (frmProyectos_Partidas_Resumen -> frmProyectos_Memorias_Detalle).
     ''' </summary>
     Private Shared Function Proyecto_Completo(ByVal P As Programa, ByVal Proyecto As String, ByVal Aportacion As Integer, ByVal Mensual As Integer) As EVNOBEX.frmProyectos
-        Dim Subfuente As Object = Valor("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'")
+        Dim Subfuente As Object = Escalar("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'")
         Dim Proyectos As EVNOBEX.frmProyectos = Guardado(P, Proyecto)
         With P.Dialogos
             .Cuando(Of EVNOBEX.frmProyectos_Fuentes)(Sub(d) d.BeginInvoke(Sub()
-                                                                             Elegir(d.lstFuentes, d.lstFuentes._Valores, Valor("SELECT Id_Fuente FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA'"))
+                                                                             Elegir(d.lstFuentes, d.lstFuentes._Valores, Escalar("SELECT Id_Fuente FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA'"))
                                                                              Elegir(d.lstSubfuente, d.lstSubfuente._Valores, Subfuente)
                                                                              d.txtAportacion.Text = CStr(Aportacion)
                                                                              d.cmdAgregar.PerformClick()
@@ -145,7 +141,7 @@ Public Class ProyectosTests
                                                                              d.cmdAgregar.PerformClick()
                                                                          End Sub))
             .Cuando(Of EVNOBEX.frmProyectos_PDI_2018_Objetivos)(Sub(d) d.BeginInvoke(Sub()
-                                                                                        Elegir(d.cboAtributos, d.cboAtributos._Valores, Valor("SELECT Id_Atributo FROM Vision_Estrategica_PDI WHERE Atributo = 'ATRIBUTO DE PRUEBA'"))
+                                                                                        Elegir(d.cboAtributos, d.cboAtributos._Valores, Escalar("SELECT Id_Atributo FROM Vision_Estrategica_PDI WHERE Atributo = 'ATRIBUTO DE PRUEBA'"))
                                                                                         d.Grid_Objetivos.CurrentCell = d.Grid_Objetivos.Rows(0).Cells("Objetivo")
                                                                                         d.cmdAgregar.PerformClick()
                                                                                     End Sub))
@@ -154,7 +150,7 @@ Public Class ProyectosTests
                                                                                         d.cmdAgregar.PerformClick()
                                                                                     End Sub))
             .Cuando(Of EVNOBEX.frmSel_FuncionesProgramasSub)(Sub(d) d.BeginInvoke(Sub()
-                                                                                     Elegir(d.lstFunciones, d.lstFunciones._Valores, Valor("SELECT Id_Funcion FROM Cat_Funciones WHERE Funcion = 'FUNCION DE PRUEBA'"))
+                                                                                     Elegir(d.lstFunciones, d.lstFunciones._Valores, Escalar("SELECT Id_Funcion FROM Cat_Funciones WHERE Funcion = 'FUNCION DE PRUEBA'"))
                                                                                      d.lstProgramas.SelectedIndex = 0
                                                                                      d.txtSubprograma.Text = "SUBPROGRAMA DE PRUEBA"
                                                                                      d.Grid_Subprogramas.CurrentCell = d.Grid_Subprogramas.Rows(0).Cells("Subprograma")
@@ -183,10 +179,10 @@ Public Class ProyectosTests
                                                                              End Sub))
             .Cuando(Of EVNOBEX.frmProyectos_Partidas_Titulos)(Sub(d) d.BeginInvoke(Sub()
                                                                                       d.Grid_Fuentes.CurrentCell = d.Grid_Fuentes.Rows(0).Cells("Subfuente")
-                                                                                      Elegir(d.lstCapitulos, d.lstCapitulos._Valores, Valor("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '90000'"))
-                                                                                      Elegir(d.lstNivel_2, d.lstNivel_2._Valores, Valor("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '99000'"))
-                                                                                      Elegir(d.lstNivel_3, d.lstNivel_3._Valores, Valor("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '99900'"))
-                                                                                      Elegir(d.lstPartidas, d.lstPartidas._Valores, Valor("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '99990'"))
+                                                                                      Elegir(d.lstCapitulos, d.lstCapitulos._Valores, Escalar("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '90000'"))
+                                                                                      Elegir(d.lstNivel_2, d.lstNivel_2._Valores, Escalar("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '99000'"))
+                                                                                      Elegir(d.lstNivel_3, d.lstNivel_3._Valores, Escalar("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '99900'"))
+                                                                                      Elegir(d.lstPartidas, d.lstPartidas._Valores, Escalar("SELECT Id_Partida FROM Cat_Partidas WHERE Num_Partida = '99990'"))
                                                                                       d.cmdPartida_Guardar.PerformClick()
                                                                                   End Sub))
             .Cuando(Of EVNOBEX.frmProyectos_Partidas_Subfuentes)(Sub(d) d.BeginInvoke(Sub()
@@ -269,16 +265,16 @@ Public Class ProyectosTests
             Dim Id As String = Proyectos.txtId_Proyecto.Text
 
             Assert.Empty(P.Dialogos.Mensajes)
-            Assert.Equal(1000D, CDec(Valor("SELECT Aportacion FROM Proyectos_Subfuentes WHERE Id_Proyecto = " & Id)))
-            Assert.Equal(1000D, CDec(Valor("SELECT Costo FROM Proyectos WHERE Id_Proyecto = " & Id)))
-            Assert.Equal("OBJETIVO DE PRUEBA", Valor("SELECT Objetivo_Especifico FROM Proyectos_ObjetivosEspecificos WHERE Id_Proyecto = " & Id))
-            Assert.Equal("META DE PRUEBA", Valor("SELECT Meta FROM Proyectos_Metas WHERE Id_Proyecto = " & Id))
-            Assert.Equal("PIEZAS DE PRUEBA", Valor("SELECT Medida FROM Proyectos_Actividades WHERE Id_Proyecto = " & Id))
+            Assert.Equal(1000D, CDec(Escalar("SELECT Aportacion FROM Proyectos_Subfuentes WHERE Id_Proyecto = " & Id)))
+            Assert.Equal(1000D, CDec(Escalar("SELECT Costo FROM Proyectos WHERE Id_Proyecto = " & Id)))
+            Assert.Equal("OBJETIVO DE PRUEBA", Escalar("SELECT Objetivo_Especifico FROM Proyectos_ObjetivosEspecificos WHERE Id_Proyecto = " & Id))
+            Assert.Equal("META DE PRUEBA", Escalar("SELECT Meta FROM Proyectos_Metas WHERE Id_Proyecto = " & Id))
+            Assert.Equal("PIEZAS DE PRUEBA", Escalar("SELECT Medida FROM Proyectos_Actividades WHERE Id_Proyecto = " & Id))
             Dim Partida As DataRow = Consultar("SELECT p.*, c.Num_Partida FROM Proyectos_Partidas p JOIN Cat_Partidas c ON c.Id_Partida = p.Id_Partida WHERE p.Id_Proyecto = " & Id).Rows(0)
             Assert.Equal("99990", Partida("Num_Partida"))
             Assert.Equal(1000D, CDec(Partida("Costo")))
-            Assert.Equal(Valor("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'"), Partida("Id_Subfuente"))
-            Assert.Equal(1000D, CDec(Valor("SELECT Costo_Total FROM Proyectos_Memorias_Detalle WHERE Id_Proyecto = " & Id)))
+            Assert.Equal(Escalar("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'"), Partida("Id_Subfuente"))
+            Assert.Equal(1000D, CDec(Escalar("SELECT Costo_Total FROM Proyectos_Memorias_Detalle WHERE Id_Proyecto = " & Id)))
             ' The whole cost programmed: nothing left.
             Assert.Equal(0D, CDec(Proyectos.txtPor_Programar._Valor))
 
@@ -301,7 +297,7 @@ Public Class ProyectosTests
         Using P As New Programa
             Dim Proyectos As EVNOBEX.frmProyectos = Proyecto_Completo(P, Nombre & " REPORTES", 1000, 1000)
             Dim Id As String = Proyectos.txtId_Proyecto.Text, Numero As String = Proyectos.txtNum_Proyecto.Text
-            Dim Dependencia As Object = Valor("SELECT Id_Dependencia FROM Cat_Subdependencias WHERE Id_Subdependencia = " & Subdependencia)
+            Dim Dependencia As Object = Escalar("SELECT Id_Dependencia FROM Cat_Subdependencias WHERE Id_Subdependencia = " & Subdependencia)
             ' The project picked in frmSel_Dep_Sub_Proy by dependencia, subdependencia and row, then Imprimir.
             P.Dialogos.Cuando(Of EVNOBEX.frmSel_Dep_Sub_Proy)(Sub(d) d.BeginInvoke(Sub()
                                                                                       Elegir(d.lstDependencias, d.lstDependencias._Valores, Dependencia)
@@ -357,7 +353,7 @@ Public Class ProyectosTests
 
             Assert.Contains("*   Por programar", P.Dialogos.Mensajes.Last)
             Assert.False(Proyectos.chkPresupuestal.Checked)
-            Assert.Equal(0, CInt(Valor("SELECT COALESCE(Presupuestal, 0) FROM Proyectos WHERE Id_Proyecto = " & Proyectos.txtId_Proyecto.Text)))
+            Assert.Equal(0, CInt(Escalar("SELECT COALESCE(Presupuestal, 0) FROM Proyectos WHERE Id_Proyecto = " & Proyectos.txtId_Proyecto.Text)))
         End Using
     End Sub
 

@@ -1059,7 +1059,7 @@ Module mdlFunciones
         ''' This is a Structure, so calling _Agregar on a copy, such as an element read into a local
         ''' variable, does not change the original.
         ''' </summary>
-        Sub _Agregar(ByVal _Id_Campo As String, Optional ByVal _No_Campo_Ordenar As Integer = 0, Optional ByVal _Ordenar As Boolean = True, Optional ByVal _Exportar As Boolean = True, Optional ByVal _Imprimir As Boolean = True, Optional ByVal _Seleccionar As Boolean = True, Optional ByVal _Grid_Formato() As Data_Grid.struc_Estilo_Columna = Nothing)
+        Sub _Agregar(ByVal _Id_Campo As String, ByVal _No_Campo_Ordenar As Integer, ByVal _Ordenar As Boolean, ByVal _Exportar As Boolean, ByVal _Imprimir As Boolean, ByVal _Seleccionar As Boolean, Optional ByVal _Grid_Formato() As Data_Grid.struc_Estilo_Columna = Nothing)
             Me.vId_Campo = _Id_Campo
             Me.vNo_Campo_Ordenar = _No_Campo_Ordenar
             Me.vOrdenar = _Ordenar

@@ -10,72 +10,23 @@ Partial Public Class frmPresupuestos_Resumen
 
 #Region "Capitulo"
     Private Sub _Capitulo_Dependencias()
-        Dim Formulario As frmMensajes = New frmMensajes
-        Dim vRs_Auxiliar As DataTable
-        Dim Parametros() As Procedimientos.strucParametros
-        Dim Consulta As New Procedimientos
-
-        Formulario.lblMensaje.Text = "Obteniendo información..."
-        Formulario.Show()
-        Application.DoEvents()
-
-        Grid_Registros.DataSource = Nothing
-        vRs_Registros = New DataTable
-
-        ' As in _Mes_Dependencias: only the chosen dependencias, or all of them in one call with zeros.
-        vRs_Dependencias.DefaultView.RowFilter = "OK=True"
-        If vRs_Dependencias.DefaultView.Count = 0 Then
-            ReDim Parametros(1)
-            Parametros(0).Agregar_Parametros("@Ciclo", 0)
-            Parametros(1).Agregar_Parametros("@Id_Dependencia", 0)
-
-            Consulta._Obtener_Datos(vRs_Registros, _Conexion, "_ResumenPresupuestal_xCapitulo_xIdDependencia", Parametros, True)
-            If Consulta._Exito = -1 Then MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
-        Else
-            vRs_Auxiliar = New DataTable
-            For Indice As Integer = 0 To vRs_Dependencias.DefaultView.Count - 1
-                Formulario.lblMensaje.Text = "Obteniendo dependencias..." & vbNewLine & vbNewLine & Indice + 1 & " / " & vRs_Dependencias.DefaultView.Count
-                Application.DoEvents()
-
-                vRs_Auxiliar = New DataTable
-                ReDim Parametros(1)
-                Parametros(0).Agregar_Parametros("@Ciclo", mdiPrincipal.tsCiclo.Tag)
-                Parametros(1).Agregar_Parametros("@Id_Dependencia", vRs_Dependencias.DefaultView(Indice).Item("Id_Dependencia"))
-
-                Consulta._Obtener_Datos(vRs_Auxiliar, _Conexion, "_ResumenPresupuestal_xCapitulo_xIdDependencia", Parametros, True)
-                If Consulta._Exito = -1 Then
-                    MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
-                Else
-                    vRs_Registros.Merge(vRs_Auxiliar)
-                End If
-            Next
-            vRs_Registros.AcceptChanges()
-
-            vRs_Auxiliar.Dispose()
-            vRs_Auxiliar = Nothing
-        End If
-
-        Formulario.lblMensaje.Text = "Configurando vista previa..."
-        Application.DoEvents()
-
-        Grid_Registros.DataSource = vRs_Registros
-        Erase Parametros
-        Consulta = Nothing
-
-        _Estilo_Capitulos("Dependencia", "Dependencia")
-
-        Formulario.Close()
-        Formulario.Dispose()
-        Formulario = Nothing
-
-        lblRegistros.Text = vRs_Registros.Rows.Count & " registros"
+        _Capitulo_xId(vRs_Dependencias, "Dependencia")
     End Sub
 
     Private Sub _Capitulo_Subdependencias()
+        _Capitulo_xId(vRs_Subdependencias, "Subdependencia")
+    End Sub
+
+    ''' <summary>
+    ''' The chapter summary of the chosen dependencias or subdependencias (Nivel names which), one call
+    ''' each; as in _Mes_Dependencias, all of them in one call with zeros when none is chosen.
+    ''' </summary>
+    Private Sub _Capitulo_xId(ByVal vRs_Elegidos As DataTable, ByVal Nivel As String)
         Dim Formulario As frmMensajes = New frmMensajes
         Dim vRs_Auxiliar As DataTable
         Dim Parametros() As Procedimientos.strucParametros
         Dim Consulta As New Procedimientos
+        Dim Procedimiento As String = "_ResumenPresupuestal_xCapitulo_xId" & Nivel
 
         Formulario.lblMensaje.Text = "Obteniendo información..."
         Formulario.Show()
@@ -84,26 +35,26 @@ Partial Public Class frmPresupuestos_Resumen
         Grid_Registros.DataSource = Nothing
         vRs_Registros = New DataTable
 
-        vRs_Subdependencias.DefaultView.RowFilter = "OK=True"
-        If vRs_Subdependencias.DefaultView.Count = 0 Then
+        vRs_Elegidos.DefaultView.RowFilter = "OK=True"
+        If vRs_Elegidos.DefaultView.Count = 0 Then
             ReDim Parametros(1)
             Parametros(0).Agregar_Parametros("@Ciclo", 0)
-            Parametros(1).Agregar_Parametros("@Id_Subdependencia", 0)
+            Parametros(1).Agregar_Parametros("@Id_" & Nivel, 0)
 
-            Consulta._Obtener_Datos(vRs_Registros, _Conexion, "_ResumenPresupuestal_xCapitulo_xIdSubdependencia", Parametros, True)
+            Consulta._Obtener_Datos(vRs_Registros, _Conexion, Procedimiento, Parametros, True)
             If Consulta._Exito = -1 Then MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
         Else
             vRs_Auxiliar = New DataTable
-            For Indice As Integer = 0 To vRs_Subdependencias.DefaultView.Count - 1
-                Formulario.lblMensaje.Text = "Obteniendo subdependencias..." & vbNewLine & vbNewLine & Indice + 1 & " / " & vRs_Subdependencias.DefaultView.Count
+            For Indice As Integer = 0 To vRs_Elegidos.DefaultView.Count - 1
+                Formulario.lblMensaje.Text = "Obteniendo " & Nivel.ToLower & "s..." & vbNewLine & vbNewLine & Indice + 1 & " / " & vRs_Elegidos.DefaultView.Count
                 Application.DoEvents()
 
                 vRs_Auxiliar = New DataTable
                 ReDim Parametros(1)
                 Parametros(0).Agregar_Parametros("@Ciclo", mdiPrincipal.tsCiclo.Tag)
-                Parametros(1).Agregar_Parametros("@Id_Subdependencia", vRs_Subdependencias.DefaultView(Indice).Item("Id_Subdependencia"))
+                Parametros(1).Agregar_Parametros("@Id_" & Nivel, vRs_Elegidos.DefaultView(Indice).Item("Id_" & Nivel))
 
-                Consulta._Obtener_Datos(vRs_Auxiliar, _Conexion, "_ResumenPresupuestal_xCapitulo_xIdSubdependencia", Parametros, True)
+                Consulta._Obtener_Datos(vRs_Auxiliar, _Conexion, Procedimiento, Parametros, True)
                 If Consulta._Exito = -1 Then
                     MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                 Else
@@ -123,7 +74,7 @@ Partial Public Class frmPresupuestos_Resumen
         Erase Parametros
         Consulta = Nothing
 
-        _Estilo_Capitulos("Subdependencia", "Subdependencia")
+        _Estilo_Capitulos(Nivel, Nivel)
 
         Formulario.Close()
         Formulario.Dispose()

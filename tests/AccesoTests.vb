@@ -134,6 +134,9 @@ Public Class AccesoTests
 
     <Fact>
     Public Sub El_Respaldo_Escribe_El_Archivo_En_La_Carpeta_Respaldo()
+        ' The folder ships with the program's build output (copied beside the tests); the test
+        ' host, whose folder is Application.StartupPath here, gets its own below.
+        Assert.True(IO.Directory.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Respaldo")))
         Dim Carpeta As String = IO.Path.Combine(Application.StartupPath, "Respaldo")
         If IO.Directory.Exists(Carpeta) Then IO.Directory.Delete(Carpeta, True)
         Try

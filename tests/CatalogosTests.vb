@@ -236,6 +236,22 @@ Partial Public Class CatalogosTests
                 P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
                 Pulsar(P.Principal.tbR_Eliminar)
                 Assert.Equal({"¿Desea eliminar este registro?", "Registro eliminado"}, P.Dialogos.Mensajes)
+
+                ' Import from an .xls: there is no Jet provider here, so the code's own message. The
+                ' half-built connection's finalizer throws later under Mono; the test host outlives
+                ' that by its own config, the program by the same setting in its own.
+                Dim Libro As String = IO.Path.Combine(IO.Path.GetTempPath(), "colonias.xls")
+                IO.File.WriteAllText(Libro, "")
+                P.Dialogos.Cuando(Of Form)(Sub(Dialogo)
+                                               If Dialogo.Text <> "Importar Colonias" Then Return
+                                               For Each c As Control In Dialogo.Controls
+                                                   If TypeOf c Is ComboBox AndAlso c.Text = "" Then c.Text = Libro
+                                               Next
+                                               Dialogo.AcceptButton.PerformClick()
+                                           End Sub)
+                F.cmdImportar.PerformClick()
+                Assert.StartsWith("Error al abrir el Archivo de Excel", P.Dialogos.Mensajes(2))
+                Assert.Contains("<legacyUnhandledExceptionPolicy enabled=""1"" />", IO.File.ReadAllText(GetType(EVNOBEX.frmCat_Colonias).Assembly.Location & ".config"))
                 Assert.Equal(1L, CLng(Escalar("SELECT COUNT(*) FROM Cat_Colonias WHERE Colonia LIKE 'COLONIA DE PRUEBA%'")))
             End Using
         Finally

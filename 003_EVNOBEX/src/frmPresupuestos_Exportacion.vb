@@ -94,8 +94,9 @@ Public Class frmPresupuestos_Exportacion
 
     Private Sub cmdBorrar_Seleccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBorrar_Seleccion.Click
         If MsgBox("¿Desea borrar la selección de proyectos?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Me.Text) = MsgBoxResult.Yes Then
-            ' Only the rows visible under the current filter are unmarked.
-            For vCont As Integer = 0 To Me.Grid_Proyectos.Rows.Count - 1
+            ' Only the rows visible under the current filter are unmarked, from the last up, since
+            ' under "Ver seleccionados" each unmarked row leaves the grid.
+            For vCont As Integer = Me.Grid_Proyectos.Rows.Count - 1 To 0 Step -1
                 Me.Grid_Proyectos.Rows(vCont).Cells("OK").Value = False
             Next
             Me.vRs_Proyectos.AcceptChanges()

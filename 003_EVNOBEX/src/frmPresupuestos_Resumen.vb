@@ -16,6 +16,8 @@ Partial Public Class frmPresupuestos_Resumen
 
         gbPresentacion.Visible = False
         gbDetalle.Visible = False
+        ' The grouping options read vRs_Registros, which no query has filled yet here.
+        If IsNothing(vRs_Registros) Then vRs_Registros = New DataTable
         gbAgrupacion.Enabled = True
     End Sub
 
@@ -61,8 +63,8 @@ Partial Public Class frmPresupuestos_Resumen
             rbProyecto.Enabled = False
 
 
-            ' vRs_Registros must already hold a table here, since it is only created by the query
-            ' routines. Clearing it empties the grid while the selection dialog is open.
+            ' vRs_Registros holds a table from the query routines or _Configurar_Control_Proyectos.
+            ' Clearing it empties the grid while the selection dialog is open.
             If vRs_Registros.Rows.Count > 0 Then
                 vRs_Registros.Rows.Clear()
             End If

@@ -230,7 +230,8 @@ Public Class frmPresupuestos_Resumen_Agrupar
 
     Private Sub cmdBorrar_Seleccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBorrar_Seleccion.Click
         If MsgBox("¿Desea borrar la selección de registros?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Me.Text) = MsgBoxResult.Yes Then
-            For i = 0 To Grid_Proyectos.Rows.Count - 1
+            ' From the last row up: under "Ver seleccionados" each unticked row leaves the grid.
+            For i = Grid_Proyectos.Rows.Count - 1 To 0 Step -1
                 Grid_Proyectos.Rows.Item(i).Cells("OK").Value = False
             Next
             CType(Grid_Proyectos.DataSource, DataTable).AcceptChanges()

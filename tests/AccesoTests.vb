@@ -220,7 +220,10 @@ Public Class AccesoTests
 
     <Fact>
     Public Sub Usuarios_Lista_Alta_Busqueda_Modificacion_Y_Baja_Desde_La_Barra()
-        Ejecutar("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131;" &
+        ' A dependencia with the subdependencia's id: the user shows the subdependencia chosen, not it.
+        Ejecutar("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131; DELETE FROM Cat_Dependencias WHERE Id_Dependencia = 9131;" &
+            "INSERT INTO Cat_Dependencias (Id_DES_EDU, Id_Dependencia, Num_Dependencia, Dependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
+            "VALUES (1, 9131, '9131', 'DEPENDENCIA DEL MISMO ID', '', '', '', '', '', '', '', '9131', '001');" &
             "INSERT INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " &
             "VALUES (1, 9131, '9131', 'SUBDEPENDENCIA DE USUARIOS', '', '', '', '', '', '', '', '9131', '001')")
         Dim Usuarios As Integer = CInt(Escalar("SELECT COUNT(*) FROM Cat_Usuarios"))
@@ -272,6 +275,7 @@ Public Class AccesoTests
                 Assert.Equal("9131", CStr(Escalar("SELECT Id_Dependencia FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'")))
                 Assert.Equal(New NorveLor.Utilerias()._Encriptar_Texto("clave", "NUEVOUSR"), Escalar("SELECT Pass FROM Cat_Usuarios WHERE Id_Usuario = '" & Id & "'"))
                 Assert.Equal(Id, Forma.txtId_Usuario.Text)
+                Assert.Equal("SUBDEPENDENCIA DE USUARIOS", Forma.cboDependencias.Text)
                 Assert.Equal(Usuarios + 1 & " registros", Forma.tsNo_Registros.Text)
 
                 P.Principal.tbR_Inicial.PerformClick()
@@ -291,6 +295,7 @@ Public Class AccesoTests
                 Assert.Single(P.Dialogos.Reportes)
                 Assert.Equal(1, P.Dialogos.Reportes(0).Datos.Rows.Count)
                 Assert.Equal("NUEVOUSR", P.Dialogos.Reportes(0).Datos.Rows(0)("Nick"))
+                Assert.Equal("SUBDEPENDENCIA DE USUARIOS", P.Dialogos.Reportes(0).Datos.Rows(0)("Dependencia"))
 
                 P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
                 P.Principal.tbR_Eliminar.PerformClick()
@@ -299,7 +304,7 @@ Public Class AccesoTests
                 Assert.Equal(Usuarios & " registros", Forma.tsNo_Registros.Text)
             End Using
         Finally
-            Ejecutar("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131")
+            Ejecutar("DELETE FROM Cat_Usuarios WHERE Nick = 'NUEVOUSR'; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9131; DELETE FROM Cat_Dependencias WHERE Id_Dependencia = 9131")
         End Try
     End Sub
 

@@ -56,6 +56,7 @@ Public Class ConfiguracionTests
                 Dim Listas As New Queue(Of Action(Of EVNOBEX.frmBusquedas_Combos))
                 Listas.Enqueue(Sub(Lista)
                                    Lista.txtBuscar.Text = "registrado" & Marca
+                                   Lista.cmdExportar.PerformClick()
                                    Lista.cmdAceptar.PerformClick()
                                End Sub)
                 Listas.Enqueue(Sub(Lista)
@@ -86,6 +87,8 @@ Public Class ConfiguracionTests
                     Correos.Add(CStr(Fila.Cells("Correo").Value))
                 Next
                 Assert.Equal({"nuevo" & Marca & "@correo.mx", "registrado" & Marca & "@correo.mx"}, Correos)
+                ' The list's Exportar wrote the address shown to Excel's CSV.
+                Assert.Equal({"Correo", "registrado" & Marca & "@correo.mx"}, IO.File.ReadAllLines(IO.Path.Combine(IO.Path.GetTempPath(), "Lista de correos.csv")).Take(2))
             End Using
             Assert.Equal(2, CInt(Escalar("SELECT COUNT(*) FROM CorreosAsuntos_Detalle d JOIN CorreosAsuntos a ON a.Id_Asunto = d.Id_Asunto WHERE a.Asunto = '" & Asunto & "'")))
         Finally

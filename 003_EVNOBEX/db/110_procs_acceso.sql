@@ -70,12 +70,12 @@ CREATE PROCEDURE _Cat_Tipos_Usuarios()
     SELECT Id_Tipo_Usuario, Tipo_Usuario, Descripcion, Modifico FROM vsCat_Tipos_Usuarios ORDER BY Id_Tipo_Usuario //
 
 -- frmCat_Usuarios lists and edits the users with this one. Its cmdDependencias gives a user the
--- Id_Subdependencia chosen from _Cat_SubDependencias, while the first access (mdiPrincipal) gives one
--- an Id_Dependencia: Dependencia names whichever the user's id is, so the combo shows it again.
+-- Id_Subdependencia chosen from _Cat_SubDependencias: Dependencia names that subdependencia (the
+-- dependencia of that id only where no subdependencia has it), so the combo shows it again.
 DROP PROCEDURE IF EXISTS _Cat_Usuarios //
 CREATE PROCEDURE _Cat_Usuarios()
     SELECT u.Id_Usuario, u.Clave_Usuario, u.Nombre, u.Paterno, u.Materno, u.Iniciales, u.Tipo_Usuario, u.Nick, u.Pass,
-           u.Id_Dependencia, IFNULL(u.Dependencia, s.Subdependencia) AS Dependencia, u.Fecha_Ingreso, u.Fecha_Baja,
+           u.Id_Dependencia, IFNULL(s.Subdependencia, u.Dependencia) AS Dependencia, u.Fecha_Ingreso, u.Fecha_Baja,
            u.Estatus, u.Foto, u.Modifico
     FROM vsCat_Usuarios u LEFT JOIN Cat_Subdependencias s ON s.Id_Subdependencia = u.Id_Dependencia
     ORDER BY u.Id_Usuario //

@@ -58,6 +58,7 @@ Public Class frmBusquedas_Combos
             Dim _Columna As New DataGridViewTextBoxColumn
             _Columna.Name = vColumnas(i)
             _Columna.DataPropertyName = vColumnas(i)
+            If vRs_Datos.Columns.Contains(vColumnas(i)) Then _Columna.ValueType = vRs_Datos.Columns(vColumnas(i)).DataType
             _Columna.HeaderText = vEncabezados(i)
             _Columna.Visible = (vEncabezados(i) <> "")
             _Columna.Width = _Ancho_Columna

@@ -255,6 +255,33 @@ Public Class ProyectosTests
             ' Back to browsing, on the saved project.
             Assert.Equal(CStr(Fila("Id_Proyecto")), Proyectos.txtId_Proyecto.Text)
             Assert.Equal(Fila("Num_Proyecto"), Proyectos.txtNum_Proyecto.Text)
+
+            ' Its funding: the same source twice is refused and nothing is saved; removing the
+            ' second ("−", Yes) saves the first alone; removing that too saves none.
+            Dim Aportaciones As New Queue(Of String)({"30000", "100"})
+            P.Dialogos.Cuando(Of EVNOBEX.frmProyectos_Fuentes)(Sub(d) d.BeginInvoke(Sub()
+                                                                                       Elegir(d.lstFuentes, d.lstFuentes._Valores, Escalar("SELECT Id_Fuente FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA'"))
+                                                                                       Elegir(d.lstSubfuente, d.lstSubfuente._Valores, Escalar("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'"))
+                                                                                       d.txtAportacion.Text = Aportaciones.Dequeue
+                                                                                       d.cmdAgregar.PerformClick()
+                                                                                   End Sub))
+            Dim Fuentes As Func(Of String) = Function() CStr(Escalar("SELECT CONCAT(COUNT(s.Id_Subfuente), ' ', COALESCE(SUM(s.Aportacion), 0), ' ', MAX(p.Costo)) FROM Proyectos p LEFT JOIN Proyectos_Subfuentes s ON s.Id_Proyecto = p.Id_Proyecto WHERE p.Id_Proyecto = " & Fila("Id_Proyecto")))
+            P.Principal.tbR_Modificar.PerformClick()
+            Proyectos.cmdSubfuente_Agregar.PerformClick()
+            Proyectos.cmdSubfuente_Agregar.PerformClick()
+            P.Principal.tbR_Guardar.PerformClick()
+            Assert.Contains("Duplicate entry", P.Dialogos.Mensajes.Single)
+            Assert.Equal("0 0.00 0.00", Fuentes())
+            Proyectos.Grid_Subfuentes.CurrentCell = Proyectos.Grid_Subfuentes.Rows(1).Cells("Subfuente")
+            P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+            Proyectos.cmdSubfuente_Eliminar.PerformClick()
+            P.Principal.tbR_Guardar.PerformClick()
+            Assert.Equal("1 30000.00 30000.00", Fuentes())
+            P.Principal.tbR_Modificar.PerformClick()
+            P.Dialogos.Respuestas.Enqueue(DialogResult.Yes)
+            Proyectos.cmdSubfuente_Eliminar.PerformClick()
+            P.Principal.tbR_Guardar.PerformClick()
+            Assert.Equal("0 0.00 0.00", Fuentes())
         End Using
     End Sub
 

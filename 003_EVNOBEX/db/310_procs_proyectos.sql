@@ -169,6 +169,8 @@ BEGIN
             CAST(NULLIF(NULLIF(p_Id_Proyecto_Anterior, ''), '0') AS INT), p_Modifico);
 END$$
 
+-- The form saves its funding grid again after the header, in the same transaction, so the header
+-- clears the project's funding first.
 DROP PROCEDURE IF EXISTS `_Proyectos_Modificar`$$
 CREATE PROCEDURE `_Proyectos_Modificar`(
     IN p_Id_Gestion INT, IN p_Id_Proyecto VARCHAR(20), IN p_Num_Proyecto VARCHAR(20), IN p_Clave_Presupuestal VARCHAR(15),
@@ -194,6 +196,7 @@ BEGIN
            Metodologia = COALESCE(p_Metodologia, ''), Observaciones = COALESCE(p_Observaciones, ''), Estatus = p_Estatus,
            Id_Proyecto_Anterior = CAST(NULLIF(NULLIF(p_Id_Proyecto_Anterior, ''), '0') AS INT), Modifico = p_Modifico
      WHERE Id_Proyecto = CAST(p_Id_Proyecto AS INT);
+    DELETE FROM Proyectos_Subfuentes WHERE Id_Proyecto = CAST(p_Id_Proyecto AS INT);
 END$$
 
 -- Deleting keeps the project: it leaves the lists and waits in _Proyectos_Eliminados.
@@ -379,14 +382,14 @@ BEGIN
       FROM vsProyectos_Subfuentes WHERE Id_Proyecto = p_Id_Proyecto AND Id_Subfuente = p_Id_Subfuente;
 END$$
 
--- One row of the funding grid (every column of it). A row already there takes the new contribution.
+-- One row of the funding grid (every column of it). A source repeated in the grid breaks the key:
+-- the form then does not commit.
 DROP PROCEDURE IF EXISTS `_Proyectos_Subfuentes_Guardar`$$
 CREATE PROCEDURE `_Proyectos_Subfuentes_Guardar`(IN p_Id_Proyecto INT, IN p_Id_Subfuente INT, IN p_Num_Subfuente VARCHAR(20),
     IN p_Subfuente VARCHAR(200), IN p_Aportacion DECIMAL(18,2), IN p_Modifico VARCHAR(3))
 BEGIN
     INSERT INTO Proyectos_Subfuentes (Id_Proyecto, Id_Subfuente, Aportacion, Modifico)
-    VALUES (p_Id_Proyecto, p_Id_Subfuente, COALESCE(p_Aportacion, 0), p_Modifico)
-        ON DUPLICATE KEY UPDATE Aportacion = VALUES(Aportacion), Modifico = VALUES(Modifico);
+    VALUES (p_Id_Proyecto, p_Id_Subfuente, COALESCE(p_Aportacion, 0), p_Modifico);
 END$$
 
 -- A new contribution; the project's cost becomes the sum of its contributions.

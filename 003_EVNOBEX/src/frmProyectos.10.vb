@@ -450,8 +450,8 @@ Partial Public Class frmProyectos
                                "Modifique la relación con las partidas antes de eliminar esta subfuente de financiamiento",
                                MsgBoxStyle.Information + MsgBoxStyle.OkOnly, Me.Text)
                     Else
-                        Me.Grid_Subfuentes.Rows.RemoveAt(Me.Grid_Subfuentes.CurrentRow.Index)
-                        ' Accepting right after the grid removal makes the removal final in the
+                        CType(Me.Grid_Subfuentes.CurrentRow.DataBoundItem, DataRowView).Delete()
+                        ' Accepting right after the deletion makes the removal final in the
                         ' table, so no Deleted row is left behind.
                         Me.vRs_Subfuentes.AcceptChanges()
                         ' SUM over an empty table yields DBNull, so the cost is set to 0

@@ -198,7 +198,7 @@ Public Class ProyectosTests
                                                                                       d.cmdAccion.PerformClick()
                                                                                   End Sub))
             .Cuando(Of EVNOBEX.frmProyectos_Partidas_Resumen)(Sub(d) d.BeginInvoke(Sub()
-                                                                                      d.Grid_Partidas.CurrentCell = d.Grid_Partidas.Rows(0).Cells("Partida")
+                                                                                      If d.Grid_Partidas.Rows.Count > 0 Then d.Grid_Partidas.CurrentCell = d.Grid_Partidas.Rows(0).Cells("Partida")
                                                                                       d.cmdMemoria_Detalle_Agregar.PerformClick()
                                                                                       d.cmdCerrar.PerformClick()
                                                                                   End Sub))
@@ -278,16 +278,19 @@ Public Class ProyectosTests
             ' The whole cost programmed: nothing left.
             Assert.Equal(0D, CDec(Proyectos.txtPor_Programar._Valor))
 
-            ' Follow-up (tbSeguimiento_Evaluacion) shows the project's schedule.
+            ' Follow-up (tbSeguimiento_Evaluacion) shows the project's schedule; its Resumen de partidas
+            ' shows the project's budget line, to which a memory is added as in the project's own summary.
             Dim Objetivos As Integer = -1, Costo As Decimal = -1
             P.Dialogos.Cuando(Of EVNOBEX.frmProyectos_Cronograma)(Sub(d) d.BeginInvoke(Sub()
                                                                                           Objetivos = d.Grid_ObjetivosEspecificos.Rows.Count
                                                                                           Costo = CDec(d.txtCosto_Total._Valor)
+                                                                                          d.cmdPartidas_Resumen.PerformClick()
                                                                                           d.cmdCerrar.PerformClick()
                                                                                       End Sub))
             P.Principal.tbSeguimiento_Evaluacion.PerformClick()
             Assert.Equal(1, Objetivos)
             Assert.Equal(1000D, Costo)
+            Assert.Equal(2, CInt(Escalar("SELECT COUNT(*) FROM Proyectos_Memorias_Detalle WHERE Id_Proyecto = " & Id)))
         End Using
     End Sub
 
@@ -336,6 +339,20 @@ Public Class ProyectosTests
                 For Each Menu As ToolStripMenuItem In {.mnuRPT_Concentrado_DepenFinanProy, .mnuRPT_Concentrado_FinanDepenProy}
                     Assert.Equal(1000D, CDec(Fila(Menu, 0)("Aportacion")))
                     Assert.Equal(1000D, CDec(Fila(Menu, 0)("Sum_Costo")))
+                Next
+                ' A second source with a budget line of 500 of its own: each source's row of the
+                ' concentrated reports carries that source's programmed amount.
+                For Each Sql As String In {
+                    "INSERT INTO Cat_Subfuentes (Id_Fuente, Num_Subfuente, Subfuente, Modifico) SELECT Id_Fuente, '99002', 'SUBFUENTE DE PRUEBA DOS', '001' FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA' AND NOT EXISTS (SELECT 1 FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA DOS')",
+                    "INSERT INTO Proyectos_Subfuentes (Id_Proyecto, Id_Subfuente, Aportacion, Modifico) SELECT " & Id & ", Id_Subfuente, 500, '001' FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA DOS'",
+                    "INSERT INTO Proyectos_Partidas (Id_Proyecto, Id_Objetivo_Especifico, Id_Meta, Id_Actividad, Id_Partida, Id_Subfuente, Costo, Modifico) SELECT pp.Id_Proyecto, pp.Id_Objetivo_Especifico, pp.Id_Meta, pp.Id_Actividad, c.Id_Partida, s.Id_Subfuente, 500, '001' " &
+                        "FROM Proyectos_Partidas pp, Cat_Partidas c, Cat_Subfuentes s WHERE pp.Id_Proyecto = " & Id & " AND c.Num_Partida = '99900' AND s.Subfuente = 'SUBFUENTE DE PRUEBA DOS'"}
+                    BaseDatos.Ejecutar(Sql)
+                Next
+                For Each Menu As ToolStripMenuItem In {.mnuRPT_Concentrado_DepenFinanProy, .mnuRPT_Concentrado_FinanDepenProy}
+                    Menu.PerformClick()
+                    Application.DoEvents()
+                    Assert.Equal({1000D, 500D}, P.Dialogos.Reportes.Last.Datos.Select("Id_Proyecto = " & Id, "Aportacion DESC").Select(Function(r) CDec(r("Sum_Costo"))))
                 Next
             End With
         End Using

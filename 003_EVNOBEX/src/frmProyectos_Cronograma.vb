@@ -764,9 +764,10 @@ Public Class frmProyectos_Cronograma
     End Sub
 
     Private Sub cmdPartidas_Resumen_Click(sender As System.Object, e As System.EventArgs) Handles cmdPartidas_Resumen.Click
-        ' The summary opens as a modal dialog and receives only the project label text. The label
+        ' The summary opens as a modal dialog for this form's project, months and cost. The label
         ' is copied even though it is hidden on this form.
         Dim frm_Pr As New frmProyectos_Partidas_Resumen
+        frm_Pr._Configurar(vId_Proyecto, vMes_Inicial, vMes_Final, txtCosto_Total._Valor, False, False)
         frm_Pr.lblProyecto.Text = lblProyecto.Text
         frm_Pr.ShowDialog()
         frm_Pr.Close()

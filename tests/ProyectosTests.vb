@@ -117,6 +117,16 @@ Public Class ProyectosTests
         Return Proyectos
     End Function
 
+    ''' <summary>Answers frmProyectos_Fuentes with the test's source and the next contribution.</summary>
+    Private Shared Function Fuente_De_Prueba(ByVal Aportacion As Func(Of String)) As Action(Of EVNOBEX.frmProyectos_Fuentes)
+        Return Sub(d) d.BeginInvoke(Sub()
+                                        Elegir(d.lstFuentes, d.lstFuentes._Valores, Escalar("SELECT Id_Fuente FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA'"))
+                                        Elegir(d.lstSubfuente, d.lstSubfuente._Valores, Escalar("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'"))
+                                        d.txtAportacion.Text = Aportacion()
+                                        d.cmdAgregar.PerformClick()
+                                    End Sub)
+    End Function
+
     ''' <summary>
     ''' A saved project filled through its sub-forms as a user does: its funding (frmProyectos_Fuentes,
     ''' Aportacion), its alignment (frmProyectos_PA_2010, _PDI_2018_Objetivos, _PDI_2018_Politicas), an objective of a program (frmSel_FuncionesProgramasSub), a goal, an activity with its unit (frmProyectos_Medidas), a budget
@@ -125,15 +135,9 @@ Public Class ProyectosTests
     ''' (frmProyectos_Partidas_Resumen -> frmProyectos_Memorias_Detalle).
     ''' </summary>
     Private Shared Function Proyecto_Completo(ByVal P As Programa, ByVal Proyecto As String, ByVal Aportacion As Integer, ByVal Mensual As Integer) As EVNOBEX.frmProyectos
-        Dim Subfuente As Object = Escalar("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'")
         Dim Proyectos As EVNOBEX.frmProyectos = Guardado(P, Proyecto)
         With P.Dialogos
-            .Cuando(Of EVNOBEX.frmProyectos_Fuentes)(Sub(d) d.BeginInvoke(Sub()
-                                                                             Elegir(d.lstFuentes, d.lstFuentes._Valores, Escalar("SELECT Id_Fuente FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA'"))
-                                                                             Elegir(d.lstSubfuente, d.lstSubfuente._Valores, Subfuente)
-                                                                             d.txtAportacion.Text = CStr(Aportacion)
-                                                                             d.cmdAgregar.PerformClick()
-                                                                         End Sub))
+            .Cuando(Fuente_De_Prueba(Function() CStr(Aportacion)))
             .Cuando(Of EVNOBEX.frmProyectos_PA_2010)(Sub(d) d.BeginInvoke(Sub()
                                                                              Elegir(d.lstProgramas, d.lstProgramas._Valores, 99)
                                                                              Elegir(d.lstSubprogramas, d.lstSubprogramas._Valores, "99")
@@ -259,12 +263,7 @@ Public Class ProyectosTests
             ' Its funding: the same source twice is refused and nothing is saved; removing the
             ' second ("−", Yes) saves the first alone; removing that too saves none.
             Dim Aportaciones As New Queue(Of String)({"30000", "100"})
-            P.Dialogos.Cuando(Of EVNOBEX.frmProyectos_Fuentes)(Sub(d) d.BeginInvoke(Sub()
-                                                                                       Elegir(d.lstFuentes, d.lstFuentes._Valores, Escalar("SELECT Id_Fuente FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA'"))
-                                                                                       Elegir(d.lstSubfuente, d.lstSubfuente._Valores, Escalar("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'"))
-                                                                                       d.txtAportacion.Text = Aportaciones.Dequeue
-                                                                                       d.cmdAgregar.PerformClick()
-                                                                                   End Sub))
+            P.Dialogos.Cuando(Fuente_De_Prueba(AddressOf Aportaciones.Dequeue))
             Dim Fuentes As Func(Of String) = Function() CStr(Escalar("SELECT CONCAT(COUNT(s.Id_Subfuente), ' ', COALESCE(SUM(s.Aportacion), 0), ' ', MAX(p.Costo)) FROM Proyectos p LEFT JOIN Proyectos_Subfuentes s ON s.Id_Proyecto = p.Id_Proyecto WHERE p.Id_Proyecto = " & Fila("Id_Proyecto")))
             P.Principal.tbR_Modificar.PerformClick()
             Proyectos.cmdSubfuente_Agregar.PerformClick()

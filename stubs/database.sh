@@ -70,6 +70,10 @@ skip-log-bin
 # SQL Server keeps idle connections open and takes large values.
 wait_timeout=31536000
 max_allowed_packet=256M
+# SQL Server compares a text column with a number as numbers; MariaDB's MIN/MAX shortcut through
+# a key's implicit primary-key suffix looks the number up as text instead, so frmProyectos' "max(id_proyecto)
+# ... where Modifico=1" missed '001' on the FK_Proyectos_Cat_Usuarios key. Without that suffix it scans.
+optimizer_switch=extended_keys=off
 user=$(id -un)
 CNF
   if [ ! -d "$BASE/data/mysql" ]; then

@@ -24,6 +24,7 @@ Public Class ProyectosTests
             For Each Sql As String In {
                 "INSERT INTO Cat_Fuentes (Num_Fuente, Fuente, Tipo, Modifico) SELECT '99', 'FUENTE DE PRUEBA', 'FED', '001' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA')",
                 "INSERT INTO Cat_Subfuentes (Id_Fuente, Num_Subfuente, Subfuente, Modifico) SELECT Id_Fuente, '99001', 'SUBFUENTE DE PRUEBA', '001' FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA' AND NOT EXISTS (SELECT 1 FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA')",
+                "INSERT INTO Cat_Subfuentes (Id_Fuente, Num_Subfuente, Subfuente, Modifico) SELECT Id_Fuente, '99002', 'SUBFUENTE DE PRUEBA DOS', '001' FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA' AND NOT EXISTS (SELECT 1 FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA DOS')",
                 "INSERT IGNORE INTO Cat_Partidas (Num_Partida, Partida, Nivel, Activo, Modifico) VALUES ('90000', 'CAPITULO DE PRUEBA', 1, 1, '001'), ('99000', 'CONCEPTO DE PRUEBA', 2, 1, '001'), ('99900', 'GENERICA DE PRUEBA', 3, 1, '001'), ('99990', 'PARTIDA DE PRUEBA', 4, 1, '001')",
                 "INSERT IGNORE INTO Cat_Subfuentes_Partidas (Id_Subfuente, Id_Partida, Modifico) SELECT s.Id_Subfuente, p.Id_Partida, '001' FROM Cat_Subfuentes s, Cat_Partidas p WHERE s.Subfuente = 'SUBFUENTE DE PRUEBA' AND p.Num_Partida IN ('90000', '99000')",
                 "INSERT IGNORE INTO cat_indicadores (id_indicador, descripcion) VALUES (9901, 'INDICADOR DE PRUEBA')",
@@ -117,11 +118,11 @@ Public Class ProyectosTests
         Return Proyectos
     End Function
 
-    ''' <summary>Answers frmProyectos_Fuentes with the test's source and the next contribution.</summary>
-    Private Shared Function Fuente_De_Prueba(ByVal Aportacion As Func(Of String)) As Action(Of EVNOBEX.frmProyectos_Fuentes)
+    ''' <summary>Answers frmProyectos_Fuentes with the test's source, the next subsource (the first one when none is given) and the next contribution.</summary>
+    Private Shared Function Fuente_De_Prueba(ByVal Aportacion As Func(Of String), Optional ByVal Subfuente As Func(Of String) = Nothing) As Action(Of EVNOBEX.frmProyectos_Fuentes)
         Return Sub(d) d.BeginInvoke(Sub()
                                         Elegir(d.lstFuentes, d.lstFuentes._Valores, Escalar("SELECT Id_Fuente FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA'"))
-                                        Elegir(d.lstSubfuente, d.lstSubfuente._Valores, Escalar("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA'"))
+                                        Elegir(d.lstSubfuente, d.lstSubfuente._Valores, Escalar("SELECT Id_Subfuente FROM Cat_Subfuentes WHERE Subfuente = '" & If(Subfuente Is Nothing, "SUBFUENTE DE PRUEBA", Subfuente()) & "'"))
                                         d.txtAportacion.Text = Aportacion()
                                         d.cmdAgregar.PerformClick()
                                     End Sub)
@@ -262,8 +263,9 @@ Public Class ProyectosTests
 
             ' Its funding: the same source twice is refused and nothing is saved; removing the
             ' second ("−", Yes) saves the first alone; removing that too saves none.
-            Dim Aportaciones As New Queue(Of String)({"30000", "100"})
-            P.Dialogos.Cuando(Fuente_De_Prueba(AddressOf Aportaciones.Dequeue))
+            Dim Aportaciones As New Queue(Of String)({"30000", "100", "30000", "5000"})
+            Dim Subfuentes As New Queue(Of String)({"SUBFUENTE DE PRUEBA", "SUBFUENTE DE PRUEBA", "SUBFUENTE DE PRUEBA", "SUBFUENTE DE PRUEBA DOS"})
+            P.Dialogos.Cuando(Fuente_De_Prueba(AddressOf Aportaciones.Dequeue, AddressOf Subfuentes.Dequeue))
             Dim Fuentes As Func(Of String) = Function() CStr(Escalar("SELECT CONCAT(COUNT(s.Id_Subfuente), ' ', COALESCE(SUM(s.Aportacion), 0), ' ', MAX(p.Costo)) FROM Proyectos p LEFT JOIN Proyectos_Subfuentes s ON s.Id_Proyecto = p.Id_Proyecto WHERE p.Id_Proyecto = " & Fila("Id_Proyecto")))
             P.Principal.tbR_Modificar.PerformClick()
             Proyectos.cmdSubfuente_Agregar.PerformClick()
@@ -281,6 +283,18 @@ Public Class ProyectosTests
             Proyectos.cmdSubfuente_Eliminar.PerformClick()
             P.Principal.tbR_Guardar.PerformClick()
             Assert.Equal("0 0.00 0.00", Fuentes())
+
+            ' A new project given two sources before its first save is saved with both under its
+            ' new id, its cost their sum, and shown.
+            P.Dialogos.Mensajes.Clear()
+            Proyectos = Nuevo(P, Nombre & " FINANCIADO")
+            Proyectos.cmdSubfuente_Agregar.PerformClick()
+            Proyectos.cmdSubfuente_Agregar.PerformClick()
+            P.Principal.tbR_Guardar.PerformClick()
+            Assert.Empty(P.Dialogos.Mensajes)
+            Fila = Consultar("SELECT * FROM Proyectos WHERE Proyecto = '" & Nombre & " FINANCIADO'").Rows(0)
+            Assert.Equal(CStr(Fila("Id_Proyecto")), Proyectos.txtId_Proyecto.Text)
+            Assert.Equal("2 35000.00 35000.00", Fuentes())
         End Using
     End Sub
 
@@ -369,7 +383,6 @@ Public Class ProyectosTests
                 ' A second source with a budget line of 500 of its own: each source's row of the
                 ' concentrated reports carries that source's programmed amount.
                 For Each Sql As String In {
-                    "INSERT INTO Cat_Subfuentes (Id_Fuente, Num_Subfuente, Subfuente, Modifico) SELECT Id_Fuente, '99002', 'SUBFUENTE DE PRUEBA DOS', '001' FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA' AND NOT EXISTS (SELECT 1 FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA DOS')",
                     "INSERT INTO Proyectos_Subfuentes (Id_Proyecto, Id_Subfuente, Aportacion, Modifico) SELECT " & Id & ", Id_Subfuente, 500, '001' FROM Cat_Subfuentes WHERE Subfuente = 'SUBFUENTE DE PRUEBA DOS'",
                     "INSERT INTO Proyectos_Partidas (Id_Proyecto, Id_Objetivo_Especifico, Id_Meta, Id_Actividad, Id_Partida, Id_Subfuente, Costo, Modifico) SELECT pp.Id_Proyecto, pp.Id_Objetivo_Especifico, pp.Id_Meta, pp.Id_Actividad, c.Id_Partida, s.Id_Subfuente, 500, '001' " &
                         "FROM Proyectos_Partidas pp, Cat_Partidas c, Cat_Subfuentes s WHERE pp.Id_Proyecto = " & Id & " AND c.Num_Partida = '99900' AND s.Subfuente = 'SUBFUENTE DE PRUEBA DOS'"}

@@ -284,10 +284,11 @@ Public Class ProyectosTests
             P.Principal.tbR_Guardar.PerformClick()
             Assert.Equal("0 0.00 0.00", Fuentes())
 
-            ' A new project given two sources before its first save is saved with both under its
-            ' new id, its cost their sum, and shown.
+            ' A new project (a number of its own) given two sources before its first save is saved
+            ' with both under its new id, its cost their sum, and shown.
             P.Dialogos.Mensajes.Clear()
             Proyectos = Nuevo(P, Nombre & " FINANCIADO")
+            Proyectos.txtClave_Presupuestal.Text = "0002"
             Proyectos.cmdSubfuente_Agregar.PerformClick()
             Proyectos.cmdSubfuente_Agregar.PerformClick()
             P.Principal.tbR_Guardar.PerformClick()

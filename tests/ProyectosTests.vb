@@ -18,8 +18,8 @@ Public Class ProyectosTests
             BaseDatos.Ejecutar(Conexion, "INSERT IGNORE INTO Cat_Subdependencias (Id_Dependencia, Id_Subdependencia, Num_Subdependencia, Subdependencia, " & _
                 "Titular, Titular_Cargo, Titular_Correo, Administrador, Administrador_Cargo, Administrador_Correo, Telefonos, Num_Cuenta, Modifico) " & _
                 "SELECT MIN(Id_Dependencia), " & Subdependencia & ", '" & Subdependencia & "', 'SUBDEPENDENCIA DE PRUEBA', 'TITULAR DE PRUEBA', 'JEFE', 't@x.mx', 'A', 'AC', 'a@x.mx', '', '', '001' FROM Cat_Dependencias")
-            ' A funding source with a subsource, the four levels of a budget line (the first two
-            ' allowed to the subsource), an indicator, a unit, and a line of action, PDI objective
+            ' A funding source with two subsources, the four levels of a budget line (the first two
+            ' allowed to the first subsource), an indicator, a unit, and a line of action, PDI objective
             ' and policy of a function, for the sub-forms' pickers.
             For Each Sql As String In {
                 "INSERT INTO Cat_Fuentes (Num_Fuente, Fuente, Tipo, Modifico) SELECT '99', 'FUENTE DE PRUEBA', 'FED', '001' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM Cat_Fuentes WHERE Fuente = 'FUENTE DE PRUEBA')",

@@ -193,11 +193,11 @@ Public Class ConfiguracionTests
                 Assert.True(P.Principal.Enabled)
             End Using
 
-            ' The server delivers each copy on its own, right after taking the message.
+            ' The server delivers each copy on its own, right after taking the message, in no set order.
             Dim Buzon As String = ""
             For i As Integer = 1 To 100
                 Buzon = IO.File.ReadAllText(IO.Path.Combine(Base, "smtp/buzon"))
-                If Buzon.Contains("Envelope-to: " & Responsable) Then Exit For
+                If Buzon.Contains("Envelope-to: " & Responsable) AndAlso Buzon.Contains("Envelope-to: " & Copia) Then Exit For
                 Threading.Thread.Sleep(100)
             Next
             ' The first message goes to the sender and the subject's addresses, then one to each typed address.

@@ -91,14 +91,15 @@ Public Class ProyectosTests
     End Sub
 
     ''' <summary>
-    ''' tbProyectos, then Nuevo; the identification as a user fills it: number, the dependencia and
-    ''' subdependencia chosen in frmProyectos_Dependencias (which fills the responsible), model and name.
+    ''' tbProyectos, then Nuevo; the identification as a user fills it: number (Folio), the dependencia and
+    ''' subdependencia chosen in frmProyectos_Dependencias (which fills the responsible and builds the
+    ''' project's number from the folio, with no focus needed), model and name.
     ''' </summary>
-    Private Shared Function Nuevo(ByVal P As Programa, ByVal Proyecto As String) As EVNOBEX.frmProyectos
+    Private Shared Function Nuevo(ByVal P As Programa, ByVal Proyecto As String, Optional ByVal Folio As String = "0001") As EVNOBEX.frmProyectos
         P.Principal.tbProyectos.PerformClick()
         Dim Proyectos As EVNOBEX.frmProyectos = P.Activo(Of EVNOBEX.frmProyectos)()
         P.Principal.tbR_Nuevo.PerformClick()
-        Proyectos.txtClave_Presupuestal.Text = "0001"
+        Proyectos.txtClave_Presupuestal.Text = Folio
         Dim Dependencia As Object = Consultar("SELECT Id_Dependencia FROM Cat_Subdependencias WHERE Id_Subdependencia = " & Subdependencia).Rows(0)(0)
         P.Dialogos.Cuando(Of EVNOBEX.frmProyectos_Dependencias)(Sub(d) d.BeginInvoke(Sub()
                                                                                           Elegir(d.lstDependencias, d.lstDependencias._Valores, Dependencia)
@@ -287,13 +288,13 @@ Public Class ProyectosTests
             ' A new project (a number of its own) given two sources before its first save is saved
             ' with both under its new id, its cost their sum, and shown.
             P.Dialogos.Mensajes.Clear()
-            Proyectos = Nuevo(P, Nombre & " FINANCIADO")
-            Proyectos.txtClave_Presupuestal.Text = "0002"
+            Proyectos = Nuevo(P, Nombre & " FINANCIADO", "0002")
             Proyectos.cmdSubfuente_Agregar.PerformClick()
             Proyectos.cmdSubfuente_Agregar.PerformClick()
             P.Principal.tbR_Guardar.PerformClick()
             Assert.Empty(P.Dialogos.Mensajes)
             Fila = Consultar("SELECT * FROM Proyectos WHERE Proyecto = '" & Nombre & " FINANCIADO'").Rows(0)
+            Assert.Equal(Subdependencia & "-" & Today.ToString("yy") & "-0002", Fila("Num_Proyecto"))
             Assert.Equal(CStr(Fila("Id_Proyecto")), Proyectos.txtId_Proyecto.Text)
             Assert.Equal("2 35000.00 35000.00", Fuentes())
         End Using

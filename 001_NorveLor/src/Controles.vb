@@ -305,7 +305,7 @@ Public Class Controles
                                     ' cannot be turned into an image, the picture falls back to
                                     ' InitialImage and the other fields are still filled.
                                     oMemory = New System.IO.MemoryStream(_Grid.Item(inti, _Grid.CurrentCell.RowIndex).Value, True)
-                                    DirectCast(_Controles(inti_Cont).Control, System.Windows.Forms.PictureBox).Image = Image.FromStream(oMemory)
+                                    DirectCast(_Controles(inti_Cont).Control, System.Windows.Forms.PictureBox).Image = New Bitmap(Image.FromStream(oMemory))
                                     oMemory.Dispose()
                                     oMemory = Nothing
                                 Catch ex As Exception
@@ -560,6 +560,8 @@ Public Class Controles
                                     Parametros(intParametros).Agregar_Parametros("@" & _Controles(intj).Parametro_Guardar, Format(CDate(DirectCast(_Controles(intj).Control, JaltaRix.MaskTextBox).Text.Trim), "yyyyMMdd"))
                                 ElseIf DirectCast(_Controles(intj).Control, JaltaRix.MaskTextBox).Mask = "00:00" Then
                                     Parametros(intParametros).Agregar_Parametros("@" & _Controles(intj).Parametro_Guardar, Format(CDate(DirectCast(_Controles(intj).Control, JaltaRix.MaskTextBox).Text.Trim), "HH:mm"))
+                                Else
+                                    Parametros(intParametros).Agregar_Parametros("@" & _Controles(intj).Parametro_Guardar, DirectCast(_Controles(intj).Control, JaltaRix.MaskTextBox).Text.Trim)
                                 End If
                             Else
                                 ' Text that does not parse as a date, or any mask other than the
@@ -627,11 +629,11 @@ Public Class Controles
                             If IsNothing(DirectCast(_Controles(intj).Control, System.Windows.Forms.PictureBox).Image) Then
                                 omemory = New System.IO.MemoryStream
                                 DirectCast(_Controles(intj).Control, System.Windows.Forms.PictureBox).InitialImage.Save(omemory, System.Drawing.Imaging.ImageFormat.Jpeg)
-                                Parametros(intParametros).Agregar_Parametros("@" & _Controles(intj).Parametro_Guardar, omemory.GetBuffer)
+                                Parametros(intParametros).Agregar_Parametros("@" & _Controles(intj).Parametro_Guardar, omemory.ToArray)
                             Else
                                 omemory2 = New System.IO.MemoryStream
                                 DirectCast(_Controles(intj).Control, System.Windows.Forms.PictureBox).Image.Save(omemory2, System.Drawing.Imaging.ImageFormat.Jpeg)
-                                Parametros(intParametros).Agregar_Parametros("@" & _Controles(intj).Parametro_Guardar, omemory2.GetBuffer)
+                                Parametros(intParametros).Agregar_Parametros("@" & _Controles(intj).Parametro_Guardar, omemory2.ToArray)
                             End If
                         ElseIf TypeOf _Controles(intj).Control Is System.Windows.Forms.CheckBox Then
                             ' Check states are sent as 1 or 0.
@@ -723,6 +725,11 @@ Public Class Controles
                 Parametros(0).Agregar_Parametros(_Controles(0).Parametro_Guardar, DirectCast(_Controles(0).Control, System.Windows.Forms.DateTimePicker).Value)
             Else
                 MsgBox("Este tipo de control: " & _Controles(0).Control.GetType.ToString & " no esta configurado para eliminar", MsgBoxStyle.Information, "Eliminar información")
+                If Not IsNothing(_Transaccion) Then
+                    _Transaccion.Rollback()
+                    _Transaccion = Nothing
+                End If
+                Return False
             End If
 
             clsSQL = New Procedimientos

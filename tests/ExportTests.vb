@@ -32,6 +32,23 @@ Public Class ExportTests
     End Sub
 
     <Fact>
+    Public Sub Data_Grid_Exports_The_Headers_Of_An_Empty_Grid()
+        Using Cuadros As New Dialogos, Ventana As New Form, Grid As New DataGridView
+            Ventana.Controls.Add(Grid)
+            Grid.Columns.Add("Clave", "Clave")
+            Grid.Columns.Add("Nombre", "Nombre")
+            Grid.AllowUserToAddRows = False
+            Ventana.Show()
+            Dim Titulo As String = "Prueba_Grid_Vacio_" & Guid.NewGuid.ToString("N")
+            Call New NorveLor.Data_Grid()._Exportar_A_Excel(Grid, Titulo, Ventana)
+            Assert.Empty(Cuadros.Mensajes)
+            Dim Lineas As String() = Leer_CSV(Titulo)
+            Assert.Equal("Clave,Nombre", Lineas(0))
+            Assert.Equal("Num. de registros: 0", Lineas(2))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Data_Table_Exports_Rows_With_Numbers_As_Values()
         Dim Tabla As New DataTable
         Tabla.Columns.Add("Clave", GetType(String))

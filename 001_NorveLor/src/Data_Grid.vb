@@ -88,9 +88,12 @@ Public Class Data_Grid
         ' is enabled again at the end, even after an error.
         _Ventana.Enabled = False
 
+        Dim Windows As New Form
+        Dim Cult As Globalization.CultureInfo = System.Threading.Thread.CurrentThread.CurrentCulture
+        Dim Hoja_Excel_App As Excel.Application = Nothing
+
         Try
 
-            Dim Windows As New Form
             Dim ProgressBar As New ProgressBar
 
             Windows.FormBorderStyle = FormBorderStyle.FixedToolWindow
@@ -116,7 +119,7 @@ Public Class Data_Grid
             Application.DoEvents()
 
             ' Creamos una instancia hacia la hoja de Excel
-            Dim Hoja_Excel_App As New Excel.Application
+            Hoja_Excel_App = New Excel.Application
             Dim Hoja_Excel_Wk As Excel.Workbook
             Dim Hoja_Excel As Excel.Worksheet
             Dim Fila_Excel As Integer
@@ -131,11 +134,10 @@ Public Class Data_Grid
 
             ProgressBar.Minimum = 0
             ' The progress value is the row index, so it runs from 0 to Num_Filas - 1.
-            ProgressBar.Maximum = Num_Filas - 1
+            ProgressBar.Maximum = Math.Max(Num_Filas - 1, 0)
 
             Application.DoEvents()
 
-            Dim Cult As Globalization.CultureInfo = System.Threading.Thread.CurrentThread.CurrentCulture
             ' Excel workbook calls run under en-US. The caller's culture is kept in Cult and set
             ' back once the export has finished.
             System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo("en-US")
@@ -239,6 +241,12 @@ Public Class Data_Grid
             Cult = Nothing
 
         Catch ex As Exception
+            If Not IsNothing(Windows) Then
+                Windows.Close()
+                Windows.Dispose()
+            End If
+            If Not IsNothing(Cult) Then System.Threading.Thread.CurrentThread.CurrentCulture = Cult
+            If Not IsNothing(Hoja_Excel_App) AndAlso Not Hoja_Excel_App.Visible Then Hoja_Excel_App.Quit()
             MsgBox(ex.Message + vbNewLine + vbNewLine + "Contacte con el Administrador del programa", MsgBoxStyle.Critical)
             _Ventana.Enabled = True
         End Try
@@ -261,15 +269,15 @@ Public Class Data_Grid
 
                     Case enumPosicion.Inicial
 
-                        _Grid.CurrentCell = _Grid.Rows(0).Cells(0)
+                        _Grid.CurrentCell = _Grid.Rows(0).Cells(_Primera_Columna_Visible(_Grid))
                         _Mover_Registro_xPosicion = False
 
                     Case enumPosicion.Anterior
 
                         If IsNothing(_Grid.CurrentCell) = True Then
-                            _Grid.CurrentCell = _Grid.Rows(0).Cells(0)
+                            _Grid.CurrentCell = _Grid.Rows(0).Cells(_Primera_Columna_Visible(_Grid))
                         Else
-                            _Grid.CurrentCell = _Grid.Rows(_Grid.CurrentCell.RowIndex - 1).Cells(0)
+                            _Grid.CurrentCell = _Grid.Rows(_Grid.CurrentCell.RowIndex - 1).Cells(_Primera_Columna_Visible(_Grid))
                         End If
 
                         ' False means the new position is the first row.
@@ -282,9 +290,9 @@ Public Class Data_Grid
                     Case enumPosicion.Siguiente
 
                         If IsNothing(_Grid.CurrentCell) = True Then
-                            _Grid.CurrentCell = _Grid.Rows(1).Cells(0)
+                            _Grid.CurrentCell = _Grid.Rows(0).Cells(_Primera_Columna_Visible(_Grid))
                         Else
-                            _Grid.CurrentCell = _Grid.Rows(_Grid.CurrentCell.RowIndex + 1).Cells(0)
+                            _Grid.CurrentCell = _Grid.Rows(_Grid.CurrentCell.RowIndex + 1).Cells(_Primera_Columna_Visible(_Grid))
                         End If
 
                         ' False means the new position is the last row.
@@ -296,7 +304,7 @@ Public Class Data_Grid
 
                     Case enumPosicion.Final
 
-                        _Grid.CurrentCell = _Grid.Rows(_Grid.Rows.Count - 1).Cells(0)
+                        _Grid.CurrentCell = _Grid.Rows(_Grid.Rows.Count - 1).Cells(_Primera_Columna_Visible(_Grid))
                         _Mover_Registro_xPosicion = False
 
 
@@ -324,7 +332,7 @@ Public Class Data_Grid
                 If _Fila > _Grid.Rows.Count - 1 Then _Fila = _Fila - 1
 
                 ' Only one step past the end is pulled back. With 5 rows, 5 becomes 4.
-                _Grid.CurrentCell = _Grid.Rows.Item(_Fila).Cells(0)
+                _Grid.CurrentCell = _Grid.Rows.Item(_Fila).Cells(_Primera_Columna_Visible(_Grid))
 
             End If
 
@@ -352,7 +360,7 @@ Public Class Data_Grid
                 If Indice > -1 Then
                     ' The index is taken from the sorted DefaultView, which is the order a grid
                     ' bound to the DataTable shows.
-                    _Grid.CurrentCell = _Grid.Rows(Indice).Cells(0)
+                    _Grid.CurrentCell = _Grid.Rows(Indice).Cells(_Primera_Columna_Visible(_Grid))
                 End If
 
             End If
@@ -362,5 +370,13 @@ Public Class Data_Grid
         End Try
 
     End Sub
+
+    Private Function _Primera_Columna_Visible(ByVal _Grid As DataGridView) As Integer
+        ' Mono's Columns.GetFirstColumn always returns Nothing, so the columns are walked here.
+        For Each Columna As DataGridViewColumn In _Grid.Columns
+            If Columna.Visible Then Return Columna.Index
+        Next
+        Return 0
+    End Function
 
 End Class

@@ -143,9 +143,11 @@ Public Class Data_Table
         ' The calling window stays disabled for the whole export. Both the success path and the
         ' error path enable it again.
         _Ventana.Enabled = False
+        Dim frmTitulo As System.Windows.Forms.Form = Nothing
+        Dim oExcel As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim cultInfoActual As System.Globalization.CultureInfo = Nothing
         Try
             'Creamos la ventana del progresbar
-            Dim frmTitulo As System.Windows.Forms.Form
             Dim ProgressBar As New System.Windows.Forms.ProgressBar
             frmTitulo = New System.Windows.Forms.Form
             frmTitulo.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
@@ -173,8 +175,7 @@ Public Class Data_Table
             'variables que utilizaremos
             Dim cntCol, cntFil As Integer
             Dim totFil, totCol As Integer
-            Dim oExcel As New Microsoft.Office.Interop.Excel.Application
-            Dim cultInfoActual As System.Globalization.CultureInfo
+            oExcel = New Microsoft.Office.Interop.Excel.Application
 
             'Demasiado codigo para explicar
             'Ni se me ocurre como explicar los objetos, metodos y propiedades
@@ -296,7 +297,7 @@ Public Class Data_Table
             arrTmp = Nothing
 
             'Agregar etiqueta con la cantidad de regitros
-            oSheet.Cells(cntFil + 3, 1) = "Num. de registros: " & _Rs_Datos.Rows.Count
+            oSheet.Cells(cntFil + 3, 1) = "Num. de registros: " & totFil
 
             'Damos un toque bonito a la Hoja (algunas opciones de Formato)
             oSheet.Range(oSheet.Cells(1, 1), oSheet.Cells(cntFil + 3, totCol)).AutoFormat(Microsoft.Office.Interop.Excel.XlRangeAutoFormat.xlRangeAutoFormatSimple)
@@ -316,6 +317,12 @@ Public Class Data_Table
             System.Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.CultureInfo((cultInfoActual.Name))
             cultInfoActual = Nothing
         Catch moExc As Exception
+            If Not IsNothing(cultInfoActual) Then System.Threading.Thread.CurrentThread.CurrentCulture = cultInfoActual
+            If Not IsNothing(frmTitulo) Then
+                frmTitulo.Close()
+                frmTitulo.Dispose()
+            End If
+            If Not IsNothing(oExcel) AndAlso Not oExcel.Visible Then oExcel.Quit()
             'Mostramos el mensaje de error
             'sin ir mas lejos, una excepcion si no encuentra Excel en el equipo
             MsgBox(moExc.Message & vbNewLine & vbNewLine & "Contacte con el Administrador del programa", MsgBoxStyle.Critical)
@@ -338,9 +345,10 @@ Public Class Data_Table
                                               Optional ByVal _Impresora As String = Nothing, _
                                               Optional ByVal _Impresora_Margenes() As struc_Impresion_Margenes = Nothing, _
                                               Optional ByRef _SubReportes() As struc_SubReportes = Nothing)
+        Dim _rptReporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         Try
             'Asignar el reporte
-            Dim _rptReporte As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+            _rptReporte = New CrystalDecisions.CrystalReports.Engine.ReportDocument
             _rptReporte.FileName = _Reporte 'Variable almacenada en memoria
             ' The template is opened from a temporary copy of the file, not from the file itself.
             _rptReporte.Load(_Reporte, CrystalDecisions.Shared.OpenReportMethod.OpenReportByTempCopy) 'Ruta de acceso
@@ -410,9 +418,9 @@ Public Class Data_Table
                             _CR.Cursor = Cursors.Default
                             _CR.Text = _Titulo
                             _CR.Show()
-                            ' The form is shown without a modal wait, so this call returns while
-                            ' the report is still on screen.
-                            _Formulario.Show()
+                            ' The form is modal, so the report document is only disposed after
+                            ' the user closes it.
+                            _Formulario.ShowDialog()
                     End Select
                 End If
             Else
@@ -424,6 +432,8 @@ Public Class Data_Table
         Catch ex As Exception
             'Mostrar mensaje
             MsgBox(ex.Message & vbNewLine & "Contacte con el administrador del programa", MsgBoxStyle.Critical, "QuaroNor")
+        Finally
+            If Not IsNothing(_rptReporte) Then _rptReporte.Dispose()
         End Try
     End Sub
 

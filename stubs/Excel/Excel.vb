@@ -25,6 +25,11 @@ Namespace Microsoft.Office.Interop.Excel
                 End If
             End Set
         End Property
+
+        ''' <summary>Closes the application; its workbooks go unsaved.</summary>
+        Public Sub Quit()
+            Workbooks.Items.Clear()
+        End Sub
     End Class
 
     Public Class ApplicationClass

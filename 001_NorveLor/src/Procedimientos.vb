@@ -156,9 +156,10 @@ Public Class Procedimientos
             vExito = enumExito._Error
             vMensaje_Error = ex.Message
             ' This rolls back the caller's whole transaction, including work done before this
-            ' read, but leaves the caller's variable still pointing at it.
+            ' read, and sets the caller's variable to Nothing.
             If Not IsNothing(Comando_SQL.Transaction) Then
                 Comando_SQL.Transaction.Rollback()
+                _Transaccion_Segura = Nothing
             End If
             Adaptador_Datos.Dispose()
             Adaptador_Datos = Nothing
@@ -200,6 +201,7 @@ Public Class Procedimientos
             vMensaje_Error = ex.Message
             If Not IsNothing(Comando_SQL.Transaction) Then
                 Comando_SQL.Transaction.Rollback()
+                _Transaccion_Segura = Nothing
             End If
             Adaptador_Datos.Dispose()
             Adaptador_Datos = Nothing
@@ -454,9 +456,10 @@ Public Class Procedimientos
                     _Folio = Format(1, _Mask)
                 End If
             ElseIf _Rs_Temporal.Rows.Count > 1 Then
-                ' When there is more than one row, the function returns "" while _Exito stays _Ok
-                ' and _No_Registros_Afectados holds the row count.
+                ' When there is more than one row, the function returns "" with _Exito set to
+                ' _Error.
                 MsgBox("No se pudo obtener un Folio único", vbCritical, "Obtener Folio siguiente")
+                Throw New Exception("No se pudo obtener un Folio único")
             ElseIf _Rs_Temporal.Rows(0).IsNull("Folio_Siguiente") Then
                 If _Mask = "" Then
                     _Folio = "1"
@@ -484,6 +487,7 @@ Public Class Procedimientos
             vMensaje_Error = ex.Message
             If Not IsNothing(_Comando_SQL.Transaction) Then
                 _Comando_SQL.Transaction.Rollback()
+                _Transaccion_Segura = Nothing
             End If
             _Adaptador_Datos.Dispose()
             _Adaptador_Datos = Nothing

@@ -19,7 +19,7 @@ Public Class Funciones
             Dim xDecenas2() As String = New String() {"DIEZ ", "VEINTI", "TREINTA ", "CUARENTA ", "CINCUENTA ", "SESENTA ", "SETENTA ", "OCHENTA ", "NOVENTA "}
             Dim xCentenas() As String = New String() {"CIENTO ", "DOSCIENTOS ", "TRESCIENTOS ", "CUATROCIENTOS ", "QUINIENTOS ",
                                                       "SEISCIENTOS ", "SETECIENTOS ", "OCHOCIENTOS ", "NOVECIENTOS "}
-            Dim xBlq() As String = New String() {"UNO", "DOS", "TRES"}
+            Dim xBlq() As String = New String() {"UNO", "DOS", "TRES", "CUATRO"}
 
             xNumero = Trim(Str(_Numero))                'Función que devuelve el número que entra en formato de cadena, con recortes de blancos por los 2 lados. 
             xNumero = Format(CDbl(xNumero), "#.00")     'Formateamos el número recibido para forzar a que tenga 2 decimales
@@ -50,7 +50,10 @@ Public Class Funciones
                 ElseIf iNumDecimales = 8 Then
                     xBlq(1) = Microsoft.VisualBasic.Mid(xNumero, 1, 2)
                 End If
-                If iNumDecimales = 12 Then
+                If iNumDecimales > 12 Then
+                    xBlq(2) = Microsoft.VisualBasic.Mid(xNumero, iNumDecimales - 11, 3)
+                    xBlq(3) = Microsoft.VisualBasic.Mid(xNumero, 1, iNumDecimales - 12)
+                ElseIf iNumDecimales = 12 Then
                     xBlq(2) = Microsoft.VisualBasic.Mid(xNumero, 1, 3)
                 ElseIf iNumDecimales = 11 Then
                     xBlq(2) = Microsoft.VisualBasic.Mid(xNumero, 1, 2)
@@ -66,8 +69,10 @@ Public Class Funciones
             Else
                 If xBlq(2) = "TRES" Then
                     iUnidadMillar = 1
-                Else
+                ElseIf xBlq(3) = "CUATRO" Then
                     iUnidadMillar = 2
+                Else
+                    iUnidadMillar = 3
                 End If
             End If
 
@@ -166,16 +171,20 @@ Public Class Funciones
                 If xUnidadesAux = "UNIDAD" And n >= 1 Then
                     If n = 2 Then
                         xLetra_Enteros = "MILLONES "
-                    ElseIf n = 1 Then
+                    ElseIf n = 1 Or n = 3 Then
                         xLetra_Enteros = "MIL "
                     End If
+                ElseIf xUnidadesAux = "CERO" And n = 2 And iUnidadMillar = 3 Then
+                    xLetra_Enteros = "MILLONES "
                 ElseIf xUnidadesAux = "CERO" Or n = 1 Then
                     xLetra_Enteros = ""
                 End If
 
                 xParcial = xCentena & xDecena & xUnidades & xLetra_Enteros
-                If xParcial = "UN MILLONES " Then
+                If xParcial = "UN MILLONES " And iUnidadMillar = 2 Then
                     xParcial = "UN MILLON "
+                ElseIf xParcial = "UN MIL " And n = 3 Then
+                    xParcial = "MIL "
                 End If
 
                 xLetras &= xParcial

@@ -128,9 +128,9 @@ Public Class MaskTextBox
                     Me.Text = Format(CDate(Me.Text), "dd/MM/yy")
                 ElseIf Me.Mask = "00:00" And IsDate(Me.Text) Then
                     Me.Text = Format(CDate(Me.Text), "HH:mm")
-                Else
-                    ' Any other mask, and any date that isn't valid, lands here. Val keeps only
-                    ' the leading number, and the mask is used as its number format.
+                ElseIf Me.Mask <> "" And IsNumeric(Me.Text) Then
+                    ' Any other mask holding a number lands here; other text is left as typed.
+                    ' The mask is used as its number format.
                     Me.Text = Format(Val(Me.Text), Me.Mask)
                 End If
             End If

@@ -62,19 +62,20 @@ Public Class Procs
             ' Fill opens a closed connection and closes it again.
             _Da.Fill(_Rs_Datos)
             ' This is the returned row count, not rows changed by an update.
-            vNo_Registros_Afectados = _Rs_Datos.Rows.Count
+            _No_Registros_Afectados = _Rs_Datos.Rows.Count
             _Da.Dispose()
             _Da = Nothing
             _Cmd.Dispose()
             _Cmd = Nothing
 
-            vExito = enumExito._Ok
+            _Exito = enumExito._Ok
         Catch ex As Exception
-            vExito = enumExito._Error
-            vMensaje_Error = ex.Message
+            _Exito = enumExito._Error
+            _Mensaje_Error = ex.Message
             ' Rolls back the caller's transaction, so it cannot be committed afterwards.
             If Not IsNothing(_Cmd.Transaction) Then
                 _Cmd.Transaction.Rollback()
+                _Transaccion_Segura = Nothing
             End If
             _Da.Dispose()
             _Da = Nothing

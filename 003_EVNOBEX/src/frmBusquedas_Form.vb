@@ -420,21 +420,24 @@ Public Class frmBusquedas_Form
                 Select Case cboCampos._Extra
                     Case "String" 'Si el campo es una cadena
                         ' String values shorter than 2 characters apply only the stored filters.
-                        ' The method then exits early, so the record count label is not refreshed.
+                        ' The method then exits early, after refreshing the record count label.
                         If cboValores.Text.Length < 2 Then
                             vRs_Datos.DefaultView.RowFilter = SQL_Filtro
+                            tsRegistros_Encontrados.Text = "(" + CType(vRs_Datos.DefaultView.Count, String) + "  Registros encontrados)"
                             Exit Sub
                         End If
                         If cboOperadores._Valor = "like" Then
+                            ' Wildcards and brackets are bracketed so they match literally (50%
+                            ' becomes 50[%]), and single quotes are doubled so the typed value
+                            ' stays inside the filter expression's string literal.
+                            Dim vTexto As String = System.Text.RegularExpressions.Regex.Replace(cboValores.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''")
                             Select Case cboOperadores.SelectedItem
                                 Case "Like"
-                                    ' Single quotes are doubled so the typed value stays inside
-                                    ' the filter expression's string literal.
-                                    Termino_ScQ = cboCampos._Valores(cboCampos.SelectedIndex) & " " & cboOperadores._Valor & " '%" & cboValores.Text.Trim.Replace("'", "''") & "%'"
+                                    Termino_ScQ = cboCampos._Valores(cboCampos.SelectedIndex) & " " & cboOperadores._Valor & " '%" & vTexto & "%'"
                                 Case "Like Derecha"
-                                    Termino_ScQ = cboCampos._Valores(cboCampos.SelectedIndex) & " " & cboOperadores._Valor & " '" & cboValores.Text.Trim.Replace("'", "''") & "%'"
+                                    Termino_ScQ = cboCampos._Valores(cboCampos.SelectedIndex) & " " & cboOperadores._Valor & " '" & vTexto & "%'"
                                 Case "Like Izquierda"
-                                    Termino_ScQ = cboCampos._Valores(cboCampos.SelectedIndex) & " " & cboOperadores._Valor & " '%" & cboValores.Text.Trim.Replace("'", "''") & "'"
+                                    Termino_ScQ = cboCampos._Valores(cboCampos.SelectedIndex) & " " & cboOperadores._Valor & " '%" & vTexto & "'"
                             End Select
                         Else
                             Termino_ScQ = cboCampos._Valores(cboCampos.SelectedIndex) & cboOperadores._Valor & "'" & cboValores.Text.Trim.Replace("'", "''") & "'"
@@ -465,8 +468,10 @@ Public Class frmBusquedas_Form
                     Case "Boolean" 'Si el campo es una valor binario
                         Termino_ScQ = cboCampos._Valores(cboCampos.SelectedIndex) & "=" & cboValores.Text.Trim
                 End Select
+                ' With no live term built, the connector is dropped and nothing is added.
+                If Termino_ScQ = "" Then Termino_ScE = ""
 
-                If _Agregar_Filtro Then
+                If _Agregar_Filtro And Termino_ScQ <> "" Then
                     ' A connector is added only when stored filters already exist, so the list
                     ' never starts with "Y".
                     If Termino_ScE <> "" Then

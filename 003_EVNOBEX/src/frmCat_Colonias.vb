@@ -372,7 +372,7 @@ Public Class frmCat_Colonias
         'Filtro para buscar y cargar un subconjunto de datos que serán los impresos
         Me.vRs_Datos.DefaultView.RowFilter = "Id_Colonia='" & txtId_Colonia.Text.Replace("'", "''") & "'"
 
-        Call __Generar_Reporte(New rptCat_Usuarios, vRs_Datos, Me.Text, "", _Enviar_A)
+        Call __Generar_Reporte(New rptCat_Colonias, vRs_Datos, Me.Text, "", _Enviar_A)
 
         ' The filter is cleared so later reports and searches see every row of the view.
         Me.vRs_Datos.DefaultView.RowFilter = ""
@@ -543,6 +543,8 @@ Public Class frmCat_Colonias
         Arch_Origen = vOpenFileDialog.FileName
         If Arch_Origen <> "" Then
             Dim vMensajes As New frmMensajes
+            Dim vConexion As System.Data.OleDb.OleDbConnection = Nothing
+            Dim vComando As System.Data.OleDb.OleDbCommand = Nothing
             Try
                 vMensajes.cmdCancelar.Visible = True
                 vMensajes._Deshabilitar = True
@@ -550,8 +552,8 @@ Public Class frmCat_Colonias
                 vMensajes.Show()
                 System.Windows.Forms.Application.DoEvents()
 
-                Dim vConexion As New System.Data.OleDb.OleDbConnection
-                Dim vComando As New System.Data.OleDb.OleDbCommand
+                vConexion = New System.Data.OleDb.OleDbConnection
+                vComando = New System.Data.OleDb.OleDbCommand
                 vConexion.ConnectionString = "Data Source=" & Arch_Origen & "; Provider=Microsoft.Jet.OLEDB.4.0; Extended Properties=Excel 8.0;"
                 vConexion.Open()
 
@@ -609,9 +611,13 @@ Public Class frmCat_Colonias
                         vParametros(5).Agregar_Parametros("@CP", "" & vDatosExcel("CP"))
                         vParametros(6).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
 
-                        ' The result of each row's save is not checked here. Whatever
-                        ' _Actualizar_Datos leaves in _Exito is overwritten by the next row.
-                        vProcedimiento._Actualizar_Datos(_Conexion, "_Cat_Colonias_Guardar", vParametros)
+                        ' A row whose folio lookup or save fails is not counted as imported.
+                        If vProcedimiento._Exito <> -1 Then
+                            vProcedimiento._Actualizar_Datos(_Conexion, "_Cat_Colonias_Guardar", vParametros)
+                        End If
+                        If vProcedimiento._Exito = -1 Then
+                            vAlumnos -= 1
+                        End If
                     End While
                     MsgBox("Colonias Importadas = " & vAlumnos & vbCrLf & vbCrLf & "Vuelva a abrir el Módulo de Colonias", vbInformation, Me.Text)
                     ' vRs_Datos is not reloaded after the import, which is why the user is told to
@@ -626,8 +632,8 @@ Public Class frmCat_Colonias
                            "      En el Menu de Excel dar click en : 'Insertar' -> 'Nombre' -> 'Definir'" & vbCrLf & _
                            "      Teclear la palabra: Datos y dar click en el botón 'Aceptar'. Guardar el Documento y cerrar Excel", vbInformation, Me.Text)
                 End If
-                ' This cleanup runs only on the normal path. When an exception occurs, the Catch
-                ' closes only the message window.
+                ' This cleanup runs on the normal path. When an exception occurs, the Catch
+                ' closes the message window, the command and the connection.
                 vMensajes.Close()
                 vMensajes.Dispose()
                 vMensajes = Nothing
@@ -652,6 +658,8 @@ Public Class frmCat_Colonias
                     vMensajes.Dispose()
                     vMensajes = Nothing
                 End If
+                If IsNothing(vComando) = False Then vComando.Dispose()
+                If IsNothing(vConexion) = False Then vConexion.Dispose()
             End Try
         End If
         vOpenFileDialog.Dispose()

@@ -154,6 +154,7 @@ Public Class frmCat_Cuentas
                 Else
                     MsgBox("Este Num. de Partida  " & trCuentas.SelectedNode.Name & " no existe", MsgBoxStyle.OkOnly)
                 End If
+                .RowFilter = ""
             End With
         End If
     End Sub
@@ -239,6 +240,7 @@ Public Class frmCat_Cuentas
             Else
                 MsgBox("Este Num. de Partida  " & trCuentas.SelectedNode.Name & " no existe", MsgBoxStyle.OkOnly)
             End If
+            .RowFilter = ""
         End With
 
     End Sub
@@ -298,16 +300,17 @@ Public Class frmCat_Cuentas
             Else
                 MsgBox("Este Num. de Partida  " & trCuentas.SelectedNode.Name & " no existe", MsgBoxStyle.OkOnly)
             End If
+            .RowFilter = ""
         End With
 
     End Sub
 
     Private Sub _Imprimir_VistaPreliminar(ByVal _Enviar_A As Data_Table.enumImprimir)
-        ' The filter limits the report to the selected account and is cleared once the report is
-        ' done.
-        vRs_Datos.DefaultView.RowFilter = "Num_Partida='" & trCuentas.SelectedNode.Name & "'"
+        ' When an account is selected, the filter limits the report to it and is cleared once the
+        ' report is done.
+        If Not IsNothing(trCuentas.SelectedNode) Then vRs_Datos.DefaultView.RowFilter = "Num_Partida='" & trCuentas.SelectedNode.Name & "'"
 
-        Dim xRpt As New rptCat_Usuarios
+        Dim xRpt As New rptCat_Partidas
         __Generar_Reporte(xRpt, vRs_Datos, Me.Text, , _Enviar_A)
         vRs_Datos.DefaultView.RowFilter = ""
     End Sub
@@ -404,6 +407,7 @@ Public Class frmCat_Cuentas
 
             ' The tree is rebuilt from scratch on every load, with drawing held until EndUpdate.
             trCuentas.Nodes.Clear()
+            txtCuentas.AutoCompleteCustomSource.Clear()
             xOrden = -1
             trCuentas.BeginUpdate()
             For x = 0 To vRs_Datos.Rows.Count - 1
@@ -515,7 +519,6 @@ Public Class frmCat_Cuentas
         ' no search.
         If xBuscar_Cuentas Then
 
-            Me.Text = txtCuentas.Text
             ' The whole text is the key here, so a node is found only when the box holds a bare
             ' account number.
             Dim xNodos() As TreeNode = trCuentas.Nodes.Find(txtCuentas.Text, True)

@@ -111,7 +111,7 @@ Public Class frmCat_Cuentas_Ind
     ''' </summary>
     Private Sub cmdPartida_Eliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPartida_Eliminar.Click
         If lstPadres.SelectedIndex = -1 Then
-            txtNivel.Text = ""
+            txtNivel.Text = CStr(lstPadres.Items.Count + 1)
             MsgBox("No existen Partidas por eliminar", MsgBoxStyle.Information, Me.Text)
         ElseIf lstPadres.SelectedIndex <> lstPadres.Items.Count - 1 Then
             MsgBox("Elimine la Partida de nivel mas alto antes de elimnar esta partida seleccionada", MsgBoxStyle.Exclamation, Me.Text)

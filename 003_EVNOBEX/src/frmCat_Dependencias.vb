@@ -580,7 +580,7 @@ Public Class frmCat_Dependencias
         _Cargar_Subprogramas()
 
         ' A row whose Id_Dependencia is 0 can never be modified or deleted from this screen.
-        If vRs_Datos.Rows(vId_Indice)("Id_Dependencia") = 0 Then
+        If vId_Indice = -1 OrElse vRs_Datos.Rows(vId_Indice)("Id_Dependencia") = 0 Then
             mdiPrincipal.tbR_Modificar.Enabled = False
             mdiPrincipal.tbR_Eliminar.Enabled = False
         Else
@@ -909,11 +909,11 @@ Public Class frmCat_Dependencias
     ''' </summary>
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         If TabControl1.SelectedIndex = 1 Then
-            If Grid_Funciones.Columns(0).Visible Then
+            If Grid_Funciones.Columns.Count > 0 AndAlso Grid_Funciones.Columns(0).Visible Then
                 Grid_Funciones.Columns(0).Visible = False
             End If
 
-            If Grid_Subprogramas.Columns(0).Visible Then
+            If Grid_Subprogramas.Columns.Count > 0 AndAlso Grid_Subprogramas.Columns(0).Visible Then
                 Grid_Subprogramas.Columns(0).Visible = False
             End If
         End If

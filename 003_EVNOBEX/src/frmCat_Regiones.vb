@@ -282,7 +282,7 @@ Public Class frmCat_Regiones
         ' Restricts the report to the displayed region. The filter is cleared afterwards so the
         ' default view shows all rows again.
         Me.vRs_Datos.DefaultView.RowFilter = "Id_Region='" & txtId_Region.Text & "'"
-        Call __Generar_Reporte(New rptCat_Regiones, vRs_Datos, Me.Text, "", _Enviar_A, Nothing, Nothing, Nothing, Nothing, Nothing)
+        Call __Generar_Reporte(New rptCat_Regiones, vRs_Datos, Me.Text, "", _Enviar_A, Nothing, Nothing, Nothing, Nothing, _SubReportes)
         Me.vRs_Datos.DefaultView.RowFilter = ""
         _SubReportes = Nothing
     End Sub

@@ -87,6 +87,7 @@ Public Class frmCat_Subfuentes_Partidas
             ' sub-source, so it counts as success and the second-level items are still saved.
             If Proceso._Exito = -1 And InStr(Proceso._Mensaje_Error, "PRIMARY") = 0 Then
                 Call MsgBox(Proceso._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+                Exit Sub
             Else
                 For Fila As Integer = 0 To lstNivel_2.SelectedItems.Count - 1
                     Parametros = New strucParametros(2) {}

@@ -132,7 +132,16 @@ Public Class frmCorreo
 
                 Dim attachment As System.Net.Mail.Attachment
                 If lblAdjuntar.Visible Then
-                    attachment = New System.Net.Mail.Attachment(lblAdjuntar.Text)
+                    Try
+                        attachment = New System.Net.Mail.Attachment(lblAdjuntar.Text)
+                    Catch ex As Exception
+                        MsgBox(ex.Message, vbExclamation, Text)
+                        message.Dispose()
+                        frmM.Close()
+                        frmM.Dispose()
+                        Dato.Dispose()
+                        Exit Sub
+                    End Try
                     message.Attachments.Add(attachment)
                 End If
 
@@ -166,6 +175,8 @@ Public Class frmCorreo
                 ' own address in To.
                 For lngCont2 = 0 To lstDestinatarios.Items.Count - 1
 
+                    message.Dispose()
+                    smtp.Dispose()
                     message = New MailMessage
                     smtp = New SmtpClient
 
@@ -210,6 +221,7 @@ Public Class frmCorreo
 
                 message.Dispose()
                 message = Nothing
+                smtp.Dispose()
                 smtp = Nothing
 
                 MsgBox("Correo enviado correctamente", vbInformation, Text)
@@ -232,12 +244,12 @@ Public Class frmCorreo
         Dim strCorreo As String = InputBox("Agregar destinatario", Text)
         Dim i As Integer = InStr(strCorreo, "@")
         If i > 1 Then
-            i = InStr(strCorreo, ".com")
+            i = InStr(i + 1, strCorreo, ".")
             If i > 1 Then
                 ' Duplicates are not checked, so an address added twice is sent to twice.
                 lstDestinatarios.Items.Add(strCorreo.Trim)
             Else
-                MsgBox("Dirección de correo mal escrito" & vbNewLine & vbNewLine & "Falta: .com", vbInformation, Text)
+                MsgBox("Dirección de correo mal escrito" & vbNewLine & vbNewLine & "Falta: .", vbInformation, Text)
             End If
         Else
             MsgBox("Dirección de correo mal escrito" & vbNewLine & vbNewLine & "Falta: @", vbInformation, Text)

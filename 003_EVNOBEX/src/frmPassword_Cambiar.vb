@@ -1,6 +1,8 @@
 Imports NorveLor
 Public Class frmPassword_Cambiar
 
+    Private _Pass_Nuevo As String = ""
+
     ''' <summary>
     ''' Asks the user to retype the new password in a modal dialog. The change goes ahead only if
     ''' that entry is confirmed, not empty, and identical.
@@ -57,14 +59,14 @@ Public Class frmPassword_Cambiar
                                     ' Keep the plain password before the box is overwritten.
                                     ' _Cambiar_Password sends whatever txtPass_Nuevo holds, so it
                                     ' must hold the encrypted text.
-                                    _Usuario.Password = txtPass_Nuevo.Text
+                                    _Pass_Nuevo = txtPass_Nuevo.Text
                                     txtPass_Nuevo.Text = ._Encriptar_Texto(txtPass_Nuevo.Text, _Usuario.Nick)
                                     _Cambiar_Password()
                                 Else
                                     ' The current password is encrypted with the nick and compared
                                     ' with the stored value as is.
                                     If ._Encriptar_Texto(txtPass_Anterior.Text, _Usuario.Nick) = _DT.Rows(0).Item("Pass") Then
-                                        _Usuario.Password = txtPass_Nuevo.Text
+                                        _Pass_Nuevo = txtPass_Nuevo.Text
                                         txtPass_Nuevo.Text = ._Encriptar_Texto(txtPass_Nuevo.Text, _Usuario.Nick)
                                         _Cambiar_Password()
                                     Else
@@ -111,7 +113,9 @@ Public Class frmPassword_Cambiar
 
         If Proced._Exito = -1 Then
             MsgBox(Proced._Mensaje_Error, MsgBoxStyle.Information, Text)
+            txtPass_Nuevo.Text = _Pass_Nuevo
         Else
+            _Usuario.Password = _Pass_Nuevo
             _Usuario.Nick = txtNick.Text
             MsgBox("La Contraseña se cambio con exito", MsgBoxStyle.Information, Text)
             Me.Close()

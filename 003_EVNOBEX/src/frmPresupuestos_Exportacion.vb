@@ -126,9 +126,10 @@ Public Class frmPresupuestos_Exportacion
     End Sub
 
     Private Sub txtBusqueda_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBusqueda.TextChanged
-        ' Quotes are doubled so the text stays inside the RowFilter literal, e.g. O'NEIL becomes
-        ' O''NEIL.
-        Dim vTexto As String = Me.txtBusqueda.Text.Trim.Replace("'", "''")
+        ' Wildcards and brackets are bracketed so LIKE matches them literally, e.g. 50% becomes
+        ' 50[%], and quotes are doubled so the text stays inside the RowFilter literal, e.g. O'NEIL
+        ' becomes O''NEIL.
+        Dim vTexto As String = System.Text.RegularExpressions.Regex.Replace(Me.txtBusqueda.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''")
         ' This replaces the status and selection filter rather than combining with it.
         Me.vRs_Proyectos.DefaultView.RowFilter = "Num_Proyecto LIKE '%" & vTexto & "%' OR Proyecto LIKE '%" & vTexto & "%' OR Dependencia LIKE '%" & vTexto & "%' OR Subdependencia LIKE '%" & vTexto & "%' OR Estatus LIKE '%" & vTexto & "%'"
 

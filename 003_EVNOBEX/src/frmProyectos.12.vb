@@ -274,8 +274,8 @@ Partial Public Class frmProyectos
     End Sub
 
     Private Sub Grid_Actividad_Crono_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid_Actividad_Crono.CellValueChanged
-        ' Any exception in this handler is caught and discarded, so the edit stays in the grid
-        ' without a message.
+        ' Any exception in this handler is caught and shown in a message; the edit stays in the
+        ' grid.
         Try
             If IsNothing(Grid_Actividad_Crono.CurrentRow) = False Then
                 ' Only edits in the twelve columns at index 8 through 19 recompute the total.
@@ -320,13 +320,13 @@ Partial Public Class frmProyectos
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 
     Private Sub Grid_Actividad_Crono_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Grid_Actividad_Crono.DataError
         ' Input the grid cannot convert is replaced with 0. Setting the value raises
         ' CellValueChanged, which recomputes the row total.
-        Grid_Actividad_Crono.CurrentCell.Value = 0
+        Grid_Actividad_Crono.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = 0
     End Sub
 End Class

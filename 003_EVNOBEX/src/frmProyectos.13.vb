@@ -11,7 +11,7 @@ Partial Public Class frmProyectos
     '---------------------------------------------------------------------------------------------
 
     Private Sub Grid_Partidas_Crono_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles Grid_Partidas_Crono.CellValueChanged
-        ' Any exception ends this handler silently. An empty vRs_Actividad_Cronograma makes
+        ' Any exception ends this handler and its message is shown. An empty vRs_Actividad_Cronograma makes
         ' Rows(0) throw, so Costo is not recomputed and nothing is saved.
         Try
 
@@ -84,6 +84,8 @@ Partial Public Class frmProyectos
 
         Catch ex As Exception
 
+            MsgBox(ex.Message, vbExclamation, Me.Text)
+
         End Try
 
     End Sub
@@ -94,7 +96,7 @@ Partial Public Class frmProyectos
     ''' </summary>
     Private Sub Grid_Partidas_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) Handles Grid_Partidas_Crono.DataError
 
-        Grid_Partidas_Crono.CurrentCell.Value = 0
+        Grid_Partidas_Crono.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = 0
 
     End Sub
 
@@ -121,7 +123,7 @@ Partial Public Class frmProyectos
             ' Commit happens only when _Exito is not -1.
             _Transaccion.Commit()
 
-            If IsNothing(cboActividades.SelectedIndex = -1) Then
+            If cboActividades.SelectedIndex = -1 Then
 
                 _Cargar_Actividad_Cronograma(-1, -1, -1, -1)
 
@@ -168,7 +170,7 @@ Partial Public Class frmProyectos
 
             _Transaccion.Commit()
 
-            If IsNothing(cboActividades.SelectedIndex = -1) Then
+            If cboActividades.SelectedIndex = -1 Then
 
                 _Cargar_Partidas_Cronograma(-1, -1, -1, -1)
 

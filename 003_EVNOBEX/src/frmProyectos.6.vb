@@ -387,9 +387,10 @@ Partial Public Class frmProyectos
                                     _Fila.Item(0) = _Tabla(0).Item(0)
                                 Next
                             Else
-                                ' The save is not stopped here: the funding rows keep their
-                                ' previous project id and the detail save still runs.
+                                ' The save is stopped here: the failed read has already rolled
+                                ' back the transaction, and the detail save does not run.
                                 MsgBox("OCurrió un error al momento de obtener el id del proyecto")
+                                Exit Sub
                             End If
                         End If
                         Dim _Validar_2 As New NorveLor.Procedimientos

@@ -301,6 +301,30 @@ Public Class ProyectosTests
     End Sub
 
     <Fact>
+    Public Sub Un_Proyecto_Que_Termina_Antes_Del_Mes_De_Inicio_Se_Muestra_Con_Los_Doce_Meses()
+        Using P As New Programa
+            ' November to February of one year: the save takes it (same year); showing it, and its
+            ' follow-up schedule, lays out all twelve months.
+            Dim Meses() As String = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
+            Dim Proyectos As EVNOBEX.frmProyectos = Nuevo(P, Nombre & " FECHAS")
+            Proyectos.txtFecha_Inicial.Value = New Date(Today.Year, 11, 1)
+            Proyectos.txtFecha_Final.Value = New Date(Today.Year, 2, 1)
+            P.Principal.tbR_Guardar.PerformClick()
+            Assert.Empty(P.Dialogos.Mensajes)
+            Assert.Equal(CStr(Escalar("SELECT Id_Proyecto FROM Proyectos WHERE Proyecto = '" & Nombre & " FECHAS'")), Proyectos.txtId_Proyecto.Text)
+            Assert.All(Meses, Sub(m) Assert.True(Proyectos.Grid_Actividad_Crono.Columns(m).Visible))
+
+            Dim Visibles As Integer = -1
+            P.Dialogos.Cuando(Of EVNOBEX.frmProyectos_Cronograma)(Sub(d) d.BeginInvoke(Sub()
+                                                                                          Visibles = Array.FindAll(Meses, Function(m) d.Grid_Actividad_Crono.Columns(m).Visible).Length
+                                                                                          d.cmdCerrar.PerformClick()
+                                                                                      End Sub))
+            P.Principal.tbSeguimiento_Evaluacion.PerformClick()
+            Assert.Equal(12, Visibles)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Un_Proyecto_Se_Llena_Con_Sus_Subformularios_Y_Se_Sigue_En_Su_Cronograma()
         Using P As New Programa
             Dim Proyectos As EVNOBEX.frmProyectos = Proyecto_Completo(P, Nombre & " COMPLETO", 1000, 1000)

@@ -210,6 +210,11 @@ Partial Public Class frmProyectos
 
         _Mes_Ini = Me.txtFecha_Inicial.Value.Month
         _Mes_Fin = Me.txtFecha_Final.Value.Month
+        ' An end month before the start month shows every month.
+        If _Mes_Fin < _Mes_Ini Then
+            _Mes_Ini = 1
+            _Mes_Fin = 12
+        End If
         _Columna = 0
         ReDim _Columnas(0)
 

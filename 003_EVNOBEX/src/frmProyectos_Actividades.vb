@@ -219,5 +219,6 @@ Public Class frmProyectos_Actividades
         If _Frm._Ok Then
             txtMedida.Text = _Frm.lstMedidas.SelectedItem.ToString
         End If
+        _Frm.Dispose()
     End Sub
 End Class

@@ -189,7 +189,9 @@ Public Class frmProyectos_Adjuntos
                             ' The Tag keeps the lowercase extension for saving and for choosing
                             ' the viewer in cmdAdjunto_1_Click.
                             _PictureBox.Tag = _FileInfo.Extension.ToLower
-                            _PictureBox.Image = Image.FromFile(_Dialog.FileName)
+                            Using _Imagen As Image = Image.FromFile(_Dialog.FileName)
+                                _PictureBox.Image = New Bitmap(_Imagen)
+                            End Using
                             _PictureBox.SizeMode = PictureBoxSizeMode.Zoom
                             '
                             _Adjunto = _Archivos._Imagen_aBytes(_PictureBox.Image)
@@ -212,16 +214,26 @@ Public Class frmProyectos_Adjuntos
                     _Archivos = Nothing
                 End If
                 _FileInfo = Nothing
+            Else
+                Dim _Accion As enumAccion = vAccion
+                vAccion = enumAccion.Consultar
+                chkAdjunto_1.Checked = False
+                vAccion = _Accion
             End If
             _Dialog.Dispose()
             _Dialog = Nothing
         Else
-            ' The box is already unchecked here. Answering No keeps the picture, but saving with
-            ' the box unchecked still sends the placeholder.
+            ' The box is already unchecked here. Answering No keeps the picture and checks the
+            ' box again.
             If MsgBox("¿Desea eliminar este Documento: " & _Titulo & "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, Me.Text) = MsgBoxResult.Yes Then
                 _PictureBox.Tag = ""
                 _PictureBox.Image = Nothing
                 chkAdjunto_1.Text = "Agregar documento"
+            Else
+                Dim _Accion As enumAccion = vAccion
+                vAccion = enumAccion.Consultar
+                chkAdjunto_1.Checked = True
+                vAccion = _Accion
             End If
         End If
     End Sub

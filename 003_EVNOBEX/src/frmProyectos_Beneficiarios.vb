@@ -107,7 +107,8 @@ Public Class frmProyectos_Beneficiarios
                 If vId_Proyecto = 0 Then
                     MsgBox("Falta especificar el Proyecto", MsgBoxStyle.Information, Me.Text)
 
-                ElseIf Me.cboBeneficiarios.SelectedIndex = -1 Then
+                ElseIf Me.cboBeneficiarios.SelectedIndex = -1 OrElse _
+                        Me.cboBeneficiarios.SelectedItem = "ESPECIFIQUE" Then
                     MsgBox("Falta especificar el beneficiario", MsgBoxStyle.Information, Me.Text)
                     Me.cboBeneficiarios.Focus()
 

@@ -44,6 +44,11 @@ Public Class frmProyectos_Cronograma
         Dim I As Integer
         vMes_Inicial = _Mes_Inicial
         vMes_Final = _MesFinal
+        ' An end month before the start month shows every month.
+        If vMes_Final < vMes_Inicial Then
+            vMes_Inicial = 1
+            vMes_Final = 12
+        End If
 
         Dim tGrid As New NorveLor.Data_Grid
         Dim vGrid_Estilo(2) As NorveLor.Data_Grid.struc_Estilo_Columna
@@ -609,7 +614,7 @@ Public Class frmProyectos_Cronograma
 
             '*** CARGAR PARTIDAS DEL PROYECTO ***
             If IsNothing(Grid_Actividades.CurrentRow) Then
-                If vRs_Partidas_Cronograma.Rows.Count = 0 Then
+                If vRs_Actividades.Rows.Count = 0 Then
                     _Cargar_Partidas_Cronograma(-1, -1, -1, -1)
                 Else
                     _Cargar_Partidas_Cronograma(vRs_Actividades.Rows(0)("Id_Proyecto"), vRs_Actividades.Rows(0)("Id_Objetivo_Especifico"), vRs_Actividades.Rows(0)("Id_Meta"), vRs_Actividades.Rows(0)("Id_Actividad"))
@@ -648,7 +653,7 @@ Public Class frmProyectos_Cronograma
 
             '*** CARGAR PARTIDAS DEL PROYECTO ***
             If IsNothing(Grid_Actividades.CurrentRow) Then
-                If vRs_Partidas_Cronograma.Rows.Count = 0 Then
+                If vRs_Actividades.Rows.Count = 0 Then
                     _Cargar_Partidas_Cronograma(-1, -1, -1, -1)
                 Else
                     _Cargar_Partidas_Cronograma(vRs_Actividades.Rows(0)("Id_Proyecto"), vRs_Actividades.Rows(0)("Id_Objetivo_Especifico"), vRs_Actividades.Rows(0)("Id_Meta"), vRs_Actividades.Rows(0)("Id_Actividad"))
@@ -715,14 +720,14 @@ Public Class frmProyectos_Cronograma
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 
     Private Sub Grid_Actividad_Crono_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Grid_Actividad_Crono.DataError
         ' A value the grid cannot convert is replaced by 0. In a month column that change goes
         ' through CellValueChanged like a typed value, so the row is recalculated and saved.
-        Grid_Actividad_Crono.CurrentCell.Value = 0
+        Grid_Actividad_Crono.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = 0
     End Sub
 
     Private Sub Grid_Partidas_Crono_CellValueChanged(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid_Partidas_Crono.CellValueChanged
@@ -753,14 +758,14 @@ Public Class frmProyectos_Cronograma
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 
     Private Sub Grid_Partidas_DataError(sender As System.Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles Grid_Partidas_Crono.DataError
         ' Same rule as the activity grid: an unconvertible entry becomes 0, and in a month column
         ' that is then summed and saved.
-        Grid_Partidas_Crono.CurrentCell.Value = 0
+        Grid_Partidas_Crono.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = 0
     End Sub
 
     Private Sub cmdPartidas_Resumen_Click(sender As System.Object, e As System.EventArgs) Handles cmdPartidas_Resumen.Click

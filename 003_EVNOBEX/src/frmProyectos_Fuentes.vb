@@ -34,10 +34,11 @@ Public Class frmProyectos_Fuentes
     End Sub
 
     Private Sub lstFuentess_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstFuentes.SelectedIndexChanged
-        ' Both lists are cleared together to stay aligned; with no fund selected or a failed
+        ' The lists are cleared together to stay aligned; with no fund selected or a failed
         ' query, the source list stays empty.
         lstSubfuente.Items.Clear()
         lstSubfuente._Valores.Clear()
+        lstSubfuente._Extras.Clear()
 
         If lstFuentes.SelectedIndex > -1 Then
             Dim _Tabla As New DataTable

@@ -108,7 +108,7 @@ Public Class frmProyectos_Memorias
                     MsgBox("Falta especificar el Id. de la Memoria de calculo", vbInformation, Me.Text)
                 ElseIf cboProveedor.SelectedIndex = -1 Then
                     MsgBox("Falta especificar el proveedor", vbInformation, Me.Text)
-                    txtConcepto.Focus()
+                    cboProveedor.Focus()
                 ElseIf txtConcepto.Text.Trim = "" Then
                     MsgBox("Falta especificar la descripción", vbInformation, Me.Text)
                     txtConcepto.Focus()
@@ -257,8 +257,8 @@ Public Class frmProyectos_Memorias
 
     ''' <summary>
     ''' _Adjunto is ByRef so the form's own array field is replaced. Checking a box picks a file.
-    ''' Unchecking it asks before clearing the preview. If the answer is No, only the preview stays,
-    ''' because save sends an unchecked slot as empty anyway.
+    ''' Unchecking it asks before clearing the preview. If the answer is No, the box is checked
+    ''' again and the attachment is kept.
     ''' </summary>
     Private Sub _Guardar_Eliminar(ByRef _CheckBox As CheckBox, ByRef _PictureBox As PictureBox, ByRef _Adjunto() As Byte, ByVal _Titulo As String)
         If _CheckBox.Checked Then
@@ -268,8 +268,9 @@ Public Class frmProyectos_Memorias
             ' FilterIndex is 1-based, so the dialog opens on JPG.
             _OpenFile.FilterIndex = 3
 
-            ' If the dialog is cancelled, the box stays checked and the slot keeps its previous
+            ' If the dialog is cancelled, the box is unchecked again and the slot keeps its previous
             ' Tag and bytes.
+            Dim _Cargado As Boolean = False
             If _OpenFile.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Dim _Archivo As New System.IO.FileInfo(_OpenFile.FileName)
                 ' Length / 1024 is a floating division giving kilobytes. With _Archivo_Size =
@@ -284,7 +285,8 @@ Public Class frmProyectos_Memorias
                         Case ".jpg"
                             _PictureBox.Tag = _Archivo.Extension.ToLower
                             ' Image.FromFile keeps the file open for as long as the image lives.
-                            _PictureBox.Image = Image.FromFile(_OpenFile.FileName)
+                            _Cambiar_Imagen(_PictureBox, Image.FromFile(_OpenFile.FileName))
+                            _Cargado = True
 
                             ' The stored bytes come from the loaded Image object, not from reading
                             ' the file.
@@ -293,12 +295,16 @@ Public Class frmProyectos_Memorias
                             _PictureBox.Tag = _Archivo.Extension.ToLower
                             ' Documents get a fixed icon as preview. Their bytes are read straight
                             ' from the file.
-                            _PictureBox.Image = My.Resources.Apuntes_48
+                            _Cambiar_Imagen(_PictureBox, My.Resources.Apuntes_48)
+                            _Cargado = True
                             _Adjunto = _Archivos._Documento_aBytes(_OpenFile.FileName)
                     End Select
                     _Archivos = Nothing
                 End If
                 _Archivo = Nothing
+            End If
+            If Not _Cargado Then
+                _Cambiar_Marca(_CheckBox, False)
             End If
 
             _OpenFile.Dispose()
@@ -306,9 +312,24 @@ Public Class frmProyectos_Memorias
         Else
             If MsgBox("¿Desea eliminar este Documento: " & _Titulo & "?", vbQuestion + vbYesNo, Me.Text) = vbYes Then
                 _PictureBox.Tag = ""
-                _PictureBox.Image = Nothing
+                _Cambiar_Imagen(_PictureBox, Nothing)
+            Else
+                _Cambiar_Marca(_CheckBox, True)
             End If
         End If
+    End Sub
+
+    Private Sub _Cambiar_Marca(ByVal _CheckBox As CheckBox, ByVal _Marcado As Boolean)
+        Dim _Accion As enumAccion = vAccion
+        vAccion = enumAccion.Consultar
+        _CheckBox.Checked = _Marcado
+        vAccion = _Accion
+    End Sub
+
+    Private Sub _Cambiar_Imagen(ByVal _PictureBox As PictureBox, ByVal _Imagen As Image)
+        Dim _Anterior As Image = _PictureBox.Image
+        _PictureBox.Image = _Imagen
+        If _Anterior IsNot Nothing Then _Anterior.Dispose()
     End Sub
 
     Private Sub cmdAdjunto_1_Click(sender As Object, e As EventArgs) Handles cmdAdjunto_1.Click

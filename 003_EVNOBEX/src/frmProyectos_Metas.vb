@@ -47,7 +47,7 @@ Public Class frmProyectos_Metas
             Case enumAccion.Nuevo
                 cmdAccion.Image = My.Resources.Guardar_16
                 cmdAccion.Text = "Guardar"
-                _Id_Meta = -1
+                vId_Meta = -1
                 txtMeta.Focus()
             Case enumAccion.Modificar
                 cmdAccion.Image = My.Resources.Modificar_16

@@ -56,6 +56,7 @@ Public Class frmProyectos_PDI_2018_Politicas
                 cboFunciones.SelectedItem = _Tabla.Rows(0)("Funcion")
 
                 'Configura el GRID
+                If Grid_Politicas.Columns.Count > 0 Then
                 Grid_Politicas.Columns("Id_Funcion").Visible = False
                 Grid_Politicas.Columns("Id_Politica").Visible = False
 
@@ -68,6 +69,7 @@ Public Class frmProyectos_PDI_2018_Politicas
                 Grid_Politicas.Columns("Politica").DefaultCellStyle.WrapMode = DataGridViewTriState.True
 
                 Grid_Politicas.Columns("Modifico").Visible = False
+                End If
 
             End If
         End If

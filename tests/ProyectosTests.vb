@@ -134,7 +134,8 @@ Public Class ProyectosTests
     ''' Aportacion), its alignment (frmProyectos_PA_2010, _PDI_2018_Objetivos, _PDI_2018_Politicas), an objective of a program (frmSel_FuncionesProgramasSub), a goal, an activity with its unit (frmProyectos_Medidas), a budget
     ''' line (frmProyectos_Partidas_Titulos) with Mensual in the project's first month and its
     ''' funding (frmProyectos_Partidas_Subfuentes), and a calculation memory of it
-    ''' (frmProyectos_Partidas_Resumen -> frmProyectos_Memorias_Detalle).
+    ''' (frmProyectos_Partidas_Resumen -> frmProyectos_Memorias_Detalle); the summary is then
+    ''' exported to Excel (the stand-in's CSV, named after the project).
     ''' </summary>
     Private Shared Function Proyecto_Completo(ByVal P As Programa, ByVal Proyecto As String, ByVal Aportacion As Integer, ByVal Mensual As Integer) As EVNOBEX.frmProyectos
         Dim Proyectos As EVNOBEX.frmProyectos = Guardado(P, Proyecto)
@@ -206,6 +207,7 @@ Public Class ProyectosTests
             .Cuando(Of EVNOBEX.frmProyectos_Partidas_Resumen)(Sub(d) d.BeginInvoke(Sub()
                                                                                       If d.Grid_Partidas.Rows.Count > 0 Then d.Grid_Partidas.CurrentCell = d.Grid_Partidas.Rows(0).Cells("Partida")
                                                                                       d.cmdMemoria_Detalle_Agregar.PerformClick()
+                                                                                      d.cmdResumen_Exportar.PerformClick()
                                                                                       d.cmdCerrar.PerformClick()
                                                                                   End Sub))
         End With
@@ -343,6 +345,11 @@ Public Class ProyectosTests
             Assert.Equal(1000D, CDec(Escalar("SELECT Costo_Total FROM Proyectos_Memorias_Detalle WHERE Id_Proyecto = " & Id)))
             ' The whole cost programmed: nothing left.
             Assert.Equal(0D, CDec(Proyectos.txtPor_Programar._Valor))
+            ' The exported summary: titles, the one budget line, then its totals, each under that
+            ' line's own value.
+            Dim Hoja As String() = IO.File.ReadAllLines(IO.Path.Combine(IO.Path.GetTempPath(), Nombre & " COMPLETO.csv"))
+            Dim Linea As String() = Hoja(3).Split(","c), Totales As String() = Hoja(4).Split(","c)
+            Assert.All(Enumerable.Range(0, Totales.Length).Where(Function(i) Totales(i) <> ""), Sub(i) Assert.Equal(Linea(i), Totales(i)))
 
             ' Follow-up (tbSeguimiento_Evaluacion) shows the project's schedule; its Resumen de partidas
             ' shows the project's budget line, to which a memory is added as in the project's own summary.

@@ -41,6 +41,11 @@ Public Class frmProyectos_Partidas_Resumen
         vId_Proyecto = _Id_Proyecto
         vMes_Inicial = _Mes_Inicial
         vMes_Final = _MesFinal
+        ' An end month before the start month shows every month.
+        If vMes_Final < vMes_Inicial Then
+            vMes_Inicial = 1
+            vMes_Final = 12
+        End If
 
         _Validacion_CodigoPresupuestal = _Validacion_Codigo_Presupuestal
 
@@ -363,9 +368,10 @@ Public Class frmProyectos_Partidas_Resumen
         ' the end.
         If Grid_Partidas.Rows.Count > 0 Then '# ====================================================================================
 
+            Dim Excel_App As Excel.Application = Nothing
+
             Try
 
-                Dim Excel_App As Excel.Application
                 Dim Total_Rows As Integer
                 Dim Total_Cols As Integer
 
@@ -454,21 +460,17 @@ Public Class frmProyectos_Partidas_Resumen
                 ElementosArray = Nothing
 
                 ' After the loop, Fila equals Total_Rows, so Fila + 4 is the first row below the
-                ' data. The totals go to fixed sheet columns 3 to 15, Enero through Programado.
+                ' data. Each total goes under the sheet column of its visible grid column.
                 If Grid_Sumas.Rows.Count > 0 Then
-                    xHoja.Cells(Fila + 4, 3) = Grid_Sumas.Rows(0).Cells("Sum_Enero").Value
-                    xHoja.Cells(Fila + 4, 4) = Grid_Sumas.Rows(0).Cells("Sum_Febrero").Value
-                    xHoja.Cells(Fila + 4, 5) = Grid_Sumas.Rows(0).Cells("Sum_Marzo").Value
-                    xHoja.Cells(Fila + 4, 6) = Grid_Sumas.Rows(0).Cells("Sum_Abril").Value
-                    xHoja.Cells(Fila + 4, 7) = Grid_Sumas.Rows(0).Cells("Sum_Mayo").Value
-                    xHoja.Cells(Fila + 4, 8) = Grid_Sumas.Rows(0).Cells("Sum_Junio").Value
-                    xHoja.Cells(Fila + 4, 9) = Grid_Sumas.Rows(0).Cells("Sum_Julio").Value
-                    xHoja.Cells(Fila + 4, 10) = Grid_Sumas.Rows(0).Cells("Sum_Agosto").Value
-                    xHoja.Cells(Fila + 4, 11) = Grid_Sumas.Rows(0).Cells("Sum_Septiembre").Value
-                    xHoja.Cells(Fila + 4, 12) = Grid_Sumas.Rows(0).Cells("Sum_Octubre").Value
-                    xHoja.Cells(Fila + 4, 13) = Grid_Sumas.Rows(0).Cells("Sum_Noviembre").Value
-                    xHoja.Cells(Fila + 4, 14) = Grid_Sumas.Rows(0).Cells("Sum_Diciembre").Value
-                    xHoja.Cells(Fila + 4, 15) = Grid_Sumas.Rows(0).Cells("Sum_Costo").Value
+                    Col_Actual = 0
+                    For Columna = 0 To Total_Cols - 1
+                        If Grid_Partidas.Columns(Columna).Visible Then
+                            Col_Actual += 1
+                            If Grid_Partidas.Columns(Columna).Name.StartsWith("Sum_") Then
+                                xHoja.Cells(Fila + 4, Col_Actual) = Grid_Sumas.Rows(0).Cells(Grid_Partidas.Columns(Columna).Name).Value
+                            End If
+                        End If
+                    Next Columna
                 End If
 
                 ' The record count goes one row below the totals.
@@ -491,6 +493,13 @@ Public Class frmProyectos_Partidas_Resumen
                 Cultura = Nothing
 
             Catch ex As Exception
+
+                If Not IsNothing(Excel_App) AndAlso Not Excel_App.Visible Then
+                    Excel_App.Quit()
+                End If
+                If Not IsNothing(Cultura) Then
+                    System.Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(Cultura.Name)
+                End If
 
                 MsgBox(ex.Message & vbNewLine & vbNewLine & "Contacte con el Administrador del programa", MsgBoxStyle.Critical)
 
@@ -940,7 +949,7 @@ Public Class frmProyectos_Partidas_Resumen
 
             Dim Obj As New Archivos
 
-            If vRs_Memorias.Rows(0)("Adjunto_1_Tipo") = "" Then
+            If vRs_Memorias.Rows(0).IsNull("Adjunto_1_Tipo") OrElse vRs_Memorias.Rows(0)("Adjunto_1_Tipo") = "" Then
                 Frm.chkAdjunto_1.Checked = False
                 Frm.foto_Adjunto_1.Image = Nothing
             Else
@@ -956,7 +965,7 @@ Public Class frmProyectos_Partidas_Resumen
 
             End If
 
-            If vRs_Memorias.Rows(0)("Adjunto_2_Tipo") = "" Then
+            If vRs_Memorias.Rows(0).IsNull("Adjunto_2_Tipo") OrElse vRs_Memorias.Rows(0)("Adjunto_2_Tipo") = "" Then
                 Frm.chkAdjunto_2.Checked = False
                 Frm.foto_Adjunto_2.Image = Nothing
             Else
@@ -971,7 +980,7 @@ Public Class frmProyectos_Partidas_Resumen
                 End If
             End If
 
-            If vRs_Memorias.Rows(0)("Adjunto_3_Tipo") = "" Then
+            If vRs_Memorias.Rows(0).IsNull("Adjunto_3_Tipo") OrElse vRs_Memorias.Rows(0)("Adjunto_3_Tipo") = "" Then
                 Frm.chkAdjunto_3.Checked = False
                 Frm.foto_Adjunto_3.Image = Nothing
             Else
@@ -1319,6 +1328,11 @@ Public Class frmProyectos_Partidas_Resumen
     End Sub
 
     Private Sub cmdJustificacion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdJustificacion_Modificar.Click
+
+        If IsNothing(Grid_Partidas.CurrentRow) Then
+            MsgBox("Seleccione la Partida para modificar la Justificación", MsgBoxStyle.Information, Me.Text)
+            Exit Sub
+        End If
 
         Dim Frm As New frmInput_MultiTextbox
 

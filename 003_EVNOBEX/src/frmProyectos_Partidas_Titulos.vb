@@ -93,7 +93,7 @@ Public Class frmProyectos_Partidas_Titulos
         lstPartidas._Valores.Clear()
         lstPartidas._Extras.Clear()
 
-        If lstCapitulos.SelectedIndex > -1 Then 'Si no esta deseleccionado
+        If lstNivel_2.SelectedIndex > -1 Then 'Si no esta deseleccionado
 
             'Carga los niveles
             Dim _Tabla As New NorveLor.Procedimientos
@@ -126,7 +126,7 @@ Public Class frmProyectos_Partidas_Titulos
         lstPartidas._Valores.Clear()
         lstPartidas._Extras.Clear()
 
-        If lstCapitulos.SelectedIndex > -1 Then 'Si no esta deseleccionado
+        If lstNivel_3.SelectedIndex > -1 Then 'Si no esta deseleccionado
 
             'Carga los niveles
             Dim _Tabla As New NorveLor.Procedimientos

@@ -17,6 +17,7 @@ Public Class frmProyectos_Regiones
         lstLocalidades.Items.Clear()
         lstLocalidades._Valores.Clear()
         lstLocalidades._Extras.Clear()
+        vRs_Localidades.Clear()
 
         If lstRegiones.SelectedIndex > -1 Then
             With New NorveLor.Procedimientos

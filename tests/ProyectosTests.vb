@@ -430,6 +430,34 @@ Public Class ProyectosTests
         End Using
     End Sub
 
+    ''' <summary>A project with no funding source prints its breakdown, with all its cost still to program.</summary>
+    <Fact>
+    Public Sub El_Desglose_De_Un_Proyecto_Sin_Fuentes_Se_Imprime()
+        AccesoTests.Proyecto(9106, "PROYECTO SIN FUENTES", Today.Year, "NUEVO")
+        Try
+            BaseDatos.Ejecutar("UPDATE Proyectos SET Costo = 1500 WHERE Id_Proyecto = 9106")
+            Using P As New Programa
+                ' Closed in Finally: an exception inside BeginInvoke is swallowed and would leave the dialog open.
+                P.Dialogos.Cuando(Of EVNOBEX.frmSel_Dep_Sub_Proy)(Sub(d) d.BeginInvoke(Sub()
+                                                                                          Try
+                                                                                              Elegir(d.lstDependencias, d.lstDependencias._Valores, 1)
+                                                                                              Elegir(d.lstSubdependencias, d.lstSubdependencias._Valores, 9101)
+                                                                                              d.GridProyectos.CurrentCell = d.GridProyectos.Rows(0).Cells("Proyecto")
+                                                                                              d.cmdImprimir.PerformClick()
+                                                                                          Finally
+                                                                                              d.Close()
+                                                                                          End Try
+                                                                                      End Sub))
+                P.Principal.mnuRPT_Proyecto_Desglose.PerformClick()
+                Application.DoEvents()
+                Dim Reporte As CrystalDecisions.CrystalReports.Engine.ReportDocument = Assert.Single(P.Dialogos.Reportes)
+                Assert.Contains(Reporte.DataDefinition.ParameterFields, Function(c) c.Name = "Por_Programar" AndAlso CDec(c.Value) = 1500D)
+            End Using
+        Finally
+            BaseDatos.Ejecutar("DELETE FROM Proyectos WHERE Id_Proyecto = 9106; DELETE FROM Cat_Subdependencias WHERE Id_Subdependencia = 9101")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Una_Partida_Mayor_A_Su_Financiamiento_No_Deja_Validar_El_Presupuesto()
         Using P As New Programa

@@ -192,8 +192,9 @@ Public Class frmSel_Dep_Sub_Proy
     Private Sub txtSubprograma_TextChanged(sender As Object, e As EventArgs) Handles txtProyectos.TextChanged
 
         Dim view As DataView = vRs_Proyectos.DefaultView
-        Dim _Buscar As String = Me.txtProyectos.Text.Trim.Replace("'", "''")
-        ' Doubling the single quote keeps the typed text inside the filter's string literal. An
+        Dim _Buscar As String = System.Text.RegularExpressions.Regex.Replace(Me.txtProyectos.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''")
+        ' Bracketing wildcards and brackets makes them match literally, e.g. 50% becomes 50[%], and
+        ' doubling the single quote keeps the typed text inside the filter's string literal. An
         ' empty box gives LIKE '%%' on both columns, which leaves the list unfiltered. The filter
         ' stays on the table's DefaultView, so it still applies after the table is refilled for
         ' another sub-department.
@@ -449,7 +450,7 @@ Public Class frmSel_Dep_Sub_Proy
         ' Budget still to assign is the project cost less what the funding sources already carry.
         ' For example, Costo 100000 with Sum_Costo rows 60000 and 25000 gives Programado 85000 and
         ' Por_Programar 15000.
-        _Tabla_Parametros(2).Agregar_Parametros("Por_Programar", Val(vRs.Rows(0).Item("Costo")) - vRs_Subfuentes_Sum.Compute("SUM(Sum_Costo)", ""))
+        _Tabla_Parametros(2).Agregar_Parametros("Por_Programar", Val(vRs.Rows(0).Item("Costo")) - _Sin_Nulo(vRs_Subfuentes_Sum.Compute("SUM(Sum_Costo)", "")))
         _Tabla_Parametros(3).Agregar_Parametros("Administrativo", vRs.Rows(0).Item("Administrador"))
         _Tabla_Parametros(4).Agregar_Parametros("Administrativo_Cargo", vRs.Rows(0).Item("Administrador_Cargo"))
         _Tabla_Parametros(5).Agregar_Parametros("Titular", vRs.Rows(0).Item("Titular"))
@@ -767,7 +768,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         _Tabla_Parametros(0).Agregar_Parametros("Total", vRs.Rows(0).Item("Costo"))
         _Tabla_Parametros(1).Agregar_Parametros("Programado", vRs_Subfuentes_Sum.Compute("SUM(Sum_Costo)", ""))
-        _Tabla_Parametros(2).Agregar_Parametros("Por_Programar", Val(vRs.Rows(0).Item("Costo")) - vRs_Subfuentes_Sum.Compute("SUM(Sum_Costo)", ""))
+        _Tabla_Parametros(2).Agregar_Parametros("Por_Programar", Val(vRs.Rows(0).Item("Costo")) - _Sin_Nulo(vRs_Subfuentes_Sum.Compute("SUM(Sum_Costo)", "")))
         _Tabla_Parametros(3).Agregar_Parametros("Administrativo", vRs.Rows(0).Item("Administrador"))
         _Tabla_Parametros(4).Agregar_Parametros("Administrativo_Cargo", vRs.Rows(0).Item("Administrador_Cargo"))
         _Tabla_Parametros(5).Agregar_Parametros("Titular", vRs.Rows(0).Item("Titular"))
@@ -972,4 +973,9 @@ Public Class frmSel_Dep_Sub_Proy
         Consulta_sql = Nothing
 
     End Sub
+
+    Private Function _Sin_Nulo(ByVal Valor As Object) As Object
+        If IsDBNull(Valor) Then Return 0
+        Return Valor
+    End Function
 End Class

@@ -85,6 +85,11 @@ Public Class frmSel_FuncionesProgramas
                         strc_Parametros(1).Agregar_Parametros("@Id_Funcion", cboFunciones._Valor)
                         strc_Parametros(2).Agregar_Parametros("@Id_Programa", ._Valores(ii))
                         Dependencias_xFuncion._Actualizar_Datos(_Conexion, "_Cat_Dependencias_Funciones_Guardar", strc_Parametros)
+                        ' A failed save (e.g. a program already assigned) is shown and the rest are
+                        ' still saved; _Ok stays True so the caller reloads what was saved.
+                        If Dependencias_xFuncion._Exito = -1 Then
+                            MsgBox(Dependencias_xFuncion._Mensaje_Error, vbExclamation + vbOKOnly, Me.Text)
+                        End If
                     End If
                 Next
             End With

@@ -10,12 +10,13 @@ Public Class frmSel_Proyecto
     End Sub
    
     Private Sub txtProyectos_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtProyectos.TextChanged
-        ' Apostrophes are doubled so a quote typed by the user stays inside the filter literal
-        ' instead of ending it, e.g. O'BRIEN becomes O''BRIEN. A row matches when either column
-        ' contains the text, and empty text gives '%%', which matches every non-null value.
+        ' Wildcards and brackets are bracketed and apostrophes doubled, so typed text matches
+        ' literally, e.g. 50% becomes 50[%] and O'BRIEN becomes O''BRIEN. A row matches when either
+        ' column contains the text, and empty text gives '%%', which matches every non-null value.
+        Dim _Buscar As String = System.Text.RegularExpressions.Regex.Replace(txtProyectos.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''")
         vRs_Proyectos.DefaultView.RowFilter = _
-            "Num_Proyecto LIKE '%" & txtProyectos.Text.Trim.Replace("'", "''") & "%'  OR " & _
-            "Proyecto LIKE '%" & txtProyectos.Text.Trim.Replace("'", "''") & "%'"
+            "Num_Proyecto LIKE '%" & _Buscar & "%'  OR " & _
+            "Proyecto LIKE '%" & _Buscar & "%'"
     End Sub
 
     Private Sub cmdRecuperar_Click(sender As System.Object, e As System.EventArgs) Handles cmdRecuperar.Click

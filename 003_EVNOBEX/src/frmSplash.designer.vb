@@ -29,7 +29,7 @@ Partial Class frmSplash
         Me.lblConfiguraciones.BackColor = System.Drawing.Color.Transparent
         Me.lblConfiguraciones.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblConfiguraciones.ForeColor = System.Drawing.Color.Yellow
-        Me.lblConfiguraciones.Location = New System.Drawing.Point(4, 350)
+        Me.lblConfiguraciones.Location = New System.Drawing.Point(4, 250)
         Me.lblConfiguraciones.Name = "lblConfiguraciones"
         Me.lblConfiguraciones.Size = New System.Drawing.Size(485, 18)
         Me.lblConfiguraciones.TabIndex = 3
@@ -57,8 +57,8 @@ Partial Class frmSplash
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.ClientSize = New System.Drawing.Size(290, 268)
         Me.ControlBox = False
-        Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.lblConfiguraciones)
+        Me.Controls.Add(Me.PictureBox1)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle

@@ -715,6 +715,37 @@ Public Class CatalogosTests2
         End Try
     End Sub
 
+    ''' <summary>A line added after an earlier one was taken off gets a key no other line holds.</summary>
+    <Fact>
+    Public Sub Vision_Estrategica_PA_Linea_Nueva_Tras_Una_Borrada_Toma_Clave_Libre()
+        Preparar_PA("INSERT INTO Vision_Estrategica_PA_Subprograma (Id_Gestion, Id_Programa, Id_Subprograma, Subprograma, Reto, Objetivo_Especifico, Modifico) VALUES (1, 92, '92.1', 'SUBPROGRAMA', '', 'OBJETIVO', '001');" &
+                    "INSERT INTO Vision_Estrategica_PA_Linea (Id_Gestion, Id_Programa, Id_Subprograma, Id_Linea_Estrategica, Linea_Estrategica, Id_Funcion, Modifico) VALUES (1, 92, '92.1', '92.1.2', 'LINEA DOS', NULL, '001')")
+        Try
+            Using P As New Programa
+                Dim Lineas As Queue(Of String) = Textos(P)
+                Dim Dialogo As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PA_Programas)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PA_Programas)(P)
+                P.Principal.mnuVision_Estrategica_PA_2010.PerformClick()
+                Dim F As EVNOBEX.frmVision_Estrategica_PA = P.Activo(Of EVNOBEX.frmVision_Estrategica_PA)()
+                Elegir(P, "PROGRAMA EXISTENTE")
+                P.Principal.tbR_Buscar.PerformClick()
+                Application.DoEvents()
+
+                Lineas.Enqueue("LINEA TRES")
+                Dialogo.Enqueue(Sub(S)
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.cmdLinea_Agregar.PerformClick()
+                                    S.Close()
+                                End Sub)
+                F.Grid_Subprogramas.CurrentCell = F.Grid_Subprogramas.Rows(0).Cells("Subprograma")
+                F.cmdSub_Consultar.PerformClick()
+                Assert.Empty(P.Dialogos.Mensajes)
+                Assert.Equal("LINEA TRES", CStr(Escalar("SELECT Linea_Estrategica FROM Vision_Estrategica_PA_Linea WHERE Id_Gestion = 1 AND Id_Programa = 92 AND Id_Linea_Estrategica = '92.1.3'")))
+            End Using
+        Finally
+            Ejecutar(Limpiar_PA)
+        End Try
+    End Sub
+
     ''' <summary>Gestiones of the PA 2010-2014 give each subprogram its challenge in frmVision_Estrategica_PA_Subprograma.</summary>
     <Fact>
     Public Sub Vision_Estrategica_PA_2010_2014_Subprograma_Con_Reto_Y_Lineas()

@@ -36,9 +36,9 @@ Public Class frmVision_Estrategica_PA_Programas
                 ' The next click saves through the Modificar procedure.
                 _Accion = enumAccion.Actualizar
 
-                ' The key box is unlocked as well, so whatever key is typed here is the one sent
-                ' to the Modificar procedure.
-                Me.txtId_Subprograma._Solo_Lectura = False
+                ' The key box stays locked, because the key is what the Modificar procedure
+                ' uses to find the subprogram.
+                Me.txtId_Subprograma._Solo_Lectura = True
                 Me.txtSubprograma._Solo_Lectura = False
                 Me.txtObjetivo_Especifico._Solo_Lectura = False
             Case enumAccion.Actualizar, enumAccion.Guardar
@@ -180,9 +180,10 @@ Public Class frmVision_Estrategica_PA_Programas
         Dim _Fila(5) As NorveLor.Procedimientos.strucParametros
         Dim _Id As String
 
-        ' The new key is the program key plus the row count plus one: key "A1" with 3 lines listed
-        ' gives "A1.4". It depends on the grid holding every line of this program.
-        _Id = Me.txtId_Subprograma.Text & "." & CStr(Me.Grid_Lineas.Rows.Count + 1)
+        ' The new key is the program key plus one more than the highest number listed, and never
+        ' less than the row count plus one: key "A1" with 3 lines listed gives "A1.4". It depends
+        ' on the grid holding every line of this program.
+        _Id = Me.txtId_Subprograma.Text & "." & CStr(_Siguiente_Numero(Me.Grid_Lineas, "Id_Linea_Estrategica"))
 
         _Nuevo_Registro = New frmInput_MultiTextbox()
         _Nuevo_Registro.Width = 400
@@ -386,7 +387,8 @@ Public Class frmVision_Estrategica_PA_Programas
         Dim _Fila(5) As NorveLor.Procedimientos.strucParametros
         Dim _Id As String
 
-        ' Same key rule as for lines: key "A1" with no challenges listed gives "A1.1".
+        ' This key is only shown in the dialog; the table numbers Id_Reto itself. Key "A1" with
+        ' no challenges listed shows "A1.1".
         _Id = Me.txtId_Subprograma.Text & "." & CStr(Me.Grid_Retos.Rows.Count + 1)
 
         _Nuevo_Registro = New frmInput_MultiTextbox()
@@ -484,4 +486,17 @@ Public Class frmVision_Estrategica_PA_Programas
         _Fila = Nothing
         _Tabla_Error = Nothing
     End Sub
+
+    Private Function _Siguiente_Numero(ByVal _Grid As DataGridView, ByVal _Columna As String) As Integer
+        Dim _Prefijo As String = Me.txtId_Subprograma.Text & "."
+        Dim _Mayor As Integer = _Grid.Rows.Count
+        Dim _Numero As Integer
+        For Each _Renglon As DataGridViewRow In _Grid.Rows
+            Dim _Clave As String = Convert.ToString(_Renglon.Cells(_Columna).Value)
+            If _Clave.StartsWith(_Prefijo) AndAlso Integer.TryParse(_Clave.Substring(_Prefijo.Length), _Numero) Then
+                If _Numero > _Mayor Then _Mayor = _Numero
+            End If
+        Next
+        Return _Mayor + 1
+    End Function
 End Class

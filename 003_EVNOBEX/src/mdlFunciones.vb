@@ -41,7 +41,7 @@ Module mdlFunciones
             'Si no existe "Servidores" debo crearla con los datos basicos
             If IsNothing(_Reg01) Then
                 'Creao la subclave
-                Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Telrelin\" & _Sistema & "\Servidores\Server01")
+                Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Telrelin\" & _Sistema & "\Servidores\Server01").Close()
                 'Cargo la subclave principal
                 _Reg01 = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Telrelin\" & _Sistema, True)
                 'Creo los datos de esta subclave
@@ -49,6 +49,7 @@ Module mdlFunciones
                 _Reg01.SetValue("Version", "1.0", Microsoft.Win32.RegistryValueKind.String)
                 _Reg01.SetValue("Correo", "contacto@planeacion.example", Microsoft.Win32.RegistryValueKind.String)
                 _Reg01.SetValue("Web", "http://planeacion.example", Microsoft.Win32.RegistryValueKind.String)
+                _Reg01.Close()
 
                 ' The values are written now, but _Ok_Conexion stays False. The caller therefore
                 ' does not connect during this run, and the user has to restart as the message
@@ -479,7 +480,7 @@ Module mdlFunciones
                 End If
             End If
 
-            _Registro.Close()
+            If Not IsNothing(_Registro) Then _Registro.Close()
             _Registro = Nothing
 
         Catch ex As Exception
@@ -655,7 +656,7 @@ Module mdlFunciones
                 End If
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, _Sistema)
         End Try
     End Sub
     ''' <summary>
@@ -767,7 +768,9 @@ Module mdlFunciones
             Dim Buffer As New IO.MemoryStream(CType(_Rs_Imagen, Byte()), True)
             ' Any bytes that do not decode as an image also end in the catch and return the
             ' default.
-            _Convertir_RsImage_A_Foto = Drawing.Image.FromStream(Buffer)
+            Using _Img As Drawing.Image = Drawing.Image.FromStream(Buffer)
+                _Convertir_RsImage_A_Foto = New Drawing.Bitmap(_Img)
+            End Using
             Buffer.Dispose()
             Buffer = Nothing
         Catch ex As Exception
@@ -846,6 +849,9 @@ Module mdlFunciones
             _Tablas._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
             If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
                 MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
+            ElseIf _Tabla.Rows.Count = 0 Then
+                MsgBox("No existe la configuración: " & _Concepto, MsgBoxStyle.Exclamation, _Titulo)
+                _Frm_InputBox.Dispose()
             Else
                 'Poner la fecha de hoy como anterior
                 If IsDBNull(_Tabla.Rows(0)("Fecha_Anterior")) Then
@@ -902,6 +908,9 @@ Module mdlFunciones
             _Tablas._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
             If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
                 MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
+            ElseIf _Tabla.Rows.Count = 0 Then
+                MsgBox("No existe la configuración: " & _Concepto, MsgBoxStyle.Exclamation, _Titulo)
+                _Frm_InputBox.Dispose()
             Else
                 'Poner la fecha de hoy como anterior
                 If IsDBNull(_Tabla.Rows(0)("Fecha_Anterior")) Then

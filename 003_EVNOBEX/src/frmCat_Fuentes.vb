@@ -359,7 +359,7 @@ Public Class frmCat_Fuentes
 
         Dim _Reporte As New rptCat_Fuentes
 
-        __Generar_Reporte(_Reporte, vRs_Datos, Text, "", _Enviar_A, Nothing)
+        __Generar_Reporte(_Reporte, vRs_Datos, Text, "", _Enviar_A, Nothing, Nothing, Nothing, Nothing, vSubReportes)
 
         vRs_Datos.DefaultView.RowFilter = ""
 

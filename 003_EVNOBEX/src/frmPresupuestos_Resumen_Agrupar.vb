@@ -251,16 +251,18 @@ Public Class frmPresupuestos_Resumen_Agrupar
     End Sub
 
     Private Sub txtFiltro_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFiltro.TextChanged
+        ' Wildcards and brackets are bracketed so they match literally, e.g. 50% becomes 50[%].
+        Dim vFiltro As String = System.Text.RegularExpressions.Regex.Replace(txtFiltro.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''")
         Select Case vAgrupar_Por
             Case enumTipo.Dependencia
                 ' Single quotes are doubled so the typed text stays inside the RowFilter string
                 ' literal. txtFiltro upper-cases input, so matching depends on how names are
                 ' stored.
-                CType(Grid_Proyectos.DataSource, DataTable).DefaultView.RowFilter = "Num_Dependencia LIKE '%" & txtFiltro.Text.Trim.Replace("'", "''") & "%' OR Dependencia LIKE '%" & txtFiltro.Text.Trim.Replace("'", "''") & "%'"
+                CType(Grid_Proyectos.DataSource, DataTable).DefaultView.RowFilter = "Num_Dependencia LIKE '%" & vFiltro & "%' OR Dependencia LIKE '%" & vFiltro & "%'"
             Case enumTipo.Subdependencia
-                CType(Grid_Proyectos.DataSource, DataTable).DefaultView.RowFilter = "Num_Subdependencia LIKE '%" & txtFiltro.Text.Trim.Replace("'", "''") & "%' OR Subdependencia LIKE '%" & txtFiltro.Text.Trim.Replace("'", "''") & "%'"
+                CType(Grid_Proyectos.DataSource, DataTable).DefaultView.RowFilter = "Num_Subdependencia LIKE '%" & vFiltro & "%' OR Subdependencia LIKE '%" & vFiltro & "%'"
             Case enumTipo.Proyecto
-                CType(Grid_Proyectos.DataSource, DataTable).DefaultView.RowFilter = "Num_Proyecto LIKE '%" & txtFiltro.Text.Trim.Replace("'", "''") & "%' OR Proyecto LIKE '%" & txtFiltro.Text.Trim.Replace("'", "''") & "%'"
+                CType(Grid_Proyectos.DataSource, DataTable).DefaultView.RowFilter = "Num_Proyecto LIKE '%" & vFiltro & "%' OR Proyecto LIKE '%" & vFiltro & "%'"
         End Select
 
 

@@ -62,6 +62,7 @@ Public Class frmSel_Subprogramas
             _Datos(1).Agregar_Parametros("@Id_Subprograma", vRs_Subprogramas.DefaultView(I)("Id_Subprograma"))
 
             Cmp_Procedimientos._Actualizar_Datos(_Conexion, "_Cat_Dependencias_Subprogramas_Guardar", _Datos, True)
+            If Cmp_Procedimientos._Exito = -1 Then MsgBox(Cmp_Procedimientos._Mensaje_Error, 48, Me.Text)
         Next
 
         _Datos = Nothing
@@ -74,8 +75,10 @@ Public Class frmSel_Subprogramas
     End Sub
 
     Private Sub txtSubprograma_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSubprograma.TextChanged
-        ' Quotes are doubled so a typed apostrophe cannot break the filter expression.
-        vRs_Subprogramas.DefaultView.RowFilter = "Subprograma LIKE '%" & txtSubprograma.Text.Trim.Replace("'", "''") & "%'  OR Num_Subprograma LIKE '%" & txtSubprograma.Text.Trim.Replace("'", "''") & "%'"
+        ' Wildcards and brackets are bracketed and quotes doubled, so typed text such as 50% or an
+        ' apostrophe matches literally instead of breaking the filter expression.
+        Dim vBuscar As String = System.Text.RegularExpressions.Regex.Replace(txtSubprograma.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''")
+        vRs_Subprogramas.DefaultView.RowFilter = "Subprograma LIKE '%" & vBuscar & "%'  OR Num_Subprograma LIKE '%" & vBuscar & "%'"
     End Sub
 
 End Class

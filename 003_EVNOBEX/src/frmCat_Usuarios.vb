@@ -532,11 +532,13 @@ Salir:
             vOpen_Dialog.Filter = "Archivo de Imagen (*.jpg)|*.jpg"
             If vOpen_Dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If Mid(vOpen_Dialog.FileName, vOpen_Dialog.FileName.Length - 2).ToUpper = "JPG" Then
-                    If Image.FromFile(vOpen_Dialog.FileName).Width < 100 And Image.FromFile(vOpen_Dialog.FileName).Height < 100 Then
-                        Fotografia.Image = Image.FromFile(vOpen_Dialog.FileName)
-                    Else
-                        MsgBox("El tamaño máximo de la imagen es de : 100x100 pixeles")
-                    End If
+                    Using _Imagen As Image = Image.FromFile(vOpen_Dialog.FileName)
+                        If _Imagen.Width < 100 And _Imagen.Height < 100 Then
+                            Fotografia.Image = New Bitmap(_Imagen)
+                        Else
+                            MsgBox("El tamaño máximo de la imagen es de : 100x100 pixeles")
+                        End If
+                    End Using
                 Else
                     MsgBox("El archivo de imagen debe de tener la extensión JPG", MsgBoxStyle.Critical, Me.Text)
                 End If

@@ -3,7 +3,7 @@
 ' opened from its menu of the main window and driven through the action toolbar (_Ejecutar_Evento ->
 ' the form's _Administrador_Eventos), through the SQL Server stand-in into MariaDB. Needs
 ' `bash stubs/database.sh start`. Each test uses numbers of its own and deletes its rows. Jobs 8 and 9
-' are in CatalogosTests.2.vb.
+' are in Catalogos_Fuentes_CuentasTests.vb.
 Partial Public Class CatalogosTests
 
     ''' <summary>Clicks a toolbar button and lets the form's messages run.</summary>

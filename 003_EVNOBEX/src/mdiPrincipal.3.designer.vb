@@ -1,4 +1,0 @@
-Partial Class mdiPrincipal
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,4 @@
-' Issue 4: every table and view the typed datasets (poa_telrelin, servidorpoa) declare exists in the
+' Checks that every table and view the typed datasets (poa_telrelin, servidorpoa) declare exists in the
 ' database with the columns they declare. The names come from the datasets themselves: the compiled
 ' classes when the program's assembly holds them, and the DataColumn declarations of their Designer
 ' files. The database is loaded by stubs/database.sh before the tests run; this reads it through

@@ -37,7 +37,7 @@ Public Class frmAcceso
 
                 clsProcedimientos._Obtener_Datos(dtParametros, _Conexion, "_Cat_Usuarios_Acceso_xNick", "@Nick", txtNick.Text, True)
 
-                If clsProcedimientos._Exito = -1 Then ' La consulta tuvo problemas
+                If clsProcedimientos._Exito = Procedimientos.enumExito._Error Then ' La consulta tuvo problemas
                     MsgBox(clsProcedimientos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                 Else
                     If dtParametros.Rows.Count = 0 Then ' La cuenta no existe
@@ -87,7 +87,7 @@ Public Class frmAcceso
                 Dim DtGestion As New DataTable
                 Dim Opc As New NorveLor.Procedimientos
                 Opc._Obtener_Datos(DtGestion, _Conexion, "SELECT * FROM Cat_Gestiones WHERE (Id_Gestion=" & cboGestiones._Valor & ")", Nothing, False)
-                If Opc._Exito = -1 Then
+                If Opc._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(Opc._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 ElseIf DtGestion.Rows.Count = 0 Then
                     MsgBox("Error al obtener los datos de la Gestión seleccionada" & vbNewLine & vbNewLine & "Se accesará a la gestión inicial", MsgBoxStyle.Information)
@@ -119,7 +119,7 @@ Public Class frmAcceso
 
         clsProcedimientos._Obtener_Datos(dtGestiones, _Conexion, "SELECT * FROM Cat_Gestiones order by Id_Gestion desc", Nothing, False)
 
-        If clsProcedimientos._Exito = -1 Then
+        If clsProcedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(clsProcedimientos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
         Else
             For i As Integer = 0 To dtGestiones.Rows.Count - 1 Step 1

@@ -28,7 +28,7 @@ Public Class frmAsuntos_Correos
 
         ' An _Exito of -1 marks failure. In that case the grid keeps its previous binding and
         ' addresses are not reloaded.
-        If obj._Exito = -1 Then
+        If obj._Exito = Procedimientos.enumExito._Error Then
             MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
         Else
             Grid_Asuntos.DataSource = vRs_Asuntos
@@ -63,7 +63,7 @@ Public Class frmAsuntos_Correos
 
             obj._Obtener_Datos(vRs_Correos, _Conexion, "_CorreosAsuntos_Detalle_Buscar_xIdAsunto", "Id_Asunto", Grid_Asuntos.CurrentRow.Cells("Id_Asunto").Value)
 
-            If obj._Exito = -1 Then
+            If obj._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
             Else
                 Grid_Correos.DataSource = vRs_Correos
@@ -104,7 +104,7 @@ Public Class frmAsuntos_Correos
 
             obj._Actualizar_Datos(_Conexion, "_CorreosAsuntos_Guardar", arrParam)
 
-            If obj._Exito = -1 Then
+            If obj._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
 
             Else
@@ -144,7 +144,7 @@ Public Class frmAsuntos_Correos
 
             obj._Actualizar_Datos(_Conexion, "_CorreosAsuntos_Modificar", arrParam)
 
-            If obj._Exito = -1 Then
+            If obj._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
 
             Else
@@ -173,7 +173,7 @@ Public Class frmAsuntos_Correos
 
             obj._Actualizar_Datos(_Conexion, "_CorreosAsuntos_Eliminar", "@Id_Asunto", Grid_Asuntos.CurrentRow.Cells("Id_Asunto").Value)
 
-            If obj._Exito = -1 Then
+            If obj._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
             Else
                 _Cargar_Asuntos()
@@ -193,7 +193,7 @@ Public Class frmAsuntos_Correos
 
         obj._Obtener_Datos(Rs, _Conexion, "_Correos")
 
-        If obj._Exito = -1 Then
+        If obj._Exito = Procedimientos.enumExito._Error Then
             MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
 
         Else
@@ -220,7 +220,7 @@ Public Class frmAsuntos_Correos
 
                 obj._Actualizar_Datos(_Conexion, "_CorreosAsuntos_Detalle_Guardar", arrParam)
 
-                If obj._Exito = -1 Then
+                If obj._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
                 Else
                     _Cargar_Correos()
@@ -244,7 +244,7 @@ Public Class frmAsuntos_Correos
 
                         obj._Actualizar_Datos(_Conexion, "_Correos_Guardar", arrParam)
 
-                        If obj._Exito = -1 Then
+                        If obj._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
 
                         Else
@@ -253,7 +253,7 @@ Public Class frmAsuntos_Correos
                             ' loaded above.
                             obj._Obtener_Datos(Rs, _Conexion, "_Correos_Buscar_xCorreo", "@Correo", f.txtBuscar.Text.Trim)
 
-                            If obj._Exito = -1 Then
+                            If obj._Exito = Procedimientos.enumExito._Error Then
                                 MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
 
                             ElseIf Rs.Rows.Count = 0 Then
@@ -267,7 +267,7 @@ Public Class frmAsuntos_Correos
 
                                 obj._Actualizar_Datos(_Conexion, "_CorreosAsuntos_Detalle_Guardar", arrParamX)
 
-                                If obj._Exito = -1 Then
+                                If obj._Exito = Procedimientos.enumExito._Error Then
                                     MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
                                 Else
                                     _Cargar_Correos()
@@ -326,7 +326,7 @@ Public Class frmAsuntos_Correos
 
             obj._Actualizar_Datos(_Conexion, "_CorreosAsuntos_Detalle_Eliminar", arrParam)
 
-            If obj._Exito = -1 Then
+            If obj._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(obj._Mensaje_Error, vbExclamation, Me.Text)
             Else
                 ' This reloads both grids, because _Cargar_Asuntos ends by calling

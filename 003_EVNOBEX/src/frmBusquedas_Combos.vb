@@ -96,7 +96,7 @@ Public Class frmBusquedas_Combos
         Dim _Tabla As New DataTable
 
         _Tablas._Obtener_Datos(_Tabla, _Conexion, _Procedimiento, _Parametros, True, Nothing)
-        If _Tablas._Exito = -1 Then
+        If _Tablas._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Titulo)
         End If
         _Configurar(_Titulo, _Tabla, _Columnas, _Encabezados, _Campo_Coincidir, _Ancho, _Alto, _Ancho_Columna, _Coincidir)

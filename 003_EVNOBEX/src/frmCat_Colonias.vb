@@ -290,7 +290,7 @@ Public Class frmCat_Colonias
         ' the stored key is the one fetched at save time.
         txtId_Colonia.Text = vProc._Obtener_Folio_Siguiente(_Conexion, Me.vProcedimiento_Folio_Sig)
         ' On failure the message is shown but the form stays in Nueva_Captura.
-        If vProc._Exito = -1 Then
+        If vProc._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProc._Mensaje_Error, vbExclamation, Me.Text)
         End If
 
@@ -327,7 +327,7 @@ Public Class frmCat_Colonias
         If Me.vFormulario_Estatus = NorveLor.Controles.enumFormulario_Estatus.Nueva_Captura Then
             Dim vProc As New NorveLor.Procedimientos
             txtId_Colonia.Text = vProc._Obtener_Folio_Siguiente(_Conexion, Me.vProcedimiento_Folio_Sig)
-            If vProc._Exito = -1 Then
+            If vProc._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(vProc._Mensaje_Error, vbExclamation, Me.Text)
             Else
                 vProcedimiento = Me.vProcedimiento_Guardar
@@ -510,7 +510,7 @@ Public Class frmCat_Colonias
 
         Dim vProcedimiento As New NorveLor.Procedimientos
         vProcedimiento._Obtener_Datos(vRs_Datos, _Conexion, Me.vProcedimiento_Consultar)
-        If vProcedimiento._Exito = -1 Then
+        If vProcedimiento._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimiento._Mensaje_Error, vbInformation, Me.Text)
         Else
             ' The key is captured before _Consultar so that a Buscar reload can find the record
@@ -572,7 +572,7 @@ Public Class frmCat_Colonias
                     If MsgBox("¿Desea eliminar la Colonias actuales de la Base de Datos?", vbQuestion + vbYesNo, Me.Text) = vbYes Then
                         vProcedimiento._Actualizar_Datos(_Conexion, "_Cat_Colonias_Eliminar_Todo")
                         ' A failed delete-all is reported, but the import still continues.
-                        If vProcedimiento._Exito = -1 Then
+                        If vProcedimiento._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(vProcedimiento._Mensaje_Error, vbCritical, Me.Text)
                         End If
                     End If
@@ -612,10 +612,10 @@ Public Class frmCat_Colonias
                         vParametros(6).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
 
                         ' A row whose folio lookup or save fails is not counted as imported.
-                        If vProcedimiento._Exito <> -1 Then
+                        If vProcedimiento._Exito <> Procedimientos.enumExito._Error Then
                             vProcedimiento._Actualizar_Datos(_Conexion, "_Cat_Colonias_Guardar", vParametros)
                         End If
-                        If vProcedimiento._Exito = -1 Then
+                        If vProcedimiento._Exito = Procedimientos.enumExito._Error Then
                             vAlumnos -= 1
                         End If
                     End While

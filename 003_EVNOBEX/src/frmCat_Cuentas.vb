@@ -380,7 +380,7 @@ Public Class frmCat_Cuentas
         'Obtener datos
         xDatos._Obtener_Datos(vRs_Datos, mdl._Conexion, vProcedimiento_Consultar, , True)
         ' When the query fails, the old tree and toolbar state stay as they were.
-        If xDatos._Exito = -1 Then
+        If xDatos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(xDatos._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
         Else
             'Deshabilitar opciones

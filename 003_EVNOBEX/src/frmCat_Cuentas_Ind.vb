@@ -32,7 +32,7 @@ Public Class frmCat_Cuentas_Ind
         Dim _Leer As New Procedimientos
 
         _Leer._Obtener_Datos(_Tabla, _Conexion, "_Cat_Partidas_xNivel", "@Nivel", 1, True, Nothing)
-        If _Leer._Exito = -1 Then
+        If _Leer._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Leer._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             For _Cont As Integer = 0 To _Tabla.Rows.Count - 1
@@ -90,7 +90,7 @@ Public Class frmCat_Cuentas_Ind
             cboPartidas._Valores.Clear()
             cboPartidas._Extras.Clear()
             _Leer._Obtener_Datos(_Tabla, _Conexion, "_Cat_Partidas_xNivel_xNumPartida", _Parametros, True, Nothing)
-            If _Leer._Exito = -1 Then
+            If _Leer._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Leer._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Cont As Integer = 0 To _Tabla.Rows.Count - 1
@@ -137,7 +137,7 @@ Public Class frmCat_Cuentas_Ind
                 _Parametros(1).Agregar_Parametros("@Num_Partida", lstPadres._Valores(lstPadres.Items.Count - 1))
                 _Leer._Obtener_Datos(_Tabla, _Conexion, "_Cat_Partidas_xNivel_xNumPartida", _Parametros, True, Nothing)
             End If
-            If _Leer._Exito = -1 Then
+            If _Leer._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Leer._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Cont As Integer = 0 To _Tabla.Rows.Count - 1
@@ -170,7 +170,7 @@ Public Class frmCat_Cuentas_Ind
                 ' An account linked to any project is not deleted; the linked projects are listed
                 ' instead.
                 _Leer._Obtener_Datos(_Tabla, _Conexion, "_Proyectos_Partidas_Buscar_xIdPartida", "@Id_Partida", txtId_Partida.Text, True, Nothing)
-                If _Leer._Exito = -1 Then
+                If _Leer._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_Leer._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Else
                     If _Tabla.Rows.Count > 0 Then
@@ -181,7 +181,7 @@ Public Class frmCat_Cuentas_Ind
                         MsgBox("No se puede eliminar esta Partida." & vbNewLine & "Proyectos:" & vbNewLine & _Cadena, MsgBoxStyle.Information, Me.Text)
                     Else
                         _Leer._Actualizar_Datos(_Conexion, "_Cat_Partidas_Eliminar", "@Id_Partida", txtId_Partida.Text, True, Nothing)
-                        If _Leer._Exito = -1 Then
+                        If _Leer._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(_Leer._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                         Else
                             _Ok = True
@@ -252,7 +252,7 @@ Public Class frmCat_Cuentas_Ind
                         Else
                             _Actualizar._Actualizar_Datos(_Conexion, "_Cat_Partidas_Modificar", _Parametros, True, Nothing)
                         End If
-                        If _Actualizar._Exito = -1 Then
+                        If _Actualizar._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(_Actualizar._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                         Else
                             _Ok = True

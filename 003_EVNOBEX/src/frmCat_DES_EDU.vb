@@ -443,7 +443,7 @@ Public Class frmCat_DES_EDU
 
         ' A result of -1 means the query failed. The message is shown and the screen is not
         ' refreshed.
-        If vError._Exito = -1 Then
+        If vError._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vError._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
         Else
             ' The number is read before _Consultar redisplays the current row and overwrites the

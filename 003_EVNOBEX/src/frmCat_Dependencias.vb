@@ -65,7 +65,7 @@ Public Class frmCat_Dependencias
         Dim Mis_Procedimientos As New Procedimientos
 
         Mis_Procedimientos._Obtener_Datos(vRs, _Conexion, "_Cat_DES_EDU", Nothing, True, Nothing)
-        If Mis_Procedimientos._Exito = -1 Then
+        If Mis_Procedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Mis_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             For Each Registro As DataRow In vRs.Rows
@@ -78,7 +78,7 @@ Public Class frmCat_Dependencias
 
 
         Mis_Procedimientos._Obtener_Datos(vRs, _Conexion, "_Cat_Funciones", Nothing, True, Nothing)
-        If Mis_Procedimientos._Exito = -1 Then
+        If Mis_Procedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Mis_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             ' "TODAS" is always index 0. The filter code treats index 0 and -1 as no filter, so
@@ -549,7 +549,7 @@ Public Class frmCat_Dependencias
         ' Reloads the whole catalogue. vId_Valor is taken from txtNum_Dependencia before
         ' _Consultar runs, so a Buscar positioning after a save lands on the record just saved.
         Mis_Procedimientos._Obtener_Datos(vRs_Datos, _Conexion, vProcedimiento_Consultar, Nothing, True, Nothing)
-        If Mis_Procedimientos._Exito = -1 Then
+        If Mis_Procedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Mis_Procedimientos._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
         Else
 
@@ -594,7 +594,7 @@ Public Class frmCat_Dependencias
         Dim Mis_Procedimientos As New NorveLor.Procedimientos
 
         Mis_Procedimientos._Obtener_Datos(vRs_Subdependencias, _Conexion, "_Cat_Subdependencias_Buscar_xIdDependencia", "@Id_Dependencia", txtId_Dependencia.Text, True, Nothing)
-        If Mis_Procedimientos._Exito = -1 Then
+        If Mis_Procedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Mis_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Subdependencias.DataSource = vRs_Subdependencias
@@ -629,7 +629,7 @@ Public Class frmCat_Dependencias
         ' vRs_Funciones is a field and is not disposed here, because
         ' cboFunciones_SelectedIndexChanged later changes its DefaultView filter.
         Mis_Procedimientos._Obtener_Datos(vRs_Funciones, _Conexion, "_Cat_Dependencias_Funciones_xIdDependencia", "@Id_Dependencia", txtId_Dependencia.Text, True, Nothing)
-        If Mis_Procedimientos._Exito = -1 Then
+        If Mis_Procedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Mis_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Funciones.DataSource = vRs_Funciones
@@ -674,7 +674,7 @@ Public Class frmCat_Dependencias
         Dim vRs_Subprogramas As New DataTable
 
         Mis_Procedimientos._Obtener_Datos(vRs_Subprogramas, _Conexion, "_Cat_Dependencias_Subprogramas_xIdDependencia", "@Id_Dependencia", txtId_Dependencia.Text, True, Nothing)
-        If Mis_Procedimientos._Exito = -1 Then
+        If Mis_Procedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Mis_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Subprogramas.DataSource = vRs_Subprogramas
@@ -830,7 +830,7 @@ Public Class frmCat_Dependencias
 
                 Mis_Procedimientos._Actualizar_Datos(_Conexion, "_Cat_Dependencias_Funciones_Eliminar", vParametros, True, Nothing)
 
-                If Mis_Procedimientos._Exito = -1 Then
+                If Mis_Procedimientos._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(Mis_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
                 End If
@@ -890,7 +890,7 @@ Public Class frmCat_Dependencias
 
                 Mis_Procedimientos._Actualizar_Datos(_Conexion, "_Cat_Dependencias_Subprogramas_Eliminar", vParametros, True, Nothing)
 
-                If Mis_Procedimientos._Exito = -1 Then
+                If Mis_Procedimientos._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(Mis_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
                 End If

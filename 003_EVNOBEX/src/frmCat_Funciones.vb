@@ -314,7 +314,7 @@ Public Class frmCat_Funciones
 
         Obj._Obtener_Datos(vRs_Datos, _Conexion, vProcedimiento_Consultar, Nothing, True, Nothing)
 
-        If Obj._Exito = -1 Then
+        If Obj._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Obj._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
         Else
             ' Read before _Consultar fills the controls from the reloaded table.
@@ -359,7 +359,7 @@ Public Class frmCat_Funciones
                                        "_Cat_Politicas_Institucionales_Buscar_xIdFuncion", _
                                        "@Id_Funcion", txtId_Funcion.Text, True, Nothing)
 
-        If vProcedimientos._Exito = -1 Then
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Politicas.DataSource = vRs_Politicas
@@ -426,7 +426,7 @@ Public Class frmCat_Funciones
 
         vProcedimientos._Actualizar_Datos(_Conexion, _Procedimiento, vParametros, True, Nothing)
 
-        If vProcedimientos._Exito = -1 Then
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Cargar_Politicas()
@@ -449,7 +449,7 @@ Public Class frmCat_Funciones
 
                 vProcedimientos._Actualizar_Datos(_Conexion, "_Cat_Politicas_Institucionales_Eliminar", vParametros, True, Nothing)
 
-                If vProcedimientos._Exito = -1 Then
+                If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 End If
 

@@ -60,7 +60,7 @@ Public Class frmCat_Municipios
 
                                 ' Only -1 counts as failure; any other value is taken as success
                                 ' and sets _Ok.
-                                If _SQL._Exito = -1 Then
+                                If _SQL._Exito = Procedimientos.enumExito._Error Then
                                     MsgBox(_SQL._Mensaje_Error, vbOKOnly + vbExclamation, Me.Text)
                                 Else
                                     _Ok = True
@@ -87,7 +87,7 @@ Public Class frmCat_Municipios
                             _Parametros(0).Agregar_Parametros("@Id_Region", _Id_Region)
                             _Parametros(1).Agregar_Parametros("@Id_Municipio", _Id_Municipio)
                             _SQL._Actualizar_Datos(_Conexion, "_Cat_Municipios_Eliminar", _Parametros, True, Nothing)
-                            If _SQL._Exito = -1 Then
+                            If _SQL._Exito = Procedimientos.enumExito._Error Then
                                 MsgBox(_SQL._Mensaje_Error, vbOKOnly + vbExclamation, Me.Text)
                             Else
                                 MsgBox("Municipio eliminado", vbInformation + vbOKOnly, Me.Text)

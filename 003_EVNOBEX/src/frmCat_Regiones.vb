@@ -429,7 +429,7 @@ Public Class frmCat_Regiones
         Dim _Mensaje_Error As New Procedimientos
         With _Mensaje_Error
             Call ._Obtener_Datos(Me.vRs_Datos, mdl._Conexion, vProcedimiento_Consultar, Nothing, True, Nothing)
-            If ._Exito = -1 Then
+            If ._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 Me.vId_Valor = txtNum_Region.Text
@@ -453,7 +453,7 @@ Public Class frmCat_Regiones
         Dim _Mensaje_Error As New Procedimientos
         With _Mensaje_Error
             Call ._Obtener_Datos(Me.vRs_Municipios, mdl._Conexion, "_Cat_Municipios_Buscar_xIdRegion", "@Id_Region", txtId_Region.Text, True, Nothing)
-            If ._Exito = -1 Then
+            If ._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 Grid_Municipios.DataSource = Me.vRs_Municipios
@@ -540,7 +540,7 @@ Public Class frmCat_Regiones
         End If
         With _Mensaje_Error
             Call ._Obtener_Datos(Me.vRs_Localidades, mdl._Conexion, "_Cat_Localidades_Buscar_xIdRegion_xIdMunicipio", _Parametros, True, Nothing)
-            If ._Exito = -1 Then
+            If ._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 Grid_Localidades.DataSource = Me.vRs_Localidades

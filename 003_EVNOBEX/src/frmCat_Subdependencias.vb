@@ -87,7 +87,7 @@ Public Class frmCat_Subdependencias
                 Else
                     _Cmd._Actualizar_Datos(mdl._Conexion, "_Cat_Subdependencias_Modificar", _Dt, True, Nothing)
                 End If
-                If _Cmd._Exito = -1 Then
+                If _Cmd._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_Cmd._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Else
                     _Ok = True
@@ -113,7 +113,7 @@ Public Class frmCat_Subdependencias
                     _Dt(0).Agregar_Parametros("@Id_Dependencia", _Id_Dependencia)
                     _Dt(1).Agregar_Parametros("@Id_Subdependencia", _Id_Subdependencia)
                     _Cmd._Actualizar_Datos(mdl._Conexion, "_Cat_Subdependencias_Eliminar", _Dt, True, Nothing)
-                    If _Cmd._Exito = -1 Then
+                    If _Cmd._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Cmd._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                     Else
                         MsgBox("Subdependencia eliminada", MsgBoxStyle.Information, Me.Text)

@@ -69,7 +69,7 @@ Public Class frmCat_Subfuentes
                     _Cmd._Actualizar_Datos(mdl._Conexion, "_Cat_Subfuentes_Modificar", _Dt, True, Nothing)
                 End If
                 ' Only -1 counts as failure; any other value marks success.
-                If _Cmd._Exito = -1 Then
+                If _Cmd._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_Cmd._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Else
                     _Ok = True
@@ -97,7 +97,7 @@ Public Class frmCat_Subfuentes
                     _Dt(0).Agregar_Parametros("@Id_Fuente", _Id_Fuente)
                     _Dt(1).Agregar_Parametros("@Id_Subfuente", _Id_Subfuente)
                     _Cmd._Actualizar_Datos(mdl._Conexion, "_Cat_Subfuentes_Eliminar", _Dt, True, Nothing)
-                    If _Cmd._Exito = -1 Then
+                    If _Cmd._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Cmd._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                     Else
                         MsgBox("Subfuente de Financiamiento eliminada", MsgBoxStyle.Information, Me.Text)

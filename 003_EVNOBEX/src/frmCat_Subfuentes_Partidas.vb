@@ -19,7 +19,7 @@ Public Class frmCat_Subfuentes_Partidas
         Proceso._Obtener_Datos(Tabla_Partidas_Nivel_1, _Conexion, "_Cat_Partidas_xNivel", _
                                "@Nivel", 1, True, Nothing)
 
-        If Proceso._Exito = -1 Then
+        If Proceso._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(Proceso._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             For Fila As Integer = 0 To Tabla_Partidas_Nivel_1.Rows.Count - 1
@@ -52,7 +52,7 @@ Public Class frmCat_Subfuentes_Partidas
             Parametros_Partidas(1).Agregar_Parametros("@Num_Partida", lstCapitulos._Extra)
 
             Proceso._Obtener_Datos(Tabla_Partidas, _Conexion, "_Cat_Partidas_xNivel_xNumPartida", Parametros_Partidas, True, Nothing)
-            If Proceso._Exito = -1 Then
+            If Proceso._Exito = Procedimientos.enumExito._Error Then
                 Call MsgBox(Proceso._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For Fila As Integer = 0 To Tabla_Partidas.Rows.Count - 1
@@ -85,7 +85,7 @@ Public Class frmCat_Subfuentes_Partidas
 
             ' A message containing "PRIMARY" means the chapter is already linked to this
             ' sub-source, so it counts as success and the second-level items are still saved.
-            If Proceso._Exito = -1 And InStr(Proceso._Mensaje_Error, "PRIMARY") = 0 Then
+            If Proceso._Exito = Procedimientos.enumExito._Error And InStr(Proceso._Mensaje_Error, "PRIMARY") = 0 Then
                 Call MsgBox(Proceso._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Exit Sub
             Else
@@ -100,7 +100,7 @@ Public Class frmCat_Subfuentes_Partidas
 
                     ' Duplicate links are skipped here too. Any other error is shown, and the loop
                     ' goes on with the remaining items.
-                    If Proceso._Exito = -1 And InStr(Proceso._Mensaje_Error, "PRIMARY") = 0 AndAlso InStr(Proceso._Mensaje_Error, "PRIMARY") = 0 Then
+                    If Proceso._Exito = Procedimientos.enumExito._Error And InStr(Proceso._Mensaje_Error, "PRIMARY") = 0 AndAlso InStr(Proceso._Mensaje_Error, "PRIMARY") = 0 Then
                         Call MsgBox(Proceso._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                     End If
                 Next

@@ -55,7 +55,7 @@ Public Class frmCat_Usuarios
 
         _Obj_Datos._Obtener_Datos(_Datos_Tipos, _Conexion, "_Cat_Tipos_Usuarios", , True)
 
-        If _Obj_Datos._Exito = -1 Then
+        If _Obj_Datos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Obj_Datos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
         Else
             cboTipos_Usuarios.Items.Clear()
@@ -503,7 +503,7 @@ Siguiente:
 
         _Obj_Datos._Obtener_Datos(vRs_Datos, _Conexion, vProcedimiento_Consultar, , True)
 
-        If _Obj_Datos._Exito = -1 Then MsgBox(_Obj_Datos._Mensaje_Error, MsgBoxStyle.OkOnly + MsgBoxStyle.Information, Me.Text) : GoTo Salir
+        If _Obj_Datos._Exito = Procedimientos.enumExito._Error Then MsgBox(_Obj_Datos._Mensaje_Error, MsgBoxStyle.OkOnly + MsgBoxStyle.Information, Me.Text) : GoTo Salir
 
         'Modificar los passwrs (una vez por lectura: _Consultar también se llama sin volver a leer)
         For Each vRow In vRs_Datos.Rows
@@ -598,7 +598,7 @@ Salir:
         _Obj_Datos = New NorveLor.Procedimientos
         _Obj_Datos._Obtener_Datos(_Datos_Dependencias, _Conexion, "_Cat_SubDependencias", , True)
 
-        If _Obj_Datos._Exito = -1 Then MsgBox(_Obj_Datos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text) : GoTo Salir
+        If _Obj_Datos._Exito = Procedimientos.enumExito._Error Then MsgBox(_Obj_Datos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text) : GoTo Salir
 
         _Obj_Buscar = New frmBusquedas_Combos
         vColumnas = {"Id_subDependencia", "Num_subDependencia", "subDependencia"}

@@ -114,7 +114,7 @@ Public Class frmConfiguraciones
 
         For i = 0 To vConfigurar.Length - 1
             vProcedimientos._Obtener_Datos(vRs_Datos(i), _Conexion, "_Configuraciones_Buscar", "@Configurar", vConfigurar(i), True, Nothing)
-            If vProcedimientos._Exito = -1 Then
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 vRs_Datos(i) = Nothing
                 vCajas(i).Text = ""
@@ -206,7 +206,7 @@ Public Class frmConfiguraciones
                 vParametros(4).Agregar_Parametros("@Fecha_Anterior", vFecha_Anterior)
                 vParametros(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
                 vProcedimientos._Actualizar_Datos(_Conexion, "_Configuraciones_Modificar", vParametros, True, Nothing)
-                If vProcedimientos._Exito = -1 Then
+                If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                     vParametros = Nothing
                     vProcedimientos = Nothing

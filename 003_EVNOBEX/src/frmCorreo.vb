@@ -22,7 +22,7 @@ Public Class frmCorreo
         cSQL._Obtener_Datos(Dato, mdl._Conexion, "_CorreosAsuntos", Nothing, True, Nothing)
         ' If loading fails, the list stays empty and every send later stops at the missing-subject
         ' check.
-        If cSQL._Exito = -1 Then
+        If cSQL._Exito = Procedimientos.enumExito._Error Then
             MsgBox(cSQL._Mensaje_Error, vbExclamation, Text)
         Else
             Dim lngCont As Integer
@@ -51,7 +51,7 @@ Public Class frmCorreo
 
         'buscar
         cSQL._Obtener_Datos(Dato, mdl._Conexion, "SELECT * FROM Configuraciones WHERE (Configurar LIKE 'CORREO%')", Nothing, False, Nothing)
-        If cSQL._Exito = -1 Then
+        If cSQL._Exito = Procedimientos.enumExito._Error Then
             MsgBox(cSQL._Mensaje_Error, vbExclamation, Text)
         Else
 
@@ -118,7 +118,7 @@ Public Class frmCorreo
                 ' because the constructor fills Items and _Valores in the same order. If this
                 ' lookup fails, the first message still goes to the sender alone.
                 cSQL._Obtener_Datos(Detalle_Correos, mdl._Conexion, "_CorreosAsuntos_Detalle_Buscar_xIdAsunto", "@Id_Asunto", cboAsuntos._Valor, True, Nothing)
-                If cSQL._Exito = -1 Then
+                If cSQL._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(cSQL._Mensaje_Error, vbExclamation, Text)
                 Else
                     Dim lngCont As Integer

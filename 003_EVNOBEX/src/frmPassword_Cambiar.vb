@@ -42,7 +42,7 @@ Public Class frmPassword_Cambiar
             ' Reloads the account by nick so the check uses the stored password and status.
             Proced._Obtener_Datos(_DT, _Conexion, "_Cat_Usuarios_Acceso_xNick", Parametros, True, Nothing)
 
-            If Proced._Exito = -1 Then
+            If Proced._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(Proced._Mensaje_Error, MsgBoxStyle.Critical, Text)
             Else
                 If _DT.Rows.Count > 0 Then
@@ -111,7 +111,7 @@ Public Class frmPassword_Cambiar
         Parametros(2).Agregar_Parametros("@Pass", txtPass_Nuevo.Text)
         Proced._Actualizar_Datos(_Conexion, "_Cat_Usuarios_Cambiar_Password", Parametros, True, Nothing)
 
-        If Proced._Exito = -1 Then
+        If Proced._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Proced._Mensaje_Error, MsgBoxStyle.Information, Text)
             txtPass_Nuevo.Text = _Pass_Nuevo
         Else

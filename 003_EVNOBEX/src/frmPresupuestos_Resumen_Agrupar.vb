@@ -40,7 +40,7 @@ Public Class frmPresupuestos_Resumen_Agrupar
                     End If
 
                     ' On failure the grid stays unbound and no OK column is added.
-                    If _Dp._Exito = -1 Then
+                    If _Dp._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Dp._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                     Else
                         _Rs_Dependencias.Columns.Add("OK", GetType(Boolean))
@@ -91,7 +91,7 @@ Public Class frmPresupuestos_Resumen_Agrupar
                 ' instead. The table must not be Nothing here.
                 If _Rs_Dependencias.DefaultView.Count = 0 Then
                     _Dp._Obtener_Datos(_Rs, _Conexion, "_Cat_Subdependencias_Buscar_xIdDependencia", "@Id_Dependencia", 0)
-                    If _Dp._Exito = -1 Then
+                    If _Dp._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Dp._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                     Else
                         _Rs_Subdependencias.Merge(_Rs)
@@ -100,7 +100,7 @@ Public Class frmPresupuestos_Resumen_Agrupar
 
                 For i = 0 To _Rs_Dependencias.DefaultView.Count - 1
                     _Dp._Obtener_Datos(_Rs, _Conexion, "_Cat_Subdependencias_Buscar_xIdDependencia", "@Id_Dependencia", _Rs_Dependencias.DefaultView.Item(i).Item("Id_Dependencia"))
-                    If _Dp._Exito = -1 Then
+                    If _Dp._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Dp._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                     Else
                         _Rs_Subdependencias.Merge(_Rs)
@@ -156,7 +156,7 @@ Public Class frmPresupuestos_Resumen_Agrupar
                     _Param(1).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
 
                     _Dp._Obtener_Datos(_Rs, _Conexion, "_Proyectos_Lista_sinAnteproyecto", _Param)
-                    If _Dp._Exito = -1 Then
+                    If _Dp._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Dp._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                     Else
                         _Rs_Proyectos.Merge(_Rs)
@@ -173,7 +173,7 @@ Public Class frmPresupuestos_Resumen_Agrupar
 
 
                     _Dp._Obtener_Datos(_Rs, _Conexion, "_Proyectos_Lista_xIdSubdependencia_sinAnteproyecto", _Param)
-                    If _Dp._Exito = -1 Then
+                    If _Dp._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Dp._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                     Else
                         _Rs_Proyectos.Merge(_Rs)

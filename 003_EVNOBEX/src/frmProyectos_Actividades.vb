@@ -141,7 +141,7 @@ Public Class frmProyectos_Actividades
                 End If
 
                 ' Only -1 counts as failure; any other result is taken as success.
-                If _SQL._Exito = -1 Then 'error
+                If _SQL._Exito = Procedimientos.enumExito._Error Then 'error
                     MsgBox((_SQL._Mensaje_Error), vbOKOnly + vbExclamation, Me.Text)
 
                 Else  'success
@@ -187,7 +187,7 @@ Public Class frmProyectos_Actividades
 
                     _SQL._Actualizar_Datos(_Conexion, "_Proyectos_Actividades_Eliminar", _listParam, True, Nothing)
 
-                    If _SQL._Exito = -1 Then
+                    If _SQL._Exito = Procedimientos.enumExito._Error Then
                         MsgBox((_SQL._Mensaje_Error), vbOKOnly + vbExclamation, Me.Text)
 
                     Else

@@ -27,7 +27,7 @@ Public Class frmProyectos_Beneficiarios
 
             ' _Exito = -1 means the load failed, and the list is left empty without even
             ' ESPECIFIQUE.
-            If ._Exito = -1 Then
+            If ._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 With Me.cboBeneficiarios
@@ -133,7 +133,7 @@ Public Class frmProyectos_Beneficiarios
                                 ._Actualizar_Datos(_Conexion, "_Proyectos_Beneficiarios_Modificar", _Parametros, True, Nothing)
                             End If
 
-                            If ._Exito = -1 Then
+                            If ._Exito = Procedimientos.enumExito._Error Then
                                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
                             Else
@@ -179,7 +179,7 @@ Public Class frmProyectos_Beneficiarios
 
                             ._Actualizar_Datos(_Conexion, "_Proyectos_Beneficiarios_Eliminar", _Parametros, True, Nothing)
 
-                            If ._Exito = -1 Then
+                            If ._Exito = Procedimientos.enumExito._Error Then
                                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                             Else
                                 MsgBox("Beneficiario eliminado", MsgBoxStyle.Information, Me.Text)

@@ -361,7 +361,7 @@ Public Class frmProyectos_Cronograma
 
         Dim tProy As New NorveLor.Procedimientos
         tProy._Obtener_Datos(vRs_Objetivos, _Conexion, "_Proyectos_ObjetivosEspecificos_Buscar_xIdProyecto", "@Id_Proyecto", _Id_Proyecto, True)
-        If tProy._Exito = -1 Then
+        If tProy._Exito = Procedimientos.enumExito._Error Then
             MsgBox(tProy._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             Dim tRs As New DataTable
@@ -376,7 +376,7 @@ Public Class frmProyectos_Cronograma
                 tParam(1).Agregar_Parametros("@Id_Objetivo_Especifico", vRs_Objetivos.Rows(I)("Id_Objetivo_Especifico"))
 
                 tProy._Obtener_Datos(tRs, _Conexion, "_Proyectos_Partidas_Costos_xIdProy_xIdObj", tParam, True)
-                If tProy._Exito = -1 Then
+                If tProy._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(tProy._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
                 ElseIf tRs.Rows.Count > 0 Then
                     ' The Programado value from the cost query replaces the Costo shown for that
@@ -411,7 +411,7 @@ Public Class frmProyectos_Cronograma
         tParam(1).Agregar_Parametros("@Id_Objetivo_Especifico", _Id_Objetivo_Especifico)
         tProy._Obtener_Datos(vRs_Metas, _Conexion, "_Proyectos_Metas_Buscar_xIdProy_xIdObj", tParam, True)
 
-        If tProy._Exito = -1 Then
+        If tProy._Exito = Procedimientos.enumExito._Error Then
             MsgBox(tProy._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             ' Callers pass -1 when the parent level is empty. The main query still runs, but the
@@ -425,7 +425,7 @@ Public Class frmProyectos_Cronograma
                     tParam(2).Agregar_Parametros("@Id_Meta", vRs_Metas.Rows(I)("Id_Meta"))
 
                     tProy._Obtener_Datos(tRs, _Conexion, "_Proyectos_Partidas_Costos_xIdProy_xIdObj_xIdMeta", tParam, True)
-                    If tProy._Exito = -1 Then
+                    If tProy._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(tProy._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
                     ElseIf tRs.Rows.Count > 0 Then
                         vRs_Metas.Rows(I)("Costo") = tRs.Rows(0)("Programado")
@@ -457,7 +457,7 @@ Public Class frmProyectos_Cronograma
         tParam(2).Agregar_Parametros("@Id_Meta", _Id_Meta)
         tProy._Obtener_Datos(vRs_Actividades, _Conexion, "_Proyectos_Actividades_Buscar_xIdProy_xIdObj_xIdMeta", tParam, True)
 
-        If tProy._Exito = -1 Then
+        If tProy._Exito = Procedimientos.enumExito._Error Then
             MsgBox(tProy._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             ' The -1 placeholder skips the per-activity cost queries, as with goals.
@@ -471,7 +471,7 @@ Public Class frmProyectos_Cronograma
                     tParam(3).Agregar_Parametros("@Id_Actividad", vRs_Actividades.Rows(I)("Id_Actividad"))
 
                     tProy._Obtener_Datos(tRs, _Conexion, "_Proyectos_Partidas_Costos_xIdProy_xIdObj_xIdMeta_xIdAct", tParam, True)
-                    If tProy._Exito = -1 Then
+                    If tProy._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(tProy._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
                     ElseIf tRs.Rows.Count > 0 Then
                         vRs_Actividades.Rows(I)("Costo") = tRs.Rows(0)("Programado")
@@ -499,7 +499,7 @@ Public Class frmProyectos_Cronograma
         tParam(3).Agregar_Parametros("@Id_Actividad", _Id_Actividad)
 
         tProy._Obtener_Datos(vRs_Actividad_Cronograma, _Conexion, "_Proyectos_Actividades_Buscar", tParam, True)
-        If tProy._Exito = -1 Then
+        If tProy._Exito = Procedimientos.enumExito._Error Then
             MsgBox(tProy._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             Grid_Actividad_Crono.DataSource = vRs_Actividad_Cronograma
@@ -523,7 +523,7 @@ Public Class frmProyectos_Cronograma
         tParam(3).Agregar_Parametros("@Id_Actividad", _Id_Actividad)
 
         tProy._Obtener_Datos(vRs_Partidas_Cronograma, _Conexion, "_Proyectos_Partidas_Buscar_xIdProy_xIdObj_xIdMeta_xIdAct", tParam, True)
-        If tProy._Exito = -1 Then
+        If tProy._Exito = Procedimientos.enumExito._Error Then
             MsgBox(tProy._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             Grid_Partidas_Crono.DataSource = vRs_Partidas_Cronograma
@@ -573,7 +573,7 @@ Public Class frmProyectos_Cronograma
         ' The programmed amount is the sum of Sum_Costo over all funding sub-sources. For example,
         ' 25,000 and 35,000 give 60,000. With no rows it is set to 0 directly.
         tProy._Obtener_Datos(tRs, _Conexion, "_Proyectos_Subfuentes_Sumas_xIdProyecto", "@Id_Proyecto", _Id_Proyecto, True)
-        If tProy._Exito = -1 Then
+        If tProy._Exito = Procedimientos.enumExito._Error Then
             MsgBox(tProy._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         ElseIf tRs.Rows.Count = 0 Then
             Grid_Fuentes_Crono.DataSource = tRs
@@ -597,7 +597,7 @@ Public Class frmProyectos_Cronograma
         _Transaccion = _Conexion.BeginTransaction(IsolationLevel.Serializable)
         tProy._Actualizar_Datos_Detalle(vRs_Actividad_Cronograma, _Conexion, "_Proyectos_Actividades_Modificar", True, _Transaccion)
 
-        If tProy._Exito = -1 Then
+        If tProy._Exito = Procedimientos.enumExito._Error Then
             MsgBox(tProy._Mensaje_Error, vbExclamation, Me.Text)
         Else
             _Transaccion.Commit()
@@ -636,7 +636,7 @@ Public Class frmProyectos_Cronograma
         _Transaccion = _Conexion.BeginTransaction(IsolationLevel.Serializable)
         tProy._Actualizar_Datos_Detalle(vRs_Partidas_Cronograma, _Conexion, "_Proyectos_Partidas_Modificar", True, _Transaccion)
 
-        If tProy._Exito = -1 Then
+        If tProy._Exito = Procedimientos.enumExito._Error Then
             MsgBox(tProy._Mensaje_Error, vbExclamation, Me.Text)
         Else
             _Transaccion.Commit()

@@ -15,7 +15,7 @@ Public Class frmProyectos_Dependencias
             Cmd._Obtener_Datos(Tabla, _Conexion, "_Cat_Dependencias_Buscar", "@Id_Dependencia", _Usuario.Id_Sucursal, True, Nothing)
         End If
 
-        If Cmd._Exito = -1 Then
+        If Cmd._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Cmd._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             For I As Integer = 0 To Tabla.Rows.Count - 1
@@ -42,7 +42,7 @@ Public Class frmProyectos_Dependencias
 
             Cmd._Obtener_Datos(Tabla, _Conexion, "_Cat_Subdependencias_Buscar_xIdDependencia", "@Id_Dependencia", lstDependencias._Valor, True, Nothing)
 
-            If Cmd._Exito = -1 Then
+            If Cmd._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(Cmd._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
             Else
                 For I As Integer = 0 To Tabla.Rows.Count - 1

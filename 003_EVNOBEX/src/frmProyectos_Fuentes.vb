@@ -18,7 +18,7 @@ Public Class frmProyectos_Fuentes
         Dim _Prc As NorveLor.Procedimientos = New NorveLor.Procedimientos
 
         _Prc._Obtener_Datos(_Tabla, _Conexion, "_Cat_Fuentes", Nothing, True, Nothing)
-        If _Prc._Exito = -1 Then
+        If _Prc._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Prc._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             For _Fila As Integer = 0 To _Tabla.Rows.Count - 1
@@ -45,7 +45,7 @@ Public Class frmProyectos_Fuentes
             Dim _Prc As NorveLor.Procedimientos = New NorveLor.Procedimientos
 
             _Prc._Obtener_Datos(_Tabla, _Conexion, "_Cat_Subfuentes_Buscar_xIdFuente", "@Id_Fuente", lstFuentes._Valor, True, Nothing)
-            If _Prc._Exito = -1 Then
+            If _Prc._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Prc._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Fila As Integer = 0 To _Tabla.Rows.Count - 1

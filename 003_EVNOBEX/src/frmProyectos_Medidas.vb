@@ -20,7 +20,7 @@ Public Class frmProyectos_Medidas
         Bs._Obtener_Datos(Dt_Datos, _Conexion, "_Cat_Medidas_Clasificaciones")
 
         ' An _Exito of -1 means the load failed; the classification list is then left empty.
-        If Bs._Exito = -1 Then
+        If Bs._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Bs._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             For i = 0 To Dt_Datos.Rows.Count - 1
@@ -53,7 +53,7 @@ Public Class frmProyectos_Medidas
 
             Bs._Obtener_Datos(Dt_Datos, _Conexion, "_Cat_Medidas_Buscar_xClasificacion", "@Clasificacion", lstClasificaciones.SelectedItem)
 
-            If Bs._Exito = -1 Then
+            If Bs._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(Bs._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For i = 0 To Dt_Datos.Rows.Count - 1
@@ -111,7 +111,7 @@ Public Class frmProyectos_Medidas
 
                 _Error._Actualizar_Datos(_Conexion, "_Cat_Medidas_Guardar", _Datos)
 
-                If _Error._Exito = -1 Then
+                If _Error._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Else
                     ' Reloading pulls the new unit together with its Id_Medida, so it can be
@@ -143,7 +143,7 @@ Public Class frmProyectos_Medidas
 
             _Actividades._Actualizar_Datos(_Conexion, "_Cat_Medidas_Eliminar", "@Id_Medida", lstMedidas._Valor)
 
-            If _Actividades._Exito = -1 Then
+            If _Actividades._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Actividades._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Medidas()

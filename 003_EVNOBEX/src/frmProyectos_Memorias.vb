@@ -175,7 +175,7 @@ Public Class frmProyectos_Memorias
                     '---------------------------------------------------------------------------------------------------------------
                     'Si existe algún error al guardar los Datos
                     '---------------------------------------------------------------------------------------------------------------
-                    If _Datos._Exito = -1 Then
+                    If _Datos._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Datos._Mensaje_Error, vbExclamation + vbOKOnly, Me.Text)
                     Else
                         _Ok = True
@@ -212,7 +212,7 @@ Public Class frmProyectos_Memorias
                         '---------------------------------------------------------------------------------------------------------------
                         'Si existe algún error al eliminar los Datos
                         '---------------------------------------------------------------------------------------------------------------
-                        If _Datos._Exito = -1 Then
+                        If _Datos._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(_Datos._Mensaje_Error, vbExclamation + vbOKOnly, Me.Text)
                         Else
                             MsgBox("Memoria de calculo eliminada", vbInformation + vbOKOnly, Me.Text)
@@ -440,7 +440,7 @@ Public Class frmProyectos_Memorias
 
                     ' The new supplier is looked up by the number typed on the supplier form.
                     _Datos_Forma._Obtener_Datos(_Tabla, _Conexion, "_Cat_Proveedores_Buscar_xNumProveedor", "@Num_Proveedor", _Formulario_Agregar.txtNum_Proveedor.Text, True, Nothing)
-                    If _Datos_Forma._Exito = -1 Then
+                    If _Datos_Forma._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Datos_Forma._Mensaje_Error, vbInformation + vbOKOnly, Me.Text)
                     Else
                         ' Zero or several matching rows leave the combo as it was.

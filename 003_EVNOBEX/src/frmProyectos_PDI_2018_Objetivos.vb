@@ -29,7 +29,7 @@ Public Class frmProyectos_PDI_2018_Objetivos
 
         Call cCnn._Obtener_Datos(Tabla, _Conexion, "_Vision_Estrategica_PDI")
         ' On failure the attribute list stays empty, so nothing can be saved.
-        If cCnn._Exito = -1 Then
+        If cCnn._Exito = Procedimientos.enumExito._Error Then
             MsgBox(cCnn._Mensaje_Error, 48, Me.Text)
         Else
             For i = 0 To Tabla.Rows.Count - 1
@@ -54,7 +54,7 @@ Public Class frmProyectos_PDI_2018_Objetivos
             Dim cCnn As New Procedimientos
 
             Call cCnn._Obtener_Datos(Tabla, _Conexion, "_Vision_Estrategica_PDI_Objetivos_Buscar_xIdAtributo", "@Id_Atributo", cboAtributos._Valor)
-            If cCnn._Exito = -1 Then
+            If cCnn._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(cCnn._Mensaje_Error, 48, Me.Text)
             Else
                 ' The result must include the columns Id_Atributo, Id_Objetivo, Num_Objetivo,
@@ -76,7 +76,7 @@ Public Class frmProyectos_PDI_2018_Objetivos
 
             ' Refreshed on every attribute change; the save reads this challenge.
             Call cCnn._Obtener_Datos(vRs_Reto, _Conexion, "_Vision_Estrategica_PDI_Retos_Buscar_xIdAtributo", "@Id_Atributo", cboAtributos._Valor)
-            If cCnn._Exito = -1 Then
+            If cCnn._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(cCnn._Mensaje_Error, 48, Me.Text)
             End If
 
@@ -117,7 +117,7 @@ Public Class frmProyectos_PDI_2018_Objetivos
         vParam(3).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
 
         Call cCnn._Actualizar_Datos(_Conexion, "_Proyectos_PDI_2018_Objetivos_Guardar", vParam)
-        If cCnn._Exito = -1 Then
+        If cCnn._Exito = Procedimientos.enumExito._Error Then
             MsgBox(cCnn._Mensaje_Error, vbExclamation, Me.Text)
             Exit Sub
         Else

@@ -13,7 +13,7 @@ Public Class frmProyectos_PDI_2018_Politicas
         Dim _Consulta As New Procedimientos
         _Consulta._Obtener_Datos(_Tabla, _Conexion, "_Cat_Funciones")
 
-        If _Consulta._Exito = -1 Then
+        If _Consulta._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Consulta._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
 
@@ -42,7 +42,7 @@ Public Class frmProyectos_PDI_2018_Politicas
         Dim _Consulta As New Procedimientos
         _Consulta._Obtener_Datos(_Tabla, _Conexion, "_Cat_Funciones_Buscar", "@Id_Funcion", _Id_Funcion)
 
-        If _Consulta._Exito = -1 Then
+        If _Consulta._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Consulta._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             'Si hay datos, carga el REGISTRO  -----------------------------------------
@@ -108,7 +108,7 @@ Public Class frmProyectos_PDI_2018_Politicas
         _Parametros(2).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
         _Consulta._Actualizar_Datos(_Conexion, "_Proyectos_PDI_2018_Politicas_Guardar", _Parametros)
 
-        If _Consulta._Exito = -1 Then
+        If _Consulta._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Consulta._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
         Else
             _Ok = True
@@ -132,7 +132,7 @@ Public Class frmProyectos_PDI_2018_Politicas
             Dim _Tabla As New DataTable
             _Consulta._Obtener_Datos(_Tabla, _Conexion, "_Cat_Politicas_Institucionales_Buscar_xIdFuncion", "@Id_Funcion", cboFunciones._Valor)
 
-            If _Consulta._Exito = -1 Then
+            If _Consulta._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Consulta._Mensaje_Error, MsgBoxStyle.Exclamation, Text)
             Else
                 Grid_Politicas.DataSource = _Tabla

@@ -68,7 +68,7 @@ Public Class frmProyectos_Partidas_Titulos
             ' name.
             _Parametros(2).Agregar_Parametros("@Num_Partida", lstCapitulos._Extra)
             _Tabla._Obtener_Datos(_Consulta, _Conexion, "_Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel_xNumPartida", _Parametros, True, Nothing)
-            If _Tabla._Exito = -1 Then
+            If _Tabla._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Tabla._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Contador As Integer = 0 To _Consulta.Rows.Count - 1
@@ -104,7 +104,7 @@ Public Class frmProyectos_Partidas_Titulos
             ' Level 3 rows are those whose parent number matches the selected level 2 item.
             _Parametros(1).Agregar_Parametros("@Num_Partida", lstNivel_2._Extra)
             _Tabla._Obtener_Datos(_Consulta, _Conexion, "_Cat_Partidas_xNivel_xNumPartida", _Parametros, True, Nothing)
-            If _Tabla._Exito = -1 Then
+            If _Tabla._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Tabla._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Contador As Integer = 0 To _Consulta.Rows.Count - 1
@@ -137,7 +137,7 @@ Public Class frmProyectos_Partidas_Titulos
             ' Level 4 rows are the budget lines that can be saved.
             _Parametros(1).Agregar_Parametros("@Num_Partida", lstNivel_3._Extra)
             _Tabla._Obtener_Datos(_Consulta, _Conexion, "_Cat_Partidas_xNivel_xNumPartida", _Parametros, True, Nothing)
-            If _Tabla._Exito = -1 Then
+            If _Tabla._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Tabla._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Contador As Integer = 0 To _Consulta.Rows.Count - 1
@@ -181,7 +181,7 @@ Public Class frmProyectos_Partidas_Titulos
             _Tabla_SQL_Param(1).Agregar_Parametros("@Id_Partida", lstPartidas._Valor)
             _Tabla_SQL._Obtener_Datos(_Partida, _Conexion, "_Proyectos_Partidas_Buscar_xIdProyecto_xIdPartida", _Tabla_SQL_Param, True, Nothing)
             ' If this lookup fails, _Consulto_Ok blocks the save, and no transaction is opened.
-            If _Tabla_SQL._Exito = -1 Then
+            If _Tabla_SQL._Exito = Procedimientos.enumExito._Error Then
                 _Consulto_Ok = False
                 MsgBox(_Tabla_SQL._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
@@ -215,7 +215,7 @@ Public Class frmProyectos_Partidas_Titulos
                 Else
                     _Tabla_SQL._Actualizar_Datos(_Conexion, "_Proyectos_Partidas_Guardar_Titulo", _Tabla_SQL_Param, True, _Transaccion)
                 End If
-                If _Tabla_SQL._Exito = -1 Then
+                If _Tabla_SQL._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_Tabla_SQL._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Else
                     ' The commit happens only when the save reports success. _Ok is set only after
@@ -267,7 +267,7 @@ Public Class frmProyectos_Partidas_Titulos
             _Parametros(0).Agregar_Parametros("@Id_Subfuente", Grid_Fuentes.CurrentRow.Cells("Id_Subfuente").Value)
             _Parametros(1).Agregar_Parametros("@Nivel", 1)
             _Tabla._Obtener_Datos(_Consulta, _Conexion, "_Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel", _Parametros, True, Nothing)
-            If _Tabla._Exito = -1 Then
+            If _Tabla._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Tabla._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 ' The lists are cleared only after the query succeeds, so on an error the previous

@@ -37,7 +37,7 @@ Public Class frmSel_Dep_Sub_Proy
             Consulta_sql._Obtener_Datos(vRs, _Conexion, "_Cat_Dependencias_Buscar", "@Id_Dependencia", _Usuario.Id_Sucursal)
         End If
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
 
@@ -85,7 +85,7 @@ Public Class frmSel_Dep_Sub_Proy
                 Consulta_sql._Obtener_Datos(vRs, _Conexion, "_Cat_Subdependencias_Buscar_xIdDependencia", "@Id_Dependencia", Me.lstDependencias._Valor)
             End If
 
-            If Consulta_sql._Exito = -1 Then
+            If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
 
@@ -161,7 +161,7 @@ Public Class frmSel_Dep_Sub_Proy
             End If
 
             ' On failure the grid is not rebound and stays on the emptied table.
-            If Consulta_sql._Exito = -1 Then
+            If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
                 MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Exit Sub
@@ -260,7 +260,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Subfuentes, _Conexion, "_Proyectos_Subfuentes_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -283,7 +283,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_PA_Impacto, _Conexion, "_Proyectos_PA_2010_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -295,7 +295,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_PDI_2018_Obj_Impacto, _Conexion, "_Proyectos_PDI_2018_Objetivos_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -307,7 +307,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_PDI_2018_Pol_Impacto, _Conexion, "_Proyectos_PDI_2018_Politicas_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -318,7 +318,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Beneficiarios, _Conexion, "_Proyectos_Beneficiarios_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -329,7 +329,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Regiones_Impacto, _Conexion, "_Proyectos_Regiones_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -340,7 +340,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs, _Conexion, "_Proyectos_Buscar", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -376,7 +376,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         ' A failed configuration query only shows the message; the report still prints, without
         ' the signer values.
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
 
@@ -418,7 +418,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Partidas, _Conexion, "_Proyectos_conPartidas", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -429,7 +429,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Subfuentes_Sum, _Conexion, "_Proyectos_Subfuentes_Sumas_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Exit Sub
         End If
@@ -540,7 +540,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Subfuentes, _Conexion, "_Proyectos_Subfuentes_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -561,7 +561,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_PA_Impacto, _Conexion, "_Proyectos_PA_2010_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -573,7 +573,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_PDI_2018_Obj_Impacto, _Conexion, "_Proyectos_PDI_2018_Objetivos_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -585,7 +585,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_PDI_2018_Pol_Impacto, _Conexion, "_Proyectos_PDI_2018_Politicas_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -596,7 +596,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Beneficiarios, _Conexion, "_Proyectos_Beneficiarios_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -607,7 +607,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Regiones_Impacto, _Conexion, "_Proyectos_Regiones_Buscar_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -618,7 +618,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs, _Conexion, "_Proyectos_Buscar", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -648,7 +648,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Configuraciones, _Conexion, "SELECT * FROM Configuraciones WHERE Configurar LIKE 'VAL_%'", Nothing, False)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
 
@@ -736,7 +736,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Partidas, _Conexion, "_Proyectos_conPartidas", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
 
@@ -747,7 +747,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Subfuentes_Sum, _Conexion, "_Proyectos_Subfuentes_Sumas_xIdProyecto", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Exit Sub
         End If
@@ -756,7 +756,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs, _Conexion, "_Proyectos_Buscar", vParametros)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Exit Sub
         End If
@@ -780,7 +780,7 @@ Public Class frmSel_Dep_Sub_Proy
         Consulta_sql._Obtener_Datos(vRs_Configuraciones, _Conexion, "SELECT * FROM Configuraciones WHERE Configurar LIKE 'VAL_%'", Nothing, False)
 
         ' As in the proposal, a failed configuration query does not stop the print.
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
 
@@ -854,7 +854,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         ' Here a failed configuration query stops the print, unlike the proposal and breakdown
         ' reports.
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Exit Sub
         End If
@@ -910,7 +910,7 @@ Public Class frmSel_Dep_Sub_Proy
 
         Consulta_sql._Obtener_Datos(vRs_Configuraciones, _Conexion, "SELECT * FROM Configuraciones WHERE Configurar LIKE 'VAL_%'", Nothing, False)
 
-        If Consulta_sql._Exito = -1 Then
+        If Consulta_sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Consulta_sql._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Exit Sub
         End If

@@ -15,7 +15,7 @@ Public Class frmSel_FuncionesProgramas
 
         Cat_Funciones._Obtener_Datos(dt_Funciones, _Conexion, "_Cat_Funciones")
         ' When _Exito is -1, the combo stays empty.
-        If Cat_Funciones._Exito = -1 Then
+        If Cat_Funciones._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Cat_Funciones._Mensaje_Error, vbExclamation + vbOKOnly, Me.Text)
         Else
             With dt_Funciones
@@ -46,7 +46,7 @@ Public Class frmSel_FuncionesProgramas
             Cat_Programas_xFuncion = New NorveLor.Procedimientos
             dt_Programas_xFuncion = New DataTable
             Cat_Programas_xFuncion._Obtener_Datos(dt_Programas_xFuncion, _Conexion, "_Cat_Programas_Buscar_xIdFuncion", "@Id_Funcion", cboFunciones._Valor)
-            If Cat_Programas_xFuncion._Exito = -1 Then
+            If Cat_Programas_xFuncion._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(Cat_Programas_xFuncion._Mensaje_Error, vbExclamation + vbOKOnly, Me.Text)
             Else
                 With dt_Programas_xFuncion
@@ -87,7 +87,7 @@ Public Class frmSel_FuncionesProgramas
                         Dependencias_xFuncion._Actualizar_Datos(_Conexion, "_Cat_Dependencias_Funciones_Guardar", strc_Parametros)
                         ' A failed save (e.g. a program already assigned) is shown and the rest are
                         ' still saved; _Ok stays True so the caller reloads what was saved.
-                        If Dependencias_xFuncion._Exito = -1 Then
+                        If Dependencias_xFuncion._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(Dependencias_xFuncion._Mensaje_Error, vbExclamation + vbOKOnly, Me.Text)
                         End If
                     End If

@@ -63,7 +63,7 @@ Public Class frmVision_Estrategica_PA
         ' message is shown.
         vProcedimientos._Obtener_Datos(vRs_Funciones, _Conexion, "_Cat_Funciones")
 
-        If vProcedimientos._Exito = -1 Then
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             For Fila As Integer = 0 To vRs_Funciones.Rows.Count - 1 Step 1
@@ -316,7 +316,7 @@ Public Class frmVision_Estrategica_PA
             vParametros(1).Agregar_Parametros("@Id_Programa", txtId_Programa.Text)
             vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Eliminar", vParametros)
 
-            If vProcedimientos._Exito = -1 Then
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 ' Reloading with the Eliminar event keeps the current index, which _Consultar then
@@ -515,7 +515,7 @@ Public Class frmVision_Estrategica_PA
         'SP Consulta #1'
         vProcedimientos._Obtener_Datos(vRs_Datos, _Conexion, vProcedimiento_Consultar, "@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
         ' On failure, vRs_Datos is not passed to _Consultar and the form keeps its previous state.
-        If vProcedimientos._Exito = -1 Then
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             ' Keep the current key in vId_Valor before _Consultar runs. After a save, _Guardar
@@ -538,7 +538,7 @@ Public Class frmVision_Estrategica_PA
         Params(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
         Params(1).Agregar_Parametros("@Id_Programa", txtId_Programa.Text)
         vProcedimientos._Obtener_Datos(vRs_Subprograma, _Conexion, "_Vision_Estrategica_PA_Subprograma_Buscar_xIdPrograma", Params)
-        If vProcedimientos._Exito = -1 Then
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Subprogramas.DataSource = vRs_Subprograma

@@ -79,7 +79,7 @@ Public Class frmVision_Estrategica_PA_Programas
                     End If
                     ' An _Exito of -1 means the procedure failed. _Ok stays False so the user can
                     ' correct the data and retry.
-                    If _Tabla_error._Exito = -1 Then
+                    If _Tabla_error._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_Tabla_error._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
                     Else
                         _Ok = True
@@ -103,7 +103,7 @@ Public Class frmVision_Estrategica_PA_Programas
                         _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
                         _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
                         _Tabla_error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Subprograma_Eliminar", _Fila)
-                        If _Tabla_error._Exito = -1 Then
+                        If _Tabla_error._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(_Tabla_error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                         Else
                             MsgBox("Subprograma eliminado", MsgBoxStyle.Information, Me.Text)
@@ -205,7 +205,7 @@ Public Class frmVision_Estrategica_PA_Programas
             _Fila(4).Agregar_Parametros("@Linea_Estrategica", _Nuevo_Registro.txtValor.Text.Trim())
             _Fila(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
             _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Guardar", _Fila)
-            If _Tabla_Error._Exito = -1 Then
+            If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Lineas_Accion(False)
@@ -247,7 +247,7 @@ Public Class frmVision_Estrategica_PA_Programas
             _Fila(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
             _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Modificar", _Fila)
 
-            If _Tabla_Error._Exito = -1 Then
+            If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Lineas_Accion(False)
@@ -276,7 +276,7 @@ Public Class frmVision_Estrategica_PA_Programas
         _Fila(3).Agregar_Parametros("@Id_Linea_Estrategica", Me.Grid_Lineas.CurrentRow.Cells("Id_Linea_Estrategica").Value)
 
         _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Eliminar", _Fila)
-        If _Tabla_Error._Exito = -1 Then
+        If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Cargar_Lineas_Accion(False)
@@ -302,7 +302,7 @@ Public Class frmVision_Estrategica_PA_Programas
         _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
         ' On failure the grid keeps its previous rows.
         _Tabla_Error._Obtener_Datos(_Tabla, _Conexion, "_Vision_Estrategica_PA_Linea_Buscar_xIdPrograma_xIdSubprograma", _Fila)
-        If _Tabla_Error._Exito = -1 Then
+        If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Me.Grid_Lineas.DataSource = _Tabla
@@ -344,7 +344,7 @@ Public Class frmVision_Estrategica_PA_Programas
         _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
         _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
         _Tabla_Error._Obtener_Datos(_Tabla, _Conexion, "_Vision_Estrategica_PA_Reto_Buscar_xIdPrograma_xIdSubprograma", _Fila)
-        If _Tabla_Error._Exito = -1 Then
+        If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Me.Grid_Retos.DataSource = _Tabla
@@ -409,7 +409,7 @@ Public Class frmVision_Estrategica_PA_Programas
             _Fila(4).Agregar_Parametros("@Reto", _Nuevo_Registro.txtValor.Text.Trim())
             _Fila(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
             _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Reto_Guardar", _Fila)
-            If _Tabla_Error._Exito = -1 Then
+            If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Retos(False)
@@ -449,7 +449,7 @@ Public Class frmVision_Estrategica_PA_Programas
             _Fila(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
             _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Reto_Modificar", _Fila)
 
-            If _Tabla_Error._Exito = -1 Then
+            If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Retos(False)
@@ -478,7 +478,7 @@ Public Class frmVision_Estrategica_PA_Programas
         _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
         _Fila(3).Agregar_Parametros("@Id_Reto", Me.Grid_Retos.CurrentRow.Cells("Id_Reto").Value)
         _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Reto_Eliminar", _Fila)
-        If _Tabla_Error._Exito = -1 Then
+        If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Cargar_Retos(False)

@@ -70,7 +70,7 @@ Public Class frmVision_Estrategica_PA_Subprograma
 
                     ' An _Exito of -1 means the procedure failed. _Ok stays False, so the form
                     ' stays open with the user's input for another try.
-                    If _SQL._Exito = -1 Then
+                    If _SQL._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(_SQL._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
                     Else
                         ' _Ok is the only signal the opener gets that the data changed.
@@ -102,7 +102,7 @@ Public Class frmVision_Estrategica_PA_Subprograma
 
                         _SQL._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Subprograma_Eliminar", _Parametros, True, Nothing)
 
-                        If _SQL._Exito = -1 Then
+                        If _SQL._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(_SQL._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                         Else
                             MsgBox("Subprograma eliminado", MsgBoxStyle.Information, Me.Text)
@@ -225,7 +225,7 @@ Public Class frmVision_Estrategica_PA_Subprograma
 
             _SQL._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Guardar", _Parametros, True, Nothing)
 
-            If _SQL._Exito = -1 Then
+            If _SQL._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_SQL._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 ' False reloads the rows without reapplying the column layout.
@@ -290,7 +290,7 @@ Public Class frmVision_Estrategica_PA_Subprograma
 
                 _SQL._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Modificar", _Parametros, True, Nothing)
 
-                If _SQL._Exito = -1 Then
+                If _SQL._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_SQL._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Else
                     _Cargar_Lineas_Accion(False)
@@ -320,7 +320,7 @@ Public Class frmVision_Estrategica_PA_Subprograma
 
                 _SQL._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Eliminar", _Parametros, True, Nothing)
 
-                If _SQL._Exito = -1 Then
+                If _SQL._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_SQL._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Else
                     _Cargar_Lineas_Accion(False)
@@ -346,7 +346,7 @@ Public Class frmVision_Estrategica_PA_Subprograma
         _SQL._Obtener_Datos(_Tabla, _Conexion, "_Vision_Estrategica_PA_Linea_Buscar_xIdPrograma_xIdSubprograma", _Parametros, True, Nothing)
 
 
-        If _SQL._Exito = -1 Then
+        If _SQL._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_SQL._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Lineas.DataSource = _Tabla

@@ -494,7 +494,7 @@ Public Class frmVision_Estrategica_PDI
 
         vProcedimientos._Obtener_Datos(vRs_Datos, _Conexion, vProcedimiento_Consultar, Nothing, True, Nothing)
 
-        If vProcedimientos._Exito = -1 Then
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
         Else
             ' The number is read before _Consultar fills the controls from the reloaded table.
@@ -524,7 +524,7 @@ Public Class frmVision_Estrategica_PDI
                                        "_Vision_Estrategica_PDI_Objetivos_Buscar_xIdAtributo", _
                                        "@Id_Atributo", txtId_Atributo.Text, True, Nothing)
 
-        If vProcedimientos._Exito = -1 Then
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Objetivos.DataSource = vRs_Objetivos
@@ -627,7 +627,7 @@ Public Class frmVision_Estrategica_PDI
                                        "_Vision_Estrategica_PDI_Retos_Buscar_xIdAtributo", _
                                        "@Id_Atributo", txtId_Atributo.Text, True, Nothing)
 
-        If vProcedimientos._Exito = -1 Then
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Retos.DataSource = vRs_Retos

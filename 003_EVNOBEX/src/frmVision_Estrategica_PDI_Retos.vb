@@ -71,7 +71,7 @@ Public Class frmVision_Estrategica_PDI_Retos
                         End If
                         ' A value of -1 marks failure; _Ok stays False and the form stays open so
                         ' the user can correct and retry.
-                        If _SQL._Exito = -1 Then
+                        If _SQL._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(_SQL._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                         Else
                             _Ok = True
@@ -100,7 +100,7 @@ Public Class frmVision_Estrategica_PDI_Retos
 
                             _SQL._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PDI_Retos_Eliminar", _Parametros, True, Nothing)
 
-                            If _SQL._Exito = -1 Then
+                            If _SQL._Exito = Procedimientos.enumExito._Error Then
                                 MsgBox(_SQL._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                             Else
                                 MsgBox("Reto eliminado", MsgBoxStyle.Information, Me.Text)

@@ -1040,7 +1040,7 @@ Module mdlFunciones
         __Generar_Reporte = ""
 
         _Tablas._Obtener_Datos(_Tabla, _Conexion, _Procedimiento, _Parametros_SP, True, Nothing)
-        If _Tablas._Exito = -1 Then
+        If _Tablas._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Titulo)
         Else
             If _Exportar Or _Imprimir Or _Seleccionar Then _Busqueda._Agregar(_Id_Campo, -1, True, _Exportar, _Imprimir, _Seleccionar, _Grid_Formato)

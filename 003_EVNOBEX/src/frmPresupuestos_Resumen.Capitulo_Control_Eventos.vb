@@ -42,7 +42,7 @@ Partial Public Class frmPresupuestos_Resumen
             Parametros(1).Agregar_Parametros("@Id_" & Nivel, 0)
 
             Consulta._Obtener_Datos(vRs_Registros, _Conexion, Procedimiento, Parametros, True)
-            If Consulta._Exito = -1 Then MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
+            If Consulta._Exito = Procedimientos.enumExito._Error Then MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
         Else
             vRs_Auxiliar = New DataTable
             For Indice As Integer = 0 To vRs_Elegidos.DefaultView.Count - 1
@@ -55,7 +55,7 @@ Partial Public Class frmPresupuestos_Resumen
                 Parametros(1).Agregar_Parametros("@Id_" & Nivel, vRs_Elegidos.DefaultView(Indice).Item("Id_" & Nivel))
 
                 Consulta._Obtener_Datos(vRs_Auxiliar, _Conexion, Procedimiento, Parametros, True)
-                If Consulta._Exito = -1 Then
+                If Consulta._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                 Else
                     vRs_Registros.Merge(vRs_Auxiliar)
@@ -99,7 +99,7 @@ Partial Public Class frmPresupuestos_Resumen
         vRs_Proyectos.DefaultView.RowFilter = "OK=True"
         If vRs_Proyectos.DefaultView.Count = 0 Then
             Consulta._Obtener_Datos(vRs_Registros, _Conexion, "_ResumenPresupuestal_xCapitulo_xIdProyecto", "@Id_Proyecto", 0, True)
-            If Consulta._Exito = -1 Then MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
+            If Consulta._Exito = Procedimientos.enumExito._Error Then MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
         Else
             vRs_Auxiliar = New DataTable
             For Indice As Integer = 0 To vRs_Proyectos.DefaultView.Count - 1
@@ -108,7 +108,7 @@ Partial Public Class frmPresupuestos_Resumen
 
                 vRs_Auxiliar = New DataTable
                 Consulta._Obtener_Datos(vRs_Auxiliar, _Conexion, "_ResumenPresupuestal_xCapitulo_xIdProyecto", "@Id_Proyecto", vRs_Proyectos.DefaultView(Indice).Item("Id_Proyecto"), True)
-                If Consulta._Exito = -1 Then
+                If Consulta._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                 Else
                     vRs_Registros.Merge(vRs_Auxiliar)
@@ -155,7 +155,7 @@ Partial Public Class frmPresupuestos_Resumen
         vRs_Proyectos.DefaultView.RowFilter = "OK=True"
         If vRs_Proyectos.DefaultView.Count = 0 Then
             Consulta._Obtener_Datos(vRs_Registros, _Conexion, "_ResumenPresupuestal_xCapitulo_xProyecto_xFuente", "@Id_Proyecto", 0, True)
-            If Consulta._Exito = -1 Then MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
+            If Consulta._Exito = Procedimientos.enumExito._Error Then MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
         Else
             vRs_Auxiliar = New DataTable
             vRs_Fuente = New DataTable
@@ -165,7 +165,7 @@ Partial Public Class frmPresupuestos_Resumen
 
                 vRs_Auxiliar = New DataTable
                 Consulta._Obtener_Datos(vRs_Auxiliar, _Conexion, "_ResumenPresupuestal_xCapitulo_xProyecto_xFuente", "@Id_Proyecto", vRs_Proyectos.DefaultView(Indice).Item("Id_Proyecto"), True)
-                If Consulta._Exito = -1 Then
+                If Consulta._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                 Else
                     For Fila As Integer = 0 To vRs_Auxiliar.Rows.Count - 1
@@ -175,7 +175,7 @@ Partial Public Class frmPresupuestos_Resumen
                         Parametros(1).Agregar_Parametros("@Id_Subfuente", vRs_Auxiliar.Rows(Fila).Item("Id_Subfuente"))
 
                         Consulta._Obtener_Datos(vRs_Fuente, _Conexion, "_Proyectos_Subfuentes_Buscar_xIdProyecto_xIdSubfuente", Parametros, True)
-                        If Consulta._Exito = -1 Then
+                        If Consulta._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(Consulta._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                         ElseIf vRs_Fuente.Rows.Count > 0 Then
                             vRs_Auxiliar.Rows(Fila).Item("Autorizado") = vRs_Fuente.Rows(0).Item("Aportacion")
@@ -265,7 +265,7 @@ Partial Public Class frmPresupuestos_Resumen
             vParametros(1).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
 
             oDatos._Obtener_Datos(vRs_Registros, _Conexion, "_Proyectos_Control_xIdProyecto", vParametros, True, Nothing)
-            If oDatos._Exito = -1 Then MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
+            If oDatos._Exito = Procedimientos.enumExito._Error Then MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
         Else
             vRs_Auxiliar = New DataTable
             For nProy As Integer = 0 To vRs_Proyectos.DefaultView.Count - 1
@@ -278,7 +278,7 @@ Partial Public Class frmPresupuestos_Resumen
                 vParametros(1).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
 
                 oDatos._Obtener_Datos(vRs_Auxiliar, _Conexion, "_Proyectos_Control_xIdProyecto", vParametros, True, Nothing)
-                If oDatos._Exito = -1 Then
+                If oDatos._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                 Else
                     vRs_Registros.Merge(vRs_Auxiliar)
@@ -300,7 +300,7 @@ Partial Public Class frmPresupuestos_Resumen
             vRs_SubFuentes = New DataTable
             oDatos._Obtener_Datos(vRs_SubFuentes, _Conexion, "_Proyectos_Subfuentes_Buscar_xIdProyecto", "@Id_Proyecto", vRs_Registros.Rows(nR).Item("Id_Proyecto"), True, Nothing)
 
-            If oDatos._Exito = -1 Then
+            If oDatos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             ElseIf vRs_SubFuentes.Rows.Count > 0 Then
                 For nSF As Integer = 0 To vRs_SubFuentes.Rows.Count - 1

@@ -46,7 +46,7 @@ Partial Public Class frmPresupuestos_Resumen
 
             oDatos._Obtener_Datos(Me.vRs_Registros, _Conexion, "_Proyectos_Control_xIdDependencia", vParametros, True, Nothing)
 
-            If oDatos._Exito = -1 Then
+            If oDatos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
             End If
             vParametros = Nothing
@@ -69,7 +69,7 @@ Partial Public Class frmPresupuestos_Resumen
 
                 oDatos._Obtener_Datos(xLeer_Dependencias, _Conexion, "_Proyectos_Control_xIdDependencia", vParametros, True, Nothing)
 
-                If oDatos._Exito = -1 Then
+                If oDatos._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                 Else
                     ' vRs_Registros starts with no columns, so the first successful Merge brings
@@ -102,7 +102,7 @@ Partial Public Class frmPresupuestos_Resumen
             ' leaves that row's Fuente as it is and moves on to the next project.
             oDatos._Obtener_Datos(vRs_SubFuentes, _Conexion, "_Proyectos_Subfuentes_Buscar_xIdProyecto", "@Id_Proyecto", vRs_Registros.Rows(nR).Item("Id_Proyecto"), True, Nothing)
 
-            If oDatos._Exito = -1 Then
+            If oDatos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 If vRs_SubFuentes.Rows.Count > 0 Then
@@ -213,7 +213,7 @@ Partial Public Class frmPresupuestos_Resumen
 
             oDatos._Obtener_Datos(Me.vRs_Registros, _Conexion, "_Proyectos_Control_xIdSubdependencia", vParametros, True, Nothing)
 
-            If oDatos._Exito = -1 Then
+            If oDatos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
             End If
             vParametros = Nothing
@@ -237,7 +237,7 @@ Partial Public Class frmPresupuestos_Resumen
 
                 oDatos._Obtener_Datos(xLeer_Dependencias, _Conexion, "_Proyectos_Control_xIdSubdependencia", vParametros, True, Nothing)
 
-                If oDatos._Exito = -1 Then
+                If oDatos._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                 Else
                     ' The first successful Merge brings in the schema, and later ones append rows.
@@ -266,7 +266,7 @@ Partial Public Class frmPresupuestos_Resumen
             ' One call per project. A failure is reported and that row's Fuente is left as it is.
             oDatos._Obtener_Datos(vRs_SubFuentes, _Conexion, "_Proyectos_Subfuentes_Buscar_xIdProyecto", "@Id_Proyecto", vRs_Registros.Rows(nR).Item("Id_Proyecto"), True, Nothing)
 
-            If oDatos._Exito = -1 Then
+            If oDatos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(oDatos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 If vRs_SubFuentes.Rows.Count > 0 Then

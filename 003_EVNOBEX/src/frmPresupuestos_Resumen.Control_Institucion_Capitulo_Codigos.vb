@@ -27,7 +27,7 @@ Partial Public Class frmPresupuestos_Resumen
 
         _Sql._Obtener_Datos(vRs_Registros, _Conexion, "_Proyectos_Control", , True, )
 
-        If _Sql._Exito = -1 Then
+        If _Sql._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Sql._Mensaje_Error, vbCritical, Me.Text)
         Else
             ' The list is rebuilt only when the project query succeeds. On failure it keeps the
@@ -46,7 +46,7 @@ Partial Public Class frmPresupuestos_Resumen
 
                 ' A failed lookup warns and moves on. That project's Fuente is left as the query
                 ' returned it.
-                If _Sql._Exito = -1 Then
+                If _Sql._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_Sql._Mensaje_Error, vbExclamation, Me.Text)
                 Else
                     If _Dr.Rows.Count > 0 Then
@@ -148,7 +148,7 @@ Partial Public Class frmPresupuestos_Resumen
             ' With no project ticked, one call with Id_Proyecto 0 takes the place of the
             ' per-project loop below.
             _Sql._Obtener_Datos(vRs_Registros, _Conexion, "_ResumenPresupuestal_xCapitulo_xProyecto_xCodigo", "@Id_Proyecto", 0, True, )
-            If _Sql._Exito = -1 Then MsgBox(_Sql._Mensaje_Error, vbCritical, Me.Text)
+            If _Sql._Exito = Procedimientos.enumExito._Error Then MsgBox(_Sql._Mensaje_Error, vbCritical, Me.Text)
         Else
             Dim vRsCods As New DataTable
             For a As Integer = 0 To vRs_Proyectos.DefaultView.Count - 1
@@ -156,7 +156,7 @@ Partial Public Class frmPresupuestos_Resumen
                 Application.DoEvents()
                 vRsCods = New DataTable
                 _Sql._Obtener_Datos(vRsCods, _Conexion, "_ResumenPresupuestal_xCapitulo_xProyecto_xCodigo", "@Id_Proyecto", vRs_Proyectos.DefaultView(a)("Id_Proyecto"), True, )
-                If _Sql._Exito = -1 Then
+                If _Sql._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_Sql._Mensaje_Error, vbCritical, Me.Text)
                 Else
                     ' vRs_Registros starts empty, so the first Merge also brings in the columns.
@@ -192,7 +192,7 @@ Partial Public Class frmPresupuestos_Resumen
 
             _Sql._Obtener_Datos(_Dr, _Conexion, "_ResumenPresupuestal_xCapituloSumas_IdPy_IdPg_IdSubpg_IdSubdep_IdPar_IdSubf", _Parametros, True, )
 
-            If _Sql._Exito = -1 Then
+            If _Sql._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(_Sql._Mensaje_Error, vbExclamation, Me.Text)
             Else
                 For b As Integer = 0 To _Dr.Rows.Count - 1

@@ -31,7 +31,7 @@ Partial Public Class frmPresupuestos_Resumen
         ' With no project checked, one call passes 0 in place of a project id.
         If vRs_Proyectos.DefaultView.Count = 0 Then
             Comp._Obtener_Datos(vRs_Registros, _Conexion, "_ResumenPresupuestal_xMes_xProyecto_xCodigo", "@Id_Proyecto", 0, True)
-            If Comp._Exito = -1 Then MsgBox(Comp._Mensaje_Error, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Me.Text)
+            If Comp._Exito = Procedimientos.enumExito._Error Then MsgBox(Comp._Mensaje_Error, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Me.Text)
         Else
             Dim Tabla As New DataTable
             For i = 0 To vRs_Proyectos.DefaultView.Count - 1
@@ -40,7 +40,7 @@ Partial Public Class frmPresupuestos_Resumen
 
                 Tabla = New DataTable
                 Comp._Obtener_Datos(Tabla, _Conexion, "_ResumenPresupuestal_xMes_xProyecto_xCodigo", "@Id_Proyecto", vRs_Proyectos.DefaultView.Item(i).Item("Id_Proyecto"), True)
-                If Comp._Exito = -1 Then
+                If Comp._Exito = Procedimientos.enumExito._Error Then
                     ' A failed project shows its error and the loop moves on, so the grid shows
                     ' only the projects that loaded.
                     MsgBox(Comp._Mensaje_Error, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Me.Text)
@@ -116,7 +116,7 @@ Partial Public Class frmPresupuestos_Resumen
         Dim Comp As New NorveLor.Procedimientos
         Comp._Obtener_Datos(vRs_Registros, _Conexion, "_ResumenPresupuestal_xCapitulo_xIdProyecto", "@Id_Proyecto", 0, True)
         ' On failure the grid stays unbound and gbAgrupacion keeps its previous state.
-        If Comp._Exito = -1 Then
+        If Comp._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Comp._Mensaje_Error, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Me.Text)
         Else
             frm.lblMensaje.Text = "Configurando vista previa..."
@@ -174,7 +174,7 @@ Partial Public Class frmPresupuestos_Resumen
 
         Dim Comp As New NorveLor.Procedimientos
         Comp._Obtener_Datos(vRs_Registros, _Conexion, "_ResumenPresupuestal_xCapitulo_xInstitucion", "@Ciclo", mdiPrincipal.tsCiclo.Tag, True)
-        If Comp._Exito = -1 Then
+        If Comp._Exito = Procedimientos.enumExito._Error Then
             MsgBox(Comp._Mensaje_Error, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, Me.Text)
         Else
             Dim Tabla As New DataTable
@@ -186,7 +186,7 @@ Partial Public Class frmPresupuestos_Resumen
 
                 Tabla = New DataTable
                 Comp._Obtener_Datos(Tabla, _Conexion, "_ResumenPresupuestal_xCapituloSumas", "@Ciclo", mdiPrincipal.tsCiclo.Tag, True)
-                If Comp._Exito = -1 Then
+                If Comp._Exito = Procedimientos.enumExito._Error Then
                     ' A failed sum query only warns, and that institution's totals stay as the
                     ' first query returned them.
                     MsgBox(Comp._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)

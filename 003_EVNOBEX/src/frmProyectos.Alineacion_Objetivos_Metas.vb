@@ -53,7 +53,7 @@ Partial Public Class frmProyectos
 
                     vObj_Procedimientos = New NorveLor.Procedimientos
                     vObj_Procedimientos._Actualizar_Datos_Detalle(vRs_Subfuentes, _Conexion, "_Proyectos_Subfuentes_Guardar", True, _Transaccion)
-                    If vObj_Procedimientos._Exito = -1 Then
+                    If vObj_Procedimientos._Exito = Procedimientos.enumExito._Error Then
                         MsgBox(vObj_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                     Else
                         _Cargar_Subfuentes()
@@ -155,7 +155,7 @@ Partial Public Class frmProyectos
 
         ' An _Exito of -1 means the procedure failed. Its message is shown and the grid keeps its
         ' rows. Otherwise the grid is read again from the database.
-        If vObj_Procedimientos._Exito = -1 Then
+        If vObj_Procedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vObj_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Cargar_PA_2010()
@@ -196,7 +196,7 @@ Partial Public Class frmProyectos
 
         vObj_Procedimientos._Actualizar_Datos(_Conexion, "_Proyectos_PDI_2018_Objetivos_Eliminar", vParametros, True, Nothing)
 
-        If vObj_Procedimientos._Exito = -1 Then
+        If vObj_Procedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vObj_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Cargar_PDI2018_Objetivos()
@@ -247,7 +247,7 @@ Partial Public Class frmProyectos
 
         vObj_Procedimientos._Actualizar_Datos(_Conexion, "_Proyectos_PDI_2018_Politicas_Eliminar", vParametros, True, Nothing)
 
-        If vObj_Procedimientos._Exito = -1 Then
+        If vObj_Procedimientos._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vObj_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Cargar_PDI2018_Politicas()

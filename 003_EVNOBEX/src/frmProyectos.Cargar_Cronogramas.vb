@@ -23,7 +23,7 @@ Partial Public Class frmProyectos
         _SQL_Parametros(2).Agregar_Parametros("@Id_Meta", _Id_Meta)
 
         _Procedimiento._Obtener_Datos(vRs_Actividades, _Conexion, "_Proyectos_Actividades_Buscar_xIdProy_xIdObj_xIdMeta", _SQL_Parametros, True)
-        If _Procedimiento._Exito = -1 Then
+        If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             ' The per-activity cost lookup runs only for a real project id. The -1 placeholder
@@ -47,7 +47,7 @@ Partial Public Class frmProyectos
                     ' loop.
                     _Procedimiento._Obtener_Datos(_Tabla_Actividad_Meta, _Conexion, "_Proyectos_Partidas_Costos_xIdProy_xIdObj_xIdMeta_xIdAct", _SQL_Parametros, True)
                     ' A failed lookup shows a message and the loop goes on with the next activity.
-                    If _Procedimiento._Exito = -1 Then
+                    If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
                         Call MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                     Else
                         ' Only the first row's Programado is copied into Costo. If the lookup
@@ -85,7 +85,7 @@ Partial Public Class frmProyectos
         _SQL_Parametros(3).Agregar_Parametros("@Id_Actividad", _Id_Actividad)
 
         _Procedimiento._Obtener_Datos(vRs_Actividad_Cronograma, _Conexion, "_Proyectos_Actividades_Buscar", _SQL_Parametros, True)
-        If _Procedimiento._Exito = -1 Then
+        If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Actividad_Crono.DataSource = vRs_Actividad_Cronograma
@@ -120,7 +120,7 @@ Partial Public Class frmProyectos
         _SQL_Parametros(3).Agregar_Parametros("@Id_Actividad", _Id_Actividad)
 
         _Procedimiento._Obtener_Datos(vRs_Partidas_Cronograma, _Conexion, "_Proyectos_Partidas_Buscar_xIdProy_xIdObj_xIdMeta_xIdAct", _SQL_Parametros, True)
-        If _Procedimiento._Exito = -1 Then
+        If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Partidas_Crono.DataSource = vRs_Partidas_Cronograma
@@ -174,7 +174,7 @@ Partial Public Class frmProyectos
         Dim _Procedimiento As New Procedimientos
 
         _Procedimiento._Obtener_Datos(_Fuentes_Cronograma, _Conexion, "_Proyectos_Subfuentes_Sumas_xIdProyecto", "@Id_Proyecto", _Id_Proyecto, True)
-        If _Procedimiento._Exito = -1 Then
+        If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Fuentes_Crono.DataSource = _Fuentes_Cronograma
@@ -433,7 +433,7 @@ Partial Public Class frmProyectos
         ' The project id is passed as the text box's text, not as an Integer. The same applies to
         ' the beneficiary and region loads.
         _Procedimiento._Obtener_Datos(vRs_Adjuntos, _Conexion, "_Proyectos_Adjuntos_Buscar_xIdProyecto", "@Id_Proyecto", txtId_Proyecto.Text, True)
-        If _Procedimiento._Exito = -1 Then
+        If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Adjuntos.DataSource = vRs_Adjuntos
@@ -446,7 +446,7 @@ Partial Public Class frmProyectos
         Dim _Procedimiento As New Procedimientos
 
         _Procedimiento._Obtener_Datos(vRs_Beneficiarios, _Conexion, "_Proyectos_Beneficiarios_Buscar_xIdProyecto", "@Id_Proyecto", txtId_Proyecto.Text, True)
-        If _Procedimiento._Exito = -1 Then
+        If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Beneficiarios.DataSource = vRs_Beneficiarios
@@ -459,7 +459,7 @@ Partial Public Class frmProyectos
         Dim _Procedimiento As New Procedimientos
 
         _Procedimiento._Obtener_Datos(vRs_Regiones, _Conexion, "_Proyectos_Regiones_Buscar_xIdProyecto", "@Id_Proyecto", txtId_Proyecto.Text, True)
-        If _Procedimiento._Exito = -1 Then
+        If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Grid_Regiones.DataSource = vRs_Regiones

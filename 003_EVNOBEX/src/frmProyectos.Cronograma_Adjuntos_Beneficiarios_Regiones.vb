@@ -114,7 +114,7 @@ Partial Public Class frmProyectos
 
         mTabla._Actualizar_Datos_Detalle(vRs_Actividad_Cronograma, _Conexion, "_Proyectos_Actividades_Modificar", True, _Transaccion)
 
-        If mTabla._Exito = -1 Then
+        If mTabla._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(mTabla._Mensaje_Error, vbExclamation, Me.Text)
 
@@ -162,7 +162,7 @@ Partial Public Class frmProyectos
 
         mTabla._Actualizar_Datos_Detalle(vRs_Partidas_Cronograma, _Conexion, "_Proyectos_Partidas_Modificar", True, _Transaccion)
 
-        If mTabla._Exito = -1 Then
+        If mTabla._Exito = Procedimientos.enumExito._Error Then
 
             MsgBox(mTabla._Mensaje_Error, vbExclamation, Me.Text)
 
@@ -513,7 +513,7 @@ Partial Public Class frmProyectos
             ' above.
             mTabla._Actualizar_Datos(_Conexion, "_Proyectos_Regiones_Eliminar", mMatriz, True, _Transaccion)
 
-            If mTabla._Exito = -1 Then
+            If mTabla._Exito = Procedimientos.enumExito._Error Then
 
                 MsgBox(mTabla._Mensaje_Error, vbExclamation, Me.Text)
 

@@ -34,7 +34,7 @@ Partial Public Class frmProyectos
         vProcedimiento._Obtener_Datos(_Tabla_Auxiliar_2, _Conexion, _
                                       "_Proyectos_conPartidas", "@Id_Proyecto", txtId_Proyecto.Text)
 
-        If vProcedimiento._Exito = -1 Then
+        If vProcedimiento._Exito = Procedimientos.enumExito._Error Then
             MsgBox(vProcedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Dim _Subfuentes As String = ""
@@ -71,7 +71,7 @@ Partial Public Class frmProyectos
             vProcedimiento._Obtener_Datos(_Tabla_3,
                                           _Conexion,
                                           "SELECT * FROM Configuraciones WHERE Configurar LIKE 'VAL_%'", Nothing, False)
-            If vProcedimiento._Exito = -1 Then
+            If vProcedimiento._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(vProcedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Columna = 0 To _Tabla_3.Rows.Count - 1
@@ -105,7 +105,7 @@ Partial Public Class frmProyectos
             _Parametros = Nothing
             _Tabla_Auxiliar_3 = New DataTable
             vProcedimiento._Obtener_Datos(_Tabla_Auxiliar_3, _Conexion, "_Proyectos_Subfuentes_Sumas_xIdProyecto", "@Id_Proyecto", txtId_Proyecto.Text)
-            If vProcedimiento._Exito = -1 Then
+            If vProcedimiento._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(vProcedimiento._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 ReDim _Parametros(10)

@@ -71,7 +71,7 @@ Partial Public Class frmProyectos
             ' On failure the current goal and activity lists stay as they were.
             Call _Obj._Obtener_Datos(_Tabla, _Conexion, "_Proyectos_Metas_Buscar_xIdProy_xIdObj", _Parametros)
 
-            If _Obj._Exito = -1 Then
+            If _Obj._Exito = Procedimientos.enumExito._Error Then
                 Call MsgBox(_Obj._Mensaje_Error, vbExclamation, Me.Text)
             Else
 
@@ -129,7 +129,7 @@ Partial Public Class frmProyectos
 
             Call _Obj._Obtener_Datos(_Tabla, _Conexion, "_Proyectos_Actividades_Buscar_xIdProy_xIdObj_xIdMeta", _Parametros)
 
-            If _Obj._Exito = -1 Then
+            If _Obj._Exito = Procedimientos.enumExito._Error Then
                 Call MsgBox(_Obj._Mensaje_Error, vbExclamation, Me.Text)
             Else
 
@@ -187,7 +187,7 @@ Partial Public Class frmProyectos
 
         Call _Obj._Obtener_Datos(_Tabla, _Conexion, "_Proyectos_Buscar", "@Id_Proyecto", txtId_Proyecto.Text)
 
-        If _Obj._Exito = -1 Then
+        If _Obj._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(_Obj._Mensaje_Error, vbExclamation, Me.Text)
         Else
 
@@ -266,7 +266,7 @@ Partial Public Class frmProyectos
         Call mdl_Obj._Obtener_Datos(_Tabla, _Conexion, "_Cat_Usuarios_Buscar_xTipoUsuario", _
                                     "@Tipo_Usuario", "RESPONSABLE")
 
-        If mdl_Obj._Exito = -1 Then
+        If mdl_Obj._Exito = Procedimientos.enumExito._Error Then
             Call MsgBox(mdl_Obj._Mensaje_Error, vbExclamation, Me.Text)
         Else
 
@@ -291,7 +291,7 @@ Partial Public Class frmProyectos
 
                 Call mdl_Obj._Obtener_Datos(_Tabla, _Conexion, "_Proyectos_AsignarResponsable", mdl_Parametros)
 
-                If mdl_Obj._Exito = -1 Then
+                If mdl_Obj._Exito = Procedimientos.enumExito._Error Then
                     Call MsgBox(mdl_Obj._Mensaje_Error, vbExclamation, Me.Text)
                 Else
                     ' The cache is updated only after the database call succeeds.
@@ -375,7 +375,7 @@ Partial Public Class frmProyectos
 
             Call mdl_Obj._Actualizar_Datos(_Conexion, "_Proyectos_Modificar_Identificacion", mdl_Parametros)
 
-            If mdl_Obj._Exito = -1 Then
+            If mdl_Obj._Exito = Procedimientos.enumExito._Error Then
                 Call MsgBox(mdl_Obj._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
 
@@ -469,7 +469,7 @@ Partial Public Class frmProyectos
 
             Call mdl_Obj._Actualizar_Datos(_Conexion, "_Proyectos_Modificar_Alineacion", mdl_Parametros)
 
-            If mdl_Obj._Exito = -1 Then
+            If mdl_Obj._Exito = Procedimientos.enumExito._Error Then
                 Call MsgBox(mdl_Obj._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
 

@@ -51,7 +51,7 @@ Partial Public Class frmProyectos
             mParametros(1).Agregar_Parametros("@Justificacion", chkJustificacion.Checked)
             Obj_Proyectos._Actualizar_Datos(_Conexion, "_Proyectos_Modificar_Justificacion", mParametros, True, Nothing)
             '--------------------------------------------------------------------------------------------------------------------------
-            If Obj_Proyectos._Exito = -1 Then
+            If Obj_Proyectos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(Obj_Proyectos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 ' The cached row must follow every successful save, because the next click reads
@@ -143,7 +143,7 @@ Partial Public Class frmProyectos
             mParametros(1).Agregar_Parametros("@Tecnica", chkTecnica.Checked)
             Obj_Proyectos._Actualizar_Datos(_Conexion, "_Proyectos_Modificar_Tecnica", mParametros, True, Nothing)
             '--------------------------------------------------------------------------------------------------------------------------
-            If Obj_Proyectos._Exito = -1 Then
+            If Obj_Proyectos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(Obj_Proyectos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 vRs_Datos.Rows(vId_Indice).Item("Tecnica") = chkTecnica.Checked
@@ -236,7 +236,7 @@ Partial Public Class frmProyectos
             mParametros(1).Agregar_Parametros("@Presupuestal", chkPresupuestal.Checked)
             Obj_Proyectos._Actualizar_Datos(_Conexion, "_Proyectos_Modificar_Presupuestal", mParametros, True, Nothing)
             '--------------------------------------------------------------------------------------------------------------------------
-            If Obj_Proyectos._Exito = -1 Then
+            If Obj_Proyectos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(Obj_Proyectos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 vRs_Datos.Rows(vId_Indice).Item("Presupuestal") = chkPresupuestal.Checked
@@ -382,7 +382,7 @@ Partial Public Class frmProyectos
             mParametros(3).Agregar_Parametros("@FechaFinal", Mid(Me.txtFecha_Final.Text, 1, 6) & Today.Year)
             Obj_Proyectos._Actualizar_Datos(_Conexion, "_Proyectos_Clonar", mParametros, True, Nothing)
             '--------------------------------------------------------------------------------------------------------------------------
-            If Obj_Proyectos._Exito = -1 Then
+            If Obj_Proyectos._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(Obj_Proyectos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 MsgBox("Proyecto Clonado satisfactoriamente", MsgBoxStyle.Information, Me.Text)

@@ -96,7 +96,7 @@ Partial Public Class mdiPrincipal
 
                         ' An _Exito of -1 marks a failed read. The error is shown and no
                         ' department is set.
-                        If oProcedimientos._Exito = -1 Then
+                        If oProcedimientos._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(oProcedimientos._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                         Else
                             ' Column names and their headers are matched by position, so both
@@ -772,7 +772,7 @@ Partial Public Class mdiPrincipal
 
         Dim oGenerar_Busqueda As mdlFunciones.strucGenerar_Busqueda
 
-        If oProcedimienos._Exito = -1 Then
+        If oProcedimienos._Exito = Procedimientos.enumExito._Error Then
             ' The progress form is closed before the message box, so the error does not show
             ' behind it.
             ofrmMensajes.Close()
@@ -842,7 +842,7 @@ Partial Public Class mdiPrincipal
 
         Dim oGenerar_Busqueda As mdlFunciones.strucGenerar_Busqueda
 
-        If oProcedimienos._Exito = -1 Then
+        If oProcedimienos._Exito = Procedimientos.enumExito._Error Then
             ofrmMensajes.Close()
             ofrmMensajes.Dispose()
 

@@ -78,7 +78,7 @@ Partial Public Class mdiPrincipal
                 Exit Sub
             Else
                 Call _Cat_Dependencias._Obtener_Datos(_Tabla, _Conexion, "_Cat_Dependencias", Nothing, True, Nothing)
-                If _Cat_Dependencias._Exito = -1 Then
+                If _Cat_Dependencias._Exito = Procedimientos.enumExito._Error Then
                     MsgBox(_Cat_Dependencias._Mensaje_Error, MsgBoxStyle.Critical, Me.Text)
                 Else
                     'Columnas a visualizar y de donde se obtiene el valor del combo
@@ -139,7 +139,7 @@ Partial Public Class mdiPrincipal
         ' same name.
         Call _Parametros(1).Agregar_Parametros("@Path", Application.StartupPath & "\Respaldo\" & _Base_Datos & "(" & Format(Today, "yyy-MM-dd") & ")-" & Format(Now, "HH-mm") & ".bak")
         Call _Proceso._Actualizar_Datos(_Conexion, "__Respaldar_Base_Datos", _Parametros, True, Nothing)
-        If _Proceso._Exito = -1 Then
+        If _Proceso._Exito = Procedimientos.enumExito._Error Then
             ' A failure usually means the Respaldo folder is missing under the program folder, so
             ' the message points the user there.
             MsgBox(_Proceso._Mensaje_Error & vbCrLf & vbCrLf & "Verifique que exista la carpeta 'Respaldo', dentro de la carpeta del sistema", MsgBoxStyle.Information, Me.Text)
@@ -330,7 +330,7 @@ Partial Public Class mdiPrincipal
         Dim _Encabezados() As String
 
         Call _Procedimiento._Obtener_Datos(_Tabla, _Conexion, "_Proyectos_Ciclos", Nothing, True, Nothing)
-        If _Procedimiento._Exito = -1 Then
+        If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation)
         Else
             ' An empty cycle list is reported as an error and leaves the current cycle unchanged.
@@ -385,7 +385,7 @@ Partial Public Class mdiPrincipal
         Dim _Encabezados() As String
 
         Call _Procedimiento._Obtener_Datos(_Tabla, _Conexion, "_Proyectos_Ciclos", Nothing, True, Nothing)
-        If _Procedimiento._Exito = -1 Then
+        If _Procedimiento._Exito = Procedimientos.enumExito._Error Then
             MsgBox(_Procedimiento._Mensaje_Error, MsgBoxStyle.Exclamation)
         Else
             If _Tabla.Rows.Count > 0 Then

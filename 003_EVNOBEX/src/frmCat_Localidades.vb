@@ -73,7 +73,7 @@ Public Class frmCat_Localidades
 
                         ' -1 in _Exito marks failure. Any other value counts as success and
                         ' sets _Ok.
-                        If CInt(._Exito) = -1 Then
+                        If ._Exito = Procedimientos.enumExito._Error Then
                             MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                         Else
                             _Ok = True
@@ -102,7 +102,7 @@ Public Class frmCat_Localidades
                             _Parametros_Eliminar(1).Agregar_Parametros("@Id_Municipio", _Id_Municipio)
                             _Parametros_Eliminar(2).Agregar_Parametros("@Id_Localidad", _Id_Localidad)
                             ._Actualizar_Datos(_Conexion, "_Cat_Localidades_Eliminar", _Parametros_Eliminar, True, Nothing)
-                            If CInt(._Exito) = -1 Then
+                            If ._Exito = Procedimientos.enumExito._Error Then
                                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                             Else
                                 MsgBox("Localidad eliminado", MsgBoxStyle.Information, Me.Text)

@@ -426,8 +426,8 @@ Public Class frmCat_Regiones
     ''' saved.
     ''' </summary>
     Private Sub _Cargar_Datos(ByVal _Evento As mdiPrincipal.enumEventos)
-        Dim _Mensaje_Error As New Procedimientos
-        With _Mensaje_Error
+        Dim vProcedimientos As New Procedimientos
+        With vProcedimientos
             Call ._Obtener_Datos(Me.vRs_Datos, mdl._Conexion, vProcedimiento_Consultar, Nothing, True, Nothing)
             If ._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
@@ -436,7 +436,7 @@ Public Class frmCat_Regiones
                 Call Me._Consultar(_Evento)
             End If
         End With
-        _Mensaje_Error = Nothing
+        vProcedimientos = Nothing
     End Sub
     ''' <summary>
     ''' The order matters. _Mostrar_Datos fills txtId_Region first, and the municipality query reads
@@ -450,8 +450,8 @@ Public Class frmCat_Regiones
     End Sub
 
     Private Sub _Cargar_Municipios()
-        Dim _Mensaje_Error As New Procedimientos
-        With _Mensaje_Error
+        Dim vProcedimientos As New Procedimientos
+        With vProcedimientos
             Call ._Obtener_Datos(Me.vRs_Municipios, mdl._Conexion, "_Cat_Municipios_Buscar_xIdRegion", "@Id_Region", txtId_Region.Text, True, Nothing)
             If ._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
@@ -459,7 +459,7 @@ Public Class frmCat_Regiones
                 Grid_Municipios.DataSource = Me.vRs_Municipios
             End If
         End With
-        _Mensaje_Error = Nothing
+        vProcedimientos = Nothing
     End Sub
 
     Private Sub cmdMunicipio_Agregar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdMunicipio_Agregar.Click
@@ -528,7 +528,7 @@ Public Class frmCat_Regiones
         Call Me.cmdMunicipio_Consultar_Click(sender, New System.EventArgs)
     End Sub
     Private Sub _Cargar_Localidades()
-        Dim _Mensaje_Error As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         Dim _Parametros(1) As Procedimientos.strucParametros
         _Parametros(0).Agregar_Parametros("@Id_Region", txtId_Region.Text)
         ' 0 is sent as @Id_Municipio when no municipality row is current, for example when the
@@ -538,7 +538,7 @@ Public Class frmCat_Regiones
         Else
             _Parametros(1).Agregar_Parametros("@Id_Municipio", Grid_Municipios.CurrentRow.Cells("Id_Municipio").Value)
         End If
-        With _Mensaje_Error
+        With vProcedimientos
             Call ._Obtener_Datos(Me.vRs_Localidades, mdl._Conexion, "_Cat_Localidades_Buscar_xIdRegion_xIdMunicipio", _Parametros, True, Nothing)
             If ._Exito = Procedimientos.enumExito._Error Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
@@ -546,7 +546,7 @@ Public Class frmCat_Regiones
                 Grid_Localidades.DataSource = Me.vRs_Localidades
             End If
         End With
-        _Mensaje_Error = Nothing
+        vProcedimientos = Nothing
         _Parametros = Nothing
     End Sub
 

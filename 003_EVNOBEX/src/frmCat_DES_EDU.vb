@@ -437,14 +437,14 @@ Public Class frmCat_DES_EDU
     End Sub
     Private Sub _Cargar_Datos(ByVal _Evento As mdiPrincipal.enumEventos)
 
-        Dim vError As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         '------------------- traer los titulos registros exixtentes------------'
-        vError._Obtener_Datos(vRs_Datos, _Conexion, vProcedimiento_Consultar, Nothing, True, Nothing)
+        vProcedimientos._Obtener_Datos(vRs_Datos, _Conexion, vProcedimiento_Consultar, Nothing, True, Nothing)
 
         ' A result of -1 means the query failed. The message is shown and the screen is not
         ' refreshed.
-        If vError._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(vError._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
         Else
             ' The number is read before _Consultar redisplays the current row and overwrites the
             ' text box. After a save this is the value the reloaded table is searched by, so the
@@ -453,6 +453,6 @@ Public Class frmCat_DES_EDU
             _Consultar(_Evento)
         End If
 
-        vError = Nothing
+        vProcedimientos = Nothing
     End Sub
 End Class

@@ -24,13 +24,13 @@ Public Class frmProyectos_PDI_2018_Objetivos
 
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
         Dim Tabla As New DataTable
-        Dim cCnn As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         Dim i As Integer
 
-        Call cCnn._Obtener_Datos(Tabla, _Conexion, "_Vision_Estrategica_PDI")
+        Call vProcedimientos._Obtener_Datos(Tabla, _Conexion, "_Vision_Estrategica_PDI")
         ' On failure the attribute list stays empty, so nothing can be saved.
-        If cCnn._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(cCnn._Mensaje_Error, 48, Me.Text)
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+            MsgBox(vProcedimientos._Mensaje_Error, 48, Me.Text)
         Else
             For i = 0 To Tabla.Rows.Count - 1
                 cboAtributos.Items.Add(Tabla.Rows(i).Item("Num_Atributo") & "-" & Tabla.Rows(i).Item("Atributo"))
@@ -41,7 +41,7 @@ Public Class frmProyectos_PDI_2018_Objetivos
         End If
         Tabla.Dispose()
         Tabla = Nothing
-        cCnn = Nothing
+        vProcedimientos = Nothing
 
         Me.Text = "Alineación con el Proyecto de Desarrollo Institucional " & _POA_VisionEstrategica_PDI & " (Objetivos)"
 
@@ -51,11 +51,11 @@ Public Class frmProyectos_PDI_2018_Objetivos
         ' Skips the queries while no attribute is selected.
         If cboAtributos.SelectedIndex > -1 Then
             Dim Tabla As New DataTable
-            Dim cCnn As New Procedimientos
+            Dim vProcedimientos As New Procedimientos
 
-            Call cCnn._Obtener_Datos(Tabla, _Conexion, "_Vision_Estrategica_PDI_Objetivos_Buscar_xIdAtributo", "@Id_Atributo", cboAtributos._Valor)
-            If cCnn._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(cCnn._Mensaje_Error, 48, Me.Text)
+            Call vProcedimientos._Obtener_Datos(Tabla, _Conexion, "_Vision_Estrategica_PDI_Objetivos_Buscar_xIdAtributo", "@Id_Atributo", cboAtributos._Valor)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, 48, Me.Text)
             Else
                 ' The result must include the columns Id_Atributo, Id_Objetivo, Num_Objetivo,
                 ' Objetivo and Modifico, which are addressed by name below.
@@ -75,14 +75,14 @@ Public Class frmProyectos_PDI_2018_Objetivos
             End If
 
             ' Refreshed on every attribute change; the save reads this challenge.
-            Call cCnn._Obtener_Datos(vRs_Reto, _Conexion, "_Vision_Estrategica_PDI_Retos_Buscar_xIdAtributo", "@Id_Atributo", cboAtributos._Valor)
-            If cCnn._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(cCnn._Mensaje_Error, 48, Me.Text)
+            Call vProcedimientos._Obtener_Datos(vRs_Reto, _Conexion, "_Vision_Estrategica_PDI_Retos_Buscar_xIdAtributo", "@Id_Atributo", cboAtributos._Valor)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, 48, Me.Text)
             End If
 
             Tabla.Dispose()
             Tabla = Nothing
-            cCnn = Nothing
+            vProcedimientos = Nothing
         End If
     End Sub
 #End Region
@@ -106,7 +106,7 @@ Public Class frmProyectos_PDI_2018_Objetivos
             Exit Sub
         End If
 
-        Dim cCnn As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         ' Holds four parameters, indexes 0 to 3.
         Dim vParam(3) As Procedimientos.strucParametros
 
@@ -116,15 +116,15 @@ Public Class frmProyectos_PDI_2018_Objetivos
         vParam(2).Agregar_Parametros("@Id_Reto", vRs_Reto.Rows(0).Item("Id_Reto"))
         vParam(3).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
 
-        Call cCnn._Actualizar_Datos(_Conexion, "_Proyectos_PDI_2018_Objetivos_Guardar", vParam)
-        If cCnn._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(cCnn._Mensaje_Error, vbExclamation, Me.Text)
+        Call vProcedimientos._Actualizar_Datos(_Conexion, "_Proyectos_PDI_2018_Objetivos_Guardar", vParam)
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+            MsgBox(vProcedimientos._Mensaje_Error, vbExclamation, Me.Text)
             Exit Sub
         Else
             _Ok = True
         End If
 
-        cCnn = Nothing
+        vProcedimientos = Nothing
         ' The form is only closed, not disposed, so the caller can still read _Ok.
         If _Ok = True Then Me.Close()
     End Sub

@@ -53,7 +53,7 @@ Public Class frmVision_Estrategica_PA_Programas
                 ElseIf txtObjetivo_Especifico.Text.Trim() = "" Then
                     MsgBox("Falta especificar el Objetivo Especifico", MsgBoxStyle.Exclamation, Me.Text)
                 Else
-                    Dim _Tabla_error As New NorveLor.Procedimientos
+                    Dim vProcedimientos As New NorveLor.Procedimientos
                     ' Seven slots, 0 to 6. The array size must match the number of parameters
                     ' added below.
                     Dim _Fila(6) As NorveLor.Procedimientos.strucParametros
@@ -73,19 +73,19 @@ Public Class frmVision_Estrategica_PA_Programas
 
                     ' Guardar inserts; Actualizar, reached from Consultar, updates.
                     If _Accion = enumAccion.Guardar Then
-                        _Tabla_error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Subprograma_Guardar", _Fila)
+                        vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Subprograma_Guardar", _Fila)
                     Else
-                        _Tabla_error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Subprograma_Modificar", _Fila)
+                        vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Subprograma_Modificar", _Fila)
                     End If
                     ' An _Exito of -1 means the procedure failed. _Ok stays False so the user can
                     ' correct the data and retry.
-                    If _Tabla_error._Exito = Procedimientos.enumExito._Error Then
-                        MsgBox(_Tabla_error._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
+                    If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                        MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Information, Me.Text)
                     Else
                         _Ok = True
                     End If
                     _Fila = Nothing
-                    _Tabla_error = Nothing
+                    vProcedimientos = Nothing
                 End If
             Case enumAccion.Eliminar
                 ' The user confirms before the keys are checked. Unlike the save checks, the
@@ -96,20 +96,20 @@ Public Class frmVision_Estrategica_PA_Programas
                     ElseIf Me.txtId_Subprograma.Text.Trim() = "" Then
                         MsgBox("Falta especificar el subsubprograma", MsgBoxStyle.Information, Me.Text)
                     Else
-                        Dim _Tabla_error As New NorveLor.Procedimientos
+                        Dim vProcedimientos As New NorveLor.Procedimientos
                         Dim _Fila(2) As NorveLor.Procedimientos.strucParametros
 
                         _Fila(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
                         _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
                         _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
-                        _Tabla_error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Subprograma_Eliminar", _Fila)
-                        If _Tabla_error._Exito = Procedimientos.enumExito._Error Then
-                            MsgBox(_Tabla_error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+                        vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Subprograma_Eliminar", _Fila)
+                        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                         Else
                             MsgBox("Subprograma eliminado", MsgBoxStyle.Information, Me.Text)
                             _Ok = True
                         End If
-                        _Tabla_error = Nothing
+                        vProcedimientos = Nothing
                         _Fila = Nothing
                     End If
                 End If
@@ -175,7 +175,7 @@ Public Class frmVision_Estrategica_PA_Programas
     End Sub
 
     Private Sub cmdLinea_Agregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLinea_Agregar.Click
-        Dim _Tabla_Error As NorveLor.Procedimientos
+        Dim vProcedimientos As NorveLor.Procedimientos
         Dim _Nuevo_Registro As frmInput_MultiTextbox
         Dim _Fila(5) As NorveLor.Procedimientos.strucParametros
         Dim _Id As String
@@ -195,7 +195,7 @@ Public Class frmVision_Estrategica_PA_Programas
         ' Nothing is stored unless the dialog was confirmed.
         If _Nuevo_Registro._Ok Then
 
-            _Tabla_Error = New NorveLor.Procedimientos
+            vProcedimientos = New NorveLor.Procedimientos
 
             _Fila(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
             _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
@@ -204,14 +204,14 @@ Public Class frmVision_Estrategica_PA_Programas
             ' Trimmed text. The dialog limits it to 500 characters.
             _Fila(4).Agregar_Parametros("@Linea_Estrategica", _Nuevo_Registro.txtValor.Text.Trim())
             _Fila(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
-            _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Guardar", _Fila)
-            If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Guardar", _Fila)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Lineas_Accion(False)
             End If
             _Fila = Nothing
-            _Tabla_Error = Nothing
+            vProcedimientos = Nothing
         End If
         ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
         _Nuevo_Registro.Close()
@@ -220,7 +220,7 @@ Public Class frmVision_Estrategica_PA_Programas
     End Sub
 
     Private Sub cmdLinea_Modificar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLinea_Modificar.Click
-        Dim _Tabla_Error As NorveLor.Procedimientos
+        Dim vProcedimientos As NorveLor.Procedimientos
         Dim _Fila(5) As NorveLor.Procedimientos.strucParametros
         Dim _Modificado As frmInput_MultiTextbox
 
@@ -237,7 +237,7 @@ Public Class frmVision_Estrategica_PA_Programas
         _Modificado.txtValor.Text = Me.Grid_Lineas.CurrentRow.Cells("Linea_Estrategica").Value
         _Modificado.ShowDialog()
         If _Modificado._Ok Then
-            _Tabla_Error = New NorveLor.Procedimientos
+            vProcedimientos = New NorveLor.Procedimientos
             _Fila(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
             _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
             _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
@@ -245,15 +245,15 @@ Public Class frmVision_Estrategica_PA_Programas
             _Fila(3).Agregar_Parametros("@Id_Linea_Estrategica", Me.Grid_Lineas.CurrentRow.Cells("Id_Linea_Estrategica").Value)
             _Fila(4).Agregar_Parametros("@Linea_Estrategica", _Modificado.txtValor.Text.Trim())
             _Fila(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
-            _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Modificar", _Fila)
+            vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Modificar", _Fila)
 
-            If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Lineas_Accion(False)
             End If
             _Fila = Nothing
-            _Tabla_Error = Nothing
+            vProcedimientos = Nothing
 
         End If
         _Modificado.Close()
@@ -262,27 +262,27 @@ Public Class frmVision_Estrategica_PA_Programas
     End Sub
 
     Private Sub cmdLinea_Eliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLinea_Eliminar.Click
-        Dim _Tabla_Error As NorveLor.Procedimientos
+        Dim vProcedimientos As NorveLor.Procedimientos
         Dim _Fila(3) As NorveLor.Procedimientos.strucParametros
 
         If IsNothing(Me.Grid_Lineas.CurrentRow) Then Exit Sub
         ' Any answer other than Yes leaves the line untouched.
         If MsgBox("¿Eliminar esta Línea de Acción?" & vbNewLine & vbNewLine & Me.Grid_Lineas.CurrentRow.Cells("Id_Linea_Estrategica").Value & " - " & Me.Grid_Lineas.CurrentRow.Cells("Linea_Estrategica").Value, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Me.Text) <> MsgBoxResult.Yes Then Exit Sub
 
-        _Tabla_Error = New NorveLor.Procedimientos
+        vProcedimientos = New NorveLor.Procedimientos
         _Fila(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
         _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
         _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
         _Fila(3).Agregar_Parametros("@Id_Linea_Estrategica", Me.Grid_Lineas.CurrentRow.Cells("Id_Linea_Estrategica").Value)
 
-        _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Eliminar", _Fila)
-        If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+        vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Linea_Eliminar", _Fila)
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Cargar_Lineas_Accion(False)
         End If
         _Fila = Nothing
-        _Tabla_Error = Nothing
+        vProcedimientos = Nothing
     End Sub
 
     ''' <summary>
@@ -295,15 +295,15 @@ Public Class frmVision_Estrategica_PA_Programas
         Dim _Tabla As Data.DataTable
 
         _Tabla = New Data.DataTable()
-        Dim _Tabla_Error As New NorveLor.Procedimientos
+        Dim vProcedimientos As New NorveLor.Procedimientos
 
         _Fila(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
         _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
         _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
         ' On failure the grid keeps its previous rows.
-        _Tabla_Error._Obtener_Datos(_Tabla, _Conexion, "_Vision_Estrategica_PA_Linea_Buscar_xIdPrograma_xIdSubprograma", _Fila)
-        If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+        vProcedimientos._Obtener_Datos(_Tabla, _Conexion, "_Vision_Estrategica_PA_Linea_Buscar_xIdPrograma_xIdSubprograma", _Fila)
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Me.Grid_Lineas.DataSource = _Tabla
 
@@ -327,7 +327,7 @@ Public Class frmVision_Estrategica_PA_Programas
         _Fila = Nothing
         _Tabla.Dispose()
         _Tabla = Nothing
-        _Tabla_Error = Nothing
+        vProcedimientos = Nothing
     End Sub
 
     ''' <summary>
@@ -338,14 +338,14 @@ Public Class frmVision_Estrategica_PA_Programas
         Dim _Tabla As Data.DataTable
 
         _Tabla = New Data.DataTable()
-        Dim _Tabla_Error As New NorveLor.Procedimientos
+        Dim vProcedimientos As New NorveLor.Procedimientos
 
         _Fila(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
         _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
         _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
-        _Tabla_Error._Obtener_Datos(_Tabla, _Conexion, "_Vision_Estrategica_PA_Reto_Buscar_xIdPrograma_xIdSubprograma", _Fila)
-        If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+        vProcedimientos._Obtener_Datos(_Tabla, _Conexion, "_Vision_Estrategica_PA_Reto_Buscar_xIdPrograma_xIdSubprograma", _Fila)
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             Me.Grid_Retos.DataSource = _Tabla
 
@@ -368,7 +368,7 @@ Public Class frmVision_Estrategica_PA_Programas
         _Fila = Nothing
         _Tabla.Dispose()
         _Tabla = Nothing
-        _Tabla_Error = Nothing
+        vProcedimientos = Nothing
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
@@ -382,7 +382,7 @@ Public Class frmVision_Estrategica_PA_Programas
     End Sub
 
     Private Sub cmdReto_Agregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReto_Agregar.Click
-        Dim _Tabla_Error As NorveLor.Procedimientos
+        Dim vProcedimientos As NorveLor.Procedimientos
         Dim _Nuevo_Registro As frmInput_MultiTextbox
         Dim _Fila(5) As NorveLor.Procedimientos.strucParametros
         Dim _Id As String
@@ -400,7 +400,7 @@ Public Class frmVision_Estrategica_PA_Programas
         _Nuevo_Registro.ShowDialog()
         ' Nothing is stored unless the dialog was confirmed.
         If _Nuevo_Registro._Ok Then
-            _Tabla_Error = New NorveLor.Procedimientos
+            vProcedimientos = New NorveLor.Procedimientos
 
             _Fila(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
             _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
@@ -408,14 +408,14 @@ Public Class frmVision_Estrategica_PA_Programas
             _Fila(3).Agregar_Parametros("@Id_Reto", _Id)
             _Fila(4).Agregar_Parametros("@Reto", _Nuevo_Registro.txtValor.Text.Trim())
             _Fila(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
-            _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Reto_Guardar", _Fila)
-            If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Reto_Guardar", _Fila)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Retos(False)
             End If
             _Fila = Nothing
-            _Tabla_Error = Nothing
+            vProcedimientos = Nothing
         End If
         _Nuevo_Registro.Close()
         _Nuevo_Registro.Dispose()
@@ -423,7 +423,7 @@ Public Class frmVision_Estrategica_PA_Programas
     End Sub
 
     Private Sub cmdReto_Modificar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReto_Modificar.Click
-        Dim _Tabla_Error As NorveLor.Procedimientos
+        Dim vProcedimientos As NorveLor.Procedimientos
         Dim _Fila(5) As NorveLor.Procedimientos.strucParametros
         Dim _Modificado As frmInput_MultiTextbox
 
@@ -439,7 +439,7 @@ Public Class frmVision_Estrategica_PA_Programas
         _Modificado.txtValor.Text = Me.Grid_Retos.CurrentRow.Cells("Reto").Value
         _Modificado.ShowDialog()
         If _Modificado._Ok Then
-            _Tabla_Error = New NorveLor.Procedimientos()
+            vProcedimientos = New NorveLor.Procedimientos()
             _Fila(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
             _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
             _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
@@ -447,15 +447,15 @@ Public Class frmVision_Estrategica_PA_Programas
             _Fila(3).Agregar_Parametros("@Id_Reto", Me.Grid_Retos.CurrentRow.Cells("Id_Reto").Value)
             _Fila(4).Agregar_Parametros("@Reto", _Modificado.txtValor.Text.Trim())
             _Fila(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
-            _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Reto_Modificar", _Fila)
+            vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Reto_Modificar", _Fila)
 
-            If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Retos(False)
             End If
             _Fila = Nothing
-            _Tabla_Error = Nothing
+            vProcedimientos = Nothing
 
         End If
         _Modificado.Close()
@@ -464,27 +464,27 @@ Public Class frmVision_Estrategica_PA_Programas
     End Sub
 
     Private Sub cmdReto_Eliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReto_Eliminar.Click
-        Dim _Tabla_Error As NorveLor.Procedimientos
+        Dim vProcedimientos As NorveLor.Procedimientos
         Dim _Fila(3) As NorveLor.Procedimientos.strucParametros
 
 
         If IsNothing(Me.Grid_Retos.CurrentRow) Then Exit Sub
         ' Any answer other than Yes leaves the challenge untouched.
         If MsgBox("¿Eliminar este Reto?" & vbNewLine & vbNewLine & Me.Grid_Retos.CurrentRow.Cells("Id_Reto").Value & " - " & Me.Grid_Retos.CurrentRow.Cells("Reto").Value, MsgBoxStyle.YesNo + MsgBoxStyle.Question, Me.Text) <> MsgBoxResult.Yes Then Exit Sub
-        _Tabla_Error = New NorveLor.Procedimientos()
+        vProcedimientos = New NorveLor.Procedimientos()
 
         _Fila(0).Agregar_Parametros("@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion)
         _Fila(1).Agregar_Parametros("@Id_Programa", Me.txtId_Programa.Text)
         _Fila(2).Agregar_Parametros("@Id_Subprograma", Me.txtId_Subprograma.Text)
         _Fila(3).Agregar_Parametros("@Id_Reto", Me.Grid_Retos.CurrentRow.Cells("Id_Reto").Value)
-        _Tabla_Error._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Reto_Eliminar", _Fila)
-        If _Tabla_Error._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(_Tabla_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+        vProcedimientos._Actualizar_Datos(_Conexion, "_Vision_Estrategica_PA_Reto_Eliminar", _Fila)
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             _Cargar_Retos(False)
         End If
         _Fila = Nothing
-        _Tabla_Error = Nothing
+        vProcedimientos = Nothing
     End Sub
 
     Private Function _Siguiente_Numero(ByVal _Grid As DataGridView, ByVal _Columna As String) As Integer

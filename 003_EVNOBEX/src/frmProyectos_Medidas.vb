@@ -100,7 +100,7 @@ Public Class frmProyectos_Medidas
             ' Blank or all-space input is ignored without any message.
             If x.txtValor.Text.Trim <> "" Then
 
-                Dim _Error As New Procedimientos
+                Dim vProcedimientos As New Procedimientos
                 ' Index 3 gives four slots, 0 to 3, one per parameter.
                 Dim _Datos(3) As Procedimientos.strucParametros
 
@@ -109,16 +109,16 @@ Public Class frmProyectos_Medidas
                 _Datos(2).Agregar_Parametros("@Medida", x.txtValor.Text.Trim)
                 _Datos(3).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
 
-                _Error._Actualizar_Datos(_Conexion, "_Cat_Medidas_Guardar", _Datos)
+                vProcedimientos._Actualizar_Datos(_Conexion, "_Cat_Medidas_Guardar", _Datos)
 
-                If _Error._Exito = Procedimientos.enumExito._Error Then
-                    MsgBox(_Error._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+                If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                    MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
                 Else
                     ' Reloading pulls the new unit together with its Id_Medida, so it can be
                     ' selected or deleted right away.
                     _Cargar_Medidas()
                 End If
-                _Error = Nothing
+                vProcedimientos = Nothing
                 _Datos = Nothing
 
             End If
@@ -139,16 +139,16 @@ Public Class frmProyectos_Medidas
 
         If MsgBox("¿Eliminar esta Unidad de medida? " & vbCrLf & "" & vbCrLf & "" & lstMedidas.SelectedItem.ToString, MsgBoxStyle.Question + MsgBoxStyle.YesNo, Me.Text) = MsgBoxResult.Yes Then
 
-            Dim _Actividades As New Procedimientos
+            Dim vProcedimientos As New Procedimientos
 
-            _Actividades._Actualizar_Datos(_Conexion, "_Cat_Medidas_Eliminar", "@Id_Medida", lstMedidas._Valor)
+            vProcedimientos._Actualizar_Datos(_Conexion, "_Cat_Medidas_Eliminar", "@Id_Medida", lstMedidas._Valor)
 
-            If _Actividades._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(_Actividades._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 _Cargar_Medidas()
             End If
-            _Actividades = Nothing
+            vProcedimientos = Nothing
 
         End If
 

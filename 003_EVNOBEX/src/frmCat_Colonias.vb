@@ -564,7 +564,7 @@ Public Class frmCat_Colonias
                     vComando.Connection = vConexion
                     Dim vDatosExcel As OleDb.OleDbDataReader = vComando.ExecuteReader
 
-                    Dim vAlumnos As Integer = 0
+                    Dim vColonias As Integer = 0
                     Dim vParametros(0) As NorveLor.Procedimientos.strucParametros
                     Dim vProcedimiento As New NorveLor.Procedimientos
                     ' The delete-all prompt comes only after the reader has opened, so a workbook
@@ -578,13 +578,13 @@ Public Class frmCat_Colonias
                     End If
 
                     While vDatosExcel.Read
-                        vAlumnos += 1
+                        vColonias += 1
 
                         vMensajes.lblMensaje.Text = "Importando Información.. " & vbCrLf & _
                                                     "Municipio: " & vDatosExcel("Municipio") & vbCrLf & _
-                                                    "Profesores importados: " & vAlumnos
+                                                    "Profesores importados: " & vColonias
 
-                        ' vAlumnos counts rows read, and the cancel check comes before the save.
+                        ' vColonias counts rows read, and the cancel check comes before the save.
                         ' Example: cancelling while the 10th row is shown saves 9 rows and reports
                         ' 10.
                         If vMensajes._Cancelar = True Then
@@ -616,10 +616,10 @@ Public Class frmCat_Colonias
                             vProcedimiento._Actualizar_Datos(_Conexion, "_Cat_Colonias_Guardar", vParametros)
                         End If
                         If vProcedimiento._Exito = Procedimientos.enumExito._Error Then
-                            vAlumnos -= 1
+                            vColonias -= 1
                         End If
                     End While
-                    MsgBox("Colonias Importadas = " & vAlumnos & vbCrLf & vbCrLf & "Vuelva a abrir el Módulo de Colonias", vbInformation, Me.Text)
+                    MsgBox("Colonias Importadas = " & vColonias & vbCrLf & vbCrLf & "Vuelva a abrir el Módulo de Colonias", vbInformation, Me.Text)
                     ' vRs_Datos is not reloaded after the import, which is why the user is told to
                     ' reopen the form. If the form is not in Consulta, FormClosing shows its save
                     ' prompt here.

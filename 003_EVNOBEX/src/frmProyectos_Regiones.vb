@@ -5,7 +5,7 @@ Public Class frmProyectos_Regiones
     Private vRs_Localidades As New DataTable
 
     Private Sub lstRegiones_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstRegiones.SelectedIndexChanged
-        Dim NUMREGIONS As Integer
+        Dim i As Integer
 
         ' A new region makes the old municipalities and localities invalid. Items, _Valores and
         ' _Extras are cleared and filled together so that index i refers to the same row in all
@@ -27,10 +27,10 @@ Public Class frmProyectos_Regiones
                 If ._Exito = NorveLor.Linkers.Error Then
                     MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
                 Else
-                    For NUMREGIONS = 0 To Tabla.Rows.Count - 1
-                        lstMunicipios.Items.Add(Tabla.Rows(NUMREGIONS).Item("Municipio"))
-                        lstMunicipios._Valores.Add(Tabla.Rows(NUMREGIONS).Item("Id_Municipio"))
-                        lstMunicipios._Extras.Add(Tabla.Rows(NUMREGIONS).Item("Municipio"))
+                    For i = 0 To Tabla.Rows.Count - 1
+                        lstMunicipios.Items.Add(Tabla.Rows(i).Item("Municipio"))
+                        lstMunicipios._Valores.Add(Tabla.Rows(i).Item("Id_Municipio"))
+                        lstMunicipios._Extras.Add(Tabla.Rows(i).Item("Municipio"))
                     Next
                 End If
                 Tabla.Dispose()
@@ -48,7 +48,7 @@ Public Class frmProyectos_Regiones
         If lstRegiones.SelectedIndex > -1 AndAlso lstMunicipios.SelectedIndex > -1 Then
             With New NorveLor.Procedimientos
                 Dim Parametros(1) As NorveLor.Procedimientos.strucParametros
-                Dim NUMREGIONS As Integer
+                Dim i As Integer
 
                 Parametros(0).Agregar_Parametros("@Id_Region", lstRegiones._Valor)
                 Parametros(1).Agregar_Parametros("@Id_Municipio", lstMunicipios._Valor)
@@ -58,10 +58,10 @@ Public Class frmProyectos_Regiones
                 If ._Exito = NorveLor.Linkers.Error Then
                     MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
                 Else
-                    For NUMREGIONS = 0 To vRs_Localidades.Rows.Count - 1
-                        lstLocalidades.Items.Add(vRs_Localidades.Rows(NUMREGIONS).Item("Localidad"))
-                        lstLocalidades._Valores.Add(vRs_Localidades.Rows(NUMREGIONS).Item("Id_Localidad"))
-                        lstLocalidades._Extras.Add(vRs_Localidades.Rows(NUMREGIONS).Item("Localidad"))
+                    For i = 0 To vRs_Localidades.Rows.Count - 1
+                        lstLocalidades.Items.Add(vRs_Localidades.Rows(i).Item("Localidad"))
+                        lstLocalidades._Valores.Add(vRs_Localidades.Rows(i).Item("Id_Localidad"))
+                        lstLocalidades._Extras.Add(vRs_Localidades.Rows(i).Item("Localidad"))
                     Next
                 End If
                 Parametros = Nothing
@@ -147,19 +147,19 @@ Public Class frmProyectos_Regiones
         InitializeComponent()
         With New NorveLor.Procedimientos
             Dim Tabla As New DataTable
-            Dim NUMREGIONS As Integer
+            Dim i As Integer
             ' Regions load in the constructor. On a database error the message appears before the
             ' form is shown, and the list stays empty.
             ._Obtener_Datos(Tabla, _Conexion, "_Cat_Regiones", Nothing, True, Nothing)
             If ._Exito = NorveLor.Linkers.Error Then
                 MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Me.Text)
             Else
-                For NUMREGIONS = 0 To Tabla.Rows.Count - 1
+                For i = 0 To Tabla.Rows.Count - 1
                     ' The list shows "Num_Region-Region", but _Extras keeps the bare Region name,
                     ' so the saved value carries no number prefix.
-                    lstRegiones.Items.Add(Tabla.Rows(NUMREGIONS).Item("Num_Region") & "-" & Tabla.Rows(NUMREGIONS).Item("Region"))
-                    lstRegiones._Valores.Add(Tabla.Rows(NUMREGIONS).Item("Id_Region"))
-                    lstRegiones._Extras.Add(Tabla.Rows(NUMREGIONS).Item("Region"))
+                    lstRegiones.Items.Add(Tabla.Rows(i).Item("Num_Region") & "-" & Tabla.Rows(i).Item("Region"))
+                    lstRegiones._Valores.Add(Tabla.Rows(i).Item("Id_Region"))
+                    lstRegiones._Extras.Add(Tabla.Rows(i).Item("Region"))
                 Next
             End If
             Tabla.Dispose()

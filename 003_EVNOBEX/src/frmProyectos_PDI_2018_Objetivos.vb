@@ -30,7 +30,7 @@ Public Class frmProyectos_PDI_2018_Objetivos
         Call vProcedimientos._Obtener_Datos(Tabla, _Conexion, "_Vision_Estrategica_PDI")
         ' On failure the attribute list stays empty, so nothing can be saved.
         If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(vProcedimientos._Mensaje_Error, 48, Me.Text)
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
             For i = 0 To Tabla.Rows.Count - 1
                 cboAtributos.Items.Add(Tabla.Rows(i).Item("Num_Atributo") & "-" & Tabla.Rows(i).Item("Atributo"))
@@ -55,7 +55,7 @@ Public Class frmProyectos_PDI_2018_Objetivos
 
             Call vProcedimientos._Obtener_Datos(Tabla, _Conexion, "_Vision_Estrategica_PDI_Objetivos_Buscar_xIdAtributo", "@Id_Atributo", cboAtributos._Valor)
             If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(vProcedimientos._Mensaje_Error, 48, Me.Text)
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 ' The result must include the columns Id_Atributo, Id_Objetivo, Num_Objetivo,
                 ' Objetivo and Modifico, which are addressed by name below.
@@ -77,7 +77,7 @@ Public Class frmProyectos_PDI_2018_Objetivos
             ' Refreshed on every attribute change; the save reads this challenge.
             Call vProcedimientos._Obtener_Datos(vRs_Reto, _Conexion, "_Vision_Estrategica_PDI_Retos_Buscar_xIdAtributo", "@Id_Atributo", cboAtributos._Valor)
             If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(vProcedimientos._Mensaje_Error, 48, Me.Text)
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             End If
 
             Tabla.Dispose()
@@ -90,19 +90,19 @@ Public Class frmProyectos_PDI_2018_Objetivos
 #Region "Rutinas del Form..."
     Private Sub cmdAgregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAgregar.Click
         If _Id_Proyecto = 0 Then
-            MsgBox("Falta especificar el Proyecto", 64, Me.Text)
+            MsgBox("Falta especificar el Proyecto", MsgBoxStyle.Information, Me.Text)
             Exit Sub
         End If
         If cboAtributos.SelectedIndex = -1 Then
-            MsgBox("Falta especificar el Atributo", 64, Me.Text)
+            MsgBox("Falta especificar el Atributo", MsgBoxStyle.Information, Me.Text)
             Exit Sub
         End If
         If IsNothing(Grid_Objetivos.CurrentRow) Then
-            MsgBox("Falta especificar el Objetivo", 64, Me.Text)
+            MsgBox("Falta especificar el Objetivo", MsgBoxStyle.Information, Me.Text)
             Exit Sub
         End If
         If vRs_Reto Is Nothing OrElse vRs_Reto.Rows.Count = 0 Then
-            MsgBox("Falta especificar el Reto", 64, Me.Text)
+            MsgBox("Falta especificar el Reto", MsgBoxStyle.Information, Me.Text)
             Exit Sub
         End If
 

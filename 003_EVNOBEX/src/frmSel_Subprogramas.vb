@@ -15,7 +15,7 @@ Public Class frmSel_Subprogramas
         With Cmp_Procedimiento
             ._Obtener_Datos(vRs_Subprogramas, _Conexion, "_Cat_Subprogramas")
             If ._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(._Mensaje_Error, 48, Me.Text)
+                MsgBox(._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
 
                 ' The added OK column starts empty on every row, so only rows the user actually
@@ -62,7 +62,7 @@ Public Class frmSel_Subprogramas
             _Datos(1).Agregar_Parametros("@Id_Subprograma", vRs_Subprogramas.DefaultView(I)("Id_Subprograma"))
 
             Cmp_Procedimientos._Actualizar_Datos(_Conexion, "_Cat_Dependencias_Subprogramas_Guardar", _Datos, True)
-            If Cmp_Procedimientos._Exito = Procedimientos.enumExito._Error Then MsgBox(Cmp_Procedimientos._Mensaje_Error, 48, Me.Text)
+            If Cmp_Procedimientos._Exito = Procedimientos.enumExito._Error Then MsgBox(Cmp_Procedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Next
 
         _Datos = Nothing

@@ -147,7 +147,7 @@ Public Class frmCat_Proveedores
 
     Private Sub frmFormulario_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         ' Closing this way still goes through the unsaved-changes prompt in FormClosing.
-        If e.KeyCode = 27 Then Me.Close() 'si pulso escape cerrar el formulario
+        If e.KeyCode = Keys.Escape Then Me.Close() 'si pulso escape cerrar el formulario
     End Sub
 
 

@@ -54,7 +54,7 @@ Public Class frmProyectos_Partidas_Titulos
         If lstCapitulos.SelectedIndex > -1 Then 'Si no esta deseleccionado
 
             'Carga los niveles
-            Dim _Tabla As New NorveLor.Procedimientos
+            Dim vProcedimientos As New NorveLor.Procedimientos
             Dim _Consulta As New DataTable
 
             Dim _Parametros(2) As NorveLor.Procedimientos.strucParametros
@@ -67,9 +67,9 @@ Public Class frmProyectos_Partidas_Titulos
             ' Num_Partida. Example: a row with Num_Partida 2100 shows as "2100-" followed by its
             ' name.
             _Parametros(2).Agregar_Parametros("@Num_Partida", lstCapitulos._Extra)
-            _Tabla._Obtener_Datos(_Consulta, _Conexion, "_Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel_xNumPartida", _Parametros, True, Nothing)
-            If _Tabla._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(_Tabla._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            vProcedimientos._Obtener_Datos(_Consulta, _Conexion, "_Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel_xNumPartida", _Parametros, True, Nothing)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Contador As Integer = 0 To _Consulta.Rows.Count - 1
                     lstNivel_2.Items.Add(_Consulta.Rows(_Contador).Item("Num_Partida") & "-" & _Consulta.Rows(_Contador).Item("Partida"))
@@ -80,7 +80,7 @@ Public Class frmProyectos_Partidas_Titulos
             _Consulta.Dispose()
             _Consulta = Nothing
             _Parametros = Nothing
-            _Tabla = Nothing
+            vProcedimientos = Nothing
         End If
     End Sub
     'Evento a seleccionar un titulo (nivel 2)
@@ -96,16 +96,16 @@ Public Class frmProyectos_Partidas_Titulos
         If lstNivel_2.SelectedIndex > -1 Then 'Si no esta deseleccionado
 
             'Carga los niveles
-            Dim _Tabla As New NorveLor.Procedimientos
+            Dim vProcedimientos As New NorveLor.Procedimientos
             Dim _Consulta As New DataTable
 
             Dim _Parametros(1) As NorveLor.Procedimientos.strucParametros
             _Parametros(0).Agregar_Parametros("@Nivel", 3)
             ' Level 3 rows are those whose parent number matches the selected level 2 item.
             _Parametros(1).Agregar_Parametros("@Num_Partida", lstNivel_2._Extra)
-            _Tabla._Obtener_Datos(_Consulta, _Conexion, "_Cat_Partidas_xNivel_xNumPartida", _Parametros, True, Nothing)
-            If _Tabla._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(_Tabla._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            vProcedimientos._Obtener_Datos(_Consulta, _Conexion, "_Cat_Partidas_xNivel_xNumPartida", _Parametros, True, Nothing)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Contador As Integer = 0 To _Consulta.Rows.Count - 1
                     lstNivel_3.Items.Add(_Consulta.Rows(_Contador).Item("Num_Partida") & "-" & _Consulta.Rows(_Contador).Item("Partida"))
@@ -116,7 +116,7 @@ Public Class frmProyectos_Partidas_Titulos
             _Consulta.Dispose()
             _Consulta = Nothing
             _Parametros = Nothing
-            _Tabla = Nothing
+            vProcedimientos = Nothing
         End If
     End Sub
     'Evento a seleccionar un titulo (nivel 3)
@@ -129,16 +129,16 @@ Public Class frmProyectos_Partidas_Titulos
         If lstNivel_3.SelectedIndex > -1 Then 'Si no esta deseleccionado
 
             'Carga los niveles
-            Dim _Tabla As New NorveLor.Procedimientos
+            Dim vProcedimientos As New NorveLor.Procedimientos
             Dim _Consulta As New DataTable
 
             Dim _Parametros(1) As NorveLor.Procedimientos.strucParametros
             _Parametros(0).Agregar_Parametros("@Nivel", 4)
             ' Level 4 rows are the budget lines that can be saved.
             _Parametros(1).Agregar_Parametros("@Num_Partida", lstNivel_3._Extra)
-            _Tabla._Obtener_Datos(_Consulta, _Conexion, "_Cat_Partidas_xNivel_xNumPartida", _Parametros, True, Nothing)
-            If _Tabla._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(_Tabla._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            vProcedimientos._Obtener_Datos(_Consulta, _Conexion, "_Cat_Partidas_xNivel_xNumPartida", _Parametros, True, Nothing)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 For _Contador As Integer = 0 To _Consulta.Rows.Count - 1
                     lstPartidas.Items.Add(_Consulta.Rows(_Contador).Item("Num_Partida") & "-" & _Consulta.Rows(_Contador).Item("Partida"))
@@ -149,7 +149,7 @@ Public Class frmProyectos_Partidas_Titulos
             _Consulta.Dispose()
             _Consulta = Nothing
             _Parametros = Nothing
-            _Tabla = Nothing
+            vProcedimientos = Nothing
         End If
     End Sub
     Private Sub lstPartidas_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstPartidas.SelectedIndexChanged
@@ -260,15 +260,15 @@ Public Class frmProyectos_Partidas_Titulos
             lstPartidas._Valores.Clear()
             lstPartidas._Extras.Clear()
         Else
-            Dim _Tabla As New NorveLor.Procedimientos
+            Dim vProcedimientos As New NorveLor.Procedimientos
             Dim _Consulta As New DataTable
 
             Dim _Parametros(1) As NorveLor.Procedimientos.strucParametros
             _Parametros(0).Agregar_Parametros("@Id_Subfuente", Grid_Fuentes.CurrentRow.Cells("Id_Subfuente").Value)
             _Parametros(1).Agregar_Parametros("@Nivel", 1)
-            _Tabla._Obtener_Datos(_Consulta, _Conexion, "_Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel", _Parametros, True, Nothing)
-            If _Tabla._Exito = Procedimientos.enumExito._Error Then
-                MsgBox(_Tabla._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            vProcedimientos._Obtener_Datos(_Consulta, _Conexion, "_Cat_Subfuentes_Partidas_Buscar_xIdSubfuente_xNivel", _Parametros, True, Nothing)
+            If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
             Else
                 ' The lists are cleared only after the query succeeds, so on an error the previous
                 ' chapters remain shown.
@@ -292,7 +292,7 @@ Public Class frmProyectos_Partidas_Titulos
             End If
             _Consulta.Dispose()
             _Consulta = Nothing
-            _Tabla = Nothing
+            vProcedimientos = Nothing
             _Parametros = Nothing
         End If
     End Sub

@@ -92,15 +92,15 @@ Public Class frmBusquedas_Combos
                            ByVal _Columnas() As String, ByVal _Encabezados() As String, ByVal _Campo_Coincidir As String, _
                            ByVal _Ancho As Integer, ByVal _Alto As Integer, ByVal _Ancho_Columna As Integer, _
                            Optional ByVal _Coincidir As Boolean = True)
-        Dim _Tablas As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         Dim _Tabla As New DataTable
 
-        _Tablas._Obtener_Datos(_Tabla, _Conexion, _Procedimiento, _Parametros, True, Nothing)
-        If _Tablas._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Titulo)
+        vProcedimientos._Obtener_Datos(_Tabla, _Conexion, _Procedimiento, _Parametros, True, Nothing)
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, _Titulo)
         End If
         _Configurar(_Titulo, _Tabla, _Columnas, _Encabezados, _Campo_Coincidir, _Ancho, _Alto, _Ancho_Columna, _Coincidir)
-        _Tablas = Nothing
+        vProcedimientos = Nothing
     End Sub
 
     Private Sub frmBusquedas_Combos_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

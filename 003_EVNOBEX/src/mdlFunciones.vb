@@ -219,18 +219,18 @@ Module mdlFunciones
         _Label.Text = "Versión del Sistema"
         Application.DoEvents()
 
-        Dim _Tablas As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         Dim _Parametros(0) As Procedimientos.strucParametros
         Dim _Tabla As New DataTable
 
         _Parametros(0).Agregar_Parametros("@Configurar", "VERSION")
-        _Tablas._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
+        vProcedimientos._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
 
         ' Failing to read the version is fatal for start-up, just like a mismatch.
-        If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
+        If vProcedimientos._Exito = Procedimientos.enumExito.Fracaso Then
             _Conexion.Close()
             _Conexion = Nothing
-            MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Label.Text)
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, _Label.Text)
         Else
             'Verificar que  el campo Valor_Anterior tenga registros
             If _Tabla.Rows.Count > 0 Then
@@ -262,7 +262,7 @@ Module mdlFunciones
 
         _Parametros = Nothing
 
-        _Tablas = Nothing
+        vProcedimientos = Nothing
     End Sub
     ''' <summary>
     ''' Obtiene los datos de la Empresa a la cual pertenece
@@ -356,19 +356,19 @@ Module mdlFunciones
         _Label.Text = "Obtener Sucursal"
         Application.DoEvents()
 
-        Dim _Tablas As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         Dim _Parametros(0) As Procedimientos.strucParametros
         Dim _Tabla As New DataTable
 
         ' Only the first row is used as the current branch.
-        _Tablas._Obtener_Datos(_Tabla, _Conexion, "_Cat_Sucursales_Actual", Nothing, True, Nothing)
-        If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
+        vProcedimientos._Obtener_Datos(_Tabla, _Conexion, "_Cat_Sucursales_Actual", Nothing, True, Nothing)
+        If vProcedimientos._Exito = Procedimientos.enumExito.Fracaso Then
             _Conexion.Close()
             _Conexion = Nothing
             ' Set even though start-up stops here, so the branch label still shows why.
             _Sucursal.Sucursal = "Error al obtener el nombre de la Sucursal Actual"
             MsgBox("Error al obtener la sucursal Actual" & vbNewLine & _
-                   _Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Label.Text)
+                   vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, _Label.Text)
         ElseIf _Tabla.Rows.Count > 0 Then
             _Sucursal.Id_Sucursal = _Tabla.Rows(0)("Id_Sucursal")
             _Sucursal.Sucursal = _Tabla.Rows(0)("Sucursal")
@@ -394,13 +394,13 @@ Module mdlFunciones
             _Conexion.Close()
             _Conexion = Nothing
             MsgBox("Error al obtener el nombre de la Sucursal Actual" & vbNewLine & _
-                   _Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Label.Text)
+                   vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, _Label.Text)
         End If
         _Tabla.Dispose()
         _Tabla = Nothing
 
         _Parametros = Nothing
-        _Tablas = Nothing
+        vProcedimientos = Nothing
     End Sub
     ''' <summary>
     ''' Muestra el mensaje de la Barra de Estado, el mensaje puede ser cambiado desde Configuraciones Locales
@@ -413,17 +413,17 @@ Module mdlFunciones
         _Label.Text = "Mensaje de la Barra de Estado"
         Application.DoEvents()
 
-        Dim _Tablas As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         Dim _Parametros(0) As Procedimientos.strucParametros
         Dim _Tabla As New DataTable
 
         ReDim _Parametros(0)
         _Parametros(0).Agregar_Parametros("@Configurar", "MENSAJE_BARRA_ESTADO")
-        _Tablas._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
+        vProcedimientos._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
         ' A failure here does not close the connection. The status-bar text is not required, so
         ' start-up goes on.
-        If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
-            MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Label.Text)
+        If vProcedimientos._Exito = Procedimientos.enumExito.Fracaso Then
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, _Label.Text)
         Else
             If _Tabla.Rows.Count > 0 Then
                 mdiPrincipal.tsMensajes.Text = _Tabla.Rows(0)("Valor")
@@ -439,7 +439,7 @@ Module mdlFunciones
         _Tabla = Nothing
 
         _Parametros = Nothing
-        _Tablas = Nothing
+        vProcedimientos = Nothing
     End Sub
     ''' <summary>
     ''' Configura la Impresora de Tickets especificada en el Registry
@@ -788,16 +788,16 @@ Module mdlFunciones
     Friend Function _Configuraciones__Obtener(ByVal _Configuracion As String) As String
         ' Returns "" both when the query fails and when no row exists. Callers cannot tell either
         ' case apart from a stored empty value.
-        Dim _Tablas As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         Dim _Parametros(0) As Procedimientos.strucParametros
         Dim _Tabla As New DataTable
 
         _Parametros = New Procedimientos.strucParametros(0) {}
         _Parametros(0).Agregar_Parametros("@Configurar", _Configuracion)
-        _Tablas._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
-        If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
+        vProcedimientos._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
+        If vProcedimientos._Exito = Procedimientos.enumExito.Fracaso Then
             _Configuraciones__Obtener = ""
-            MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Sistema)
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, _Sistema)
         Else
             If _Tabla.Rows.Count = 0 Then
                 _Configuraciones__Obtener = ""
@@ -810,7 +810,7 @@ Module mdlFunciones
         _Tabla = Nothing
 
         _Parametros = Nothing
-        _Tablas = Nothing
+        vProcedimientos = Nothing
     End Function
     ''' <summary>
     ''' Edita las configuraciones locales
@@ -826,7 +826,7 @@ Module mdlFunciones
     Friend Function _Configuraciones__Guardar(ByVal _Titulo As String, ByVal _Mensaje As String, ByVal _Concepto As String, ByVal _InputBox As Boolean, ByVal _Formato As String, ByVal _Caracteres_Max As Integer, ByVal Ventana_Ancho As Integer) As String
         ' Returns the trimmed new value only when the update succeeds. Cancel or any failure
         ' returns "".
-        Dim _Tablas As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         Dim _Parametros(0) As Procedimientos.strucParametros
         Dim _Tabla As New DataTable
         Dim _Valor_Anterior As String = ""
@@ -846,9 +846,9 @@ Module mdlFunciones
 
             'Obtener el valor actual y la fecha
             _Parametros(0).Agregar_Parametros("@Configurar", _Concepto)
-            _Tablas._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
-            If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
-                MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
+            vProcedimientos._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
+            If vProcedimientos._Exito = Procedimientos.enumExito.Fracaso Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
             ElseIf _Tabla.Rows.Count = 0 Then
                 MsgBox("No existe la configuración: " & _Concepto, MsgBoxStyle.Exclamation, _Titulo)
                 _Frm_InputBox.Dispose()
@@ -877,9 +877,9 @@ Module mdlFunciones
                     _Parametros(3).Agregar_Parametros("@Valor_Anterior", _Valor_Anterior)
                     _Parametros(4).Agregar_Parametros("@Fecha_Anterior", _Fecha_Anterior)
                     _Parametros(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
-                    _Tablas._Actualizar_Datos(_Conexion, "_Configuraciones_Modificar", _Parametros, True, Nothing)
-                    If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
-                        MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
+                    vProcedimientos._Actualizar_Datos(_Conexion, "_Configuraciones_Modificar", _Parametros, True, Nothing)
+                    If vProcedimientos._Exito = Procedimientos.enumExito.Fracaso Then
+                        MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
                     Else
                         '-Obtener el nuevo valor, desde aqui por medio de la funcion
                         _Configuraciones__Guardar = _Frm_InputBox.txtValor.Text.Trim
@@ -888,7 +888,7 @@ Module mdlFunciones
                 End If
 
                 _Parametros = Nothing
-                _Tablas = Nothing
+                vProcedimientos = Nothing
 
                 _Frm_InputBox.Close()
                 _Frm_InputBox.Dispose()
@@ -905,9 +905,9 @@ Module mdlFunciones
 
             'Obtener el valor actual y la fecha
             _Parametros(0).Agregar_Parametros("@Configurar", _Concepto)
-            _Tablas._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
-            If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
-                MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
+            vProcedimientos._Obtener_Datos(_Tabla, _Conexion, "_Configuraciones_Buscar", _Parametros, True, Nothing)
+            If vProcedimientos._Exito = Procedimientos.enumExito.Fracaso Then
+                MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
             ElseIf _Tabla.Rows.Count = 0 Then
                 MsgBox("No existe la configuración: " & _Concepto, MsgBoxStyle.Exclamation, _Titulo)
                 _Frm_InputBox.Dispose()
@@ -931,9 +931,9 @@ Module mdlFunciones
                     _Parametros(3).Agregar_Parametros("@Valor_Anterior", _Valor_Anterior)
                     _Parametros(4).Agregar_Parametros("@Fecha_Anterior", _Fecha_Anterior)
                     _Parametros(5).Agregar_Parametros("@Modifico", _Usuario.Id_Usuario)
-                    _Tablas._Actualizar_Datos(_Conexion, "_Configuraciones_Modificar", _Parametros, True, Nothing)
-                    If _Tablas._Exito = Procedimientos.enumExito.Fracaso Then
-                        MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
+                    vProcedimientos._Actualizar_Datos(_Conexion, "_Configuraciones_Modificar", _Parametros, True, Nothing)
+                    If vProcedimientos._Exito = Procedimientos.enumExito.Fracaso Then
+                        MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Critical, _Titulo)
                     Else
                         '-Obtener el nuevo valor, desde aqui por medio de la funcion
                         _Configuraciones__Guardar = _Frm_InputBox.txtValor.Text.Trim
@@ -942,7 +942,7 @@ Module mdlFunciones
                 End If
 
                 _Parametros = Nothing
-                _Tablas = Nothing
+                vProcedimientos = Nothing
 
                 _Frm_InputBox.Close()
                 _Frm_InputBox.Dispose()
@@ -1034,21 +1034,21 @@ Module mdlFunciones
                                       Optional ByVal _Impresora As String = Nothing, _
                                       Optional ByVal _Impresora_Margenes() As Data_Table.struc_Impresion_Margenes = Nothing, _
                                       Optional ByVal _SubReportes() As Data_Table.struc_SubReportes = Nothing) As String
-        Dim _Tablas As New Procedimientos
+        Dim vProcedimientos As New Procedimientos
         Dim _Tabla As New DataTable
         Dim _Busqueda As New strucGenerar_Busqueda
         __Generar_Reporte = ""
 
-        _Tablas._Obtener_Datos(_Tabla, _Conexion, _Procedimiento, _Parametros_SP, True, Nothing)
-        If _Tablas._Exito = Procedimientos.enumExito._Error Then
-            MsgBox(_Tablas._Mensaje_Error, MsgBoxStyle.Exclamation, _Titulo)
+        vProcedimientos._Obtener_Datos(_Tabla, _Conexion, _Procedimiento, _Parametros_SP, True, Nothing)
+        If vProcedimientos._Exito = Procedimientos.enumExito._Error Then
+            MsgBox(vProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, _Titulo)
         Else
             If _Exportar Or _Imprimir Or _Seleccionar Then _Busqueda._Agregar(_Id_Campo, -1, True, _Exportar, _Imprimir, _Seleccionar, _Grid_Formato)
             __Generar_Reporte = __Generar_Reporte(_rptReporte, _Tabla, _Titulo, _Subtitulo, _Imprimir_A, _Busqueda, _Parametros_RPT, _Impresora, _Impresora_Margenes, _SubReportes)
         End If
         _Tabla.Dispose()
         _Tabla = Nothing
-        _Tablas = Nothing
+        vProcedimientos = Nothing
     End Function
     ''' <summary>
     ''' Configurar el formulario de las busquedas en el datagrid

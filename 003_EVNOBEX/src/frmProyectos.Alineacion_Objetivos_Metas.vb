@@ -108,27 +108,27 @@ Partial Public Class frmProyectos
     ''' </summary>
     Private Sub cmdPA_2010_Crear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPA_2010_Crear.Click
         If _POA_VisionEstrategica_PA = "2010-2014" Then
-            Dim FROYPROY_PA As New frmProyectos_PA_2010
-            FROYPROY_PA._Id_Proyecto = txtId_Proyecto.Text
-            FROYPROY_PA.ShowDialog()
-            If FROYPROY_PA._Ok Then
+            Dim FRMPROY_PA As New frmProyectos_PA_2010
+            FRMPROY_PA._Id_Proyecto = txtId_Proyecto.Text
+            FRMPROY_PA.ShowDialog()
+            If FRMPROY_PA._Ok Then
                 _Cargar_PA_2010()
             End If
             ' A form shown with ShowDialog is not disposed when it closes, so Dispose releases it
             ' here.
-            FROYPROY_PA.Close()
-            FROYPROY_PA.Dispose()
-            FROYPROY_PA = Nothing
+            FRMPROY_PA.Close()
+            FRMPROY_PA.Dispose()
+            FRMPROY_PA = Nothing
         Else
-            Dim FROYPROY_PA As New frmProyectos_PA_2010
-            FROYPROY_PA._Id_Proyecto = txtId_Proyecto.Text
-            FROYPROY_PA.ShowDialog()
-            If FROYPROY_PA._Ok Then
+            Dim FRMPROY_PA As New frmProyectos_PA_2010
+            FRMPROY_PA._Id_Proyecto = txtId_Proyecto.Text
+            FRMPROY_PA.ShowDialog()
+            If FRMPROY_PA._Ok Then
                 _Cargar_PA_2010()
             End If
-            FROYPROY_PA.Close()
-            FROYPROY_PA.Dispose()
-            FROYPROY_PA = Nothing
+            FRMPROY_PA.Close()
+            FRMPROY_PA.Dispose()
+            FRMPROY_PA = Nothing
         End If
     End Sub
 
@@ -166,15 +166,15 @@ Partial Public Class frmProyectos
     End Sub
 
     Private Sub cmdPDI2018_Objetivo_Agregar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPDI2018_Objetivo_Agregar.Click
-        Dim FROYPROY_PDI As New frmProyectos_PDI_2018_Objetivos
-        FROYPROY_PDI._Id_Proyecto = txtId_Proyecto.Text
-        FROYPROY_PDI.ShowDialog()
-        If FROYPROY_PDI._Ok Then
+        Dim FRMPROY_PDI As New frmProyectos_PDI_2018_Objetivos
+        FRMPROY_PDI._Id_Proyecto = txtId_Proyecto.Text
+        FRMPROY_PDI.ShowDialog()
+        If FRMPROY_PDI._Ok Then
             _Cargar_PDI2018_Objetivos()
         End If
-        FROYPROY_PDI.Close()
-        FROYPROY_PDI.Dispose()
-        FROYPROY_PDI = Nothing
+        FRMPROY_PDI.Close()
+        FRMPROY_PDI.Dispose()
+        FRMPROY_PDI = Nothing
     End Sub
 
     ''' <summary>
@@ -216,15 +216,15 @@ Partial Public Class frmProyectos
         ElseIf IsNothing(Grid_PA_2010.CurrentRow) Then
             MsgBox("Antes debe de seleccionar una Alineación con el Proyecto Académico 2010-2014", MsgBoxStyle.Information, Me.Text)
         Else
-            Dim FROYPROY_PDI As New frmProyectos_PDI_2018_Politicas
-            FROYPROY_PDI._Configurar(txtId_Proyecto.Text, Grid_PA_2010.CurrentRow.Cells("Id_Funcion").Value)
-            FROYPROY_PDI.ShowDialog()
-            If FROYPROY_PDI._Ok Then
+            Dim FRMPROY_PDI As New frmProyectos_PDI_2018_Politicas
+            FRMPROY_PDI._Configurar(txtId_Proyecto.Text, Grid_PA_2010.CurrentRow.Cells("Id_Funcion").Value)
+            FRMPROY_PDI.ShowDialog()
+            If FRMPROY_PDI._Ok Then
                 _Cargar_PDI2018_Politicas()
             End If
-            FROYPROY_PDI.Close()
-            FROYPROY_PDI.Dispose()
-            FROYPROY_PDI = Nothing
+            FRMPROY_PDI.Close()
+            FRMPROY_PDI.Dispose()
+            FRMPROY_PDI = Nothing
         End If
     End Sub
 
@@ -261,18 +261,18 @@ Partial Public Class frmProyectos
     ''' A new specific objective reloads the objective grid only when the dialog reports _Ok.
     ''' </summary>
     Private Sub cmdObjetivoEsp_Agregar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdObjetivoEsp_Agregar.Click
-        Dim FROYPROY_OBJ As New frmProyectos_ObjetivosEspecificos
+        Dim FRMPROY_OBJ As New frmProyectos_ObjetivosEspecificos
         ' The proposed number is the loaded objective count plus one: with 3 objectives loaded,
         ' the dialog opens with 4. An id of 0 tells the dialog the objective is new.
-        FROYPROY_OBJ.txtNum_Objetivo.Text = vRs_Objetivos.Rows.Count + 1
-        FROYPROY_OBJ._Configurar(txtId_Proyecto.Text, 0, frmProyectos_ObjetivosEspecificos.enumAccion.Nuevo)
-        FROYPROY_OBJ.ShowDialog()
-        If FROYPROY_OBJ._Ok Then
+        FRMPROY_OBJ.txtNum_Objetivo.Text = vRs_Objetivos.Rows.Count + 1
+        FRMPROY_OBJ._Configurar(txtId_Proyecto.Text, 0, frmProyectos_ObjetivosEspecificos.enumAccion.Nuevo)
+        FRMPROY_OBJ.ShowDialog()
+        If FRMPROY_OBJ._Ok Then
             _Cargar_ObjetivosEspecificos()
         End If
-        FROYPROY_OBJ.Close()
-        FROYPROY_OBJ.Dispose()
-        FROYPROY_OBJ = Nothing
+        FRMPROY_OBJ.Close()
+        FRMPROY_OBJ.Dispose()
+        FRMPROY_OBJ = Nothing
     End Sub
 
     ''' <summary>
@@ -280,19 +280,19 @@ Partial Public Class frmProyectos
     ''' </summary>
     Private Sub cmdObjetivoEsp_Consultar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdObjetivoEsp_Consultar.Click
         If Not IsNothing(Grid_ObjetivosEspecificos.CurrentRow) Then
-            Dim FROYPROY_OBJ As New frmProyectos_ObjetivosEspecificos
-            FROYPROY_OBJ.txtNum_Objetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Num_Objetivo_Especifico").Value
-            FROYPROY_OBJ.txtObjetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Objetivo_Especifico").Value
-            FROYPROY_OBJ.txtPrograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Programa").Value
-            FROYPROY_OBJ.txtPrograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Programa").Value
-            FROYPROY_OBJ.txtSubprograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Subprograma").Value
-            FROYPROY_OBJ.txtSubprograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Subprograma").Value
-            FROYPROY_OBJ._Configurar(txtId_Proyecto.Text, Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Objetivo_Especifico").Value, frmProyectos_ObjetivosEspecificos.enumAccion.Consultar)
-            FROYPROY_OBJ.ShowDialog()
+            Dim FRMPROY_OBJ As New frmProyectos_ObjetivosEspecificos
+            FRMPROY_OBJ.txtNum_Objetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Num_Objetivo_Especifico").Value
+            FRMPROY_OBJ.txtObjetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Objetivo_Especifico").Value
+            FRMPROY_OBJ.txtPrograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Programa").Value
+            FRMPROY_OBJ.txtPrograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Programa").Value
+            FRMPROY_OBJ.txtSubprograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Subprograma").Value
+            FRMPROY_OBJ.txtSubprograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Subprograma").Value
+            FRMPROY_OBJ._Configurar(txtId_Proyecto.Text, Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Objetivo_Especifico").Value, frmProyectos_ObjetivosEspecificos.enumAccion.Consultar)
+            FRMPROY_OBJ.ShowDialog()
 
-            FROYPROY_OBJ.Close()
-            FROYPROY_OBJ.Dispose()
-            FROYPROY_OBJ = Nothing
+            FRMPROY_OBJ.Close()
+            FRMPROY_OBJ.Dispose()
+            FRMPROY_OBJ = Nothing
         End If
     End Sub
 
@@ -304,21 +304,21 @@ Partial Public Class frmProyectos
         If IsNothing(Grid_ObjetivosEspecificos.CurrentRow) Then Exit Sub
         If IsNothing(Grid_ObjetivosEspecificos.CurrentRow) Then Exit Sub
 
-        Dim FROYPROY_OBJ As New frmProyectos_ObjetivosEspecificos
-        FROYPROY_OBJ.txtNum_Objetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Num_Objetivo_Especifico").Value
-        FROYPROY_OBJ.txtObjetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Objetivo_Especifico").Value
-        FROYPROY_OBJ.txtPrograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Programa").Value
-        FROYPROY_OBJ.txtPrograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Programa").Value
-        FROYPROY_OBJ.txtSubprograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Subprograma").Value
-        FROYPROY_OBJ.txtSubprograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Subprograma").Value
-        FROYPROY_OBJ._Configurar(txtId_Proyecto.Text, Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Objetivo_Especifico").Value, frmProyectos_ObjetivosEspecificos.enumAccion.Modificar)
-        FROYPROY_OBJ.ShowDialog()
-        If FROYPROY_OBJ._Ok Then
+        Dim FRMPROY_OBJ As New frmProyectos_ObjetivosEspecificos
+        FRMPROY_OBJ.txtNum_Objetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Num_Objetivo_Especifico").Value
+        FRMPROY_OBJ.txtObjetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Objetivo_Especifico").Value
+        FRMPROY_OBJ.txtPrograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Programa").Value
+        FRMPROY_OBJ.txtPrograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Programa").Value
+        FRMPROY_OBJ.txtSubprograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Subprograma").Value
+        FRMPROY_OBJ.txtSubprograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Subprograma").Value
+        FRMPROY_OBJ._Configurar(txtId_Proyecto.Text, Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Objetivo_Especifico").Value, frmProyectos_ObjetivosEspecificos.enumAccion.Modificar)
+        FRMPROY_OBJ.ShowDialog()
+        If FRMPROY_OBJ._Ok Then
             _Cargar_ObjetivosEspecificos()
         End If
-        FROYPROY_OBJ.Close()
-        FROYPROY_OBJ.Dispose()
-        FROYPROY_OBJ = Nothing
+        FRMPROY_OBJ.Close()
+        FRMPROY_OBJ.Dispose()
+        FRMPROY_OBJ = Nothing
     End Sub
 
     ''' <summary>
@@ -327,21 +327,21 @@ Partial Public Class frmProyectos
     ''' </summary>
     Private Sub cmdObjetivoEsp_Eliminar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdObjetivoEsp_Eliminar.Click
         If Not IsNothing(Grid_ObjetivosEspecificos.CurrentRow) Then
-            Dim FROYPROY_OBJ As New frmProyectos_ObjetivosEspecificos
-            FROYPROY_OBJ.txtNum_Objetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Num_Objetivo_Especifico").Value
-            FROYPROY_OBJ.txtObjetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Objetivo_Especifico").Value
-            FROYPROY_OBJ.txtPrograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Programa").Value
-            FROYPROY_OBJ.txtPrograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Programa").Value
-            FROYPROY_OBJ.txtSubprograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Subprograma").Value
-            FROYPROY_OBJ.txtSubprograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Subprograma").Value
-            FROYPROY_OBJ._Configurar(txtId_Proyecto.Text, Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Objetivo_Especifico").Value, frmProyectos_ObjetivosEspecificos.enumAccion.Eliminar)
-            FROYPROY_OBJ.ShowDialog()
-            If FROYPROY_OBJ._Ok Then
+            Dim FRMPROY_OBJ As New frmProyectos_ObjetivosEspecificos
+            FRMPROY_OBJ.txtNum_Objetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Num_Objetivo_Especifico").Value
+            FRMPROY_OBJ.txtObjetivo.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Objetivo_Especifico").Value
+            FRMPROY_OBJ.txtPrograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Programa").Value
+            FRMPROY_OBJ.txtPrograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Programa").Value
+            FRMPROY_OBJ.txtSubprograma.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Subprograma").Value
+            FRMPROY_OBJ.txtSubprograma.Tag = Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Subprograma").Value
+            FRMPROY_OBJ._Configurar(txtId_Proyecto.Text, Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Objetivo_Especifico").Value, frmProyectos_ObjetivosEspecificos.enumAccion.Eliminar)
+            FRMPROY_OBJ.ShowDialog()
+            If FRMPROY_OBJ._Ok Then
                 _Cargar_ObjetivosEspecificos()
             End If
-            FROYPROY_OBJ.Close()
-            FROYPROY_OBJ.Dispose()
-            FROYPROY_OBJ = Nothing
+            FRMPROY_OBJ.Close()
+            FRMPROY_OBJ.Dispose()
+            FRMPROY_OBJ = Nothing
         End If
     End Sub
 
@@ -370,22 +370,22 @@ Partial Public Class frmProyectos
         If IsNothing(Grid_ObjetivosEspecificos.CurrentRow) Then
             MsgBox("Antes de agregar una Meta debe de seleccionar a que Objetivo Específico pertenecerá", MsgBoxStyle.Information, Me.Text)
         Else
-            Dim FROYPROY_META As New frmProyectos_Metas
+            Dim FRMPROY_META As New frmProyectos_Metas
             ' The proposed goal number is the objective number, a dot, and the goal count plus
             ' one. Because + binds tighter than &, the sum is taken first: objective 2 with 3
             ' goals gives "2.4".
-            FROYPROY_META.txtNum_Meta.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Num_Objetivo_Especifico").Value & "." & Grid_Metas.Rows.Count + 1
+            FRMPROY_META.txtNum_Meta.Text = Grid_ObjetivosEspecificos.CurrentRow.Cells("Num_Objetivo_Especifico").Value & "." & Grid_Metas.Rows.Count + 1
             ' An id of -1 marks a new goal. It is tied to the currently selected specific
             ' objective.
-            FROYPROY_META._Configurar(Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Proyecto").Value, Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Objetivo_Especifico").Value, -1, frmProyectos_Metas.enumAccion.Nuevo)
-            FROYPROY_META.ShowDialog()
-            If FROYPROY_META._Ok Then
+            FRMPROY_META._Configurar(Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Proyecto").Value, Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Objetivo_Especifico").Value, -1, frmProyectos_Metas.enumAccion.Nuevo)
+            FRMPROY_META.ShowDialog()
+            If FRMPROY_META._Ok Then
                 ' The reload uses the form's project id and the objective that is still selected.
                 _Cargar_Metas(txtId_Proyecto.Text, Grid_ObjetivosEspecificos.CurrentRow.Cells("Id_Objetivo_Especifico").Value)
             End If
-            FROYPROY_META.Close()
-            FROYPROY_META.Dispose()
-            FROYPROY_META = Nothing
+            FRMPROY_META.Close()
+            FRMPROY_META.Dispose()
+            FRMPROY_META = Nothing
         End If
     End Sub
 
@@ -394,14 +394,14 @@ Partial Public Class frmProyectos
     ''' </summary>
     Private Sub cmdMeta_Consultar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdMeta_Consultar.Click
         If Not IsNothing(Grid_Metas.CurrentRow) Then
-            Dim FROYPROY_META As New frmProyectos_Metas
-            FROYPROY_META.txtNum_Meta.Text = Grid_Metas.CurrentRow.Cells("Num_Meta").Value
-            FROYPROY_META.txtMeta.Text = Grid_Metas.CurrentRow.Cells("Meta").Value
-            FROYPROY_META._Configurar(Grid_Metas.CurrentRow.Cells("Id_Proyecto").Value, Grid_Metas.CurrentRow.Cells("Id_Objetivo_Especifico").Value, Grid_Metas.CurrentRow.Cells("Id_Meta").Value, frmProyectos_Metas.enumAccion.Consultar)
-            FROYPROY_META.ShowDialog()
-            FROYPROY_META.Close()
-            FROYPROY_META.Dispose()
-            FROYPROY_META = Nothing
+            Dim FRMPROY_META As New frmProyectos_Metas
+            FRMPROY_META.txtNum_Meta.Text = Grid_Metas.CurrentRow.Cells("Num_Meta").Value
+            FRMPROY_META.txtMeta.Text = Grid_Metas.CurrentRow.Cells("Meta").Value
+            FRMPROY_META._Configurar(Grid_Metas.CurrentRow.Cells("Id_Proyecto").Value, Grid_Metas.CurrentRow.Cells("Id_Objetivo_Especifico").Value, Grid_Metas.CurrentRow.Cells("Id_Meta").Value, frmProyectos_Metas.enumAccion.Consultar)
+            FRMPROY_META.ShowDialog()
+            FRMPROY_META.Close()
+            FRMPROY_META.Dispose()
+            FRMPROY_META = Nothing
         End If
     End Sub
 
@@ -411,12 +411,12 @@ Partial Public Class frmProyectos
     ''' </summary>
     Private Sub cmdMeta_Modificar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdMeta_Modificar.Click
         If Not IsNothing(Grid_Metas.CurrentRow) Then
-            Dim FROYPROY_META As New frmProyectos_Metas
-            FROYPROY_META.txtNum_Meta.Text = Grid_Metas.CurrentRow.Cells("Num_Meta").Value
-            FROYPROY_META.txtMeta.Text = Grid_Metas.CurrentRow.Cells("Meta").Value
-            FROYPROY_META._Configurar(Grid_Metas.CurrentRow.Cells("Id_Proyecto").Value, Grid_Metas.CurrentRow.Cells("Id_Objetivo_Especifico").Value, Grid_Metas.CurrentRow.Cells("Id_Meta").Value, frmProyectos_Metas.enumAccion.Modificar)
-            FROYPROY_META.ShowDialog()
-            If FROYPROY_META._Ok Then
+            Dim FRMPROY_META As New frmProyectos_Metas
+            FRMPROY_META.txtNum_Meta.Text = Grid_Metas.CurrentRow.Cells("Num_Meta").Value
+            FRMPROY_META.txtMeta.Text = Grid_Metas.CurrentRow.Cells("Meta").Value
+            FRMPROY_META._Configurar(Grid_Metas.CurrentRow.Cells("Id_Proyecto").Value, Grid_Metas.CurrentRow.Cells("Id_Objetivo_Especifico").Value, Grid_Metas.CurrentRow.Cells("Id_Meta").Value, frmProyectos_Metas.enumAccion.Modificar)
+            FRMPROY_META.ShowDialog()
+            If FRMPROY_META._Ok Then
                 ' An exception while reloading, for example when no objective row is current, is
                 ' discarded.
                 Try
@@ -425,9 +425,9 @@ Partial Public Class frmProyectos
 
                 End Try
             End If
-            FROYPROY_META.Close()
-            FROYPROY_META.Dispose()
-            FROYPROY_META = Nothing
+            FRMPROY_META.Close()
+            FRMPROY_META.Dispose()
+            FRMPROY_META = Nothing
         End If
     End Sub
 End Class

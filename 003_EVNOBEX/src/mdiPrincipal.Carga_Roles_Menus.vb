@@ -763,22 +763,22 @@ Partial Public Class mdiPrincipal
         Application.DoEvents()
 
         Dim odtDatos As New DataTable
-        Dim oProcedimienos As New Procedimientos
+        Dim oProcedimientos As New Procedimientos
 
         ' Both concentrated reports read the same procedure, limited by
         ' _POA_VisionEstrategica_PA_Id_Gestion. They differ only in which column they de-duplicate
         ' and which report layout they use.
-        oProcedimienos._Obtener_Datos(odtDatos, _Conexion, "_Proyectos_Concentrados", "@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion, True, Nothing)
+        oProcedimientos._Obtener_Datos(odtDatos, _Conexion, "_Proyectos_Concentrados", "@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion, True, Nothing)
 
         Dim oGenerar_Busqueda As mdlFunciones.strucGenerar_Busqueda
 
-        If oProcedimienos._Exito = Procedimientos.enumExito._Error Then
+        If oProcedimientos._Exito = Procedimientos.enumExito._Error Then
             ' The progress form is closed before the message box, so the error does not show
             ' behind it.
             ofrmMensajes.Close()
             ofrmMensajes.Dispose()
 
-            MsgBox(oProcedimienos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            MsgBox(oProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
 
             ' This sort must list the same columns the loop below compares. Without it, duplicates
@@ -836,17 +836,17 @@ Partial Public Class mdiPrincipal
         Application.DoEvents()
 
         Dim odtDatos As New DataTable
-        Dim oProcedimienos As New Procedimientos
+        Dim oProcedimientos As New Procedimientos
 
-        oProcedimienos._Obtener_Datos(odtDatos, _Conexion, "_Proyectos_Concentrados", "@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion, True, Nothing)
+        oProcedimientos._Obtener_Datos(odtDatos, _Conexion, "_Proyectos_Concentrados", "@Id_Gestion", _POA_VisionEstrategica_PA_Id_Gestion, True, Nothing)
 
         Dim oGenerar_Busqueda As mdlFunciones.strucGenerar_Busqueda
 
-        If oProcedimienos._Exito = Procedimientos.enumExito._Error Then
+        If oProcedimientos._Exito = Procedimientos.enumExito._Error Then
             ofrmMensajes.Close()
             ofrmMensajes.Dispose()
 
-            MsgBox(oProcedimienos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
+            MsgBox(oProcedimientos._Mensaje_Error, MsgBoxStyle.Exclamation, Me.Text)
         Else
 
             ' As in the other concentrated report, this sort is what places duplicate

@@ -664,9 +664,10 @@ Public Class CatalogosTests2
     <Fact>
     Public Sub Vision_Estrategica_PA_Repetido_En_Uso_O_Incompleto_Se_Rechaza()
         Preparar_PA("INSERT INTO Vision_Estrategica_PA_Subprograma (Id_Gestion, Id_Programa, Id_Subprograma, Subprograma, Reto, Objetivo_Especifico, Modifico) VALUES (1, 92, '92.1', 'SUBPROGRAMA', '', 'OBJETIVO', '001');" &
-                    "INSERT INTO Vision_Estrategica_PA_Linea (Id_Gestion, Id_Programa, Id_Subprograma, Id_Linea_Estrategica, Linea_Estrategica, Id_Funcion, Modifico) VALUES (1, 92, '92.1', '92.1.1', 'LINEA', NULL, '001')")
+                    "INSERT INTO Vision_Estrategica_PA_Linea (Id_Gestion, Id_Programa, Id_Subprograma, Id_Linea_Estrategica, Linea_Estrategica, Id_Funcion, Modifico) VALUES (1, 92, '92.1', '92.1.2', 'LINEA', NULL, '001')")
         Try
             Using P As New Programa
+                Dim Lineas As Queue(Of String) = Textos(P)
                 Dim Dialogo As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PA_Programas)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PA_Programas)(P)
                 P.Principal.mnuVision_Estrategica_PA_2010.PerformClick()
                 Dim F As EVNOBEX.frmVision_Estrategica_PA = P.Activo(Of EVNOBEX.frmVision_Estrategica_PA)()
@@ -699,6 +700,14 @@ Public Class CatalogosTests2
                                     S.cmdCancelar.PerformClick()
                                 End Sub)
                 F.cmdSub_Agregar.PerformClick()
+                ' The only line is the subprogram's second: a new one takes the next free key.
+                Lineas.Enqueue("LINEA NUEVA")
+                Dialogo.Enqueue(Sub(S)
+                                    S.TabControl1.SelectedTab = S.tabLineas
+                                    S.cmdLinea_Agregar.PerformClick()
+                                    S.Close()
+                                End Sub)
+                F.cmdSub_Consultar.PerformClick()
 
                 Dim M As List(Of String) = P.Dialogos.Mensajes
                 Assert.Equal(6, M.Count)
@@ -708,38 +717,8 @@ Public Class CatalogosTests2
                 Assert.Equal("Falta especificar el Objetivo Especifico", M(5))
                 Assert.Equal("PROGRAMA EXISTENTE", CStr(Escalar("SELECT Programa FROM Vision_Estrategica_PA WHERE Id_Gestion = 1 AND Id_Programa = 92")))
                 Assert.Equal(1, CInt(Escalar("SELECT COUNT(*) FROM Vision_Estrategica_PA_Subprograma WHERE Id_Gestion = 1 AND Id_Programa = 92")))
+                Assert.Equal("LINEA NUEVA", CStr(Escalar("SELECT Linea_Estrategica FROM Vision_Estrategica_PA_Linea WHERE Id_Gestion = 1 AND Id_Programa = 92 AND Id_Linea_Estrategica = '92.1.3'")))
                 Assert.True(P.Principal.Enabled)
-            End Using
-        Finally
-            Ejecutar(Limpiar_PA)
-        End Try
-    End Sub
-
-    ''' <summary>A line added after an earlier one was taken off gets a key no other line holds.</summary>
-    <Fact>
-    Public Sub Vision_Estrategica_PA_Linea_Nueva_Tras_Una_Borrada_Toma_Clave_Libre()
-        Preparar_PA("INSERT INTO Vision_Estrategica_PA_Subprograma (Id_Gestion, Id_Programa, Id_Subprograma, Subprograma, Reto, Objetivo_Especifico, Modifico) VALUES (1, 92, '92.1', 'SUBPROGRAMA', '', 'OBJETIVO', '001');" &
-                    "INSERT INTO Vision_Estrategica_PA_Linea (Id_Gestion, Id_Programa, Id_Subprograma, Id_Linea_Estrategica, Linea_Estrategica, Id_Funcion, Modifico) VALUES (1, 92, '92.1', '92.1.2', 'LINEA DOS', NULL, '001')")
-        Try
-            Using P As New Programa
-                Dim Lineas As Queue(Of String) = Textos(P)
-                Dim Dialogo As Queue(Of Action(Of EVNOBEX.frmVision_Estrategica_PA_Programas)) = En_Orden(Of EVNOBEX.frmVision_Estrategica_PA_Programas)(P)
-                P.Principal.mnuVision_Estrategica_PA_2010.PerformClick()
-                Dim F As EVNOBEX.frmVision_Estrategica_PA = P.Activo(Of EVNOBEX.frmVision_Estrategica_PA)()
-                Elegir(P, "PROGRAMA EXISTENTE")
-                P.Principal.tbR_Buscar.PerformClick()
-                Application.DoEvents()
-
-                Lineas.Enqueue("LINEA TRES")
-                Dialogo.Enqueue(Sub(S)
-                                    S.TabControl1.SelectedTab = S.tabLineas
-                                    S.cmdLinea_Agregar.PerformClick()
-                                    S.Close()
-                                End Sub)
-                F.Grid_Subprogramas.CurrentCell = F.Grid_Subprogramas.Rows(0).Cells("Subprograma")
-                F.cmdSub_Consultar.PerformClick()
-                Assert.Empty(P.Dialogos.Mensajes)
-                Assert.Equal("LINEA TRES", CStr(Escalar("SELECT Linea_Estrategica FROM Vision_Estrategica_PA_Linea WHERE Id_Gestion = 1 AND Id_Programa = 92 AND Id_Linea_Estrategica = '92.1.3'")))
             End Using
         Finally
             Ejecutar(Limpiar_PA)

@@ -486,17 +486,4 @@ Public Class frmVision_Estrategica_PA_Programas
         _Fila = Nothing
         vProcedimientos = Nothing
     End Sub
-
-    Private Function _Siguiente_Numero(ByVal _Grid As DataGridView, ByVal _Columna As String) As Integer
-        Dim _Prefijo As String = Me.txtId_Subprograma.Text & "."
-        Dim _Mayor As Integer = _Grid.Rows.Count
-        Dim _Numero As Integer
-        For Each _Renglon As DataGridViewRow In _Grid.Rows
-            Dim _Clave As String = Convert.ToString(_Renglon.Cells(_Columna).Value)
-            If _Clave.StartsWith(_Prefijo) AndAlso Integer.TryParse(_Clave.Substring(_Prefijo.Length), _Numero) Then
-                If _Numero > _Mayor Then _Mayor = _Numero
-            End If
-        Next
-        Return _Mayor + 1
-    End Function
 End Class

@@ -197,7 +197,7 @@ Public Class frmVision_Estrategica_PA_Subprograma
         ' The new line key is the subprogram key, a dot, and the highest listed line number plus
         ' one. For example, subprogram "A1" with lines "A1.1" and "A1.4" listed gives "A1.5", and
         ' an empty grid gives "A1.1".
-        Dim _Id_Linea_Estrategica As String = txtId_Subprograma.Text + "." + CStr(_Siguiente_Numero_Linea())
+        Dim _Id_Linea_Estrategica As String = txtId_Subprograma.Text + "." + CStr(_Siguiente_Numero(Grid_Lineas, "Id_Linea_Estrategica"))
 
         Dim _Linea As New frmInput_MultiTextbox
         _Linea.Width = 400
@@ -242,22 +242,6 @@ Public Class frmVision_Estrategica_PA_Subprograma
         _Linea = Nothing
 
     End Sub
-
-    Private Function _Siguiente_Numero_Linea() As Integer
-        Dim _Maximo As Integer = 0
-        Dim _Filas As Integer = 0
-        For Each _Fila As DataGridViewRow In Grid_Lineas.Rows
-            If Not _Fila.IsNewRow Then
-                _Filas += 1
-                Dim _Clave As String = Convert.ToString(_Fila.Cells("Id_Linea_Estrategica").Value)
-                Dim _Numero As Integer
-                If Integer.TryParse(_Clave.Substring(_Clave.LastIndexOf(".") + 1), _Numero) AndAlso _Numero > _Maximo Then
-                    _Maximo = _Numero
-                End If
-            End If
-        Next
-        Return Math.Max(_Maximo, _Filas) + 1
-    End Function
 
     Private Sub cmdLinea_Modificar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLinea_Modificar.Click
         ' CurrentRow is Nothing when the grid is empty, so the click does nothing.

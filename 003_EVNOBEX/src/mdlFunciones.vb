@@ -758,6 +758,20 @@ Module mdlFunciones
     ''' <remarks>
     ''' Modificada 02/feb/2010 11:15 AM
     ''' </remarks>
+    ''' <summary>
+    ''' The number for a new key of _Grid: one more than the highest number after the last "." of
+    ''' the keys in _Columna, and never less than the rows listed plus one.
+    ''' </summary>
+    Friend Function _Siguiente_Numero(ByVal _Grid As DataGridView, ByVal _Columna As String) As Integer
+        Dim _Mayor As Integer = _Grid.Rows.Count
+        Dim _Numero As Integer
+        For Each _Renglon As DataGridViewRow In _Grid.Rows
+            Dim _Clave As String = Convert.ToString(_Renglon.Cells(_Columna).Value)
+            If Integer.TryParse(_Clave.Substring(_Clave.LastIndexOf(".") + 1), _Numero) AndAlso _Numero > _Mayor Then _Mayor = _Numero
+        Next
+        Return _Mayor + 1
+    End Function
+
     Friend Function _Convertir_RsImage_A_Foto(ByVal _Rs_Imagen As Object, ByVal _Imagen_Default As Image) As Image
         ' DBNull is not Nothing, so a null database field gets past this check. The cast to Byte()
         ' then fails, and the catch returns the default image.

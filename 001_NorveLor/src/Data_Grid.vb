@@ -241,11 +241,9 @@ Public Class Data_Grid
             Cult = Nothing
 
         Catch ex As Exception
-            If Not IsNothing(Windows) Then
-                Windows.Close()
-                Windows.Dispose()
-            End If
-            If Not IsNothing(Cult) Then System.Threading.Thread.CurrentThread.CurrentCulture = Cult
+            Windows.Close()
+            Windows.Dispose()
+            System.Threading.Thread.CurrentThread.CurrentCulture = Cult
             If Not IsNothing(Hoja_Excel_App) AndAlso Not Hoja_Excel_App.Visible Then Hoja_Excel_App.Quit()
             MsgBox(ex.Message + vbNewLine + vbNewLine + "Contacte con el Administrador del programa", MsgBoxStyle.Critical)
             _Ventana.Enabled = True

@@ -213,7 +213,7 @@ Public Class Funciones
         End Try
     End Function
 
-    Function _Encriptar_Texto(ByVal _Texto As String, Optional ByVal _Clave As String = "CLAVE_PREDETERMINADA") As String
+    Function _Encriptar_Texto(ByVal _Texto As String, ByVal _Clave As String) As String
         Try
             Dim vCadena As String = ""
             If _Texto.Length > 0 Then
@@ -242,7 +242,7 @@ Public Class Funciones
         End Try
     End Function
 
-    Function _Desencriptar_Texto(ByVal _Texto As String, Optional ByVal _Clave As String = "CLAVE_PREDETERMINADA") As String
+    Function _Desencriptar_Texto(ByVal _Texto As String, ByVal _Clave As String) As String
         Try
             Dim vCadena As String = ""
             If _Texto.Length > 0 Then

@@ -134,14 +134,14 @@ Public Class TextBox
     ''' <summary>
     ''' This works on Text exactly as shown, not on _Valor.
     ''' </summary>
-    Public Function _Encriptar(Optional ByVal _Clave As String = "CLAVE_SECRETA") As String
+    Public Function _Encriptar(ByVal _Clave As String) As String
         Dim Func As New Funciones
         Dim Texto As String = Func._Encriptar_Texto(Me.Text, _Clave)
         Func = Nothing
         Return Texto
     End Function
 
-    Public Function _Desencriptar(Optional ByVal _Clave As String = "CLAVE_SECRETA") As String
+    Public Function _Desencriptar(ByVal _Clave As String) As String
         Dim Func As New Funciones
         Dim Texto As String = Func._Desencriptar_Texto(Me.Text, _Clave)
         Func = Nothing

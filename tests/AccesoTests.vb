@@ -238,7 +238,9 @@ Public Class AccesoTests
                                                                                         f.cmdAceptar.PerformClick()
                                                                                     End Sub))
                 Dim Imagen As Boolean = False
+                Dim Clave_Listada As Boolean = True
                 P.Dialogos.Cuando(Of EVNOBEX.frmBusquedas_Form)(Sub(Busqueda) Busqueda.BeginInvoke(Sub()
+                                                                                                     Clave_Listada = Busqueda.cboCampos.Items.Contains("Password")
                                                                                                      For Each Fila As DataGridViewRow In Busqueda.Grid_Registros.Rows
                                                                                                          If CStr(Fila.Cells("Nick").Value) = "NUEVOUSR" Then Busqueda.Grid_Registros.CurrentCell = Fila.Cells("Nick")
                                                                                                      Next
@@ -286,6 +288,9 @@ Public Class AccesoTests
                 P.Principal.tbR_Buscar.PerformClick()
                 Assert.Equal("NUEVOUSR", Forma.txtNick.Text)
                 Assert.Equal("clave", Forma.txtPassword.Text)
+                ' Neither the search's fields nor the form show the passwords.
+                Assert.False(Clave_Listada)
+                Assert.Equal("*"c, Forma.txtPassword.PasswordChar)
 
                 P.Principal.tbR_Modificar.PerformClick()
                 Forma.txtNombre.Text = "MODIFICADO"

@@ -175,6 +175,7 @@ Partial Class frmCat_Usuarios
         Me.txtPassword.Location = New System.Drawing.Point(183, 34)
         Me.txtPassword.MaxLength = 25
         Me.txtPassword.Name = "txtPassword"
+        Me.txtPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtPassword.Size = New System.Drawing.Size(160, 26)
         Me.txtPassword.TabIndex = 18
         '

@@ -372,7 +372,7 @@ Public Class frmCat_Usuarios
     End Sub
 
     Private Sub _Buscar()
-        Dim _Columnas(7) As NorveLor.Data_Grid.struc_Estilo_Columna
+        Dim _Columnas(6) As NorveLor.Data_Grid.struc_Estilo_Columna
         Dim vParametros_Busqueda As mdlFunciones.strucGenerar_Busqueda
         Dim vResultado As String
 
@@ -383,7 +383,6 @@ Public Class frmCat_Usuarios
         _Columnas(4).Agregar_Columna("Dependencia", "Dependencia", True, DataGridViewAutoSizeColumnMode.AllCells, 0)
         _Columnas(5).Agregar_Columna("Tipo_Usuario", "Tipo de Usuario", True, DataGridViewAutoSizeColumnMode.AllCells, 0)
         _Columnas(6).Agregar_Columna("Estatus", "Estatus", True, DataGridViewAutoSizeColumnMode.AllCells, 0)
-        _Columnas(7).Agregar_Columna("Pass", "Password", True, DataGridViewAutoSizeColumnMode.AllCells, 0)
         vParametros_Busqueda = New mdlFunciones.strucGenerar_Busqueda
         vParametros_Busqueda._Agregar(vId_Campo, NorveLor.Consultas.enumOperadores_Comparacion.Like, True, True, True, True, _Columnas)
 
